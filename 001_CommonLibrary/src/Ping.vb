@@ -1,0 +1,3 @@
+<Serializable>
+Public Class Ping
+End Class

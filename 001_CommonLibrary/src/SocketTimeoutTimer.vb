@@ -1,0 +1,16 @@
+Imports System
+Imports System.Timers
+
+Public Class SocketTimeoutTimer
+  Inherits Timer
+
+  Public Sub New(ByVal Timeout As Double)
+    MyBase.New(Timeout)
+  End Sub
+
+  Public Sub Restart_timeout()
+    MyBase.Dispose()
+  End Sub
+
+  Public connectionNumber As Integer
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class FormServer
+	Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,64 @@
+Partial Class FormServer
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents DataGridViewTextBoxColumn458 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn91 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn460 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn461 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn92 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn462 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn463 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn464 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn465 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn466 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn467 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn468 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn469 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn93 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn569 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn570 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn114 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn571 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn572 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn573 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn574 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn575 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn576 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn577 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn578 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn115 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn583 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn584 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn585 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn586 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn587 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn588 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn117 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn589 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn590 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn591 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn592 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn118 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn593 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn594 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn595 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn596 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn597 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn598 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn119 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn599 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn600 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn601 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn602 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn120 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn603 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn604 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn605 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn606 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn607 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn608 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn121 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn609 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn610 As DataGridViewTextBoxColumn
+
+End Class

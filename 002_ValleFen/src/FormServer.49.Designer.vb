@@ -1,0 +1,49 @@
+Partial Class FormServer
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents DataGridViewTextBoxColumn2687 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2688 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2689 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2690 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn560 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2691 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2692 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2693 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2694 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2695 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2696 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn561 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2697 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2698 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2699 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2700 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn562 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2701 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2702 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2703 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2704 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2705 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2706 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn563 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2707 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2708 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2709 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2710 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn564 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2711 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2712 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2713 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2714 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2715 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2716 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn565 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2717 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2718 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2719 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2720 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn566 As DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2721 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2722 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2723 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2724 As DataGridViewTextBoxColumn
+End Class

@@ -1,0 +1,5 @@
+Partial Class FormServer
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents DataGridViewCheckBoxColumn427 As DataGridViewCheckBoxColumn
+End Class

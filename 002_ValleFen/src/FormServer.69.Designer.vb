@@ -1,0 +1,4 @@
+Partial Class FormServer
+    Inherits System.Windows.Forms.Form
+
+End Class
