@@ -224,7 +224,7 @@ Partial Public Class Database
 
     Public Function Get_Last_Id_ComputerName(ComputerName) As Int64
         Dim strquery As String
-        strquery = tf.Nk() & Trim(Escape(ComputerName)) & tf.@as
+        strquery = tf.Nk() & Trim(Escape(ComputerName)) & tf.[as]
         Get_Last_Id_ComputerName = 0
 
         Using cmd = QueryReaderStart(strquery, Nothing)
@@ -272,7 +272,7 @@ Partial Public Class Database
 
     Public Function Get_Last_User_Used_a_Computer(Id_Computer) As Object
         Dim strquery As String
-        strquery = tf.Nl() & Escape(Id_Computer) & tf.@as
+        strquery = tf.Nl() & Escape(Id_Computer) & tf.[as]
 
         If Is_MSSQL Then
             strquery = tf.NM() & Escape(Id_Computer) & tf.Nm()
@@ -296,7 +296,7 @@ Partial Public Class Database
 
     End Function
 
-    Public Function AlreadyExist(table As TableList, where As String, values As Dictionary(Of String, Object), Optional top As String = Nothing)
+    Public Function AlreadyExist(table As TableList, where As String, Optional values As Dictionary(Of String, Object) = Nothing, Optional top As String = Nothing)
 
         'Costruzione della query
         Dim select_from As String = tf.A()
@@ -548,7 +548,7 @@ Partial Public Class Database
         End Using
 
         For Each riga In ReportSoftware
-            where = tf.nk & Escape(riga.NomeSoftware) & tf.nL & Escape(riga.VersioneSoftware) & tf.nl & Escape(riga.Vendor) & tf.@as
+            where = tf.nk & Escape(riga.NomeSoftware) & tf.nL & Escape(riga.VersioneSoftware) & tf.nl & Escape(riga.Vendor) & tf.[as]
             strquery1 = tf.nM & where
 
             Using cmd = QueryReaderStart(strquery1, Nothing)

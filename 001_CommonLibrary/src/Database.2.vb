@@ -72,7 +72,7 @@ Partial Public Class Database
         sql = ta.tf.A
 
         If Not persistence Then
-            result = AlreadyExist(ITAssetTool.DataType.TableList.SoftwarePc, ta.tf.dn, New Dictionary(Of String, Object) From {{ta.tf.dO, Id_Computer}, {ta.tf.do, ManagementDate.DateTimeToEpoch(Date.Now.Date)}, {ta.tf.dP, ManagementDate.DateTimeToEpoch(Date.Now.AddDays(1))}}, Nothing)
+            result = AlreadyExist(TableList.SoftwarePc, ta.tf.dn, New Dictionary(Of String, Object) From {{ta.tf.dO, Id_Computer}, {ta.tf.do, ManagementDate.DateTimeToEpoch(Date.Now.Date)}, {ta.tf.dP, ManagementDate.DateTimeToEpoch(Date.Now.AddDays(1))}}, Nothing)
             'FIX per skipepare i controlli delle data 
             If result = 0 Then
                 'Se non c'e' allora inserisco le informazioni nuove e modificate 
@@ -81,7 +81,7 @@ Partial Public Class Database
                 Next
             End If
         Else
-            result = AlreadyExist(ITAssetTool.DataType.TableList.SoftwarePc, ta.tf.dn, New Dictionary(Of String, Object) From {{ta.tf.dO, Id_Computer}, {ta.tf.do, ManagementDate.DateTimeToEpoch(Date.Now.Date)}, {ta.tf.dP, ManagementDate.DateTimeToEpoch(Date.Now.AddDays(1))}}, Nothing)
+            result = AlreadyExist(TableList.SoftwarePc, ta.tf.dn, New Dictionary(Of String, Object) From {{ta.tf.dO, Id_Computer}, {ta.tf.do, ManagementDate.DateTimeToEpoch(Date.Now.Date)}, {ta.tf.dP, ManagementDate.DateTimeToEpoch(Date.Now.AddDays(1))}}, Nothing)
             'FIX per skipepare i controlli delle data 
             If result = 0 Then
                 'Se non c'e' allora inserisco le informazioni nuove e modificate 
@@ -125,7 +125,7 @@ Partial Public Class Database
 
         For i = 0 To SoftwareRecived.Count - 1
             If Not SoftwareRecived(i).NomeSoftware.Contains(ta.tf.dr) Or Not SoftwareRecived(i).VersioneSoftware.Contains(ta.tf.dr) Or Not SoftwareRecived(i).Vendor.Contains(ta.tf.dr) Then
-                Dim result As Object = AlreadyExist(ITAssetTool.DataType.TableList.Software, ta.tf.ds, New Dictionary(Of String, Object) From {{ta.tf.BH, SoftwareRecived(i).NomeSoftware}, {ta.tf.bE, SoftwareRecived(i).VersioneSoftware}, {ta.tf.dS, SoftwareRecived(i).Vendor}}, Nothing)
+                Dim result As Object = AlreadyExist(TableList.Software, ta.tf.ds, New Dictionary(Of String, Object) From {{ta.tf.BH, SoftwareRecived(i).NomeSoftware}, {ta.tf.bE, SoftwareRecived(i).VersioneSoftware}, {ta.tf.dS, SoftwareRecived(i).Vendor}}, Nothing)
                 If result <= 0 Then
                     Try
                         Dim query As String = AddSoftware(Id_Computer, SoftwareRecived(i), data, sql)

@@ -37,7 +37,7 @@ Partial Public Class Database
                 ' Each branch decrypts the message only for its own id; records with any other id
                 ' are never decrypted and keep only computer name, source and id. The index into
                 ' vet is the 0-based line of the decrypted text, fixed per id.
-                Dim vet() = AES.AES_Decrypt(Message, Database.pippa).Split(vbCrLf)
+                Dim vet() = AES.AES_Decrypt(Message, Me.pippa).Split(vbCrLf)
                 ' A message with too few lines raises IndexOutOfRangeException, which is
                 ' swallowed, so the field keeps its earlier value instead of failing the whole
                 ' record.
@@ -56,7 +56,7 @@ Partial Public Class Database
                 source = vbNullChar
             End If
             If id = 4634 Then
-                Dim vet() = AES.AES_Decrypt(Message, Database.pippa).Split(vbCrLf)
+                Dim vet() = AES.AES_Decrypt(Message, Me.pippa).Split(vbCrLf)
                 Try
                     Dim last_index As Integer = vet(4).LastIndexOf("\")
                     log_type = vet(4).Substring(last_index + 1).Trim
@@ -91,7 +91,7 @@ Partial Public Class Database
                 End If
             End If
             If id = 4624 Then
-                Dim vet() = AES.AES_Decrypt(Message, Database.pippa).Split(vbCrLf)
+                Dim vet() = AES.AES_Decrypt(Message, Me.pippa).Split(vbCrLf)
                 Try
                     Dim last_index As Integer = vet(18).LastIndexOf("\")
                     log_type = vet(18).Substring(last_index + 1).Trim
@@ -149,7 +149,7 @@ Partial Public Class Database
                 End If
             End If
             If id = 4740 Then
-                Dim vet() = AES.AES_Decrypt(Message, Database.pippa).Split(vbCrLf)
+                Dim vet() = AES.AES_Decrypt(Message, Me.pippa).Split(vbCrLf)
                 Try
                     Dim last_index As Integer = vet(10).LastIndexOf("\")
                     log_type = vet(10).Substring(last_index + 1).Trim
@@ -171,7 +171,7 @@ Partial Public Class Database
                 End Try
             End If
             If id = 4720 Then
-                Dim vet() = AES.AES_Decrypt(Message, Database.pippa).Split(vbCrLf)
+                Dim vet() = AES.AES_Decrypt(Message, Me.pippa).Split(vbCrLf)
                 Try
                     Dim last_index As Integer = vet(10).LastIndexOf("\")
                     log_type = vet(10).Substring(last_index + 1).Trim
@@ -186,7 +186,7 @@ Partial Public Class Database
                 user = vbNullChar
             End If
             If id = 4722 Then
-                Dim vet() = AES.AES_Decrypt(Message, Database.pippa).Split(vbCrLf)
+                Dim vet() = AES.AES_Decrypt(Message, Me.pippa).Split(vbCrLf)
                 Try
                     Dim last_index As Integer = vet(10).LastIndexOf("\")
                     log_type = vet(10).Substring(last_index + 1).Trim
@@ -201,7 +201,7 @@ Partial Public Class Database
                 user = vbNullChar
             End If
             If id = 4723 Then
-                Dim vet() = AES.AES_Decrypt(Message, Database.pippa).Split(vbCrLf)
+                Dim vet() = AES.AES_Decrypt(Message, Me.pippa).Split(vbCrLf)
                 Try
                     Dim last_index As Integer = vet(10).LastIndexOf("\")
                     log_type = vet(10).Substring(last_index + 1).Trim
@@ -221,7 +221,7 @@ Partial Public Class Database
                 user = vbNullChar
             End If
             If id = 4724 Then
-                Dim vet() = AES.AES_Decrypt(Message, Database.pippa).Split(vbCrLf)
+                Dim vet() = AES.AES_Decrypt(Message, Me.pippa).Split(vbCrLf)
                 Try
                     Dim last_index As Integer = vet(10).LastIndexOf("\")
                     log_type = vet(10).Substring(last_index + 1).Trim
@@ -236,7 +236,7 @@ Partial Public Class Database
                 user = vbNullChar
             End If
             If id = 4725 Then
-                Dim vet() = AES.AES_Decrypt(Message, Database.pippa).Split(vbCrLf)
+                Dim vet() = AES.AES_Decrypt(Message, Me.pippa).Split(vbCrLf)
                 Try
                     Dim last_index As Integer = vet(10).LastIndexOf("\")
                     log_type = vet(10).Substring(last_index + 1).Trim
@@ -251,7 +251,7 @@ Partial Public Class Database
                 user = vbNullChar
             End If
             If id = 4726 Then
-                Dim vet() = AES.AES_Decrypt(Message, Database.pippa).Split(vbCrLf)
+                Dim vet() = AES.AES_Decrypt(Message, Me.pippa).Split(vbCrLf)
                 Try
                     Dim last_index As Integer = vet(10).LastIndexOf("\")
                     log_type = vet(10).Substring(last_index + 1).Trim
@@ -266,7 +266,7 @@ Partial Public Class Database
                 user = vbNullChar
             End If
             If id = 4727 Then
-                Dim vet() = AES.AES_Decrypt(Message, Database.pippa).Split(vbCrLf)
+                Dim vet() = AES.AES_Decrypt(Message, Me.pippa).Split(vbCrLf)
                 Try
                     Dim last_index As Integer = vet(10).LastIndexOf("\")
                     log_type = vet(10).Substring(last_index + 1).Trim
@@ -281,7 +281,7 @@ Partial Public Class Database
                 user = vbNullChar
             End If
             If id = 4728 Then
-                Dim vet() = AES.AES_Decrypt(Message, Database.pippa).Split(vbCrLf)
+                Dim vet() = AES.AES_Decrypt(Message, Me.pippa).Split(vbCrLf)
                 Try
                     Dim last_index As Integer = vet(10).LastIndexOf("\")
                     log_type = vet(10).Substring(last_index + 1).Trim
@@ -296,7 +296,7 @@ Partial Public Class Database
                 user = vbNullChar
             End If
             If id = 4729 Then
-                Dim vet() = AES.AES_Decrypt(Message, Database.pippa).Split(vbCrLf)
+                Dim vet() = AES.AES_Decrypt(Message, Me.pippa).Split(vbCrLf)
                 Try
                     Dim last_index As Integer = vet(10).LastIndexOf("\")
                     log_type = vet(10).Substring(last_index + 1).Trim
@@ -318,7 +318,7 @@ Partial Public Class Database
                 End Try
             End If
             If id = 4730 Then
-                Dim vet() = AES.AES_Decrypt(Message, Database.pippa).Split(vbCrLf)
+                Dim vet() = AES.AES_Decrypt(Message, Me.pippa).Split(vbCrLf)
                 Try
                     Dim last_index As Integer = vet(10).LastIndexOf("\")
                     log_type = vet(10).Substring(last_index + 1).Trim
@@ -333,7 +333,7 @@ Partial Public Class Database
                 user = vbNullChar
             End If
             If id = 4767 Then
-                Dim vet() = AES.AES_Decrypt(Message, Database.pippa).Split(vbCrLf)
+                Dim vet() = AES.AES_Decrypt(Message, Me.pippa).Split(vbCrLf)
                 Try
                     Dim last_index As Integer = vet(10).LastIndexOf("\")
                     log_type = vet(10).Substring(last_index + 1).Trim
@@ -348,7 +348,7 @@ Partial Public Class Database
                 user = vbNullChar
             End If
             If id = 4625 Then
-                Dim vet() = AES.AES_Decrypt(Message, Database.pippa).Split(vbCrLf)
+                Dim vet() = AES.AES_Decrypt(Message, Me.pippa).Split(vbCrLf)
                 Try
                     Dim last_index As Integer = vet(12).LastIndexOf("\")
                     log_type = vet(12).Substring(last_index + 1).Trim
@@ -403,7 +403,7 @@ Partial Public Class Database
                 End If
             End If
             If id = 528 Then
-                Dim vet() = AES.AES_Decrypt(Message, Database.pippa).Split(vbCrLf)
+                Dim vet() = AES.AES_Decrypt(Message, Me.pippa).Split(vbCrLf)
                 Try
                     Dim last_index As Integer = vet(2).LastIndexOf("\")
                     log_type = vet(2).Substring(last_index + 1).Trim
@@ -458,7 +458,7 @@ Partial Public Class Database
                 End If
             End If
             If id = 529 Then
-                Dim vet() = AES.AES_Decrypt(Message, Database.pippa).Split(vbCrLf)
+                Dim vet() = AES.AES_Decrypt(Message, Me.pippa).Split(vbCrLf)
                 Try
                     Dim last_index As Integer = vet(4).LastIndexOf("\")
                     log_type = vet(4).Substring(last_index + 1).Trim
@@ -513,7 +513,7 @@ Partial Public Class Database
                 End If
             End If
             If id = 644 Then
-                Dim vet() = AES.AES_Decrypt(Message, Database.pippa).Split(vbCrLf)
+                Dim vet() = AES.AES_Decrypt(Message, Me.pippa).Split(vbCrLf)
                 Try
                     Dim last_index As Integer = vet(2).LastIndexOf("\")
                     log_type = vet(2).Substring(last_index + 1).Trim
@@ -560,7 +560,7 @@ Partial Public Class Database
             ' Only log type and description are read; level, user and category stay the null
             ' character.
             If Trim(id) = 4647 Then
-                Dim vet() = AES.AES_Decrypt(Message, Database.pippa).Split(vbCrLf)
+                Dim vet() = AES.AES_Decrypt(Message, Me.pippa).Split(vbCrLf)
                 Try
                     Dim last_index As Integer = vet(4).LastIndexOf("\")
                     log_type = vet(4).Substring(last_index + 1).Trim
@@ -573,7 +573,7 @@ Partial Public Class Database
                 End Try
             End If
             If Trim(id) = 538 Then
-                Dim vet() = AES.AES_Decrypt(Message, Database.pippa).Split(vbCrLf)
+                Dim vet() = AES.AES_Decrypt(Message, Me.pippa).Split(vbCrLf)
                 Try
                     Dim last_index As Integer = vet(2).LastIndexOf("\")
                     log_type = vet(2).Substring(last_index + 1).Trim
@@ -592,14 +592,14 @@ Partial Public Class Database
             End If
             ' Every stored field is encrypted with the same key, Database.pippa, including the
             ' computer name and the fields left at their default.
-            Computername = AES.AES_Encrypt(Computername, Database.pippa)
-            source = AES.AES_Encrypt(source, Database.pippa)
-            id = AES.AES_Encrypt(Trim(id), Database.pippa)
+            Computername = AES.AES_Encrypt(Computername, Me.pippa)
+            source = AES.AES_Encrypt(source, Me.pippa)
+            id = AES.AES_Encrypt(Trim(id), Me.pippa)
             ' Only log type is lowercased before encryption; all other fields keep their case.
-            log_type = AES.AES_Encrypt(log_type.ToLower, Database.pippa)
+            log_type = AES.AES_Encrypt(log_type.ToLower, Me.pippa)
             ' Trim does not remove the null-character default, so an unset user is stored as that
             ' character encrypted.
-            user = AES.AES_Encrypt(Trim(user), Database.pippa)
+            user = AES.AES_Encrypt(Trim(user), Me.pippa)
             ' This must run before the encryption below, because the ciphertext can no longer be
             ' split. Only the text after the last backslash is kept, so "A\B\C" becomes "C". The
             ' "@" lines of 4624 and 4625 can still hold backslashes at this point.
@@ -607,11 +607,11 @@ Partial Public Class Database
                 Dim vettore() As String = Category.Split("\")
                 Category = vettore(vettore.Length - 1)
             End If
-            Category = AES.AES_Encrypt(Category, Database.pippa)
-            description = AES.AES_Encrypt(description, Database.pippa)
-            level = AES.AES_Encrypt(level, Database.pippa)
-            Message = AES.AES_Encrypt(Message, Database.pippa)
-            Data = AES.AES_Encrypt(Data, Database.pippa)
+            Category = AES.AES_Encrypt(Category, Me.pippa)
+            description = AES.AES_Encrypt(description, Me.pippa)
+            level = AES.AES_Encrypt(level, Me.pippa)
+            Message = AES.AES_Encrypt(Message, Me.pippa)
+            Data = AES.AES_Encrypt(Data, Me.pippa)
             Dim Evento As New ITAssetTool.DataType.Evento(Computername, id, user, source, log_type, description, Category, level, Message, Data, Data, 0)
             Return Evento
         Else

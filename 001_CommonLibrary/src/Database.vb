@@ -213,7 +213,7 @@ Partial Public Class Database
     Protected Shared instanceSqlite_ As Database = Nothing
     Protected Shared instanceMSSql_ As Database = Nothing
 
-    Private Function Escape(str As String) As String
+    Friend Function Escape(str As String) As String
         If str Is Nothing Then
             Return str
         End If
@@ -308,7 +308,7 @@ Partial Public Class Database
         Return rows
     End Function
 
-    Private Function GetConnectionString(Optional AdditionalParams As String = Nothing, Optional MSSQL_parameters As ZALVAVIAConfig = Nothing, Optional Is_MSSQLParam As Boolean = False) As Object
+    Private Function GetConnectionString(Optional AdditionalParams As String = Nothing, Optional MSSQL_parameters As ZALVAVIAConfig = Nothing, Optional Is_MSSQLParam As Boolean = False) As String
         Dim connection_string = Conn_Stringa + Path_ + trattino + AdditionalParams
         If Is_MSSQLParam = True Then
             Dim ist = MSSQL_parameters.MSSqlIstance.Split("\")
@@ -317,7 +317,7 @@ Partial Public Class Database
                 If MSSQL_parameters.SQLUser = CurrentUserLoggedOn Then
                     dbinstance = FullName
                 End If
-                connection_string = _Addr + ist(0) + Pt + MSSQL_parameters.SQLPort + User + MSSQL_parameters.SQLUser + Pwd + MSSQL_parameters.SQLPassword + Initc + dbinstance
+                connection_string = _Addr + ist(0) + Pt + MSSQL_parameters.SQLPort + User_ + MSSQL_parameters.SQLUser + Pwd + MSSQL_parameters.SQLPassword + Initc + dbinstance
             Catch ex As Exception
                 Console.WriteLine(ex.ToString)
             End Try

@@ -17,6 +17,11 @@ Public Class Logger
     LOG_WARNING = 3
     LOG_INFO = 2
     LOG_DEBUG = 1
+    ' Other names that the callers of every part use for the levels above.
+    CRITICAL = LOG_CRIT : FAIL = LOG_ERR : ERR = LOG_ERR : [ERROR] = LOG_ERR : ERROR_MESSAGE = LOG_ERR
+    WARNING = LOG_WARNING : ALERT = LOG_WARNING
+    INFO = LOG_INFO : LOG = LOG_INFO : INFORMATION = LOG_INFO : NORMAL = LOG_INFO : NOTICE = LOG_INFO : THIS_MESSAGE = LOG_INFO : SYSTEM_MESSAGE = LOG_INFO
+    DEBUG = LOG_DEBUG
   End Enum
 
   Public Shared Sub Log(ByVal level As ErrorLevel, ByVal message As String, Optional ByVal id_event As Integer = 0)

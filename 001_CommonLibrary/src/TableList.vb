@@ -26,4 +26,20 @@ Public Enum TableList
     SyslogConfig
     Smnp
     Share
+    Alert
+    Alert_Eni
+    Alert_Euro
+    Alert_Exel
+    Alert_It
+    Alert_Votal
+    Alert_Sicilia
+    ' Other names under which callers name the tables above.
+    TabVar = Tab_Var
+    Tab_Variables = Tab_Var
+    TbTabVar = Tab_Var
+    Temporary = Tab_Var
+    CounterAlert = Tab_Var
+    Eventi = Security
+    Credentials = Login
+    SyslogHost = Syslog
 End Enum

@@ -19,7 +19,6 @@ Imports System.Timers
 Imports System.Management
 Imports System.Data.OleDb
 Imports System.Data.SqlClient
-Imports Interop
 Partial Public Class FormServer
 
     Inherits System.Windows.Forms.Form

@@ -2,6 +2,7 @@ Imports System.IO
 Imports System.Text.RegularExpressions
 Imports CommonLibrary
 Imports CommonLibrary.ITAssetTool.DataType
+Imports CommonLibrary.ManagementDate
 
 Partial Public Class FormServer
     Inherits Form

@@ -217,7 +217,7 @@ Partial Public Class FormServer
     End Sub
 
     Private Sub DataGridView5_CellClick_1(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView5.CellClick
-        SyslogQ = AddWhere(sender, SyslogQ, ctrl).ToString
+        SyslogQ = EasyQuery.AddWhere(sender, SyslogQ, ctrl).ToString
         TextBox1.Text = SyslogQ
         If Not TextBox1.Text.ToString.Contains(baa.bai.Js) Then TextBox1.ForeColor = Color.Black
     End Sub
@@ -462,7 +462,7 @@ Partial Public Class FormServer
         End If
     End Sub
     Private Sub ProcessDataGrid2_CellContentClick(sender As Object, e As DataGridViewCellEventArgs)
-        Reportprocess = AddWhere(sender, Reportprocess, ctrl).ToString
+        Reportprocess = EasyQuery.AddWhere(sender, Reportprocess, ctrl).ToString
         TextBox1.Text = Reportprocess
     End Sub
 

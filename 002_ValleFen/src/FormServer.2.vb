@@ -272,7 +272,7 @@ Partial Public Class FormServer
 
             ' Runs the timer's handler at once, on this thread, passing on this event's sender and
             ' arguments.
-            Timer1_Tick(sender, e)
+            Timer1_Tick_1(sender, e)
             ctrl = False
 
             Bt_Update.Enabled = False

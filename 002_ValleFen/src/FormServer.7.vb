@@ -221,7 +221,7 @@ Partial Public Class FormServer
 
 
                     If samrecord.Mode = My.Resources.Str.cm Then
-                        For Each os In Listaos
+                        For Each os As ZALVAVIAOperatingSystem In Listaos
                             Dim pc As Computer() = db.GetComputer(My.Resources.Str.LQ & os.Id_Computer & My.Resources.Str.eT, True)
                             Dim indexuser As String = db.Get_Last_User_Used_a_Computer(pc(0).Id)
                             If Not ListauserOs.Contains(indexuser) Then ListauserOs.Add(indexuser)

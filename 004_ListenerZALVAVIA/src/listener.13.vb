@@ -13,7 +13,7 @@ Partial Module listener
     Private date_prepolling As DateTime
     Private SUBSRIPTION_ACTIVE As Boolean
     Public Master As Boolean
-    Private PurgeTimer As System.Timers.Timer
+    Private PurgeTimer As New System.Timers.Timer
     Private tocco As String
 
     Sub Main()

@@ -14,9 +14,9 @@ Partial Module listener
     Public config As DataType.ZALVAVIAConfig
 
     Private AuditUndecrypted As List(Of DataType.TabVar)
-    Public AES As AES_Encryptor
+    Public AES As New AES_Encryptor
     Public pippa As String
-    Private CheckConnectedTimer As System.Timers.Timer
+    Private CheckConnectedTimer As New System.Timers.Timer
 #Disable Warning IDE0044 ' Aggiungi il modificatore di sola lettura
     Private Unencrypted As Boolean
 #Enable Warning IDE0044 ' Aggiungi il modificatore di sola lettura

@@ -65,7 +65,7 @@ Partial Module listener
                 Dim TabVarList As New List(Of TabVar)
                 ' This is the counter record for this computer and alert. The Value of its first
                 ' entry is compared against Recurrence below.
-                TabVarList = GetTabVar(ListenerTexts.CounterKeyPrefix() & Computer.ComputerName, CurrentAudit, Nothing, Nothing, ListenerTexts.EmptyText())
+                TabVarList = db.GetTabVar(ListenerTexts.CounterKeyPrefix() & Computer.ComputerName, CurrentAudit, Nothing, Nothing, ListenerTexts.EmptyText())
                 For Each alt As Alert In AlertList
                     Dim counter As Integer = 0
                     If TabVarList.Count > 0 Then
@@ -458,7 +458,7 @@ Partial Module listener
                 ' This is read before the mail is sent so the event record is added only once. Its
                 ' key joins the alert name, the separator and the event's record Id, stored under
                 ' the computer id.
-                TabVarList_unique = GetTabVar(ListenerTexts.AlertedEventKey(), CStr(id_computer), CurrentAudit & ListenerTexts.KeySeparator() & CType(ev, DbRecord).Id, Nothing, ListenerTexts.EmptyText())
+                TabVarList_unique = db.GetTabVar(ListenerTexts.AlertedEventKey(), CStr(id_computer), CurrentAudit & ListenerTexts.KeySeparator() & CType(ev, DbRecord).Id, Nothing, ListenerTexts.EmptyText())
                 'se trovato==1 e il log non ha già generato alert, aggiorna/inserisci record in tabvar per il pc corrente e alert corrente e valore del record
                 If trovato_concatenazione_and = True And filtro_type = True Then
                     ' This lists every rule row of the alert with its concatenation, object type
@@ -482,7 +482,7 @@ Partial Module listener
                         ' record is added only when none exists yet, so repeated checks store it
                         ' once.
                         If TabVarList_unique.Count = 0 Then
-                            AddTabVar(ListenerTexts.AlertedEventKey(), id_computer, CurrentAudit & ListenerTexts.KeySeparator() & CType(ev, DbRecord).Id)
+                            db.AddTabVar(ListenerTexts.AlertedEventKey(), id_computer, CurrentAudit & ListenerTexts.KeySeparator() & CType(ev, DbRecord).Id)
                             ' Alert generato quindi lo metto nella lista
                             ListComputerAlerted.Add(id_computer)
                         End If
@@ -493,12 +493,12 @@ Partial Module listener
 
                     Console.WriteLine(Now() & ListenerTexts.AuditCheckLog())
 
-                    If CInt(AlreadyExist(TableList.TabVar, ListenerTexts.TabVarFilterStart() & Computer.ComputerName & ListenerTexts.TabVarFilterValue() & CurrentAudit & ListenerTexts.FilterEnd(), Nothing, Nothing)) = 0 Then
-                        AddTabVar(ListenerTexts.CounterKeyPrefix() & Computer.ComputerName, CurrentAudit, ListenerTexts.InitialCounter())
+                    If CInt(db.AlreadyExist(TableList.TabVar, ListenerTexts.TabVarFilterStart() & Computer.ComputerName & ListenerTexts.TabVarFilterValue() & CurrentAudit & ListenerTexts.FilterEnd(), Nothing, Nothing)) = 0 Then
+                        db.AddTabVar(ListenerTexts.CounterKeyPrefix() & Computer.ComputerName, CurrentAudit, ListenerTexts.InitialCounter())
                     Else
                         Dim TabVarCounterList As New List(Of TabVar)
-                        TabVarCounterList = GetTabVar(ListenerTexts.CounterKeyPrefix() & Computer.ComputerName, CurrentAudit, Nothing, Nothing, ListenerTexts.EmptyText())
-                        UpdateTabVar(ListenerTexts.CounterKeyPrefix() & Computer.ComputerName, CurrentAudit, TabVarCounterList.Item(0).Value + 1, ListenerTexts.EmptyText())
+                        TabVarCounterList = db.GetTabVar(ListenerTexts.CounterKeyPrefix() & Computer.ComputerName, CurrentAudit, Nothing, Nothing, ListenerTexts.EmptyText())
+                        db.UpdateTabVar(ListenerTexts.CounterKeyPrefix() & Computer.ComputerName, CurrentAudit, TabVarCounterList.Item(0).Value + 1, ListenerTexts.EmptyText())
                     End If
                 End If
                 'codice per ZALVAVIA-96: se recovery == true
@@ -506,7 +506,7 @@ Partial Module listener
                 'allora spedisci mail recovery con lista di tutti gli alert (vedi parsing o drawgrid), svuota tabvar per il pc/alert corrente
                 Dim AlertList_unique As List(Of Alert)
                 'Cerca informazioni se è valorizzato il parametro "Recovery" per l'alert inquestione 
-                AlertList_unique = GetAlert(CType(ListenerTexts.AlertFilterStart() &
+                AlertList_unique = db.GetAlert(CType(ListenerTexts.AlertFilterStart() &
                                                         CurrentAudit &
                                                         ListenerTexts.FilterEnd(), Object))
                 ' Only the first rule row returned for this alert name decides whether recovery is
@@ -520,7 +520,7 @@ Partial Module listener
                     If AlertList_unique.Item(0).Recover Then
                         'TabVarlist contiene la lista delle anomalie che hanno generato un alert inserito nella tabvar
                         'Il contatore aumenta ogni qual volta è stata trovata un anomali  
-                        If GetTabVar(ListenerTexts.AlertedEventKey(), CStr(id_computer), CurrentAudit & ListenerTexts.KeySeparator() & CType(ev, DbRecord).Id, Nothing, ListenerTexts.EmptyText()).Count > 0 _
+                        If db.GetTabVar(ListenerTexts.AlertedEventKey(), CStr(id_computer), CurrentAudit & ListenerTexts.KeySeparator() & CType(ev, DbRecord).Id, Nothing, ListenerTexts.EmptyText()).Count > 0 _
                             And trovato_concatenazione_and = False And Not ListComputerAlerted.Contains(id_computer) _
                             And trovato_concatenazione_or Then
 
@@ -531,10 +531,10 @@ Partial Module listener
                                     email_content += ListenerTexts.ContentSeparator() & single_alert.ObjectTM & ListenerTexts.QuerySeparator() & single_alert.Query
                                 End If
                             Next
-                            Dim mail_text As String = ListenerTexts.RecoveryMailHeader() & Computer.ComputerName & ListenerTexts.RecoveryMailAlertLabel() & CurrentAudit & ListenerTexts.MailCriteriaLabel() & email_content & ListenerTexts.RecoveryMailLastUserLabel() & Get_Last_User_Used_a_Computer(id_computer)
+                            Dim mail_text As String = ListenerTexts.RecoveryMailHeader() & Computer.ComputerName & ListenerTexts.RecoveryMailAlertLabel() & CurrentAudit & ListenerTexts.MailCriteriaLabel() & email_content & ListenerTexts.RecoveryMailLastUserLabel() & db.Get_Last_User_Used_a_Computer(id_computer)
                             Send_Mail(Email, ListenerTexts.RecoveryMailSubject() & CurrentAudit, mail_text)
                             ' Alert Recovery generato quindi lo tolgo dalla tabvar
-                            RemoveTabVar(ListenerTexts.AlertedEventKey(), id_computer, CurrentAudit & ListenerTexts.KeySeparator() & CType(ev, DbRecord).Id)
+                            db.RemoveTabVar(ListenerTexts.AlertedEventKey(), id_computer, CurrentAudit & ListenerTexts.KeySeparator() & CType(ev, DbRecord).Id)
                         End If
                     End If
                 End If

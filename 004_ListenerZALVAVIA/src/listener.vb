@@ -645,6 +645,12 @@ Partial Module listener
                 AlertNew(NewAlert, auditedComputer, AlertList, Unencrypted)
 
                 AlertAudit(NewAlert, CLASSIC_READING_EVENT, auditedComputer, IDComputer)
+                AlertComputer(NewAlert, auditedComputer, IDComputer)
+                AlertOS(NewAlert, current_os, auditedComputer, IDComputer)
+                AlertSoftware(NewAlert, current_software, auditedComputer, IDComputer)
+                AlertService(NewAlert, current_services, auditedComputer, IDComputer)
+                AlertDisk(NewAlert, current_disk, auditedComputer, IDComputer)
+                If current_user IsNot Nothing Then AlertUser(NewAlert, current_user, auditedComputer, IDComputer)
                 'End NEW ALERT
 
 

@@ -290,7 +290,7 @@ Module Syslog
         Return ret
     End Function
     Public Function VerificaKey(ByVal mail As String, Optional ByVal no_internet_chk As Boolean = False) As Boolean
-        Dim request As HttpWebRequest = CType(WebRequest.Create(ai.aj.V() & mail), HttpWebRequest)
+        Dim request As HttpWebRequest = CType(WebRequest.Create(System.Configuration.ConfigurationManager.AppSettings("key_url") & mail), HttpWebRequest)
         Dim oProxy As IWebProxy
         oProxy = WebRequest.GetSystemWebProxy()
 

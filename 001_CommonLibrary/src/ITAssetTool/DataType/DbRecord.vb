@@ -9,10 +9,13 @@ Namespace ITAssetTool.DataType
         Protected ReadDate_ As Integer
         Public Sub New()
         End Sub
-        Public ReadOnly Property Id As Integer
+        Public Property Id As Integer
             Get
                 Return RecordId_
             End Get
+            Set(value As Integer)
+                RecordId_ = value
+            End Set
         End Property
 
         Public ReadOnly Property ReadDate As Integer

@@ -23,7 +23,7 @@ Namespace ITAssetTool.DataType
             ' Same date handling as Service: a DateTime goes through
             ' ManagementDate.DateTimeToEpoch, and anything else must already be numeric.
             If TypeOf (datepc) Is DateTime Then
-                datepc_ = CommonLibrary.ITAssetTool.ManagementDate.DateTimeToEpoch(CType(datepc, Date))
+                datepc_ = ManagementDate.DateTimeToEpoch(CType(datepc, Date))
             Else
                 datepc_ = datepc
             End If

@@ -23,7 +23,7 @@ Namespace ITAssetTool.DataType
             caption_ = caption
             StartMode_ = StartMode
             If TypeOf (datepc) Is DateTime Then
-                datepc_ = CommonLibrary.ITAssetTool.ManagementDate.DateTimeToEpoch(CType(datepc, Date))
+                datepc_ = ManagementDate.DateTimeToEpoch(CType(datepc, Date))
             Else
                 datepc_ = datepc
             End If

@@ -1,0 +1,38 @@
+''' <summary>
+''' Texts of ScanNowPC: filters, separators and warranty states.
+''' </summary>
+Public Class cKeys
+    Public Const Nothing_word As String = ""
+    Public Const Semicolon As String = ";"
+    Public Const Separator As String = "', '"
+    Public Const Bs As String = "\"
+    Public Const isMonitored As String = ""
+    Public Const Likelocalhostpercent As String = "ComputerName LIKE '"
+    Public Const percent As String = "%'"
+    Public Const IdEvid_Computer As String = "Id_Computer = '"
+    Public Const ASource As String = "' AND Source = '"
+    Public Const Atype As String = "' AND Type = '"
+    Public Const AID_Eventid_event As String = "' AND IdEvent = '"
+    Public Const Amessage As String = "' AND Message = '"
+    Public Const ADatepc As String = "' AND Datepc LIKE '"
+    Public Const InWarranty As String = "In Warranty"
+    Public Const OutOfWarranty As String = "Out of Warranty"
+    Public Const NoData As String = "No Data"
+    ' Names that give only a number give no hint of their text: they hold none.
+    Public Const Text0209 As String = ""
+    Public Const Text0234_End As String = ""
+    Public Const Text0234_Start As String = ""
+    Public Const text0134 As String = ""
+    Public Const text0163 As String = ""
+    Public Const text0164 As String = ""
+    Public Const text0165 As String = ""
+    Public Const text0171 As String = ""
+    Public Const text0174 As String = ""
+    Public Const text0175 As String = ""
+    Public Const text0233_End As String = ""
+    Public Const text0233_start As String = ""
+    Public Const text0236 As String = ""
+    Public Const text0241 As String = ""
+    Public Const text0261 As String = ""
+    Public Const text0263 As String = ""
+End Class
