@@ -69,10 +69,13 @@ Partial Public Class FormServer
         Return filter
     End Function
 
-    ''' <summary>Computer names by computer Id, for the grids that show the name of a record's computer.</summary>
+    ''' <summary>
+    ''' Computer names by computer Id, from the computers the Computers tab read, for the grids that
+    ''' show the name of a record's computer (an unknown Id shows as itself).
+    ''' </summary>
     Private Function ComputerNames() As Dictionary(Of String, String)
         Dim names As New Dictionary(Of String, String)
-        For Each c As Computer In db.GetComputer(Nothing, False)
+        For Each c As Computer In PopulatedComputers
             names(CStr(c.Id)) = c.ComputerName
         Next
         Return names

@@ -5,6 +5,10 @@ Imports CommonLibrary
 Partial Public Class FormServer
     Inherits System.Windows.Forms.Form
 
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
     Private Sub FormServer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Instance = Me
         AES = New AES_Encryptor

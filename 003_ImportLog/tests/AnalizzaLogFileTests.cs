@@ -18,11 +18,13 @@ namespace ImportLog.Tests
         private static readonly Type Module1 = Type.GetType("ImportLog.Module1, ImportLog", true);
         private readonly string dir = Path.Combine(Path.GetTempPath(), "importlog-" + Guid.NewGuid().ToString("N"));
         private readonly SQLiteConnection conn;
+        private readonly string connString;
 
         public AnalizzaLogFileTests()
         {
             Directory.CreateDirectory(dir);
-            conn = new SQLiteConnection("Data Source=" + Path.Combine(dir, "test.db"));
+            connString = "Data Source=" + Path.Combine(dir, "test.db");
+            conn = new SQLiteConnection(connString);
             conn.Open();
             using (var cmd = new SQLiteCommand(SyslogTable, conn)) cmd.ExecuteNonQuery();
             var db = (Database)FormatterServices.GetUninitializedObject(typeof(Database));
@@ -51,9 +53,13 @@ namespace ImportLog.Tests
         private List<string> Stored()
         {
             var rows = new List<string>();
-            using (var cmd = new SQLiteCommand("SELECT Source, Message FROM Syslog", conn))
-            using (var r = cmd.ExecuteReader())
-                while (r.Read()) rows.Add(r.GetString(0) + " " + r.GetString(1));
+            using (var c = new SQLiteConnection(connString))
+            using (var cmd = new SQLiteCommand("SELECT Source, Message FROM Syslog", c))
+            {
+                c.Open();
+                using (var r = cmd.ExecuteReader())
+                    while (r.Read()) rows.Add(r.GetString(0) + " " + r.GetString(1));
+            }
             return rows;
         }
 

@@ -43,7 +43,8 @@ Public Class ReceiveTests
             {"m_Security", New List(Of Evento)}, {"m_Services", New List(Of Service)},
             {"m_Display", New List(Of Display)}, {"m_Startup", New List(Of Startup)},
             {"m_Network", New List(Of Network)}, {"m_Printer", New List(Of Printer)},
-            {"m_Share", New List(Of Share)}, {"m_PurchaseDate", "-1"}}
+            {"m_Share", New List(Of Share)}, {"m_PurchaseDate", "-1"},
+            {"m_Office", ""}, {"m_Resolution", "1920x1080"}, {"m_Notebook", ""}, {"m_MonitorSize", ""}}
         For Each kv In values
             GetType(clsWMI).GetField(kv.Key, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(w, kv.Value)
         Next

@@ -23,7 +23,8 @@ Module TestSupport
         Try
             Return Listener.GetMethod(name, Flags).Invoke(Nothing, args)
         Catch ex As TargetInvocationException
-            Throw ex.InnerException
+            Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex.InnerException).Throw()
+            Return Nothing
         End Try
     End Function
 

@@ -450,12 +450,12 @@ Public Class Report
         Dim section As Section = document.AddSection()
         ' Plain numbers are points: a 35 pt left margin and a 125 pt top margin, about 44 mm,
         ' which leaves room for the header paragraphs and the 40 mm logo.
-        document.DefaultPageSetup.LeftMargin = 35
-        document.DefaultPageSetup.PageFormat = PageFormat.A4
-        document.DefaultPageSetup.Orientation = Orientation.Portrait
-        document.DefaultPageSetup.HorizontalPageBreak = True
-        document.DefaultPageSetup.StartingNumber = 1
-        document.DefaultPageSetup.TopMargin = 125
+        section.PageSetup.LeftMargin = 35
+        section.PageSetup.PageFormat = PageFormat.A4
+        section.PageSetup.Orientation = Orientation.Portrait
+        section.PageSetup.HorizontalPageBreak = True
+        section.PageSetup.StartingNumber = 1
+        section.PageSetup.TopMargin = 125
 
 
         Dim table As New Table
@@ -796,12 +796,12 @@ Public Class Report
         Dim row As Row
 
         Dim section As Section = document.AddSection()
-        document.DefaultPageSetup.LeftMargin = 35
-        document.DefaultPageSetup.PageFormat = PageFormat.A4
-        document.DefaultPageSetup.Orientation = Orientation.Portrait
-        document.DefaultPageSetup.HorizontalPageBreak = True
-        document.DefaultPageSetup.StartingNumber = 1
-        document.DefaultPageSetup.TopMargin = 125
+        section.PageSetup.LeftMargin = 35
+        section.PageSetup.PageFormat = PageFormat.A4
+        section.PageSetup.Orientation = Orientation.Portrait
+        section.PageSetup.HorizontalPageBreak = True
+        section.PageSetup.StartingNumber = 1
+        section.PageSetup.TopMargin = 125
 
         'define table
         Dim table As New Table
@@ -914,7 +914,7 @@ Public Class Report
         section_software = software
         ' Filter text longer than 80 characters raises the top margin to 160 pt, about 56 mm.
         If section_software.ToString.Length > 80 Then
-            document.DefaultPageSetup.TopMargin = 160
+            section.PageSetup.TopMargin = 160
         End If
         section.Headers.Primary.Add(paradata)
         section.Headers.Primary.Add(headerimage)
@@ -967,12 +967,12 @@ Public Class Report
         End If
         config = db.GetConfig(False)
         Dim section As Section = document.AddSection()
-        document.DefaultPageSetup.LeftMargin = 35
-        document.DefaultPageSetup.Orientation = Orientation.Landscape
-        document.DefaultPageSetup.PageFormat = PageFormat.A4
-        document.DefaultPageSetup.HorizontalPageBreak = True
-        document.DefaultPageSetup.StartingNumber = 1
-        document.DefaultPageSetup.TopMargin = 125
+        section.PageSetup.LeftMargin = 35
+        section.PageSetup.Orientation = Orientation.Landscape
+        section.PageSetup.PageFormat = PageFormat.A4
+        section.PageSetup.HorizontalPageBreak = True
+        section.PageSetup.StartingNumber = 1
+        section.PageSetup.TopMargin = 125
 
         'define table
         Dim table As New Table
@@ -1382,12 +1382,12 @@ Public Class Report
         Dim row As Row
 
         Dim section As Section = document.AddSection()
-        document.DefaultPageSetup.LeftMargin = 35
-        document.DefaultPageSetup.PageFormat = PageFormat.A4
-        document.DefaultPageSetup.Orientation = Orientation.Portrait
-        document.DefaultPageSetup.HorizontalPageBreak = True
-        document.DefaultPageSetup.StartingNumber = 1
-        document.DefaultPageSetup.TopMargin = 125
+        section.PageSetup.LeftMargin = 35
+        section.PageSetup.PageFormat = PageFormat.A4
+        section.PageSetup.Orientation = Orientation.Portrait
+        section.PageSetup.HorizontalPageBreak = True
+        section.PageSetup.StartingNumber = 1
+        section.PageSetup.TopMargin = 125
 
         'define table
         Dim table As New Table
@@ -1501,7 +1501,7 @@ Public Class Report
         section_user = user
         ' Filter text longer than 80 characters raises the top margin to 160 pt.
         If section_user.ToString.Length > 80 Then
-            document.DefaultPageSetup.TopMargin = 160
+            section.PageSetup.TopMargin = 160
         End If
         section.Headers.Primary.Add(paradata)
         section.Headers.Primary.Add(headerimage)
@@ -1549,12 +1549,12 @@ Public Class Report
         Dim row As Row
 
         Dim section As Section = document.AddSection()
-        document.DefaultPageSetup.LeftMargin = 35
-        document.DefaultPageSetup.PageFormat = PageFormat.A4
-        document.DefaultPageSetup.HorizontalPageBreak = True
-        document.DefaultPageSetup.Orientation = Orientation.Portrait
-        document.DefaultPageSetup.StartingNumber = 1
-        document.DefaultPageSetup.TopMargin = 125
+        section.PageSetup.LeftMargin = 35
+        section.PageSetup.PageFormat = PageFormat.A4
+        section.PageSetup.HorizontalPageBreak = True
+        section.PageSetup.Orientation = Orientation.Portrait
+        section.PageSetup.StartingNumber = 1
+        section.PageSetup.TopMargin = 125
 
         'define table
         Dim table As New Table
@@ -1651,7 +1651,7 @@ Public Class Report
         ParagraphCategory.Format.Alignment = ParagraphAlignment.Left
         section_process = process_filter
         If section_process.ToString.Length > 80 Then
-            document.DefaultPageSetup.TopMargin = 160
+            section.PageSetup.TopMargin = 160
         End If
         section.Headers.Primary.Add(paradata)
         section.Headers.Primary.Add(headerimage)
@@ -1695,12 +1695,12 @@ Public Class Report
         Dim row As Row
 
         Dim section As Section = document.AddSection()
-        document.DefaultPageSetup.LeftMargin = 35
-        document.DefaultPageSetup.PageFormat = PageFormat.A4
-        document.DefaultPageSetup.Orientation = Orientation.Portrait
-        document.DefaultPageSetup.HorizontalPageBreak = True
-        document.DefaultPageSetup.StartingNumber = 1
-        document.DefaultPageSetup.TopMargin = 125
+        section.PageSetup.LeftMargin = 35
+        section.PageSetup.PageFormat = PageFormat.A4
+        section.PageSetup.Orientation = Orientation.Portrait
+        section.PageSetup.HorizontalPageBreak = True
+        section.PageSetup.StartingNumber = 1
+        section.PageSetup.TopMargin = 125
 
         'define table
         Dim table As New Table
@@ -1813,7 +1813,7 @@ Public Class Report
         ParagraphCategory.Format.Alignment = ParagraphAlignment.Left
         section_os = os
         If section_os.ToString.Length > 80 Then
-            document.DefaultPageSetup.TopMargin = 160
+            section.PageSetup.TopMargin = 160
         End If
         section.Headers.Primary.Add(paradata)
         section.Headers.Primary.Add(headerimage)
@@ -1854,12 +1854,12 @@ Public Class Report
         Dim row As Row
 
         Dim section As Section = document.AddSection()
-        document.DefaultPageSetup.LeftMargin = 35
-        document.DefaultPageSetup.Orientation = Orientation.Portrait
-        document.DefaultPageSetup.PageFormat = PageFormat.A4
-        document.DefaultPageSetup.HorizontalPageBreak = True
-        document.DefaultPageSetup.StartingNumber = 1
-        document.DefaultPageSetup.TopMargin = 125
+        section.PageSetup.LeftMargin = 35
+        section.PageSetup.Orientation = Orientation.Portrait
+        section.PageSetup.PageFormat = PageFormat.A4
+        section.PageSetup.HorizontalPageBreak = True
+        section.PageSetup.StartingNumber = 1
+        section.PageSetup.TopMargin = 125
 
         'define table
         Dim table As New Table
@@ -2049,12 +2049,12 @@ Public Class Report
         Dim row As Row
 
         Dim section As Section = document.AddSection()
-        document.DefaultPageSetup.LeftMargin = 20
-        document.DefaultPageSetup.PageFormat = PageFormat.A4
-        document.DefaultPageSetup.Orientation = Orientation.Landscape
-        document.DefaultPageSetup.HorizontalPageBreak = True
-        document.DefaultPageSetup.StartingNumber = 1
-        document.DefaultPageSetup.TopMargin = 125
+        section.PageSetup.LeftMargin = 20
+        section.PageSetup.PageFormat = PageFormat.A4
+        section.PageSetup.Orientation = Orientation.Landscape
+        section.PageSetup.HorizontalPageBreak = True
+        section.PageSetup.StartingNumber = 1
+        section.PageSetup.TopMargin = 125
 
         'define table
         Dim table As New Table
@@ -2222,7 +2222,7 @@ Public Class Report
 
         section_computer = computer
         If section_computer.ToString.Length > 80 Then
-            document.DefaultPageSetup.TopMargin = 160
+            section.PageSetup.TopMargin = 160
         End If
         section.Headers.Primary.Add(paradata)
         section.Headers.Primary.Add(headerimage)
