@@ -10,7 +10,7 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
     Public Enum ChartValueType
         Auto
         [Double]
-        Single
+        [Single]
         Int32
         Int64
         UInt32
@@ -69,11 +69,30 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
         End Property
     End Class
 
+    Public Class TitleCollection
+        Inherits NamedCollection(Of Title)
+        Public Overloads Function Add(ByVal text As String) As Title
+            Dim t As New Title(text)
+            Add(t)
+            Return t
+        End Function
+    End Class
+
     Public MustInherit Class ChartNamedElement
         Public Property Name As String = ""
     End Class
 
+    Public Class LabelStyle
+        Public Property Format As String = ""
+    End Class
+
+    Public Class Grid
+        Public Property LineColor As System.Drawing.Color
+    End Class
+
     Public Class Axis
+        Public ReadOnly Property LabelStyle As New LabelStyle
+        Public ReadOnly Property MajorGrid As New Grid
         Public Property Interval As Double
         Public Property IntervalType As DateTimeIntervalType
         Public Property Title As String = ""
@@ -140,6 +159,7 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
         Public Property XValueType As ChartValueType
         Public Property YValueType As ChartValueType
         Public Property IsValueShownAsLabel As Boolean
+        Public Property BorderWidth As Integer
         Public ReadOnly Property Points As New DataPointCollection
         Public Sub New()
         End Sub
@@ -155,7 +175,7 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
         Public ReadOnly Property ChartAreas As New NamedCollection(Of ChartArea)
         Public ReadOnly Property Series As New NamedCollection(Of Series)
         Public ReadOnly Property Legends As New NamedCollection(Of Legend)
-        Public ReadOnly Property Titles As New NamedCollection(Of Title)
+        Public ReadOnly Property Titles As New TitleCollection
         Public Property BorderlineColor As System.Drawing.Color
 
         Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit

@@ -312,7 +312,7 @@ Partial Public Class FormServer
         End If
     End Sub
 
-    Private Sub ListBox2_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub ListBox2_DoubleClick(sender As Object, e As EventArgs) Handles ListBox2.DoubleClick
         DComputerName = baa.bai.bH()
         DManufacturer = baa.bai.bH()
         DModel = baa.bai.bH()

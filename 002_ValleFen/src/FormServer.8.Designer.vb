@@ -464,7 +464,7 @@ Partial Class FormServer
         '
         'ImageList_TabIco
         '
-        Me.ImageList_TabIco.ImageStream = CType(resources.GetObject(""), System.Windows.Forms.ImageListStreamer)
+        Me.ImageList_TabIco.ImageStream = CType(resources.GetObject("ImageList_TabIco.ImageStream"), System.Windows.Forms.ImageListStreamer)
         Me.ImageList_TabIco.TransparentColor = System.Drawing.Color.Transparent
         Me.ImageList_TabIco.Images.SetKeyName(0, "")
         Me.ImageList_TabIco.Images.SetKeyName(1, "")

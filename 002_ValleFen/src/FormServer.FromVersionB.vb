@@ -64,7 +64,7 @@ Partial Public Class FormServer
         End If
     End Sub
 
-    Private Sub Button20_Click_1(sender As Object, e As EventArgs)
+    Private Sub Button20_Click_1(sender As Object, e As EventArgs) Handles Button20.Click
         ' The all-empty case must be tested first, otherwise the domain check below would catch
         ' it. Only this case disables Button20; the single-field cases only warn.
         If TB_Domain.TextLength = 0 And TB_Admin.TextLength = 0 And TB_Password_AD.TextLength = 0 Then

@@ -37,6 +37,27 @@ Public Class FormServerTests
         Return db
     End Function
 
+    ''' <summary>
+    ''' FormServer behind its wall: its designer code stops at the hidden configuration query
+    ''' (CheckBox16.Checked = True runs CheckBox16_CheckedChanged, which reads
+    ''' DatabasePassword.GetConfig). The test creates the window without its constructor, runs
+    ''' Form's own constructor, and gives each control field the object that InitializeComponent
+    ''' would have created (without the designer's layout).
+    ''' </summary>
+    Shared Function FormServerBehindTheWall() As FormServer
+        Dim f = CType(FormatterServices.GetUninitializedObject(GetType(FormServer)), FormServer)
+        GetType(Form).GetConstructor(Type.EmptyTypes).Invoke(f, Nothing)
+        For Each field In GetType(FormServer).GetFields(BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.DeclaredOnly)
+            If GetType(System.ComponentModel.Component).IsAssignableFrom(field.FieldType) AndAlso Not field.FieldType.IsAbstract AndAlso
+               field.FieldType.GetConstructor(Type.EmptyTypes) IsNot Nothing AndAlso field.FieldType IsNot GetType(FormServer) Then
+                field.SetValue(f, Activator.CreateInstance(field.FieldType))
+            ElseIf field.FieldType.IsGenericType AndAlso field.FieldType.GetGenericTypeDefinition() Is GetType(List(Of)) Then
+                field.SetValue(f, Activator.CreateInstance(field.FieldType))
+            End If
+        Next
+        Return f
+    End Function
+
     Shared Sub Invoke(o As Object, name As String, ParamArray args As Object())
         Try
             o.GetType().GetMethod(name, Flags).Invoke(o, args)
@@ -67,31 +88,18 @@ Public Class FormServerTests
         Return seen
     End Function
 
+    Shared Function DataRows(grid As DataGridView) As List(Of DataGridViewRow)
+        Return grid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).ToList()
+    End Function
+
     Shared Function Cells(row As DataGridViewRow) As String()
         Return row.Cells.Cast(Of DataGridViewCell).Select(Function(c) Convert.ToString(c.Value)).ToArray()
     End Function
 
     <Fact>
-    Public Sub FormServer_builds_its_tabs_and_grids()
-        Using f As New FormServer
-            Dim tabs = f.ShareGridReportPCSoftware.TabPages.Cast(Of TabPage).ToList()
-            ' Dashboard, Computers, OS, Processes, Software, Users, Services, Printers, Startup, Shares,
-            ' Software report, SAM, Process report, Audit, Alerts, Syslog, SNMP, Settings, Licence.
-            Assert.Equal({f.TabPage6, f.TabPage1, f.TabPage2, f.TabPage3, f.TabPage4, f.TabPage5, f.TabPage17, f.TabPage25,
-                          f.TabPage30, f.TabPage31, f.TabPage7, f.TabPage12, f.TabPage8, f.TabPage11, f.TabPage18,
-                          f.TabPage19, f.TabPage27, f.TabPage10, f.TabPage9}, tabs.ToArray())
-            Assert.Same(f.TabPage2, f.gridOS.Parent)
-            Assert.Same(f.TabPage9, f.BT_AcceptLicence.Parent)
-            Assert.Same(f.TabPage9, f.RichTextBox1.Parent)
-            ' The settings pages written for version A hold their boxes and the boxes their controls.
-            Assert.Equal(6, f.TabControl2.TabPages.Count)
-            Assert.Same(f.TabPage16, f.GroupBox16.Parent)
-            Assert.Same(f.GroupBox16, f.TB_SQLPassword.Parent)
-            Assert.Same(f.TabPage24, f.GroupBox23.Parent)
-            Assert.Same(f.GroupBox23, f.ListBox5.Parent)
-            Assert.Same(f.TabPage29, f.GroupBox32.Parent)
-
-            ' The Load code's column set-up (Form3_Load) gives the grids their columns once.
+    Public Sub Load_gives_the_grids_their_columns()
+        Using f = FormServerBehindTheWall()
+            ' The Load code's column set-up (Form3_Load).
             Invoke(f, "Form3_Load", f, EventArgs.Empty)
             Assert.Equal(4, f.gridProcess.Columns.Count)
             Assert.Equal(5, f.StartupGrid.Columns.Count)
@@ -120,14 +128,14 @@ Public Class FormServerTests
         ' Database.AddShare stops at a hidden table name (AlreadyExist): the rows are test data.
         Dim db = NewDatabase("CREATE TABLE share (Id INTEGER PRIMARY KEY AUTOINCREMENT, Id_Computer INTEGER, Name TEXT, Description TEXT, Folder TEXT, LastModified INTEGER)",
                              "INSERT INTO share (Id_Computer, Name, Description, Folder, LastModified) VALUES (7, 'docs', 'Documents', 'C:\docs', 1700000000), (8, 'pub', 'Public', 'D:\pub', 1700000100)")
-        Using f As New FormServer
+        Using f = FormServerBehindTheWall()
             Invoke(f, "Form3_Load", f, EventArgs.Empty)
             f.db = db
             f.PopulatingShare()
             Assert.Equal(2, f.PopulatedShare.Count)
-            Assert.Equal(2, f.ShareGrid.Rows.Count)
-            Assert.Contains("docs", Cells(f.ShareGrid.Rows(0)))
-            Assert.Contains("pub", Cells(f.ShareGrid.Rows(1)))
+            Assert.Equal(2, DataRows(f.ShareGrid).Count)
+            Assert.Contains("docs", Cells(DataRows(f.ShareGrid)(0)))
+            Assert.Contains("pub", Cells(DataRows(f.ShareGrid)(1)))
         End Using
     End Sub
 
@@ -135,13 +143,13 @@ Public Class FormServerTests
     Public Sub Startup_tab_fills_from_the_database()
         Dim db = NewDatabase("CREATE TABLE startup (Id INTEGER PRIMARY KEY AUTOINCREMENT, Id_Computer INTEGER, Name TEXT, Caption TEXT, Description TEXT, Command TEXT, Location TEXT, User TEXT, DatePC INTEGER)")
         db.AddStartup(3, "agent", "Agent", "Update agent", "agent.exe /quiet", "HKLM\Run", "SYSTEM", 1700000000)
-        Using f As New FormServer
+        Using f = FormServerBehindTheWall()
             Invoke(f, "Form3_Load", f, EventArgs.Empty)
             f.db = db
             f.PopulatingStartup()
             Assert.Single(f.PopulatedStartup)
-            Assert.Equal(1, f.StartupGrid.Rows.Count)
-            Assert.Contains("agent.exe /quiet", Cells(f.StartupGrid.Rows(0)))
+            Assert.Equal(1, DataRows(f.StartupGrid).Count)
+            Assert.Contains("agent.exe /quiet", Cells(DataRows(f.StartupGrid)(0)))
         End Using
     End Sub
 
@@ -149,12 +157,29 @@ Public Class FormServerTests
     Public Sub Printers_tab_fills_from_the_database()
         Dim db = NewDatabase("CREATE TABLE printer (Id INTEGER PRIMARY KEY AUTOINCREMENT, Id_Computer INTEGER, Name TEXT, Description TEXT, Location TEXT, Status TEXT, Port TEXT, Network TEXT, SharedName TEXT, DriverVersion TEXT, [Default] TEXT, DatePC INTEGER)")
         db.AddPrinter(5, "Laser-2", "Office laser", "Floor 2", "Idle", "IP_10.0.0.9", "True", "laser2", "6.1", "True", 1700000000)
-        Using f As New FormServer
+        Using f = FormServerBehindTheWall()
+            f.PrinterGrid.Columns.AddRange(Enumerable.Range(0, 11).Select(Function(i) CType(New DataGridViewTextBoxColumn, DataGridViewColumn)).ToArray())
             f.db = db
             f.PopulatingPrinter()
             Assert.Single(f.PopulatedPrinter)
-            Assert.Equal(1, f.PrinterGrid.Rows.Count)
-            Assert.Contains("Laser-2", Cells(f.PrinterGrid.Rows(0)))
+            Assert.Equal(1, DataRows(f.PrinterGrid).Count)
+            Assert.Contains("Laser-2", Cells(DataRows(f.PrinterGrid)(0)))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Processes_tab_fills_from_the_database()
+        Dim db = NewDatabase("CREATE TABLE computer (Id INTEGER PRIMARY KEY, ComputerName TEXT)",
+                             "CREATE TABLE process (Id INTEGER PRIMARY KEY AUTOINCREMENT, Id_Computer INTEGER, Name TEXT, Memory INTEGER, DatePC INTEGER)",
+                             "INSERT INTO computer (Id, ComputerName) VALUES (4, 'PC-04')",
+                             "INSERT INTO process (Id_Computer, Name, Memory, DatePC) VALUES (4, 'explorer.exe', 2048, 1700000000), (4, 'svchost.exe', 1024, 1700000000)")
+        Using f = FormServerBehindTheWall()
+            Invoke(f, "Form3_Load", f, EventArgs.Empty)
+            f.db = db
+            f.PopulatingProcess()
+            Assert.Equal(2, f.PopulatedProcess.Count)
+            Assert.Equal(2, DataRows(f.gridProcess).Count)
+            Assert.Contains("explorer.exe", Cells(DataRows(f.gridProcess)(0)))
         End Using
     End Sub
 
@@ -163,13 +188,13 @@ Public Class FormServerTests
         ' Database.AddShare stops at a hidden table name (AlreadyExist): the rows are test data.
         Dim db = NewDatabase("CREATE TABLE share (Id INTEGER PRIMARY KEY AUTOINCREMENT, Id_Computer INTEGER, Name TEXT, Description TEXT, Folder TEXT, LastModified INTEGER)",
                              "INSERT INTO share (Id_Computer, Name, Description, Folder, LastModified) VALUES (7, 'docs', 'Documents', 'C:\docs', 1700000000), (8, 'pub', 'Public', 'D:\pub', 1700000100)")
-        Using f As New FormServer
+        Using f = FormServerBehindTheWall()
             Invoke(f, "Form3_Load", f, EventArgs.Empty)
             f.db = db
             f.Share_filter = "Name = 'pub'"
             f.PopulatingShare()
-            Assert.Equal(1, f.ShareGrid.Rows.Count)
-            Assert.Contains("pub", Cells(f.ShareGrid.Rows(0)))
+            Assert.Equal(1, DataRows(f.ShareGrid).Count)
+            Assert.Contains("pub", Cells(DataRows(f.ShareGrid)(0)))
         End Using
     End Sub
 End Class

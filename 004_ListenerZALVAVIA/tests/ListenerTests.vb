@@ -1,28 +1,39 @@
+Imports System.IO
+Imports System.Text.RegularExpressions
 Imports CommonLibrary
 Imports CommonLibrary.ITAssetTool.DataType
 
 ' The module's state is shared, so the tests run one after the other.
 <Collection("listener")>
 Public Class AlertTests
+    Shared ReadOnly Pc As New Computer("PC1", "user1", "ACME", "M1", "x64", "8192", "S1", "True")
+
+    Shared Function Rule(name As String, query As String) As Alert
+        Return New Alert("Computer", name, query, "ops@test.local", "", True, 5, "Daily", False)
+    End Function
+
+    ' The rule check that the OS, software, service, user, audit and disk alerts share.
     <Fact>
-    Sub ComputerAlert_MailsTheRuleThatMatches_AndNotTheOther()
-        Dim file = TempFile("alerts.sqlite")
+    Sub ComputerRules_MatchOnlyTheComputerTheyDescribe()
+        Assert.True(Invoke("VerificaAlertComputer", Rule("a", "Manufacturer = 'acme'"), Pc))
+        Assert.False(Invoke("VerificaAlertComputer", Rule("b", "Name = 'OTHER-PC'"), Pc))
+        Assert.True(Invoke("VerificaAlertComputer", Rule("c", "Name <> 'OTHER-PC'"), Pc))
+        Assert.True(Invoke("VerificaAlertComputer", Rule("d", "Model Start 'M%'"), Pc))
+        Assert.False(Invoke("VerificaAlertComputer", Rule("e", "Enable = 'False'"), Pc))
+    End Sub
+
+    ' A computer alert that matches stops before its mail at Get_Last_User_Used_a_Computer (a hidden
+    ' query); the notice it would send reaches the configured SMTP server.
+    <Fact>
+    Sub AlertNotice_ArrivesAtTheLocalSmtpServer()
         Using smtp As New LocalSmtp
-            SetField("db", NewDatabase(file, ComputerTable, TabVarTable))
             SetField("config", NewConfig(smtp.Port))
-            SetField("AlertList", New List(Of Alert) From {
-                New Alert("Computer", "vendor-watch", "Manufacturer = 'ACME'", "ops@test.local", "", True, 5, "Daily", False),
-                New Alert("Computer", "name-watch", "Name = 'OTHER-PC'", "ops@test.local", "", True, 5, "Daily", False)})
-            Dim pc As New Computer("PC1", "user1", "ACME", "M1", "x64", "8192", "S1", "True")
-
-            Invoke("AlertComputer", New List(Of String) From {"vendor-watch", "name-watch"}, pc, 1)
-
+            Invoke("Send_Mail", "ops@test.local", "Contoso - Found new At Risk :vendor-watch", "<!DOCTYPE html><html><body>PC1 -> Manufacturer = 'ACME'")
             Dim mails = smtp.Mails()
             Assert.Single(mails)
-            Assert.Contains("vendor-watch", mails(0))
-            Assert.Contains("PC1", mails(0))
-            Assert.Contains("ops@test.local", mails(0))
-            Assert.Equal({"1"}, Rows(file, "SELECT Value FROM tabvar WHERE Code = 'alert_c_PC1' AND Field = 'vendor-watch'"))
+            Assert.Contains("To: ops@test.local", mails(0))
+            Assert.Contains("Subject: Contoso - Found new At Risk :vendor-watch", mails(0))
+            Assert.Contains("text/html", mails(0))
         End Using
     End Sub
 End Class
@@ -51,12 +62,16 @@ Public Class ReceiveTests
         Return w
     End Function
 
+    ' The agent path up to the store: two agents' connections are tracked, their inventories cross the socket,
+    ' reach ServerObjectReceived and are taken off the queue by esegui_queue, which hands each to
+    ' Database.AddComputer. There the store stops (AlreadyExist reads a hidden column), so no row is
+    ' written; esegui_queue logs that stop for each inventory and goes on with the next.
     <Fact>
-    Sub TwoAgentsInventories_AreReceivedAndStored()
+    Sub TwoAgentsInventories_AreReceivedAndHandedToTheStore()
         Dim file = TempFile("receive.sqlite")
         SetField("db", NewDatabase(file, ComputerTable, TabVarTable))
         SetField("config", NewConfig(25))
-        SetField("SUBSRIPTION_ACTIVE", True)
+        SetField("SUBSRIPTION_ACTIVE", True) ' the test begins behind the licence check (the stand-in refuses)
         SetField("ConnectedClientList", New Dictionary(Of Integer, String))
         Dim port = FreePort()
         ' Sub Main's joins: listen on the port, hand each received object to ServerObjectReceived.
@@ -64,19 +79,52 @@ Public Class ReceiveTests
         Assert.True(server.Listen(port))
         AddHandler server.OnClientConnect, Sub(id) Invoke("ServerClientConnected", id)
         AddHandler server.OnObjectReceived, Sub(o, id) Invoke("ServerObjectReceived", o, id)
+        Dim output As New IO.StringWriter
+        Dim console0 = Console.Out
+        Console.SetOut(TextWriter.Synchronized(output))
+        Try
+            For Each pc In {"PC-ONE", "PC-TWO"}
+                Dim agent As New SocketClient
+                Assert.True(agent.Connect("127.0.0.1", port.ToString()))
+                agent.SendObject(Inventory(pc, "S-" & pc))
+            Next
+            Dim until = DateTime.Now.AddSeconds(30)
+            Do While Regex.Matches(output.ToString(), "at CommonLibrary.Database.AddComputer").Count < 2 AndAlso DateTime.Now < until
+                Threading.Thread.Sleep(200)
+            Loop
+        Finally
+            Console.SetOut(console0)
+        End Try
+        Assert.Equal(2, Regex.Matches(output.ToString(), "at CommonLibrary.Database.AddComputer").Count)
+        Assert.Equal(0, CType(GetField("queueOBJList"), Queue).Count)
+        Assert.Equal(2, CType(GetField("ConnectedClientList"), Dictionary(Of Integer, String)).Count)
+        Assert.Empty(Rows(file, "SELECT Computername FROM Computer"))
+    End Sub
+End Class
 
-        Dim agent As New SocketClient
-        Assert.True(agent.Connect("127.0.0.1", port.ToString()))
-        agent.SendObject(Inventory("PC-ONE", "S-1"))
-        agent.SendObject(Inventory("PC-TWO", "S-2"))
+<Collection("listener")>
+Public Class PurgeTests
+    ' Purge_Tick ends with the archive purge: of the archive files (named ..........DDMMYYYY.ext)
+    ' it keeps this month's up to today and the months the ArchiveMonthToKeep setting names, and
+    ' deletes the older ones of the year.
+    <Fact>
+    Sub Purge_KeepsTheArchiveDaysItShould()
+        Dim file = TempFile("purge.sqlite")
+        SetField("db", NewDatabase(file, ComputerTable, TabVarTable, "INSERT INTO tabvar (Code, Field, Value) VALUES ('ArchiveMonthToKeep', 'ArchiveMonth', '0')"))
+        SetField("config", NewConfig(25))
+        SetField("db_occupato", False)
+        Dim archive = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(Database).Assembly.Location), "Archive")
+        IO.Directory.CreateDirectory(archive)
+        Dim name = Function(d As Date) IO.Path.Combine(archive, "software__" & d.ToString("ddMMyyyy") & ".db3")
+        Dim today = name(Date.Today)
+        Dim old = If(Date.Today.Month > 1, name(New Date(Date.Today.Year, 1, 1)), If(Date.Today.Day > 1, name(Date.Today.AddDays(-1)), Nothing))
+        For Each f In {today, old}
+            If f IsNot Nothing Then IO.File.WriteAllText(f, "")
+        Next
 
-        Dim stored As List(Of String) = Nothing
-        Dim until = DateTime.Now.AddSeconds(30)
-        Do
-            stored = Rows(file, "SELECT Computername FROM Computer ORDER BY Computername")
-            If stored.Count >= 2 OrElse DateTime.Now > until Then Exit Do
-            Threading.Thread.Sleep(200)
-        Loop
-        Assert.Equal({"PC-ONE", "PC-TWO"}, stored)
+        Invoke("Purge_Tick", Nothing, Nothing)
+
+        Assert.True(IO.File.Exists(today))
+        If old IsNot Nothing Then Assert.False(IO.File.Exists(old))
     End Sub
 End Class

@@ -84,6 +84,7 @@ Module TestSupport
     End Function
 
     Public Const ComputerTable As String = "CREATE TABLE Computer (Id INTEGER PRIMARY KEY AUTOINCREMENT, Computername TEXT, UserName TEXT, Manufacturer TEXT, Model TEXT, SystemType TEXT, PhisycalMemory TEXT, Serial TEXT, Firewall TEXT, Antivirus TEXT, Enabled TEXT, AntivirusUpdated TEXT, BIOSManufacturer TEXT, BIOSVersion TEXT, BIOSDate TEXT, Office TEXT, Resolution TEXT, Notebook TEXT, MonitorSize TEXT, LastRebootTime INTEGER, PurchaseDateDefine TEXT, LastUpdatedBy TEXT, DateLastedUpdate INTEGER, UpTime TEXT, PurchaseDate INTEGER, Warranty TEXT, Enable TEXT)"
+    Public Const ConnectedTable As String = "CREATE TABLE connected (Id INTEGER PRIMARY KEY AUTOINCREMENT, ComputerName TEXT, UserName TEXT, Connected TEXT, DatePC INTEGER)"
     Public Const TabVarTable As String = "CREATE TABLE tabvar (Id INTEGER PRIMARY KEY AUTOINCREMENT, Code TEXT, Field TEXT, Value TEXT, Time INTEGER)"
 End Module
 

@@ -1,0 +1,67 @@
+Imports System.IO
+
+''' <summary>Records what clsWMI stores through the database it is handed (Save, GetKey).</summary>
+Public Class AlertRecorder
+    Public ReadOnly Saved As New List(Of String)
+    Public Sub Save(message As Object, category As Object, datepc As Object)
+        Saved.Add(CStr(message))
+    End Sub
+    Public Function GetKey() As List(Of String)
+        Return New List(Of String)
+    End Function
+End Class
+
+''' <summary>
+''' clsWMI computes an inventory from what the WMI locator reports for a host; here the locator is
+''' the stand-in of stubs/, reading the host from tests/scanned-host.wmi.txt.
+''' </summary>
+Public Class InventoryTests
+    Private Shared ReadOnly HostFile As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "scanned-host.wmi.txt")
+
+    <Fact>
+    Public Sub InventoryIsComputedFromWhatTheHostReports()
+        Environment.SetEnvironmentVariable("WMI_STANDIN_FILE", HostFile)
+        Dim wmi As New clsWMI
+        Dim db As New AlertRecorder
+        wmi.CollectData_new("scanned-host", "admin", "user", "pw", "DOMAIN", "KEY-1", New List(Of String) From {"WinDefend"}, "1600000000", Nothing, db, False)
+
+        Assert.Equal("Microsoft Windows 10 Pro", wmi.GetOperatingSystem.NameOS)
+        Assert.Equal("KEY-1", wmi.GetOperatingSystem.OSKey)
+        Assert.Equal({"wuauserv", "WinDefend"}, CType(wmi.GetServices, List(Of ITAssetTool.DataType.Service)).Select(Function(s) s.Name).ToArray())
+        Assert.Equal("LENOVO", wmi.GetBios.Brand)
+        Assert.Equal("1920x1080", wmi.GetResolution)
+        Dim processes = CType(wmi.GetProcessList, List(Of ITAssetTool.DataType.ZALVAVIAProcess))
+        Assert.Equal({"explorer.exe", "winword.exe"}, processes.Select(Function(p) p.NameProcess).ToArray())
+        Assert.Equal("102400", processes(0).MemoryProcess)
+        Dim software = CType(wmi.GetSoftwareList, List(Of ITAssetTool.DataType.Software))
+        Assert.Equal({"Microsoft Office Professional Plus 2016", "7-Zip 19.00"}, software.Select(Function(s) s.NomeSoftware).ToArray())
+        ' Next comes the Office version, read from the host's registry after a Windows logon
+        ' (LogonUser, remote registry): Mono has neither, so the run stops there, stores the
+        ' error as an alert and leaves no computer record.
+        Assert.Null(wmi.GetComputer)
+        Assert.Contains(db.Saved, Function(m) m.Contains(Constants_ErrorReadingData) AndAlso m.Contains("scanned-host"))
+    End Sub
+
+    Private Const Constants_ErrorReadingData As String = " Error reading data: "
+
+    <Fact>
+    Public Sub HostWithoutSoftwareCountsAsUnreachable()
+        Dim empty = Path.Combine(Path.GetTempPath(), "empty-host-" & Guid.NewGuid().ToString("N") & ".wmi.txt")
+        File.WriteAllLines(empty, File.ReadAllLines(HostFile).TakeWhile(Function(l) l <> "[Win32_Process]"))
+        Environment.SetEnvironmentVariable("WMI_STANDIN_FILE", empty)
+        Try
+            Dim wmi As New clsWMI
+            Dim db As New AlertRecorder
+            wmi.CollectData_new("scanned-host", "admin", "user", "pw", "DOMAIN", "KEY-1", New List(Of String) From {"WinDefend"}, "never", Nothing, db, False)
+            Assert.Null(wmi.GetComputer)
+            Assert.Empty(CType(wmi.GetSoftwareList, List(Of ITAssetTool.DataType.Software)))
+            Assert.Single(db.Saved)
+            Assert.Contains("No software installed", db.Saved(0))
+
+            wmi.CollectData_new("scanned-host", "admin", "user", "pw", "DOMAIN", "KEY-1", New List(Of String) From {"WinDefend"}, "1600000000", Nothing, db, False)
+            Assert.Single(db.Saved)
+        Finally
+            File.Delete(empty)
+        End Try
+    End Sub
+End Class
