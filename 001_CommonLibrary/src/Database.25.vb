@@ -111,3 +111,11 @@ Partial Public Class Database
 #End Region
 
 End Class
+
+Partial Public Class Database
+    ''' <summary>Deletes the user's credential of one type only (DeleteCredential, without the audit log).</summary>
+    Public Function DeleteCredentialNoAudit(username As String, Tpy As Object) As Boolean
+        Dim V As Object = Query(ta.tf.Qv & username & ta.tf.QW & Tpy & ta.tf.as)
+        Return V IsNot Nothing
+    End Function
+End Class

@@ -235,7 +235,7 @@ Partial Public Class Database
         Dim d As Disk
         Using r = QueryReaderStart(sql, Nothing)
             Do While r.Read
-                d = New Disk(r.Item("ID_DISK"), Trim(r.Item("DL")), r.Item("FileSystem"), r.Item("Size"), r.Item("AvailableFreeSpace"))
+                d = New Disk(r.Item("Id_Computer"), Trim(r.Item("Label")), r.Item("Size"), r.Item("Free"), r.Item("DatePC"))
                 rs.Add(d)
             Loop
         End Using

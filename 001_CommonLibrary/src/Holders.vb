@@ -183,7 +183,7 @@ Public Class MSSQL_FIXED
 End Class
 
 Public Class FIXED_QUERY
-    Public Const Printer_Only_SQLITE As String = "SELECT Id AS PrinterID, Port AS PortName, Description AS VendorName, Location AS Model, Name, SharedName AS Shared, DriverVersion AS DriverName, Status AS ServerName, Network, [Default] AS Local, DatePC AS PrinterLCADDED FROM printer"
+    Public Const Printer_Only_SQLITE As String = "SELECT Id_Computer AS PrinterID, Port AS PortName, Description AS VendorName, Location AS Model, Name, SharedName AS Shared, DriverVersion AS DriverName, Status AS ServerName, Network, [Default] AS Local, DatePC AS PrinterLCADDED FROM printer"
     Public Const Share_Only_SQLITE As String = "SELECT Id AS ID, Id_Computer AS GUID, Description AS UN, Name AS SHARENAME, LastModified AS LCADDED FROM share"
     Public Const Startup_Only_SQLITE As String = "SELECT Id AS ID, Name AS UN, Command AS LC, Location AS SYSDATE, DatePC AS LCADDED FROM startup"
     Public Const Service_Only_SQLITE As String = "SELECT Name, Id_Computer, Description, StartMode, Status FROM services"

@@ -73,7 +73,7 @@ Partial Public Class Searcher
             ' A driver date that is missing or malformed throws here and ends the whole listing.
             Dim driverData As DateTime = DateTime.ParseExact(time(0), "yyyyMMddHHmmss", provider)
             objVideo = New CommonLibrary.ITAssetTool.DataType.Video(0,
-                objVideoData.Caption, objVideoData.VideoProcessor, objVideoData.DriverVersion, driverData, DateTime.Now)
+                objVideoData.Caption, objVideoData.AdapterRAM, objVideoData.DriverVersion, driverData, DateTime.Now)
             listado_video.Add(objVideo)
         Next
 

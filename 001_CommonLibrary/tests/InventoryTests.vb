@@ -42,6 +42,25 @@ Public Class InventoryTests
         Assert.Contains(db.Saved, Function(m) m.Contains(Constants_ErrorReadingData) AndAlso m.Contains("scanned-host"))
     End Sub
 
+    <Fact>
+    Public Sub HostDevicesAreReadThroughTheLocator()
+        Environment.SetEnvironmentVariable("WMI_STANDIN_FILE", HostFile)
+        Dim video = CType(Searcher.GetVideo_new("scanned-host", "user", "pw", "DOMAIN"), List(Of ITAssetTool.DataType.Video)).Single()
+        Assert.Equal("1073741824", video.Ram)
+        Assert.Equal("27.20.100.8681", video.DriverVersion)
+        Dim disks = Searcher.GetDisk_new("scanned-host", "user", "pw", "DOMAIN")
+        Assert.Equal({"C:"}, CType(disks, List(Of ITAssetTool.DataType.Disk)).Select(Function(d) d.Label).ToArray())
+        Dim shares = CType(Searcher.GetShare_new("scanned-host", "user", "pw", "DOMAIN"), List(Of ITAssetTool.DataType.Share))
+        Assert.Equal({"C:\Data"}, shares.Select(Function(s) s.Folder).ToArray())
+        Dim printer = Searcher.GetPrinter_New("scanned-host", "user", "pw", "DOMAIN").Single()
+        Assert.Equal("IP_10.0.0.5", printer.Port)
+        Assert.Equal("HPLJ", printer.SharedName)
+        Assert.Equal("True", printer.DefaultA)
+        Dim pc = CType(Searcher.GetComputer_new("scanned-host", "user", "pw", "DOMAIN", "", "", "", "", "", ""), ITAssetTool.DataType.Computer)
+        Assert.Equal("16384", pc.PhisycalMemory)
+        Assert.Equal("PF1ABCDE", pc.Serial)
+    End Sub
+
     Private Const Constants_ErrorReadingData As String = " Error reading data: "
 
     <Fact>

@@ -221,6 +221,7 @@ Public Class DatabaseTests
         Dim printers = db.GetPrinter()
         Dim p = Assert.Single(printers)
         Assert.Equal("HP LaserJet", p.Name)
+        Assert.Equal("3", p.Id_Computer)
         Assert.Equal("IP_10.0.0.5", p.Port)
         Assert.Equal("HPLJ", p.SharedName)
         Assert.Equal("6.1", p.DriverVersion)

@@ -216,7 +216,7 @@ Partial Public Class FormServer
         End If
     End Sub
 
-    Private Sub gridOS_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles gridOS.CellContentDoubleClick
+    Private Sub gridOS_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles gridOS.CellContentDoubleClick, gridProcess.CellContentDoubleClick, gridUser.CellContentDoubleClick
         DComputerName = baa.bai.bH()
         DManufacturer = baa.bai.bH()
         DModel = baa.bai.bH()
@@ -230,8 +230,8 @@ Partial Public Class FormServer
         DWinFirewall = baa.bai.bH()
         DResolution = baa.bai.bH()
         DEnable = baa.bai.bH()
-        If gridOS.Rows.Count > 0 Then
-            Dim CodiceHAshSelezionato As String = gridOS.Rows(gridOS.CurrentRow.Index).Cells(0).Value.ToString
+        If sender.Rows.Count > 0 Then
+            Dim CodiceHAshSelezionato As String = sender.Rows(sender.CurrentRow.Index).Cells(0).Value.ToString
             If CodiceHAshSelezionato.ToString.Length = 0 Then
 
                 Return

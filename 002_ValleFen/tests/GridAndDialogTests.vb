@@ -57,4 +57,17 @@ Public Class GridAndDialogTests
         Assert.Equal("100", fs.DHDTot)
         Assert.Equal("25", fs.DHDFree)
     End Sub
+
+    <Fact>
+    Public Sub Print_options_dialog_sets_the_list_the_software_report_prints()
+        Dim fs = MainWindow()
+        Dim d As New Dialog1
+        Assert.Equal({"Seleziona un tipo di stampa"}, FormServerTests.Messages(Sub() FormServerTests.Invoke(d, "OK_Button_Click", Nothing, EventArgs.Empty)))
+        d.ComboBox1.SelectedIndex = 1
+        FormServerTests.Invoke(d, "OK_Button_Click", Nothing, EventArgs.Empty)
+        Assert.Equal(1, fs.print_option)
+        Assert.Equal(DialogResult.OK, d.DialogResult)
+        FormServerTests.Invoke(New Dialog1, "Cancel_Button_Click", Nothing, EventArgs.Empty)
+        Assert.Equal(-1, fs.print_option)
+    End Sub
 End Class

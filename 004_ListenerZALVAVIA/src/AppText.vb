@@ -246,13 +246,13 @@ Public Class AppText
         Return "Installed"
     End Function
     Public Shared Function ScheduleType1() As String
-        Return "Software"
+        Return "0"
     End Function
     Public Shared Function ScheduleTypeAlias2() As String
         Return "Updates"
     End Function
     Public Shared Function ScheduleType2() As String
-        Return "Removed"
+        Return "1"
     End Function
     Public Shared Function FrequencyDaily() As String
         Return "Daily"
@@ -297,7 +297,7 @@ Public Class AppText
         Return " - Daily report"
     End Function
     Public Shared Function DailyReportArgument() As String
-        Return " daily"
+        Return " - 0 0"
     End Function
     Public Shared Function ScriptStartMessage() As String
         Return " - Script start "

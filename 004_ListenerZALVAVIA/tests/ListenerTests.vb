@@ -128,3 +128,31 @@ Public Class PurgeTests
         If old IsNot Nothing Then Assert.False(IO.File.Exists(old))
     End Sub
 End Class
+
+<Collection("listener")>
+Public Class LicenceTests
+    ' The licence server (its stand-in here, which always refuses) answers, so VerificaKey reports no
+    ' licence even where the code would count an unreachable server as licensed.
+    <Fact>
+    Sub LicenceCheck_RefusedByTheServer_IsNotLicensed()
+        Dim exe = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "LicenceServer.exe")
+        Using server = Process.Start(New ProcessStartInfo("mono", """" & exe & """ 8766") With {.UseShellExecute = False})
+            Try
+                Dim until = DateTime.Now.AddSeconds(20)
+                Do
+                    Try
+                        Using c As New Net.Sockets.TcpClient("127.0.0.1", 8766)
+                            Exit Do
+                        End Using
+                    Catch ex As Exception
+                        If DateTime.Now > until Then Throw
+                        Threading.Thread.Sleep(200)
+                    End Try
+                Loop
+                Assert.False(Invoke("VerificaKey", "user@test.local", True))
+            Finally
+                server.Kill()
+            End Try
+        End Using
+    End Sub
+End Class

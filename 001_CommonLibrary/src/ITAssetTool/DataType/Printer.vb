@@ -7,7 +7,11 @@ Namespace ITAssetTool.DataType
     Public Class Printer
         Inherits DbRecord
         Public Sub New(ByVal PrinterID, ByVal Port, ByVal VendorName, ByVal Model, ByVal Name, ByVal SharedName, ByVal DriverVersion, ByVal ServerName, ByVal Network, ByVal Local, ByVal datepc)
-            If Not IsDBNull(PrinterID) Then RecordId_ = PrinterID
+            ' The printer table keys each printer by the computer it belongs to.
+            If Not IsDBNull(PrinterID) Then
+                RecordId_ = PrinterID
+                Id_Computer = PrinterID.ToString()
+            End If
             Me.Port = Port
             Me.VendorName = VendorName
             Me.Model = Model
@@ -23,6 +27,8 @@ Namespace ITAssetTool.DataType
                 Me.Datepc = datepc
             End If
         End Sub
+        ''' <summary>The computer the printer belongs to.</summary>
+        Public ReadOnly Property Id_Computer As String
         Public Property Name As String
         Public Property Description As String
         Public Property Location As String
