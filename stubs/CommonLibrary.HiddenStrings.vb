@@ -198,6 +198,19 @@ Friend Module HiddenStrings
     Public Function sq55() As String
         Return String.Empty
     End Function
+    ' The licence query and key store of Database.5 (GetIfIsLicensed, the key sender): no hint of their text.
+    Public Function STRINGS_Get_Licensed() As String
+        Return String.Empty
+    End Function
+    Public Function STRINGS_Registration_MIX() As String
+        Return String.Empty
+    End Function
+    Public Function STRINGS_Send_KEY() As String
+        Return String.Empty
+    End Function
+    Public Function ITASSET_Send_KEY_Parameter_key() As String
+        Return String.Empty
+    End Function
 End Module
 ''' <summary>Stand-in for the hidden table Classi_Statiche_TS (member sq1): holds no text.</summary>
 Public Class Classi_Statiche_TS

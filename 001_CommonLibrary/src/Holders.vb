@@ -184,10 +184,10 @@ End Class
 
 Public Class FIXED_QUERY
     Public Const Printer_Only_SQLITE As String = "SELECT Id_Computer AS PrinterID, Port AS PortName, Description AS VendorName, Location AS Model, Name, SharedName AS Shared, DriverVersion AS DriverName, Status AS ServerName, Network, [Default] AS Local, DatePC AS PrinterLCADDED FROM printer"
-    Public Const Share_Only_SQLITE As String = "SELECT Id AS ID, Id_Computer AS GUID, Description AS UN, Name AS SHARENAME, LastModified AS LCADDED FROM share"
-    Public Const Startup_Only_SQLITE As String = "SELECT Id AS ID, Name AS UN, Command AS LC, Location AS SYSDATE, DatePC AS LCADDED FROM startup"
-    Public Const Service_Only_SQLITE As String = "SELECT Name, Id_Computer, Description, StartMode, Status FROM services"
-    Public Const Processes_Only_SQLITE As String = "SELECT Name, Id_Computer FROM process"
+    Public Const Share_Only_SQLITE As String = "SELECT Id_Computer AS ID, Name AS GUID, Description AS UN, Folder AS SHARENAME, LastModified AS LCADDED FROM share"
+    Public Const Startup_Only_SQLITE As String = "SELECT Id_Computer AS ID, Description AS UN, Command AS LC, Location AS SYSDATE, DatePC AS LCADDED FROM startup"
+    Public Const Service_Only_SQLITE As String = "SELECT Name AS GUID, Description AS UN, Started AS SERVICE_LC, Caption AS SERVICE_LCADDED FROM services"
+    Public Const Processes_Only_SQLITE As String = "SELECT Name AS SoftwareName FROM process"
     Public Const Alert_history_Select_Sql As String = "SELECT * FROM alert_history"
     Public Const Syslog_Host_List_Sql As String = "SELECT DISTINCT ReceiveOn FROM syslog"
 End Class

@@ -381,10 +381,10 @@ Partial Public Class FormServer
 #End Region
 
 #Region "Licence tab"
-    ' The licence shown on the licence tab is accepted (Database.License) or declined (the console
-    ' closes). Once accepted, both buttons stay off (FormServer.2.vb, tab 18).
+    ' The licence agreement shown on the licence tab is accepted (licence_accepted, which lets the
+    ' Welcome window open) or declined (the console closes). The licensed state itself
+    ' (Database.GetIfIsLicensed) is not touched here.
     Private Sub BT_AcceptLicence_Click(sender As Object, e As EventArgs) Handles BT_AcceptLicence.Click
-        db.License()
         licence_accepted = True
         Button2.Enabled = False
         BT_AcceptLicence.Enabled = False

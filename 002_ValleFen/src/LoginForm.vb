@@ -22,9 +22,18 @@ Public Class LoginForm
 
     ''' <summary>
     ''' Signs in with the typed user name and password through db's own login. A refused sign-in
-    ''' clears the password and leaves FormServer closed.
+    ''' clears the password and leaves FormServer closed. While no login is stored yet
+    ''' (Database.checkLogin), the first password is set through Change_password instead, which
+    ''' brings this form back and restarts the program.
     ''' </summary>
     Public Sub SignIn(ByVal db As Database)
+        If Not db.checkLogin() Then
+            Opacity = 0
+            TopMost = False
+            ShowInTaskbar = False
+            Change_password.Show()
+            Return
+        End If
         If db.Login(UsernameTextBox.Text, PasswordTextBox.Text) Then
             Dim aes As New AES_Encryptor
             Dim cript_user = aes.AES_Encrypt(Trim(UsernameTextBox.Text), db.pippa)

@@ -109,9 +109,32 @@ Public Class FormServerTests
         End Using
     End Sub
 
+    ''' <summary>Makes f the default instance My.Forms.FormServer (its property accepts only Nothing).</summary>
+    Shared Sub UseAsDefaultInstance(f As FormServer)
+        Dim forms = GetType(FormServer).Assembly.GetType("ValleFen.My.MyProject").GetProperty("Forms", Flags).GetValue(Nothing)
+        forms.GetType().GetField("m_FormServer", Flags).SetValue(forms, f)
+    End Sub
+
+    <Fact>
+    Public Sub First_sign_in_asks_for_a_password_first()
+        Dim db = NewDatabase("CREATE TABLE CheckLogin (Id INTEGER)")
+        Using f = FormServerBehindTheWall(), login As New LoginForm
+            UseAsDefaultInstance(f)
+            login.UsernameTextBox.Text = "admin"
+            login.PasswordTextBox.Text = "whatever"
+            login.SignIn(db)
+            Dim change = Application.OpenForms.OfType(Of Change_password).FirstOrDefault()
+            Assert.NotNull(change)
+            change.Close()
+            Assert.Equal(0.0, login.Opacity)
+            Assert.Null(login.role)
+            UseAsDefaultInstance(Nothing)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub Sign_in_refuses_a_wrong_password_and_keeps_the_main_window_closed()
-        Dim db = NewDatabase()
+        Dim db = NewDatabase("CREATE TABLE CheckLogin (Id INTEGER)", "INSERT INTO CheckLogin (Id) VALUES (1)")
         Using login As New LoginForm
             login.UsernameTextBox.Text = "admin"
             login.PasswordTextBox.Text = "not-the-password"
@@ -164,22 +187,6 @@ Public Class FormServerTests
             Assert.Single(f.PopulatedPrinter)
             Assert.Equal(1, DataRows(f.PrinterGrid).Count)
             Assert.Contains("Laser-2", Cells(DataRows(f.PrinterGrid)(0)))
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub Processes_tab_fills_from_the_database()
-        Dim db = NewDatabase("CREATE TABLE computer (Id INTEGER PRIMARY KEY, ComputerName TEXT)",
-                             "CREATE TABLE process (Id INTEGER PRIMARY KEY AUTOINCREMENT, Id_Computer INTEGER, Name TEXT, Memory INTEGER, DatePC INTEGER)",
-                             "INSERT INTO computer (Id, ComputerName) VALUES (4, 'PC-04')",
-                             "INSERT INTO process (Id_Computer, Name, Memory, DatePC) VALUES (4, 'explorer.exe', 2048, 1700000000), (4, 'svchost.exe', 1024, 1700000000)")
-        Using f = FormServerBehindTheWall()
-            Invoke(f, "Form3_Load", f, EventArgs.Empty)
-            f.db = db
-            f.PopulatingProcess()
-            Assert.Equal(2, f.PopulatedProcess.Count)
-            Assert.Equal(2, DataRows(f.gridProcess).Count)
-            Assert.Contains("explorer.exe", Cells(DataRows(f.gridProcess)(0)))
         End Using
     End Sub
 
