@@ -224,7 +224,7 @@ Partial Public Class Database
         Dim ZALVAVIAProcess As DataType.ZALVAVIAProcess
         Using dr As Object = QueryReaderStart(strSQL, Nothing)
             Try
-                Do While dr.Read        ' ID,NAME,ID_COMPUTER,COMPUTERNAME
+                Do While dr.Read        ' Id_Computer, Name, Memory, DatePC
 
                     ZALVAVIAProcess = New DataType.ZALVAVIAProcess(dr(ID_PROCESS), dr(NAME), dr(PROCESS_ID_COMPUTER), dr(COMPUTERNAME))
                     ArrayListZALVAVIAProcess.Add(ZALVAVIAProcess)

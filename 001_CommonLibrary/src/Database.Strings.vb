@@ -1,8 +1,8 @@
 ' Readable named strings of Database (SQL pieces, column names, log texts) that the Database
 ' pieces read and no file of the first commit defines; each holds the text its name spells.
-' The column names that GetSyslog and GetSyslogConfig read hand their values to New Syslog / New
-' SyslogConfig by position, so each names the column that AddSyslog / AddSyslogConfig write for
-' that position (the same value, read under the name it is written under).
+' The column names that GetSyslog, GetSyslogConfig and GetProcess read hand their values to New Syslog /
+' New SyslogConfig / New ZALVAVIAProcess by position, so each names the column that AddSyslog /
+' AddSyslogConfig / AddProcess write for that position (the same value, read under the name it is written under).
 Partial Public Class Database
     Friend Const AND_ As String = " AND "
     Friend Const SQLAnd As String = " AND "
@@ -110,13 +110,13 @@ Partial Public Class Database
     Friend Const AGGIORNA_COMPUTER_SET_SHARES As String = "UPDATE computer SET Shares=0"
     Friend Const AGGIORNA_COMPUTERSYSTEMPRODUCT_SET_NUMERIC_VERSION_NAME As String = "UPDATE computersystemproduct SET NumericVersion=Name"
     Friend Const AGGIORNA_COMPUTERSYSTEMPRODUCT_SET_NUMERIC_VERSION_NAME_MSSQL As String = "UPDATE computersystemproduct SET NumericVersion=Name"
-    Friend Const GET_PROCESS_MYSQL As String = "SELECT process.Id, process.Name, process.Id_Computer, computer.ComputerName FROM process INNER JOIN computer ON process.Id_Computer=computer.Id"
+    Friend Const GET_PROCESS_MYSQL As String = "SELECT process.Id_Computer, process.Name, process.Memory, process.DatePC, computer.ComputerName FROM process INNER JOIN computer ON process.Id_Computer=computer.Id"
     Friend Const GET_PROCESS_SELECT_TOP As String = "SELECT TOP "
-    Friend Const GET_PROCESS_SELECT_TOP_SUBSTRING As String = " process.Id, process.Name, process.Id_Computer, computer.ComputerName FROM process INNER JOIN computer ON process.Id_Computer=computer.Id"
-    Friend Const ID_PROCESS As String = "Id"
+    Friend Const GET_PROCESS_SELECT_TOP_SUBSTRING As String = " process.Id_Computer, process.Name, process.Memory, process.DatePC, computer.ComputerName FROM process INNER JOIN computer ON process.Id_Computer=computer.Id"
+    Friend Const ID_PROCESS As String = "Id_Computer"
     Friend Const NAME As String = "Name"
-    Friend Const PROCESS_ID_COMPUTER As String = "Id_Computer"
-    Friend Const COMPUTERNAME As String = "ComputerName"
+    Friend Const PROCESS_ID_COMPUTER As String = "Memory"
+    Friend Const COMPUTERNAME As String = "DatePC"
     Friend Const LOG_GET_PROCESS As String = "GetProcess: "
     Friend Const QUERY_LOAD_PROCESS_FAILED As String = "Query load process failed"
     Friend Const WHERE_NAME_PLICE As String = "SoftwareName='"

@@ -216,6 +216,20 @@ Public Class DatabaseTests
     End Sub
 
     <Fact>
+    Public Sub ProcessesAreReadWithTheirComputer()
+        Exec("CREATE TABLE computer (Id INTEGER PRIMARY KEY, ComputerName TEXT)",
+             "CREATE TABLE process (Id INTEGER PRIMARY KEY, Id_Computer INTEGER, Name TEXT, Memory INTEGER, DatePC INTEGER)",
+             "INSERT INTO computer (Id, ComputerName) VALUES (4, 'PC-04')",
+             "INSERT INTO process (Id_Computer, Name, Memory, DatePC) VALUES (4, 'explorer.exe', 2048, 1700000000), (4, 'svchost.exe', 1024, 1700000000), (9, 'orphan.exe', 1, 1)")
+        Dim all = db.GetProcess()
+        Assert.Equal({"explorer.exe", "svchost.exe"}, all.Select(Function(p) p.NameProcess).ToArray())
+        Assert.Equal("4", all(0).Id_Computer)
+        Assert.Equal("2048", all(0).MemoryProcess)
+        Assert.Equal("1700000000", all(0).DateProcess)
+        Assert.Equal({"svchost.exe"}, db.GetProcess("Name = 'svchost.exe'").Select(Function(p) p.NameProcess).ToArray())
+    End Sub
+
+    <Fact>
     Public Sub PrinterStoredIsReadBack()
         Assert.True(db.AddPrinter(3, "HP LaserJet", "Office printer", "Floor 2", "OK", "IP_10.0.0.5", "True", "HPLJ", "6.1", "False", 1614834367))
         Dim printers = db.GetPrinter()
