@@ -121,9 +121,9 @@ Partial Public Class FormServer
     End Sub
 #End Region
 
-    ' The Users tab's "filtered out" box reloads the grid (Form3_Load ticks it).
+    ' The Users tab's "filtered out" box reloads the grid while the tab is shown.
     Private Sub CheckBox4_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox4.CheckedChanged
-        If Me.Visible Then PopulatingUser()
+        If ShareGridReportPCSoftware.SelectedIndex = 5 Then PopulatingUser()
     End Sub
 
     ' Dashboard list: the chosen computer is the one the OS/User menu (VNC) and Asset act on.
