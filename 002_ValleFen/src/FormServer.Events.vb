@@ -247,8 +247,9 @@ Partial Public Class FormServer
     End Sub
 
     ' Saves the server settings (port, days kept, SMTP, log level) with the rest of the stored
-    ' configuration, as Bt_Register does.
-    Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
+    ' configuration, as Bt_Register does; the antivirus chosen in ComboBox12 (its page has no save
+    ' button) is saved the same way.
+    Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click, ComboBox12.SelectedIndexChanged
         If AES.AES_Decrypt(LoginForm.role, pippa) = baa.bai.dH() Then
             MsgBox(baa.bai.FC(), MsgBoxStyle.OkOnly, baa.bai.dI())
             Exit Sub

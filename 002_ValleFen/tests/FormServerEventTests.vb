@@ -88,4 +88,19 @@ Public Class FormServerEventTests
             End Try
         End Using
     End Sub
+
+    <Fact>
+    Public Sub A_click_on_a_schedule_puts_it_in_the_fields_the_schedule_buttons_read()
+        Using f = FormServerTests.FormServerBehindTheWall()
+            f.ScheduleDatagrid = New DataGridView()
+            f.ScheduleDatagrid.Columns.AddRange(Enumerable.Range(0, 8).Select(Function(i) CType(New DataGridViewTextBoxColumn, DataGridViewColumn)).ToArray())
+            ' A row as PopulatingSchedule writes it: Id, destination, type, frequency, day, hour:minute, filter, status.
+            f.ScheduleDatagrid.Rows.Add(1, "it@example.org", "Software", "Weekly", 3, "7:30", "Vendor = 'X'", "ACTIVE")
+            Raise(f.ScheduleDatagrid, "OnCellClick", New DataGridViewCellEventArgs(2, 0))
+            Assert.Equal("it@example.org", f.TextBox11.Text)
+            Assert.Equal("Weekly", f.ComboBox2.Text)
+            Assert.Equal({3D, 7D, 30D}, {f.NumericUpDown1.Value, f.NumericUpDown2.Value, f.NumericUpDown3.Value})
+            Assert.Equal("Vendor = 'X'", f.TextBox25.Text)
+        End Using
+    End Sub
 End Class
