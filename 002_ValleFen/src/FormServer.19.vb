@@ -445,7 +445,7 @@ Partial Public Class FormServer
         End If
 
     End Sub
-    Private Sub ComboBox5_TextUpdate(sender As Object, e As EventArgs)
+    Private Sub ComboBox5_TextUpdate(sender As Object, e As EventArgs) Handles ComboBox5.TextUpdate
         If ComboBox5.Text.Length > 0 Then
 
 

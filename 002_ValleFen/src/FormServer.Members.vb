@@ -178,11 +178,11 @@ Partial Public Class FormServer
         Next
     End Sub
 
-    ''' <summary>Fills the list of excluded hosts (ListBox15) from the exclusions of type host.</summary>
+    ''' <summary>Fills the list of excluded hosts (ListBox25) from the exclusions of type host.</summary>
     Public Sub PopulatingExclusionHost()
-        ListBox15.Items.Clear()
+        ListBox25.Items.Clear()
         For Each ex As Exclusion In db.GetExclusion()
-            If Not ListBox15.Items.Contains(ex.enviroment) AndAlso Not String.IsNullOrEmpty(ex.enviroment) Then ListBox15.Items.Add(ex.enviroment)
+            If Not ListBox25.Items.Contains(ex.enviroment) AndAlso Not String.IsNullOrEmpty(ex.enviroment) Then ListBox25.Items.Add(ex.enviroment)
         Next
     End Sub
 
