@@ -113,10 +113,12 @@ Partial Public Class FormServer
     ' The record-count combos of the Printers and Startup tabs (checked as numbers on TextUpdate)
     ' reload their grid when a count is chosen or typed in.
     Private Sub ComboBox23_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox23.SelectedIndexChanged, ComboBox23.Leave
+        If db Is Nothing Then Exit Sub ' the designer sets the count before Load opens the database
         PopulatingPrinter()
     End Sub
 
     Private Sub ComboBox28_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox28.SelectedIndexChanged, ComboBox28.Leave
+        If db Is Nothing Then Exit Sub
         PopulatingStartup()
     End Sub
 #End Region
@@ -170,6 +172,12 @@ Partial Public Class FormServer
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         force_update = True
         TabControl1_Selected(ShareGridReportPCSoftware, Nothing)
+    End Sub
+
+    ' CheckBox24 switches the software report between grouping by Id and by name: the report and
+    ' its columns are rebuilt as Refresh does.
+    Private Sub CheckBox24_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox24.CheckedChanged
+        Button3_Click(sender, e)
     End Sub
 
     ' The hide-excluded choice is kept in the tab variable that the tab loads it from.
@@ -230,6 +238,7 @@ Partial Public Class FormServer
 #Region "Settings"
     ' A setting of the Settings tab is one tab variable: updated when it exists, added otherwise.
     Private Sub SaveTabVar(code As String, field As String, value As String)
+        If db Is Nothing Then Return ' the designer sets the controls before Load opens the database
         If db.GetTabVar(code, field, Nothing, Nothing, Language.GetInstance().NotAssigned).Count > 0 Then
             db.UpdateTabVar(code, field, value)
         Else

@@ -96,6 +96,30 @@ Public Class FormServerTests
         Return row.Cells.Cast(Of DataGridViewCell).Select(Function(c) Convert.ToString(c.Value)).ToArray()
     End Function
 
+    ''' <summary>
+    ''' The window's own designer code: InitializeComponent stops at the wall (CheckBox16.Checked
+    ''' runs the hidden configuration query); the designer parts after it lay out the rest, and the
+    ''' window shows its 19 tabs.
+    ''' </summary>
+    <Fact>
+    Public Sub Designer_code_lays_out_the_tabs_and_the_window_shows()
+        Dim f = CType(FormatterServices.GetUninitializedObject(GetType(FormServer)), FormServer)
+        GetType(Form).GetConstructor(Type.EmptyTypes).Invoke(f, Nothing)
+        Dim wall = Assert.Throws(Of TargetInvocationException)(Sub() GetType(FormServer).GetMethod("InitializeComponent", Flags).Invoke(f, Nothing))
+        Assert.Contains("DatabasePassword", wall.InnerException.StackTrace)
+        For part = 13 To 31
+            Invoke(f, "InitializeComponentPart" & part)
+        Next
+        Using f
+            Assert.Equal(19, f.ShareGridReportPCSoftware.TabPages.Count)
+            Assert.Same(f.ShareGridReportPCSoftware, f.TabPage9.Parent)
+            Assert.Contains(f.ShareGridReportPCSoftware, f.Controls.Cast(Of Control))
+            f.Show()
+            Application.DoEvents()
+            Assert.True(f.Visible)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub Load_gives_the_grids_their_columns()
         Using f = FormServerBehindTheWall()
