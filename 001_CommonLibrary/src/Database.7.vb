@@ -147,7 +147,7 @@ Partial Public Class Database
     End Function
 
     Private Function AddProcess(ByVal Id_Computer, ByVal Name, ByVal Memory, ByVal DatePC) As String
-        Dim requete As String = SQLEmptyValue & SqlQueryMacroBase.AddProcess & Id_Computer & ",'" & Escape(Name.ToString.ToLower) & "'," & Memory & "," & DatePC & ")"
+        Dim requete As String = SQLEmptyValue & SqlQueryMacroBase.AddProcess & Id_Computer & ",'" & Escape(Name.ToString.ToLower) & "'," & Memory & "," & DatePC & ");"
         Logger.Log(Logger.ErrorLevel.LOG_DEBUG, Language.GetLocalisedText(178).Value & Id_Computer & Language.GetLocalisedText(59).Value & Name, 0)
         Return requete
     End Function

@@ -97,7 +97,7 @@ Partial Public Class FormServer
             Case 3
                 PopulatingProcess()
             Case 4
-                PopulatedSoftwares = New List(Of Software)(db.GetSoftware(FilterOf(software)))
+                PopulatedSoftwares = New List(Of Software)(db.GetSoftware(If(software, String.Empty)))
                 SoftwareDataGrid3.PopulatingSoftware(PopulatedSoftwares)
             Case 5
                 PopulatingUser()
@@ -196,7 +196,7 @@ Partial Public Class FormServer
     ''' <summary>Fills the syslog sources list (ListBox11) from the stored syslog messages.</summary>
     Public Sub PopulatingSyslog()
         ListBox11.Items.Clear()
-        For Each s As Syslog In db.GetSyslog()
+        For Each s As Syslog In db.GetSyslog(Nothing, 0, "")
             If Not ListBox11.Items.Contains(s.Source.ToString) Then ListBox11.Items.Add(s.Source.ToString)
         Next
     End Sub
