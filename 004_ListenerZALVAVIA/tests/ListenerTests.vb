@@ -83,15 +83,19 @@ Public Class ReceiveTests
         Dim console0 = Console.Out
         Console.SetOut(TextWriter.Synchronized(output))
         Try
+            ' One inventory at a time: one that arrives while esegui_queue is finishing waits in the queue
+            ' for the next polling round, which this test does not run.
+            Dim sent = 0
             For Each pc In {"PC-ONE", "PC-TWO"}
                 Dim agent As New SocketClient
                 Assert.True(agent.Connect("127.0.0.1", port.ToString()))
                 agent.SendObject(Inventory(pc, "S-" & pc))
+                sent += 1
+                Dim until = DateTime.Now.AddSeconds(30)
+                Do While Regex.Matches(output.ToString(), "at CommonLibrary.Database.AddComputer").Count < sent AndAlso DateTime.Now < until
+                    Threading.Thread.Sleep(200)
+                Loop
             Next
-            Dim until = DateTime.Now.AddSeconds(30)
-            Do While Regex.Matches(output.ToString(), "at CommonLibrary.Database.AddComputer").Count < 2 AndAlso DateTime.Now < until
-                Threading.Thread.Sleep(200)
-            Loop
         Finally
             Console.SetOut(console0)
         End Try
