@@ -46,10 +46,14 @@ Public Class SocketTests
                                                 received = o
                                                 done.Set()
                                             End Sub
+        Dim connected As New ManualResetEventSlim(False)
+        AddHandler server.OnClientConnect, Sub(id) connected.Set()
         Dim port = FreePort()
         Assert.True(server.Listen(port))
         Dim client As New SocketClient
         Assert.True(client.Connect("127.0.0.1", port.ToString))
+        ' The server takes a connection's data once it has registered the connection.
+        Assert.True(connected.Wait(10000))
         client.SendObject(New Payload With {.Name = "pc-01", .Values = New List(Of Integer) From {1, 2, 3}})
         Assert.True(done.Wait(10000))
         Dim p = Assert.IsType(Of Payload)(received)

@@ -73,6 +73,8 @@ Public Class ReceiveTests
         SetField("config", NewConfig(25))
         SetField("SUBSRIPTION_ACTIVE", True) ' the test begins behind the licence check (the stand-in refuses)
         SetField("ConnectedClientList", New Dictionary(Of Integer, String))
+        SetField("db_occupato", False)
+        SetField("poller_occupato", False)
         Dim port = FreePort()
         ' Sub Main's joins: listen on the port, hand each received object to ServerObjectReceived.
         Dim server As New SocketServerWMI
@@ -83,16 +85,20 @@ Public Class ReceiveTests
         Dim console0 = Console.Out
         Console.SetOut(TextWriter.Synchronized(output))
         Try
-            ' One inventory at a time: one that arrives while esegui_queue is finishing waits in the queue
+            ' One inventory at a time: one that arrives while esegui_queue is still busy waits in the queue
             ' for the next polling round, which this test does not run.
             Dim sent = 0
             For Each pc In {"PC-ONE", "PC-TWO"}
                 Dim agent As New SocketClient
                 Assert.True(agent.Connect("127.0.0.1", port.ToString()))
-                agent.SendObject(Inventory(pc, "S-" & pc))
                 sent += 1
                 Dim until = DateTime.Now.AddSeconds(30)
-                Do While Regex.Matches(output.ToString(), "at CommonLibrary.Database.AddComputer").Count < sent AndAlso DateTime.Now < until
+                ' The server takes a connection's data once it has registered the connection.
+                Do While CType(GetField("ConnectedClientList"), Dictionary(Of Integer, String)).Count < sent AndAlso DateTime.Now < until
+                    Threading.Thread.Sleep(50)
+                Loop
+                agent.SendObject(Inventory(pc, "S-" & pc))
+                Do While (Regex.Matches(output.ToString(), "at CommonLibrary.Database.AddComputer").Count < sent OrElse CBool(GetField("poller_occupato"))) AndAlso DateTime.Now < until
                     Threading.Thread.Sleep(200)
                 Loop
             Next
