@@ -113,9 +113,8 @@ Partial Public Class Database
 End Class
 
 Partial Public Class Database
-    ''' <summary>Deletes the user's credential of one type only (DeleteCredential, without the audit log).</summary>
+    ''' <summary>Deletes the user's credential of one type only: the same delete as DeleteCredential.</summary>
     Public Function DeleteCredentialNoAudit(username As String, Tpy As Object) As Boolean
-        Dim V As Object = Query(ta.tf.Qv & username & ta.tf.QW & Tpy & ta.tf.as)
-        Return V IsNot Nothing
+        Return DeleteCredential(username, Tpy)
     End Function
 End Class
