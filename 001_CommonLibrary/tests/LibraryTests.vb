@@ -4,6 +4,9 @@ Imports System.Threading
 Imports System.Data.SQLite
 Imports System.Runtime.Serialization
 
+' Mono crashes when test classes load native libraries (SQLite, dllmap) on several threads at once.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 Public Class AesTests
     <Fact>
     Public Sub EncryptThenDecryptGivesTheTextBack()

@@ -5,6 +5,9 @@ Imports System.Data.SQLite
 Imports CommonLibrary
 Imports CommonLibrary.ITAssetTool.DataType
 
+' Mono crashes when test classes load native libraries (SQLite, dllmap) on several threads at once.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ' Joins the listener's module state the way Sub Main does, behind its wall (the password
 ' database's constructor) and behind the licence check.
 Module TestSupport
