@@ -99,7 +99,7 @@ Partial Public Class Database
                     End If
 
                     If Not SoftwareIdArray.Contains(SoftwareItem.Id_Software) Then
-                        SoftwareIdArray.Add(SoftwareItem.Id)
+                        SoftwareIdArray.Add(SoftwareItem.Id_Software)
                         SoftwareArray.Add(SoftwareItem)
                     End If
                 Loop

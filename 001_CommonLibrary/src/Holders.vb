@@ -189,7 +189,7 @@ Public Class FIXED_QUERY
     Public Const Service_Only_SQLITE As String = "SELECT Name AS GUID, Description AS UN, Started AS SERVICE_LC, Caption AS SERVICE_LCADDED FROM services"
     Public Const Processes_Only_SQLITE As String = "SELECT Name AS SoftwareName FROM process"
     Public Const Alert_history_Select_Sql As String = "SELECT * FROM alert_history"
-    Public Const Syslog_Host_List_Sql As String = "SELECT DISTINCT ReceiveOn FROM syslog"
+    Public Const Syslog_Host_List_Sql As String = "SELECT DISTINCT Source AS ReceiveOn FROM syslog"
 End Class
 
 Public Class FIXED_STRING

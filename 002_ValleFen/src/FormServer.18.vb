@@ -200,7 +200,7 @@ Partial Public Class FormServer
         End If
 
         'if end filter exist replace else append
-        If printer_filter.ToString.ToUpper.Contains(ZALVAVIAString.computer_name) Then
+        If printer_filter <> Nothing AndAlso printer_filter.ToUpper.Contains(ZALVAVIAString.computer_name) Then
             Dim separator As String = ZALVAVIAString.computer_name
             Dim distance As Integer = printer_filter.IndexOf(separator, 0)
             Dim part1 As String = Mid(printer_filter, 1, distance)
@@ -229,7 +229,7 @@ Partial Public Class FormServer
         End If
 
         'if end filter exist replace else append
-        If printer_filter.Contains(ZALVAVIAConst.computer_end) Then
+        If printer_filter <> Nothing AndAlso printer_filter.Contains(ZALVAVIAConst.computer_end) Then
             printer_filter = Nothing
         End If
 

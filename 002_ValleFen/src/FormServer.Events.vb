@@ -180,6 +180,21 @@ Partial Public Class FormServer
         Button3_Click(sender, e)
     End Sub
 
+    ' "Refresh" of the process report (tab 12), as Button3 refreshes the software report: the list
+    ' that PopulatingReportProcess appends to is emptied and the tab filled again. CheckBox9 limits
+    ' it to approved processes (PopolaDatagrid reads the box).
+    Private Sub Button15_Click(sender As Object, e As EventArgs) Handles Button15.Click, CheckBox9.CheckedChanged
+        PopulatedRepProcess.Clear()
+        PopolaDatagrid()
+    End Sub
+
+    ' The date from which ProcessDataGrid lists the computers of a process: the current process
+    ' row is clicked again (a column other than Approved). Nothing in the code fills its dates.
+    Private Sub ComboBox8_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox8.SelectedIndexChanged
+        If ProcessDataGrid2.CurrentRow Is Nothing Then Exit Sub
+        ProcessDataGrid2.simula_clic(New DataGridViewCellEventArgs(0, ProcessDataGrid2.CurrentRow.Index))
+    End Sub
+
     ' The hide-excluded choice is kept in the tab variable that the tab loads it from.
     Private Sub CheckBox5_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox5.CheckedChanged
         SaveTabVar(Language.GetInstance().ModuleAppName, Language.GetInstance().SoftwareVendor_HideExcluded, CheckBox5.Checked.ToString)
@@ -209,10 +224,10 @@ Partial Public Class FormServer
 
 #Region "Remote connection"
     ' Computers menu (version A's remote-connection item; version B's Computers menu had
-    ' VnCConnectionToolStripMenuItem instead). RdpShellLogin opens on the clicked computer's
+    ' VnCConnectionToolStripMenuItem instead) and the OS/User grids' menu (ToolStripMenuItem3). RdpShellLogin opens on the clicked computer's
     ' profile; when it closes, the connection tool of the profile's type starts with its user and
     ' port: Windows through mstsc, SSH through ssh.
-    Private Sub RdpSSHConnectionToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RdpSSHConnectionToolStripMenuItem.Click
+    Private Sub RdpSSHConnectionToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RdpSSHConnectionToolStripMenuItem.Click, ToolStripMenuItem3.Click
         If String.IsNullOrEmpty(DComputerName) Then Exit Sub
         RdpShellLogin.ShowDialog()
         Dim port As String = RdpShellLogin.NumericUpDown1.Value.ToString
@@ -289,6 +304,33 @@ Partial Public Class FormServer
         End If
     End Sub
 
+    ' Button9 installs the listener service (the listener beside the program), Button10 removes
+    ' it, through the system's service tool; the buttons then follow the new state.
+    Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
+        ServiceTool("create " & baa.bai.iS() & " binPath= """ & IO.Path.Combine(Application.StartupPath, "ListenerZALVAVIA.exe") & """", True)
+    End Sub
+
+    Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click
+        ServiceTool("delete " & baa.bai.iS(), False)
+    End Sub
+
+    Private Sub ServiceTool(arguments As String, installed As Boolean)
+        If AES.AES_Decrypt(LoginForm.role, pippa) = baa.bai.dH() Then
+            MsgBox(baa.bai.FC(), MsgBoxStyle.OkOnly, baa.bai.dI())
+            Exit Sub
+        End If
+        Try
+            Process.Start("sc", arguments).WaitForExit()
+        Catch ex As Exception
+            MsgBox(baa.bai.kM(), MsgBoxStyle.OkOnly, baa.bai.dI())
+            Exit Sub
+        End Try
+        Button14.Enabled = installed
+        Button13.Enabled = False
+        Button9.Enabled = Not installed
+        Button10.Enabled = installed
+    End Sub
+
     ' Schedules of the reports: Button7 stores the one in the fields, Button8 deletes it; a
     ' click on a row of the list puts that schedule in the fields.
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
@@ -344,6 +386,34 @@ Partial Public Class FormServer
     ' Syslog templates: a change of the Auto-Decode mode rebuilds the template grid it shapes.
     Private Sub CheckBox15_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox15.CheckedChanged
         If DataGridView7.Rows.Count > 0 Then Button28_Click(sender, e)
+    End Sub
+#End Region
+
+#Region "Excluded hosts"
+    ' GroupBox19: Button54 adds the host in TextBox26, Button53 deletes the host chosen in
+    ' ListBox25 (or typed), as Button18 and Button5 do for the exclusions.
+    Private Sub Button54_Click(sender As Object, e As EventArgs) Handles Button54.Click
+        If AES.AES_Decrypt(LoginForm.role, pippa) = baa.bai.dH() Then
+            MsgBox(baa.bai.FC(), MsgBoxStyle.OkOnly, baa.bai.dI())
+            Exit Sub
+        End If
+        If Trim(TextBox26.Text).Length = 0 Then
+            MsgBox(baa.bai.kr(), MsgBoxStyle.OkOnly, baa.bai.dI())
+            Exit Sub
+        End If
+        db.AddExclusion(TextBox26.Text, baa.bai.Ew(), TextBox26.Text, baa.bai.kR())
+        PopulatingExclusionHost()
+        PopulatingExclusion(baa.bai.bH())
+    End Sub
+
+    Private Sub Button53_Click(sender As Object, e As EventArgs) Handles Button53.Click
+        If AES.AES_Decrypt(LoginForm.role, pippa) = baa.bai.dH() Then
+            MsgBox(baa.bai.FC(), MsgBoxStyle.OkOnly, baa.bai.dI())
+            Exit Sub
+        End If
+        db.DeleteExclusion(If(CStr(ListBox25.SelectedItem), TextBox26.Text))
+        PopulatingExclusionHost()
+        PopulatingExclusion(baa.bai.bH())
     End Sub
 #End Region
 

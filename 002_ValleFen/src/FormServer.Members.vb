@@ -110,7 +110,7 @@ Partial Public Class FormServer
             Case 9
                 PopulatingShare()
             Case 12
-                ProcessDataGrid2.PopulatingReportProcess(db.GetNewProcess())
+                ProcessDataGrid2.PopulatingReportProcess(db.GetNewProcess(New Database.GetNewProcessOptions With {.Approved = If(CheckBox9.Checked, True, New Boolean?)}))
             Case 13
                 Populatingeventpc()
         End Select

@@ -52,10 +52,10 @@ Public NotInheritable Class Texts
     Public Const SqlProcessorByComputer As String = "Id_Computer = "
     Public Const SqlProcessorEnd As String = ""
     Public Const SqlDisplayByComputer As String = "Id_Computer = "
-    Public Const SqlDisplayJoin As String = " AND DatePC = (SELECT MAX(DatePC) FROM Display WHERE Id_Computer = "
+    Public Const SqlDisplayJoin As String = " AND ReconDate = (SELECT MAX(ReconDate) FROM Display WHERE Id_Computer = "
     Public Const SqlDisplayEnd As String = ")"
     Public Const OdbcDisplayByComputer As String = "Id_Computer = "
-    Public Const OdbcDisplayJoin As String = " AND DatePC = (SELECT MAX(DatePC) FROM Display WHERE Id_Computer = "
+    Public Const OdbcDisplayJoin As String = " AND ReconDate = (SELECT MAX(ReconDate) FROM Display WHERE Id_Computer = "
     Public Const OdbcDisplayEnd As String = ")"
 
     Public Const FlagTextA As String = "False"

@@ -16,7 +16,7 @@ Public Class FormServerEventTests
         Try
             m.Invoke(control, {args})
         Catch ex As TargetInvocationException
-            Throw ex.InnerException
+            System.Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex.InnerException).Throw()
         End Try
     End Sub
 
@@ -53,6 +53,31 @@ Public Class FormServerEventTests
             Assert.Equal(f.startup_filter, f.TextBox1.Text)
             f.ComboBox29.SelectedIndex = 1
             Assert.Contains(ManagementDate.EpochToDateTime(1700000000).ToString, f.startup_filter)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub First_computer_pick_on_the_printers_and_shares_tabs_lists_its_dates()
+        Dim db = FormServerTests.NewDatabase("CREATE TABLE computer (Id INTEGER PRIMARY KEY, ComputerName TEXT)",
+                                             "INSERT INTO computer VALUES (7, 'PC-07')",
+                                             "CREATE TABLE softwarepc (Id_Software INTEGER, Id_Computer INTEGER, RegID INTEGER, DatePC INTEGER)",
+                                             "INSERT INTO softwarepc VALUES (1, 7, 1, 1700000100)",
+                                             "CREATE TABLE share (Id INTEGER PRIMARY KEY AUTOINCREMENT, Id_Computer INTEGER, Name TEXT, Description TEXT, Folder TEXT, LastModified INTEGER)",
+                                             "INSERT INTO share (Id_Computer, Name, Description, Folder, LastModified) VALUES (7, 'docs', 'Documents', 'C:\docs', 1700000000)")
+        Using f = FormServerTests.FormServerBehindTheWall()
+            FormServerTests.Invoke(f, "Form3_Load", f, EventArgs.Empty)
+            f.db = db
+            f.ListBox16 = New ListBox()
+            f.ListBox22 = New ListBox()
+            f.ListBox16.Items.Add("PC-07")
+            f.ListBox22.Items.Add("PC-07")
+            ' The grids' reload that follows reads the filter (its computer part is not given).
+            FormServerTests.Messages(Sub() f.ListBox16.SelectedIndex = 0)
+            Assert.Contains("PC-07", f.printer_filter)
+            Assert.Equal({ManagementDate.EpochToDateTime(1700000100)}, f.ComboBox24.Items.Cast(Of Object))
+            FormServerTests.Messages(Sub() f.ListBox22.SelectedIndex = 0)
+            Assert.Contains("PC-07", f.Share_filter)
+            Assert.Equal({ManagementDate.EpochToDateTime(1700000000)}, f.ComboBox32.Items.Cast(Of Object))
         End Using
     End Sub
 
@@ -102,5 +127,21 @@ Public Class FormServerEventTests
             Assert.Equal({3D, 7D, 30D}, {f.NumericUpDown1.Value, f.NumericUpDown2.Value, f.NumericUpDown3.Value})
             Assert.Equal("Vendor = 'X'", f.TextBox25.Text)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub An_excluded_host_is_refused_when_empty_and_otherwise_handed_to_the_exclusions()
+        Using f = GridAndDialogTests.MainWindow()
+            GridAndDialogTests.SignedInAs(ZALVAVIA_PWX.ToolRoles.Admin.ToString())
+            f.Button54 = New Button()
+            f.TextBox26.Text = " "
+            Dim shown = FormServerTests.Messages(Sub() Raise(f.Button54, "OnClick", EventArgs.Empty))
+            Assert.Equal({baa.bai.kr()}, shown)
+            f.TextBox26.Text = "10.0.0.9"
+            ' A host goes to Database.AddExclusion, whose parameter names are hidden: it stops there.
+            Dim wall = Assert.Throws(Of ArgumentException)(Sub() Raise(f.Button54, "OnClick", EventArgs.Empty))
+            Assert.Contains("AddExclusion", wall.StackTrace)
+        End Using
+        FormServerTests.UseAsDefaultInstance(Nothing)
     End Sub
 End Class

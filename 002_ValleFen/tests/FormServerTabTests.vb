@@ -70,18 +70,46 @@ Public Class FormServerTabTests
         Dim f = GridAndDialogTests.MainWindow("CREATE TABLE Software (Id INTEGER PRIMARY KEY, Name TEXT, Version TEXT, Vendor TEXT)",
                                               "CREATE TABLE SoftwarePc (Id_Software INTEGER, Id_Computer INTEGER, RegID INTEGER, DatePC INTEGER)",
                                               "INSERT INTO Software VALUES (1, '7-Zip', '19.00', 'Igor Pavlov'), (2, 'Notepad++', '8.5', 'Notepad++ Team')",
-                                              "INSERT INTO SoftwarePc VALUES (1, 4, 1, 1700000000), (2, 4, 0, 1700000000)")
+                                              "INSERT INTO SoftwarePc VALUES (1, 4, 1, 1700000000), (2, 4, 0, 1700000000), (1, 5, 1, 1700000000)")
         Using f
             For i = 0 To 4
                 f.ShareGridReportPCSoftware.TabPages.Add(New TabPage)
             Next
             f.ShareGridReportPCSoftware.SelectedIndex = 4
-            ' The grid's export file name is a hidden string: the grid stops there with its message.
+            ' 7-Zip is on two computers and is listed once. The grid's export file name is a hidden
+            ' string: the grid stops there with its message.
             Assert.Single(FormServerTests.Messages(Sub() f.PopolaDatagrid()))
             Assert.Equal({"7-Zip", "Notepad++"}, f.PopulatedSoftwares.Select(Function(s) s.NomeSoftware).ToArray())
             Assert.Equal("19.00", f.PopulatedSoftwares(0).VersioneSoftware)
             Assert.True(f.Bt_excel.Enabled)
         End Using
         FormServerTests.UseAsDefaultInstance(Nothing)
+    End Sub
+
+    <Fact>
+    Public Sub Process_report_refresh_reads_each_approval_and_stops_at_the_grids_configuration()
+        Dim db = FormServerTests.NewDatabase("CREATE TABLE wmi_Win32_Process (NameProcess TEXT, MemoryKB INTEGER, ThreadCount INTEGER, Span TEXT, CreationDate INTEGER)",
+                                             "CREATE TABLE wkf_dwh_software (NameProcess TEXT, Approved TEXT)",
+                                             "INSERT INTO wmi_Win32_Process VALUES ('agent.exe', 2048, 4, '3', 1700000000), ('miner.exe', 4096, 9, '1', 1700000000)",
+                                             "INSERT INTO wkf_dwh_software VALUES ('agent.exe', '1'), ('miner.exe', '0')")
+        Using f = FormServerTests.FormServerBehindTheWall()
+            f.db = db
+            For i = 0 To 12
+                f.ShareGridReportPCSoftware.TabPages.Add(New TabPage)
+            Next
+            f.ShareGridReportPCSoftware.SelectedIndex = 12
+            f.PopulatedRepProcess.Add(New ReportProcess("old.exe", 1, 1, "1", True))
+            f.CheckBox9 = New CheckBox()
+            ' "Approved only" refreshes the report: the printed list is emptied and the processes
+            ' read; the grid then reads its configuration through DatabasePassword (hidden
+            ' connection string) and stops there.
+            Dim wall = Assert.ThrowsAny(Of Exception)(Sub() f.CheckBox9.Checked = True).ToString()
+            Assert.Contains("DatabasePassword", wall)
+            Assert.Contains("PopulatingReportProcess", wall)
+            Assert.Empty(f.PopulatedRepProcess)
+            ' What the tab hands the grid: each process with its approval, or the approved ones.
+            Assert.Equal({"agent.exe True", "miner.exe False"}, db.GetNewProcess(New Database.GetNewProcessOptions).Select(Function(p) p.NameProcess & " " & p.Approved))
+            Assert.Equal({"agent.exe"}, db.GetNewProcess(New Database.GetNewProcessOptions With {.Approved = True}).Select(Function(p) p.NameProcess))
+        End Using
     End Sub
 End Class

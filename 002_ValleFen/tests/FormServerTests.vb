@@ -62,7 +62,7 @@ Public Class FormServerTests
         Try
             o.GetType().GetMethod(name, Flags).Invoke(o, args)
         Catch ex As TargetInvocationException
-            Throw ex.InnerException
+            System.Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex.InnerException).Throw()
         End Try
     End Sub
 
