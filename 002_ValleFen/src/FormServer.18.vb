@@ -193,13 +193,59 @@ Partial Public Class FormServer
     End Sub
 
     Private Sub ComboBox24_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox24.SelectedIndexChanged
-        printer_filter = DateFilter(printer_filter, ComboBox24)
+        Dim filterValue As String = CStr(ComboBox24.SelectedItem)
+        ' A non-empty filter gets an AND joiner before the new condition.
+        If printer_filter <> Nothing AndAlso Len(Trim(printer_filter)) > 0 Then
+            printer_filter &= ZALVAVIAConst.AND_condition
+        End If
+
+        'if end filter exist replace else append
+        If printer_filter <> Nothing AndAlso printer_filter.ToUpper.Contains(ZALVAVIAString.computer_name) Then
+            Dim separator As String = ZALVAVIAString.computer_name
+            Dim distance As Integer = printer_filter.IndexOf(separator, 0)
+            Dim part1 As String = Mid(printer_filter, 1, distance)
+            printer_filter = part1 & ZALVAVIAConst.equal & filterValue & ZALVAVIAConst.filter_end
+        Else
+            ' The first date pick appends a fresh date condition after the joiner added above.
+            printer_filter = printer_filter & ZALVAVIAString.date_selected & filterValue & ZALVAVIAConst.filter_end
+        End If
+
+        TextBox1.Text = printer_filter
+
         ' The grid is reloaded from the rebuilt filter on every date change.
         PopulatingPrinter()
     End Sub
 
     Private Sub ListBox16_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBox16.SelectedIndexChanged
-        printer_filter = ComputerFilter(printer_filter, ListBox16, db.GetDateSoftware(CStr(ListBox16.SelectedItem)), ComboBox24)
+        Dim selectedItem = CStr(ListBox16.SelectedItem)
+        ' Dates are fetched for the chosen computer before the filter is rebuilt. They fill
+        ' ComboBox24 further down.
+        Dim date_data As Object = db.GetDateSoftware(selectedItem)
+        ComboBox24.Text = ZALVAVIAConst.empty
+
+
+        If printer_filter <> Nothing AndAlso Len(Trim(printer_filter)) > 0 Then
+            printer_filter &= ZALVAVIAConst.AND_condition
+        End If
+
+        'if end filter exist replace else append
+        If printer_filter <> Nothing AndAlso printer_filter.Contains(ZALVAVIAConst.computer_end) Then
+            printer_filter = Nothing
+        End If
+
+        printer_filter = printer_filter & ZALVAVIAConst.computer_end & selectedItem & ZALVAVIAConst.filter_end
+
+
+        ComboBox24.Items.Clear()
+        ' Stored dates are epoch values converted for display. CInt requires each value to fit a
+        ' 32-bit integer.
+        For Each item In date_data
+            ComboBox24.Items.Add(ManagementDate.EpochToDateTime(CInt(item)))
+        Next
+
+
+        TextBox1.Text = printer_filter
+
         PopulatingPrinter()
     End Sub
 

@@ -45,9 +45,9 @@ Partial Public Class FormServer
         populate_computer_extra.Start()
     End Sub
 
-#Region "Computer list and date of the Processes, Startup, Shares and Printers tabs"
-    ' The chosen computer starts the tab's filter and lists its scan dates (epoch values shown as
-    ' dates); a chosen date is added to the filter, or replaces the computer name's value.
+#Region "Computer list and date of the Processes, Startup and Shares tabs"
+    ' As ListBox16 and ComboBox24 do on the Printers tab (FormServer.18.vb): the chosen computer
+    ' starts the tab's filter and lists its scan dates; a chosen date is added to the filter.
     Private Function ComputerFilter(filter As String, list As ListBox, dates As Object, dateCombo As ComboBox) As String
         Dim selectedItem = CStr(list.SelectedItem)
         dateCombo.Text = ZALVAVIAConst.empty
