@@ -13,7 +13,7 @@ Public Class AES_Encryptor
                 AES.Key = hash
                 AES.Mode = Security.Cryptography.CipherMode.ECB
                 Dim DESEncrypter As System.Security.Cryptography.ICryptoTransform = AES.CreateEncryptor
-                Dim Buffer As Byte() = System.Text.ASCIIEncoding.ASCII.GetBytes(input)
+                Dim Buffer As Byte() = System.Text.UTF8Encoding.UTF8.GetBytes(input)
                 encrypted = Convert.ToBase64String(DESEncrypter.TransformFinalBlock(Buffer, 0, Buffer.Length))
                 Return encrypted
             End Using
@@ -47,7 +47,7 @@ Public Class AES_Encryptor
                     AES.Mode = Security.Cryptography.CipherMode.ECB
                     Dim DESDecrypter As System.Security.Cryptography.ICryptoTransform = AES.CreateDecryptor
                     Dim Buffer As Byte() = Convert.FromBase64String(input)
-                    decrypted = System.Text.ASCIIEncoding.ASCII.GetString(DESDecrypter.TransformFinalBlock(Buffer, 0, Buffer.Length))
+                    decrypted = System.Text.UTF8Encoding.UTF8.GetString(DESDecrypter.TransformFinalBlock(Buffer, 0, Buffer.Length))
                 End Using
             End Using
         Catch ex As Exception
