@@ -47,7 +47,7 @@ Partial Public Class Database
             End If
         End If
 
-        If Not where.ToString.Contains("@Registre") Then
+        If where Is Nothing OrElse Not where.ToString.Contains("@Registre") Then
             Query_Tmp = "SELECT " & Query_MSSQL &
                              "Software.id," &
                              "Software.Name," &
@@ -59,6 +59,9 @@ Partial Public Class Database
                                 "Software INNER JOIN SoftwarePc on Software.Id = SoftwarePc.Id_Software "
         Else
             Query_Tmp = "SELECT " & Query_MSSQL &
+                               "Software.Name," &
+                               "Software.Version," &
+                               "Software.Vendor," &
                                "SoftwarePc.RegID," &
                                "SoftwarePc.DatePC," &
                                "Software.id " &
@@ -92,7 +95,7 @@ Partial Public Class Database
             Try
                 Do While DbResult.Read
                     Dim SoftwareItem As Software
-                    If where.ToString.Contains("@Registre") Then
+                    If where IsNot Nothing AndAlso where.ToString.Contains("@Registre") Then
                         SoftwareItem = New Software(DbResult("id"), DbResult("Name"), DbResult("Version"), DbResult("Vendor"), DbResult("RegID"), DbResult("DatePC"))
                     Else
                         SoftwareItem = New Software(DbResult("Id"), DbResult("Name"), DbResult("Version"), DbResult("Vendor"), DbResult("RegID"), DbResult("DatePC"))
@@ -104,6 +107,7 @@ Partial Public Class Database
                     End If
                 Loop
             Catch ex As Exception
+                Logger.Log(Logger.ErrorLevel.LOG_ERR, "SQL " & Query & " - " & ex.Message, 0)
             End Try
         End Using
 
@@ -115,7 +119,7 @@ Partial Public Class Database
 
         softwareRes = Nothing
 
-        If Not where.ToString.Contains("@Registre") Then
+        If where Is Nothing OrElse Not where.ToString.Contains("@Registre") Then
             Query_Tmp = "SELECT Software.id," &
                             "Software.Name," &
                             "Software.Version," &
@@ -125,7 +129,10 @@ Partial Public Class Database
                         "FROM " &
                             "Software INNER JOIN SoftwarePc on Software.Id = SoftwarePc.Id_Software "
         Else
-            Query_Tmp = "SELECT SoftwarePc.RegID," &
+            Query_Tmp = "SELECT Software.Name," &
+                               "Software.Version," &
+                               "Software.Vendor," &
+                               "SoftwarePc.RegID," &
                                "SoftwarePc.DatePC," &
                                "Software.id " &
                             "FROM " &
@@ -147,7 +154,7 @@ Partial Public Class Database
             Try
                 Do While DbResult.Read
                     Dim SoftwareItem As Software
-                    If where.ToString.Contains("@Registre") Then
+                    If where IsNot Nothing AndAlso where.ToString.Contains("@Registre") Then
                         SoftwareItem = New Software(DbResult("id"), DbResult("Name"), DbResult("Version"), DbResult("Vendor"), DbResult("RegID"), DbResult("DatePC"))
                     Else
                         SoftwareItem = New Software(DbResult("Id"), DbResult("Name"), DbResult("Version"), DbResult("Vendor"), DbResult("RegID"), DbResult("DatePC"))
@@ -169,7 +176,7 @@ Partial Public Class Database
         Dim Query_Tmp As String
         Dim Query As String
 
-        If Not where.ToString.Contains("@Registre") Then
+        If where Is Nothing OrElse Not where.ToString.Contains("@Registre") Then
             Query_Tmp = "SELECT Software.id," &
                             "Software.Name," &
                             "Software.Version," &
@@ -179,7 +186,10 @@ Partial Public Class Database
                         "FROM " &
                             "Software INNER JOIN SoftwarePc on Software.Id = SoftwarePc.Id_Software "
         Else
-            Query_Tmp = "SELECT SoftwarePc.RegID," &
+            Query_Tmp = "SELECT Software.Name," &
+                               "Software.Version," &
+                               "Software.Vendor," &
+                               "SoftwarePc.RegID," &
                                "SoftwarePc.DatePC," &
                                "Software.id " &
                             "FROM " &
@@ -205,7 +215,7 @@ Partial Public Class Database
             Try
                 Do While DbResult.Read
                     Dim SoftwareItem As Software
-                    If where.ToString.Contains("@Registre") Then
+                    If where IsNot Nothing AndAlso where.ToString.Contains("@Registre") Then
                         SoftwareItem = New Software(DbResult("id"), DbResult("Name"), DbResult("Version"), DbResult("Vendor"), DbResult("RegID"), DbResult("DatePC"))
                     Else
                         SoftwareItem = New Software(DbResult("Id"), DbResult("Name"), DbResult("Version"), DbResult("Vendor"), DbResult("RegID"), DbResult("DatePC"))
