@@ -246,6 +246,7 @@ Partial Public Class Database
                         list.Add(Evento)
                     Catch ex As Exception
                         Console.WriteLine(tf.A())
+                        Logger.Log(Logger.ErrorLevel.LOG_INFO, ex.ToString(), 0)
                     End Try
                 End While
 
