@@ -58,7 +58,7 @@ Partial Public Class Database
 
                 If GroupBY <> Nothing Then
 
-                    inner = inner & tf.LP & GroupBY & tf.LW & LIMIT_
+                    inner = inner & tf.LW & LIMIT_
                 Else
                     inner = inner & tf.Lw & LIMIT_
                 End If
