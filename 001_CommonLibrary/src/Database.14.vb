@@ -51,7 +51,7 @@ Partial Public Class Database
             Dim pass_temp As String = user_initial & Passwd & user_last
             Dim password_temp_enc As String = AES.AES_Encrypt(pass_temp, pippa)
             Dim passwordSaved As String = sq30
-            StrSql = Classi_Statiche_TS.sq1 & Username & sq2 & passwd_enc & sq3 & username_enc & sq2 & password_temp_enc & sq4
+            StrSql = Classi_Statiche_TS.sq1 & Username.Replace("'", "''") & sq2 & passwd_enc & sq3 & username_enc & sq2 & password_temp_enc & sq4
             Dim password_temp_test As String = sq30
             Dim rsLogin
             rsLogin = QueryReaderStart(StrSql, Nothing)
@@ -124,7 +124,7 @@ Partial Public Class Database
     End Function
     Public Function GetCredential(ByVal username As String) As String
         Dim sql1 As String = sq30
-        sql1 = sq21 & username & sq22
+        sql1 = sq21 & username.Replace("'", "''") & sq22
         Dim Pass As String = sq30
         Dim rsLogin
         rsLogin = QueryReaderStart(sql1, Nothing)
@@ -144,7 +144,7 @@ Partial Public Class Database
     End Function
     Public Function GetCredentialPass(ByVal username As String) As String
         Dim sql1 As String = sq30
-        sql1 = sq26 & username & sq27
+        sql1 = sq26 & username.Replace("'", "''") & sq27
         Dim Pass As String = sq30
         Dim rsLogin
         rsLogin = QueryReaderStart(sql1, Nothing)
@@ -164,7 +164,7 @@ Partial Public Class Database
     End Function
     Public Function GetCredentialType(ByVal username As String, ByVal password As String) As String
         Dim sql1 As String = sq30
-        sql1 = sq29 & username & sq2 & password & sq27
+        sql1 = sq29 & username.Replace("'", "''") & sq2 & password.Replace("'", "''") & sq27
         Dim Pass As String = sq30
         Dim rsLogin
         rsLogin = QueryReaderStart(sql1, Nothing)
@@ -302,6 +302,7 @@ Partial Public Class Database
                 Dim cmd_sql_create_db2 As New SqlCommand(sql_create_db, Connessione_sqlcreate_new_db)
                 cmd_sql_create_db2.Connection.Open()
                 cmd_sql_create_db2.ExecuteNonQuery()
+                cmd_sql_create_db2.Connection.Close()
                 Return True
             Catch ex As Exception
                 Return False
