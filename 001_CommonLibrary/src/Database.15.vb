@@ -50,6 +50,7 @@ Partial Public Class Database
                         cmNewDb.Connection.Close()
 
                     Catch ex As Exception
+                        cmNewDb.Connection.Close()
                         MsgBox(tf.MQ() & ex.Message.ToString, vbCritical, tf.Mh())
                         Return
                     End Try
@@ -80,6 +81,8 @@ Partial Public Class Database
                 End If
 
             Catch ex As Exception
+                Logger.Log(Logger.ErrorLevel.LOG_ERR, ex.Message, Nothing)
+                MsgBox(ex.Message.ToString, vbCritical)
             End Try
             Dbconnessione.Close()
 
