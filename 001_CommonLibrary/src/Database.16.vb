@@ -129,6 +129,7 @@ Partial Public Class Database
             Try
                 MySQLiteDataAdapter.Fill(ds3)
             Catch ex As Exception
+                Throw
             End Try
 
         Else
@@ -138,6 +139,7 @@ Partial Public Class Database
                 da.Fill(ds3)
             Catch ex As Exception
                 Console.WriteLine(ex)
+                Throw
             End Try
         End If
 
@@ -408,7 +410,7 @@ Partial Public Class Database
                             Catch exxx As Exception
                                 Console.WriteLine(Now & " Database: DATABASE FASTU NON RIUSCITA")
                                 Logger.Log(Logger.ErrorLevel.LOG_DEBUG, "Database: ERRORE QUERY FASTU: " & querytxt, 0)
-                                Logger.Log(Logger.ErrorLevel.LOG_DEBUG, "Database: ERRORE QUERY FASTU: " & ex.ToString, 0)
+                                Logger.Log(Logger.ErrorLevel.LOG_DEBUG, "Database: ERRORE QUERY FASTU: " & exxx.ToString, 0)
                             End Try
                         End Try
                     End If
@@ -417,11 +419,14 @@ Partial Public Class Database
                         Me.Query(sqlText)
                     Catch ex As Exception
                         Console.WriteLine("ERROR DATABASE 324")
+                        Logger.Log(Logger.ErrorLevel.LOG_DEBUG, "Database: ERRORE QUERY FASTU: " & ex.ToString, 0)
                     End Try
                 End If
             End Using
         Catch ex As Exception
             Console.WriteLine(Now & " error Database 234 ")
+            Logger.Log(Logger.ErrorLevel.LOG_DEBUG, "Database: ERRORE FASTU: " & querytxt, 0)
+            Logger.Log(Logger.ErrorLevel.LOG_DEBUG, "Database: ERRORE FASTU: " & ex.ToString, 0)
         End Try
     End Sub
     Private Sub FastWrite(sqlText As String)
@@ -501,7 +506,7 @@ Partial Public Class Database
                             Catch exxx As Exception
                                 Console.WriteLine(Now & " error Database 123 ")
                                 Logger.Log(Logger.ErrorLevel.LOG_DEBUG, "Database: ERRORE QUERY FASTW: " & querytxt, 0)
-                                Logger.Log(Logger.ErrorLevel.LOG_DEBUG, "Database: ERRORE QUERY FASTW: " & ex.ToString, 0)
+                                Logger.Log(Logger.ErrorLevel.LOG_DEBUG, "Database: ERRORE QUERY FASTW: " & exxx.ToString, 0)
                             End Try
                         End Try
                     End If
@@ -510,6 +515,7 @@ Partial Public Class Database
                         Me.Query(sqlText)
                     Catch ex As Exception
                         Console.WriteLine("ERROR DATABASE 123")
+                        Logger.Log(Logger.ErrorLevel.LOG_DEBUG, "Database: ERRORE QUERY FASTW: " & ex.ToString, 0)
                     End Try
                 End If
             End Using
@@ -536,13 +542,14 @@ Partial Public Class Database
 
         Catch ex As Exception
             Console.WriteLine(Now & " Database: DATABASE ERRORE ")
+            Return False
         Finally
             If dr IsNot Nothing Then
                 CType(dr, IDisposable).Dispose()
             End If
         End Try
-        ' True when no row matched, or when every id read was 0. A read that fails before the
-        ' first row also reports the process as new.
+        ' True when no row matched, or when every id read was 0. A failed read reports the
+        ' process as known, so it is not added twice.
         If idx = 0 Then
             esito = True
         End If
@@ -563,14 +570,13 @@ Partial Public Class Database
             End While
 
         Catch ex As Exception
-
+            Throw
         Finally
             If dr IsNot Nothing Then
                 CType(dr, IDisposable).Dispose()
             End If
         End Try
-        ' Errors are swallowed, so a lookup that fails before the first row reports the software
-        ' as new.
+        ' Errors reach the caller, so a failed lookup does not report the software as new.
         If idx = 0 Then
             esito = True
         End If
