@@ -37,7 +37,7 @@ Partial Public Class Database
                 SOFTWAREWhere += "and "
             End If
 
-            SOFTWAREWhere += SOFTWAREJoin + ".CreationDate >'" & options.ProcessDate & "' "
+            SOFTWAREWhere += SOFTWAREJoin + ".CreationDate >'" & CDate(options.ProcessDate).ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "' "
         End If
 
         If SOFTWAREWhere <> Nothing AndAlso SOFTWAREWhere.Trim().Length > 0 Then
@@ -69,7 +69,7 @@ Partial Public Class Database
 
                     Try
                         If reader("NameProcess").ToString().Length > 0 Then
-                            Dim tmpApproved As String = reader("Approved")
+                            Dim tmpApproved As String = If(IsDBNull(reader("Approved")), Database.ApprovedNotDefined, reader("Approved"))
 
                             If tmpApproved <> Database.ApprovedNotDefined Then
                                 tmpApproved = Database.Approved
@@ -165,6 +165,7 @@ Partial Public Class Database
             Thread.Sleep(10000)
         End If
 
+        Try
         If (Not Is_MSSQL()) Then
 
 
@@ -202,9 +203,11 @@ Partial Public Class Database
         End If
 
 
+        Finally
         If connection.State = ConnectionState.Open Then
             connection.Close()
         End If
+        End Try
         Logger.Log(Logger.ErrorLevel.LOG_INFO, "Purge Table " & Table, 0)
         Return Temp
     End Function
@@ -276,12 +279,13 @@ Partial Public Class Database
                 End If
 
                 If Now.Year > year Then
+                    Dim monthsElapsed As Integer = (Now.Year - year) * 12 + Now.Month - month
                     If month > Now.Month Then
-                        If month - Now.Month > MonthTopreserve Then
+                        If monthsElapsed > MonthTopreserve Then
                             My.Computer.FileSystem.DeleteFile(foundFile)
                             Logger.Log(Logger.ErrorLevel.LOG_INFO, Database.DeletedTable + foundFile, 0)
                         End If
-                        If month - Now.Month = MonthTopreserve Then
+                        If monthsElapsed = MonthTopreserve Then
                             If day < Now.Day Then
                                 My.Computer.FileSystem.DeleteFile(foundFile)
                                 Logger.Log(Logger.ErrorLevel.LOG_INFO, Database.DeletedTable + foundFile, 0)
@@ -289,18 +293,18 @@ Partial Public Class Database
                         End If
                     Else
 
-                        If Now.Month - month > MonthTopreserve Then
+                        If monthsElapsed > MonthTopreserve Then
                             My.Computer.FileSystem.DeleteFile(foundFile)
                             Logger.Log(Logger.ErrorLevel.LOG_INFO, Database.DeletedTable + foundFile, 0)
                         End If
-                        If Now.Month - month = MonthTopreserve Then
+                        If monthsElapsed = MonthTopreserve Then
                             If day < Now.Day Then
                                 My.Computer.FileSystem.DeleteFile(foundFile)
                                 Logger.Log(Logger.ErrorLevel.LOG_INFO, Database.DeletedTable + foundFile, 0)
                             End If
                         End If
                     End If
-                    If (12 - Now.Month - month) > MonthTopreserve Then
+                    If monthsElapsed > MonthTopreserve AndAlso My.Computer.FileSystem.FileExists(foundFile) Then
                         My.Computer.FileSystem.DeleteFile(foundFile)
                         Logger.Log(Logger.ErrorLevel.LOG_INFO, Database.DeletedTable + foundFile, 0)
                     End If
