@@ -91,14 +91,15 @@ Partial Public Class Database
                     Next
                 End If
             Else
-                Query(ta.tf.dp & Id_Computer.ToString & ta.tf.dQ & ManagementDate.DateTimeToEpoch(Date.Now.Date) & ta.tf.dq & ManagementDate.DateTimeToEpoch(Date.Now.AddDays(1)))
                 Try
                     For soft As Integer = 0 To SoftwareRecived.Count - 1
                         sql &= AddSoftware_PC(Id_Computer, SoftwareRecived(soft), data, sql)
                     Next
                 Catch ex As Exception
                     Console.WriteLine(Now & ta.tf.dR)
+                    Return
                 End Try
+                Query(ta.tf.dp & Id_Computer.ToString & ta.tf.dQ & ManagementDate.DateTimeToEpoch(Date.Now.Date) & ta.tf.dq & ManagementDate.DateTimeToEpoch(Date.Now.AddDays(1)))
             End If
         End If
 
@@ -152,6 +153,7 @@ Partial Public Class Database
             sql = Nothing
         Catch ex As Exception
             Console.WriteLine(Now & ta.tf.dT)
+            Logger.Log(Logger.ErrorLevel.LOG_ERR, ex.ToString, 0)
         End Try
     End Sub
 
@@ -161,6 +163,7 @@ Partial Public Class Database
             FastWrite(query)
         Catch ex As Exception
             Console.WriteLine(Now & ta.tf.dT)
+            Throw
         End Try
     End Sub
 
@@ -204,6 +207,8 @@ Partial Public Class Database
                     Try
                         computerfind = New Computer(cache(ta.tf.dZ), cache(ta.tf.dz).ToString, cache(ta.tf.Ba), cache(ta.tf.BS), cache(ta.tf.Cl), cache(ta.tf.EA), Trim(cache(ta.tf.dY)), cache(ta.tf.Ea).ToString, cache(ta.tf.EB).ToString, cache(ta.tf.Eb).ToString, cache(ta.tf.EC).ToString, cache(ta.tf.Ec).ToString, cache(ta.tf.ED).ToString, cache(ta.tf.Ed).ToString, cache(ta.tf.EE), cache(ta.tf.Ee), percent, user, _Perc, domain, cache(ta.tf.EF).ToString, cache(ta.tf.Ef).ToString, cache(ta.tf.EG).ToString, cache(ta.tf.Eg), cache(ta.tf.dy))
                     Catch ex As Exception
+                        Logger.Log(Logger.ErrorLevel.LOG_ERR, query & ta.tf.cz & ex.Message, 0)
+                        Continue Do
                     End Try
                 End If
                 Try
