@@ -220,6 +220,7 @@ Partial Public Class Database
                         sc.Stop()
                     Catch ex As Exception
                     End Try
+                    sc.Dispose()
                     ' ServiceController.Stop sends the request without waiting for the Stopped
                     ' state, so this 5-second pause is the only wait. The stop and the pause
                     ' happen for both database kinds and before the local consent prompt. The
@@ -250,7 +251,7 @@ Partial Public Class Database
                                 Dim _client As String = ta.tf.A
                                 Dim rackspace As String = ta.tf.A
                                 Dim slot As String = ta.tf.A
-                                Dim lastupdated As Date
+                                Dim lastupdated As String = ta.tf.A
                                 Dim address As String = ta.tf.A
                                 Dim fastupdatecommand_insert As String = ta.tf.A
                                 Dim count As Integer = 0
@@ -315,6 +316,7 @@ Partial Public Class Database
                                         fastupdatecommand_insert = ta.tf.A
                                         count = 0
                                     Catch ex As Exception
+                                        Throw
                                     End Try
                                 End Using
                                 ' Rows from ta.tf.RO are copied as stored, with no decryption;
@@ -353,12 +355,14 @@ Partial Public Class Database
                                         fastupdatecommand_insert = ta.tf.A
                                         count = 0
                                     Catch ex As Exception
+                                        Throw
                                     End Try
                                 End Using
                             Catch ex As Exception
+                                Throw
                             End Try
-                            ' Runs after both copy passes even if one of them failed, because
-                            ' their exceptions are caught inside the Try above.
+                            ' Runs only after both copy passes finished without an exception; an
+                            ' exception in either pass ends this step before these queries.
                             t = ta.tf.Ro
                             Query(t)
                             t = ta.tf.RP
@@ -554,9 +558,11 @@ Partial Public Class Database
                                             fastupdatecommand_insert = ta.tf.A
                                             count = 0
                                         Catch ex As Exception
+                                            Throw
                                         End Try
                                     End Using
                                 Catch ex As Exception
+                                    Throw
                                 End Try
                                 t = ta.tf.RP
                                 pass = Nothing
