@@ -217,7 +217,6 @@ Partial Public Class Database
                     level = vet(13).Substring(last_index + 1).Trim
                 Catch ex As Exception
                 End Try
-                level = vbNullChar
                 user = vbNullChar
             End If
             If id = 4724 Then
