@@ -238,8 +238,6 @@ Partial Public Class Database
                 Catch ex As Exception
                 End Try
 
-                Category = NEW_LINE
-
                 Evt_Type = NEW_LINE
 
 
