@@ -55,7 +55,7 @@ Partial Public Class Database
             ret = Query("INSERT INTO Smnp (id_device, name, OID, oidDescription, description, uptime, contact, location, type, icon, ip, updated) VALUES (@Id_device, @name, @OID, @OIDDescription, @description, @uptime, @contact, @Location, @type, @icon, @ip, @updated)", params.ToArray())
         Else
             ' Esistono types, aggiunta della nuova tupla
-            ret = Query("insert into " & TableList.Smnp & " (id_device, name, OID, oidDescription ,description,uptime, contact,Location,type, icon, ip,updated) values (@Id_device, @name, @OID, @OIDDescription, @description, @uptime, @contact, @Location, @type, @icon, @ip, @updated)" & existingTypes & "'", params.ToArray())
+            ret = Query("insert into " & TableList.Smnp & " (id_device, name, OID, oidDescription ,description,uptime, contact,Location,type, icon, ip,updated) values (@Id_device, @name, @OID, @OIDDescription, @description, @uptime, @contact, @Location, @type, @icon, @ip, @updated)", params.ToArray())
         End If
         Logger.Log(Logger.ErrorLevel.LOG_DEBUG, String.Format("[{0}] - {1}", Now, "Added smnp: " & Name & " - " & OID & " - " & Description), 0)
         If ret Is Nothing Then
@@ -71,11 +71,11 @@ Partial Public Class Database
             AddParameters(params, New Dictionary(Of String, Object) From {
         {"@name", Name}
     })
-            Query("delete  from " & TableList.Smnp & " where name=@name", params.ToArray())
-
+            Dim ret = Query("delete  from " & TableList.Smnp & " where name=@name", params.ToArray())
+            Return ret IsNot Nothing
         End If
 
-        Return True
+        Return False
     End Function
 
     Public Function AddOID(IP As String, OID As String, Value As String, data As Date) As Boolean
@@ -136,6 +136,7 @@ Partial Public Class Database
 
             Return l
         Catch ex As Exception
+            Logger.Log(Logger.ErrorLevel.LOG_ERR, String.Format("[{0}] - {1}", Now, "Errore query alert: " & ex.Message), 0)
             Return l
 
         End Try
