@@ -140,7 +140,7 @@ Partial Public Class Database
         Dim filter_case As String = ""
         Dim inner As String = ""
         Dim filter_status As String = ""
-        Dim type_group As String = "CPU_STATUS"
+        Dim type_group As String = "CPU_STATUS,"
         If Is_MSSQL = False Then
             inner = "inner"
         Else
@@ -157,9 +157,9 @@ Partial Public Class Database
             filter_status = " " & t(0) & " AND "
         End If
         If type <> Nothing And type.Trim.Length > 0 Then
-            filter_case = " WHERE type = '" & type.Replace("'", "''") & "'"
+            filter_case = " WHERE" & filter_status & " type = '" & type.Replace("'", "''") & "'"
         End If
-        statement = "SELECT " & type_group & inner & " LEFT(DateAdded,6) AS data, COUNT(ID_CPU_STATUS) AS num FROM CPU_STATUS" & filter_status & filter_case & " GROUP BY " & type_group & inner & " LEFT(DateAdded,6) ORDER BY LEFT(DateAdded,6) ASC" & inner
+        statement = "SELECT " & type_group & " LEFT(DateAdded,6) AS data, COUNT(ID_CPU_STATUS) AS num FROM CPU_STATUS" & filter_case & " GROUP BY " & type_group & " LEFT(DateAdded,6) ORDER BY LEFT(DateAdded,6) ASC"
         Dim data_complete As New Dictionary(Of DateTime, Integer)
         Dim data As String = ""
         Dim num_live As String = ""
@@ -172,7 +172,7 @@ Partial Public Class Database
                         Dim dataYkey As Date = Date.ParseExact(data, "yyyyMM", System.Globalization.CultureInfo.InvariantCulture)
                         data_complete.Add(dataYkey, num_live)
                     Catch ex As Exception
-                        Exit Do
+                        Logger.Log(Logger.ErrorLevel.LOG_ERR, "Errore nel database query GetDataChart: " & data & vbNewLine & "Type: " & ex.Message, 0)
                     End Try
                 Loop
             Catch ex As Exception
@@ -187,10 +187,10 @@ Partial Public Class Database
         Dim statement As String
         If Is_MSSQL Then
             Dim Nto As String = "NTask_added"
-            statement = "select LEFT(DateAdded," & Nto & ") as Year_Month,COUNT(ID) AS NITEM, Size from Process " & where & " GROUP BY LEFT(DateAdded," & Nto & ") order by LEFT(DateAdded," & Nto
+            statement = "select LEFT(DateAdded," & Nto & ") as Year_Month,COUNT(ID) AS NITEM, MAX(Size) AS Size from Process " & where & " GROUP BY LEFT(DateAdded," & Nto & ") order by LEFT(DateAdded," & Nto & ")"
         Else
             statement = "SELECT strftime('%Y-%m',DateAdded,'unixepoch')"
-            statement &= " as Year_Month, Count(ID) as NITEM, Size from Process GROUP BY strftime('%Y-%m',DateAdded,'unixepoch') ORDER BY strftime('%Y-%m',DateAdded,'unixepoch') ASC"
+            statement &= " as Year_Month, Count(ID) as NITEM, Size, MIN(DateAdded) as DateAdded from Process " & where & " GROUP BY strftime('%Y-%m',DateAdded,'unixepoch') ORDER BY strftime('%Y-%m',DateAdded,'unixepoch') ASC"
         End If
         Dim data_complete As New List(Of Object())
         Using r = QueryReaderStart(statement, Nothing)
