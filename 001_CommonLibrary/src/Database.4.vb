@@ -79,6 +79,7 @@ Partial Public Class Database
                     toStore.Add(prsr)
                 Loop
             Catch ex As Exception
+                Logger.Log(Logger.ErrorLevel.LOG_ERR, sql & SQL_ERR_DESC & ex.Message, 0)
             End Try
         End Using
         Return CType(toStore.ToArray(GetType(Processor)), Processor())
@@ -102,7 +103,7 @@ Partial Public Class Database
                 Loop
 
             Catch ex As Exception
-
+                Logger.Log(Logger.ErrorLevel.LOG_ERR, sql & SQL_ERR_DESC & ex.Message, 0)
             End Try
         End Using
         Return CType(toStore.ToArray(GetType(Display)), Display())
@@ -121,6 +122,7 @@ Partial Public Class Database
                     toStore.Add(dsp)
                 Loop
             Catch ex As Exception
+                Logger.Log(Logger.ErrorLevel.LOG_ERR, sql & SQL_ERR_DESC & ex.Message, 0)
             End Try
         End Using
         Return CType(toStore.ToArray(GetType(Display)), Display())
@@ -210,6 +212,7 @@ Partial Public Class Database
                     toRet.Add(m)
                 Loop
             Catch ex As Exception
+                Logger.Log(Logger.ErrorLevel.LOG_ERR, sql & SQL_ERR_DESC & ex.Message, 0)
             End Try
         End Using
         Return CType(toRet.ToArray(GetType(Video)), Video())
