@@ -75,7 +75,7 @@ Partial Public Class Database
             Logger.Log(Logger.ErrorLevel.LOG_DEBUG, Language.GetLocalisedText(168).Value & Id_Computer & Language.GetLocalisedText(59).Value & name, 0)
 
         Else
-            resultats = Query("UPDATE share SET LastModified=" & DatePC & ",Description='" & Escape(Description) & "',Folder='" & Escape(Folder) & "' where Id_Computer=" & Id_Computer & " AND Name='" & Escape(name) & "';")
+            resultats = Query("UPDATE share SET LastModified=" & DatePC & ",Description='" & Escape(Description) & "',Folder='" & Escape(Folder) & "' where Id_Computer=" & Id_Computer & " AND Name='" & Escape(name) & "' AND LastModified<=" & DatePC & ";")
             Logger.Log(Logger.ErrorLevel.LOG_DEBUG, Language.GetLocalisedText(169).Value & Id_Computer, 0)
 
         End If
@@ -110,8 +110,8 @@ Partial Public Class Database
             End If
         End If
 
-        If Is_MSSQL = False Then SQlStr &= ";"
         If Not SQlStr.ToString.ToLower.Contains("group by") And Order IsNot Nothing Then SQlStr &= SqlOrderBy & Order
+        If Is_MSSQL = False Then SQlStr &= ";"
 
         Dim osList As ArrayList = New ArrayList
         Dim m_dt As ITAssetTool.DataType.ZALVAVIAOperatingSystem
@@ -157,8 +157,8 @@ Partial Public Class Database
 #Region "Syslog"
 
     Public Function AddSyslog(ByVal Source, ByVal Facility, ByVal Level, ByVal priority, ByVal Message, ByVal DatePC) As String
+        If Message.ToString.Length >= 65535 Then Message = Message.ToString.Substring(0, 65530)
         Dim requete As String = SQLEmptyValue & SqlQueryMacroBase.AddSyslog & Escape(Source) & "','" & Escape(Facility) & "','" & Escape(Level) & "','" & Escape(priority) & "','" & Escape(Message) & "'," & DatePC & ");"
-        If Message.ToString.Length >= 65535 Then Message.ToString.Substring(0, 65530)
         Logger.Log(Logger.ErrorLevel.LOG_DEBUG, Language.GetLocalisedText(1148).Value & Source & Language.GetLocalisedText(59).Value & Message, 190)
         Return requete
     End Function
