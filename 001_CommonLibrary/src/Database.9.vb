@@ -17,7 +17,7 @@ Partial Public Class Database
             strSQL = strSQL & SQL_WHERE & where
         End If
 
-        If top <> Nothing AndAlso (top.Trim.Length > 0 And top > 0) Then
+        If top <> Nothing AndAlso (top.ToString.Trim.Length > 0 And top > 0) Then
             strSQL = strSQL.Replace(GET_SYSLOG_TOP, SQL_TOP & top & GET_SYSLOG_TOP_SUBSTRING)
         End If
 
@@ -43,7 +43,6 @@ Partial Public Class Database
             Catch e As Exception
                 Try
                     Thread.Sleep(2000)
-                    syslogList.Clear()
                     Do While dr.Read
 
                         syslog = New Syslog(dr(SYSLOG_ID), dr(IP_ADRESS), dr(DATE_TIME), dr(MESSAGE).ToString(), dr(ID_COMPUTER), dr(FIELD))
@@ -66,7 +65,7 @@ Partial Public Class Database
         If where <> Nothing AndAlso where.Trim.Length > 0 Then
             strSQL = strSQL & SQL_WHERE & where
         End If
-        If top <> Nothing AndAlso (top.Trim.Length > 0 And top > 0) Then
+        If top <> Nothing AndAlso (top.ToString.Trim.Length > 0 And top > 0) Then
             strSQL = strSQL.Replace(GET_SYSLOG_TOP, SQL_TOP & top & GET_SYSLOG_CONFIG_TOP_SUBSTRING)
         End If
         Dim syslogConfigList As New List(Of SyslogConfig)
@@ -245,7 +244,7 @@ Partial Public Class Database
 #Region " Add Software "
 
     Public Function AddSoftware(ByVal Id_Computer As Long, ByVal software As DataType.Software, ByVal DatePC As Integer, ByVal query_result As String) As String
-        Return AddSoftware(Id_Computer, Escape(software.NomeSoftware), Escape(software.VersioneSoftware), Escape(software.Vendor), Escape(software.RegID), DatePC, query_result)
+        Return AddSoftware(Id_Computer, software.NomeSoftware, software.VersioneSoftware, software.Vendor, software.RegID, DatePC, query_result)
     End Function
 
     Private Function AddSoftware(ByVal Id_Computer As Object, ByVal NameSoftware As Object, ByVal VersionSoftware As Object, ByVal VendorSoftware As Object, ByVal InstallLocation As Object,
@@ -276,7 +275,7 @@ Partial Public Class Database
     End Function
 
     Public Function AddSoftware_PC(ByVal Id_Computer As Long, ByVal software As DataType.Software, ByVal DatePC As Integer, ByVal Query_result As String) As String
-        Return AddSoftware_PC(Id_Computer, Escape(software.NomeSoftware), Escape(software.VersioneSoftware), Escape(software.Vendor), Escape(software.RegID), DatePC, Query_result)
+        Return AddSoftware_PC(Id_Computer, Trim(software.NomeSoftware), Trim(software.VersioneSoftware), Trim(software.Vendor), Escape(software.RegID), DatePC, Query_result)
     End Function
 
 #End Region
