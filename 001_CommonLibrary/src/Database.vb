@@ -170,6 +170,8 @@ Partial Public Class Database
                 Return True
             Catch ex As Exception
                 Return False
+            Finally
+                client.Close()
             End Try
         End If
         Return False
@@ -291,7 +293,7 @@ Partial Public Class Database
             Using SQLcommand = connessione.CreateCommand()
                 SQLcommand.CommandText = query_string
                 SQLcommand.Parameters.Clear()
-                SQLcommand.CommandTimeout = 1200000
+                SQLcommand.CommandTimeout = 1200
                 If parameters IsNot Nothing Then
                     SQLcommand.Parameters.AddRange(parameters)
                 End If
@@ -329,7 +331,7 @@ Partial Public Class Database
 
         ' qui non si chiude la connessione ma la si rimette a  disposizione nel pool
 
-        Connessione_.Close()
+        connessione.Close()
         SQLcommandQueryReader.Dispose()
 
     End Sub
@@ -422,7 +424,7 @@ Partial Public Class Database
             End Using
 
         Catch ex As Exception
-            Logger.Log(Logger.ErrorLevel.LOG_DEBUG, ex.ToString + query_string, 0)
+            Logger.Log(Logger.ErrorLevel.LOG_ERR, ex.ToString + query_string, 0)
         End Try
         Return Nothing
     End Function
