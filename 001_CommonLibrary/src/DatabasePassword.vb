@@ -64,7 +64,7 @@ Public Class DatabasePassword
             {ta.tf.KF, Value}
         })
 
-        Dim result = Query(ta.tf.Kf, paramList.ToArray())
+        Dim result = Query(ta.tf.Kf, paramList.ConvertAll(Function(p) DirectCast(p, SQLiteParameter)).ToArray())
         If Code <> ta.tf.KG Then
             Logger.Log(Logger.ErrorLevel.LOG_DEBUG, ta.tf.Kg & Code & ta.tf.cz & Escape(Field), 0)
         End If
@@ -209,6 +209,7 @@ Public Class DatabasePassword
                     myArrayList.Add(item)
                 End While
             Catch ex As Exception
+                Logger.Log(Logger.ErrorLevel.LOG_WARNING, ex.ToString & queryString, 0)
             End Try
         End Using
         Return myArrayList.ToArray(GetType(Video))
@@ -482,7 +483,7 @@ Public Class DatabasePassword
         paramList.Add(New SQLiteParameter(ta.tf.PM, MSSqlIstance.ToString))
         paramList.Add(New SQLiteParameter(ta.tf.Pm, SQLUser.ToString))
         paramList.Add(New SQLiteParameter(ta.tf.PN, SQLPassword.ToString))
-        paramList.Add(New SQLiteParameter(ta.tf.Pn, ta.tf.A))
+        paramList.Add(New SQLiteParameter(ta.tf.Pn, KEY))
         paramList.Add(New SQLiteParameter(ta.tf.Po, Persistence.ToString))
         paramList.Add(New SQLiteParameter(ta.tf.PP, domain_AD.ToString))
         paramList.Add(New SQLiteParameter(ta.tf.Pp, Admin_AD.ToString))
@@ -493,7 +494,7 @@ Public Class DatabasePassword
         If CInt(AlreadyExist(ta.tf.SJ, ta.tf.Pr)) <= 0 Then
             Result = Query(ta.tf.Sj, paramList.ToArray())
         Else
-            Result = Query(ta.tf.Ps & ServerPort & ta.tf.PT & MaxDayToKeep & ta.tf.Pt & CaptureException & ta.tf.PU & SmtpServer & ta.tf.Pu & SmtpPort & ta.tf.PV & SmtpUser & ta.tf.Pv & SmtpPassword & ta.tf.PW & ErrorLevel & ta.tf.Pw & RegistryLog.ToString & ta.tf.PX & MailFrom & ta.tf.Px & SSLTSL.ToString & ta.tf.PY & Guid.ToString & ta.tf.Py & MSSqlIstance.ToString & ta.tf.PZ & SQLUser.ToString & ta.tf.Pz & SQLPassword.ToString & ta.tf.pA & KEY.ToString & ta.tf.pa & Persistence.ToString & ta.tf.pB & domain_AD.ToString & ta.tf.pb & Admin_AD.ToString & ta.tf.pC & Password_AD.ToString & ta.tf.pc & Polling_minutes.ToString & ta.tf.pd & SQLPort.ToString & ta.tf.[as])
+            Result = Query(ta.tf.Ps & Escape(ServerPort) & ta.tf.PT & Escape(MaxDayToKeep) & ta.tf.Pt & Escape(CaptureException) & ta.tf.PU & Escape(SmtpServer) & ta.tf.Pu & Escape(SmtpPort) & ta.tf.PV & Escape(SmtpUser) & ta.tf.Pv & Escape(SmtpPassword) & ta.tf.PW & Escape(ErrorLevel) & ta.tf.Pw & Escape(RegistryLog.ToString) & ta.tf.PX & Escape(MailFrom) & ta.tf.Px & Escape(SSLTSL.ToString) & ta.tf.PY & Escape(Guid.ToString) & ta.tf.Py & Escape(MSSqlIstance.ToString) & ta.tf.PZ & Escape(SQLUser.ToString) & ta.tf.Pz & Escape(SQLPassword.ToString) & ta.tf.pA & Escape(KEY.ToString) & ta.tf.pa & Escape(Persistence.ToString) & ta.tf.pB & Escape(domain_AD.ToString) & ta.tf.pb & Escape(Admin_AD.ToString) & ta.tf.pC & Escape(Password_AD.ToString) & ta.tf.pc & Escape(Polling_minutes.ToString) & ta.tf.pd & Escape(SQLPort.ToString) & ta.tf.[as])
 
         End If
 
@@ -1332,6 +1333,7 @@ Public Class DatabasePassword
             End Try
 
         End Try
+        adminSqlConnection.Close()
 
     End Sub
 
