@@ -96,8 +96,8 @@ Public Class EasyQueryClass
 
                 Dim Ftest = where.ConvertReportValues(where.GetValue("IsBitwise"))
 
-                Replace(Ftest, "%", ""):
-                Replace(text2, "'", ""):
+                Ftest = Replace(Ftest, "%", ""):
+                text2 = Replace(text2, "'", ""):
 
                 If Not IsNumeric(Left(text2, 9)) Then              '/* sayısal olarak okunan parametre çözümlendiği bir tarih ifadesi mi?
 
@@ -114,11 +114,11 @@ Public Class EasyQueryClass
                     End Try
 
 
-                    If sender.ToString = "slctCodeCriteria1" Then where = Replace(where, Ftest, " AND CAST(CONVERT(NVARCHAR(10), [ValidFrom], 104) AS DATE) >= " & DateTime.Parse(parsedate)) : If Not where.ToString.EndsWith("'") Then where &= "'" ''/*"1/1/2001 11:24:54 PM" deki biçimsel anlamdır. lambda değeri seçici' den kaynaklanır.
+                    If sender.ToString = "slctCodeCriteria1" Then where = Replace(where, Ftest, " AND CAST(CONVERT(NVARCHAR(10), [ValidFrom], 104) AS DATE) >= '" & DateTime.Parse(parsedate)) : If Not where.ToString.EndsWith("'") Then where &= "'" ''/*"1/1/2001 11:24:54 PM" deki biçimsel anlamdır. lambda değeri seçici' den kaynaklanır.
 
-                    If sender.ToString = "slctCodeCriteria2" Then where = Replace(where, Ftest, " AND CAST(CONVERT(NVARCHAR(10), [ValidTo], 104) AS DATE) >= " & DateTime.Parse(parsedate)) : If Not where.ToString.EndsWith("'") Then where &= "'" ''/*"1/1/2001 11:24:54 PM" deki biçimsel anlamdır. lambda değeri seçici' den kaynaklanır.
+                    If sender.ToString = "slctCodeCriteria2" Then where = Replace(where, Ftest, " AND CAST(CONVERT(NVARCHAR(10), [ValidTo], 104) AS DATE) >= '" & DateTime.Parse(parsedate)) : If Not where.ToString.EndsWith("'") Then where &= "'" ''/*"1/1/2001 11:24:54 PM" deki biçimsel anlamdır. lambda değeri seçici' den kaynaklanır.
 
-                    If sender.ToString = "slctCodeCriteria3" Then where = Replace(where, Ftest, " AND CAST(CONVERT(NVARCHAR(10), [Created], 104) AS DATE) >= " & DateTime.Parse(parsedate)) : If Not where.ToString.EndsWith("'") Then where &= "'" ''/*"1/1/2001 11:24:54 PM" deki biçimsel anlamdır. lambda değeri seçici' den kaynaklanır.
+                    If sender.ToString = "slctCodeCriteria3" Then where = Replace(where, Ftest, " AND CAST(CONVERT(NVARCHAR(10), [Created], 104) AS DATE) >= '" & DateTime.Parse(parsedate)) : If Not where.ToString.EndsWith("'") Then where &= "'" ''/*"1/1/2001 11:24:54 PM" deki biçimsel anlamdır. lambda değeri seçici' den kaynaklanır.
 
                 End If
 
