@@ -59,7 +59,7 @@ Public Class Logger
         End Try
       End If
     Else
-      If level <= MinimumErrorLevel Then
+      If level >= MinimumErrorLevel OrElse IsDebugMode Then
         Try
           GetInstance().stream_.WriteLine(String.Format("{0:MM-dd-yyyy HH:mm:ss} [{1}] {2}", DateTime.Now, level, message))
           GetInstance().stream_.Flush()
