@@ -42,9 +42,8 @@ Public Class ManagementDate
             ' 86400.
             Return DateTimeValue.Subtract(New DateTime(1970, 1, 1, 0, 0, 0)).TotalSeconds
         Catch ex As OverflowException
-            ' Overflow maps to -1. That is also the value for the last second before the epoch
-            ' start, so the result alone does not tell the two apart.
-            Return -1
+            ' Overflow is passed on to the caller.
+            Throw
         End Try
 
     End Function
@@ -120,7 +119,7 @@ Public Class ManagementDate
                     End If
 
                     If sToVerify(i).ToUpper.Contains("FLOOR") Then
-                        sToVerify(i).Replace("FLOOR", String.Empty)
+                        sToVerify(i) = sToVerify(i).Replace("FLOOR", String.Empty)
                     End If
 
                     If sToVerify(i).ToLower.Contains(Chr(39)) = False And sToVerify(i).ToUpper.Contains("FLOOR") = False Then
@@ -522,7 +521,7 @@ Public Class ManagementDate
                     End If
 
                     If sToVerify(i).ToUpper.Contains("FLOOR") Then
-                        sToVerify(i).Replace("FLOOR", String.Empty)
+                        sToVerify(i) = sToVerify(i).Replace("FLOOR", String.Empty)
                     End If
 
                     If sToVerify(i).ToLower.Contains(Chr(39)) = False And sToVerify(i).ToUpper.Contains("FLOOR") = False Then
@@ -790,7 +789,7 @@ Public Class ManagementDate
                                         rettaData1 = rettaData1.AddDays(giorno1 - 1)
                                         rettaData2 = rettaData2.AddDays(giorno1 - 1)
                                     Else
-                                        rettaData2 = rettaData2.AddDays(DateTime.DaysInMonth(anno1, mese1) - 1)
+                                        rettaData2 = rettaData2.AddDays(DateTime.DaysInMonth(If(anno1 <> 0, CInt(anno1), rettaData2.Year), If(mese1 <> 0, CInt(mese1), rettaData2.Month)) - 1)
                                     End If
 
                                     If mese1 <> 0 Then
@@ -982,7 +981,7 @@ Public Class ManagementDate
                                 rettaData2 = rettaData2.AddDays(giorno1 - 1)
 
                             Else
-                                rettaData2 = rettaData2.AddDays(DateTime.DaysInMonth(anno1, mese1) - 1)
+                                rettaData2 = rettaData2.AddDays(DateTime.DaysInMonth(If(anno1 <> 0, anno1, rettaData2.Year), If(mese1 <> 0, mese1, rettaData2.Month)) - 1)
 
                             End If
 
@@ -1129,7 +1128,7 @@ Public Class ManagementDate
                     Try
                         temp = DateTimeToEpoch(CDate(sToVerify(i)))
                     Catch ex As Exception
-
+                        Continue For
                     End Try
 
                     ' Every converted literal rebuilds variabile from all segments, with this
