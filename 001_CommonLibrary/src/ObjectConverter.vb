@@ -19,6 +19,7 @@ Public Class ObjectConverter
       binaryFormatter.Serialize(memoryStream, obj)
       data = memoryStream.ToArray()
     Catch ex As Exception
+      Logger.Log(Logger.ErrorLevel.LOG_DEBUG, "[CONVERTING ERROR]:" & ex.ToString())
       data = Nothing
     End Try
 
