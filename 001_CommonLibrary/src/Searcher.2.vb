@@ -22,7 +22,7 @@ Partial Public Class Searcher : Implements IDisposable
         Dim strLogCategory As String = ta.tf.aI
         Try
 
-            Dim ev As New EventLog(strLogCategory, Environment.MachineName)
+            Using ev As New EventLog(strLogCategory, Environment.MachineName)
             ' An empty log returns an empty list without scanning.
             If ev.Entries.Count <= 0 Then
                 Console.WriteLine(ta.tf.ai + strLogCategory)
@@ -188,6 +188,7 @@ Partial Public Class Searcher : Implements IDisposable
                             End If
                         End If
 
+                        Dim conteggio_prima_logoff As Integer = lista_eventi.Count
                         If (e.InstanceId = 538 Or e.InstanceId = 551 Or e.InstanceId = 4634 Or e.InstanceId = 4647) Then
                             'logon/logoff
                             If e.Message.ToString.Contains(ta.tf.W) = False Then
@@ -244,7 +245,7 @@ Partial Public Class Searcher : Implements IDisposable
                                 End If
                             End If
                         End If
-                        If e.InstanceId = 551 Then
+                        If e.InstanceId = 551 And lista_eventi.Count = conteggio_prima_logoff Then
                             Dim ev2 As Evento = Nothing
                             Dim pc As String = e.MachineName
                             Try
@@ -335,7 +336,7 @@ Partial Public Class Searcher : Implements IDisposable
                         End Try
 
                     End If
-                    If e.InstanceId = 551 Then
+                    If e.InstanceId = 551 And found = False Then
                         Dim ev2 As Evento = Nothing
                         Dim pc As String = e.MachineName
                         Try
@@ -354,6 +355,7 @@ Partial Public Class Searcher : Implements IDisposable
                 End If
             Next
             ev.Close()
+            End Using
 
             Return lista_eventi
 
