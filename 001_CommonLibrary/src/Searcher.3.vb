@@ -23,7 +23,7 @@ Partial Public Class Searcher
                                                 user,
                                                 password,
                                                 "",
-                                                "MS_409\NTLM:" + dominio)
+                                                "ntlmdomain:" + dominio)
         End If
 
 
@@ -56,7 +56,7 @@ Partial Public Class Searcher
                                                 user,
                                                 password,
                                                 "",
-                                                "MS_409\NTLM:" + dominio)
+                                                "ntlmdomain:" + dominio)
         End If
 
 
@@ -81,7 +81,7 @@ Partial Public Class Searcher
     End Function
     Public Shared Function GetBios()
         Dim winmgmts As String = "winmgmts:"
-        Dim objWMIonw As Object = GetObject("winmgmts:" & winmgmts & "\\.\root\cimv2")
+        Dim objWMIonw As Object = GetObject(winmgmts & "\\.\root\cimv2")
         For Each objBiosData In objWMIonw.ExecQuery("Select * from Win32_BIOS")
             ' A BIOS row whose date fails to parse is skipped, and the next row is tried.
             Try
@@ -113,7 +113,7 @@ Partial Public Class Searcher
                                                 user,
                                                 password,
                                                 "",
-                                                "MS_409\NTLM:" + dominio)
+                                                "ntlmdomain:" + dominio)
         End If
 
         ' Only the first BIOS row is returned.
@@ -170,7 +170,7 @@ Partial Public Class Searcher
         Catch
             ' Each product whose name matches an entry in alternative_antivirus is reported as
             ' active and up to date, with no state check.
-            Dim objWMIonw = objWMIService.ConnectServer("Localhost", "root\CIMV2\Security\MicrosoftVolumeEncryption")
+            Dim objWMIonw = objWMIService.ConnectServer("Localhost", "root\CIMV2")
             For Each objBiosData In objWMIonw.ExecQuery("Select * from Win32_Product")
                 Try
                     For Each av In alternative_antivirus
