@@ -35,7 +35,7 @@ Partial Public Class Searcher
             End If
 
             Dim ositems2 As Object
-            ositems2 = colitems2.ExecQuery("SELECT displayName, onAccessScanningEnabled, productUptoDate FROM AntiVirusProduct")
+            ositems2 = colitems2.ExecQuery("SELECT displayName, productState FROM AntiVirusProduct")
 
             Dim flag_Abilitato As Boolean = False
             Dim flag_up_to_date As Boolean = False
@@ -49,20 +49,20 @@ Partial Public Class Searcher
                     flag_up_to_date = False
                     ' Hex has no leading zeros and Mid is 1-based, so the checks below read fixed
                     ' positions of the hex text. Example: 397568 gives "61100"; chars 2-3 are
-                    ' "11", so not enabled, and chars 4-5 are "00", so not up to date.
-                    Dim HexProtectionStatus = Hex(oitem2.onAccessScanningEnabled)
+                    ' "11", so enabled, and chars 4-5 are "00", so up to date.
+                    Dim HexProtectionStatus = Hex(oitem2.productState)
 
                     If Mid(HexProtectionStatus, 2, 2) = "01" Or Mid(HexProtectionStatus, 2, 2) = "00" Then
-                        flag_Abilitato = True
-                    ElseIf Mid(HexProtectionStatus, 2, 2) = "10" Or Mid(HexProtectionStatus, 2, 2) = "11" Then
                         flag_Abilitato = False
+                    ElseIf Mid(HexProtectionStatus, 2, 2) = "10" Or Mid(HexProtectionStatus, 2, 2) = "11" Then
+                        flag_Abilitato = True
                     End If
-                    Dim HexProtectionStatus2 = Hex(oitem2.onAccessScanningEnabled)
+                    Dim HexProtectionStatus2 = Hex(oitem2.productState)
 
                     If Mid(HexProtectionStatus, 4, 2) = "10" Then
-                        flag_up_to_date = True
-                    ElseIf Mid(HexProtectionStatus, 4, 2) = "00" Then
                         flag_up_to_date = False
+                    ElseIf Mid(HexProtectionStatus, 4, 2) = "00" Then
+                        flag_up_to_date = True
                     End If
 
                     Dim antivirus As New ITAssetTool.DataType.Antivirus(oitem2.displayName, "", flag_Abilitato, flag_up_to_date)
@@ -78,7 +78,7 @@ Partial Public Class Searcher
             ' This runs only when the connection or the query fails, not when single products
             ' fail. It falls back to installed software whose name equals an entry in
             ' alternative_antivirus, ignoring case.
-            For Each item As ITAssetTool.DataType.Software In softwareList
+            For Each item As ITAssetTool.DataType.Software In If(softwareList, New List(Of ITAssetTool.DataType.Software))
 
                 Try
                     For Each item2 As String In alternative_antivirus
@@ -102,7 +102,7 @@ Partial Public Class Searcher
             ' single name Antivirus_serv.
             If Antiviruss.Count = 0 Then
                 'altro metodo
-                For Each prodotto As ITAssetTool.DataType.Software In softwareList
+                For Each prodotto As ITAssetTool.DataType.Software In If(softwareList, New List(Of ITAssetTool.DataType.Software))
 
                     Try
                         If (prodotto.NomeSoftware.ToString.ToLower() = Antivirus_serv.ToString.ToLower()) Then
@@ -146,7 +146,7 @@ Partial Public Class Searcher
             End If
 
             Dim ositems2 As Object
-            ositems2 = colitems2.ExecQuery("SELECT displayName, onAccessScanningEnabled, productUptoDate FROM AntiVirusProduct")
+            ositems2 = colitems2.ExecQuery("SELECT displayName, productState FROM AntiVirusProduct")
 
             Dim flag_Abilitato As Boolean = False
             Dim flag_up_to_date As Boolean = False
@@ -154,19 +154,19 @@ Partial Public Class Searcher
                 Try
                     flag_Abilitato = False
                     flag_up_to_date = False
-                    Dim HexProtectionStatus = Hex(oitem2.onAccessScanningEnabled)
+                    Dim HexProtectionStatus = Hex(oitem2.productState)
 
                     If Mid(HexProtectionStatus, 2, 2) = "01" Or Mid(HexProtectionStatus, 2, 2) = "00" Then
-                        flag_Abilitato = True
-                    ElseIf Mid(HexProtectionStatus, 2, 2) = "10" Or Mid(HexProtectionStatus, 2, 2) = "11" Then
                         flag_Abilitato = False
+                    ElseIf Mid(HexProtectionStatus, 2, 2) = "10" Or Mid(HexProtectionStatus, 2, 2) = "11" Then
+                        flag_Abilitato = True
                     End If
-                    Dim HexProtectionStatus2 = Hex(oitem2.onAccessScanningEnabled)
+                    Dim HexProtectionStatus2 = Hex(oitem2.productState)
 
                     If Mid(HexProtectionStatus, 4, 2) = "10" Then
-                        flag_up_to_date = True
-                    ElseIf Mid(HexProtectionStatus, 4, 2) = "00" Then
                         flag_up_to_date = False
+                    ElseIf Mid(HexProtectionStatus, 4, 2) = "00" Then
+                        flag_up_to_date = True
                     End If
 
                     Dim antivirus As New ITAssetTool.DataType.Antivirus(oitem2.displayName, "", flag_Abilitato, flag_up_to_date)
@@ -244,19 +244,21 @@ Partial Public Class Searcher
         Dim colSisitems As Object = GetObject("winmgmts:\\" & numCrt & "\root\cimv2").ExecQuery("Select * from Win32_SystemEnclosure")
         For Each objItem In colSisitems
             Try
-                ' Any one enclosure with chassis type 12 makes this True. An enclosure whose check
-                ' throws is ignored.
-                If objItem.ChassisTypes = 12 Then
-                    Return True
+                ' Any one enclosure with a portable chassis type (8, 9, 10 or 14) makes this True.
+                ' An enclosure whose check throws is ignored.
+                For Each chassisType In objItem.ChassisTypes
+                    If chassisType = 8 Or chassisType = 9 Or chassisType = 10 Or chassisType = 14 Then
+                        Return True
 
-                End If
+                    End If
+                Next
             Catch ex As Exception
             End Try
         Next
         Return False
     End Function
     Public Shared Function GetMonitorSize()
-        Dim colitems As Object = GetObject("winmgmts:\\root\wmi").ExecQuery("Select * from WmiMonitorBasicDisplayParams")
+        Dim colitems As Object = GetObject("winmgmts:\\.\root\wmi").ExecQuery("Select * from WmiMonitorBasicDisplayParams")
         Dim AvH As Double
         Dim num As Integer = 1
         For Each objitem In colitems
@@ -279,7 +281,7 @@ Partial Public Class Searcher
 
         If System.Net.Dns.GetHostName().ToUpper() = Host.ToUpper() Then
             ' The local path skips credentials, which WMI rejects on local connections.
-            colitems = GetObject("winmgmts:\\root\wmi").ExecQuery("Select * from WmiMonitorBasicDisplayParams")
+            colitems = GetObject("winmgmts:\\.\root\wmi").ExecQuery("Select * from WmiMonitorBasicDisplayParams")
         Else
             ' A remote host is always queried with the given credentials, even empty ones.
             colitems = objWMIService2.ConnectServer(Host, "root\wmi", user, password, , "ntlmdomain:" + dominio).ExecQuery("Select * from WmiMonitorBasicDisplayParams")
