@@ -10,6 +10,8 @@ Imports System.Security.Principal
 Partial Public Class Searcher
   Implements IDisposable
 
+  Private Declare Function CloseLogonToken Lib "kernel32.dll" Alias "CloseHandle" (ByVal hObject As IntPtr) As Boolean
+
 #Region "Network"
 
   ''' <summary>
@@ -118,7 +120,7 @@ Partial Public Class Searcher
     ' With no host, the local value is returned raw, without the version mapping below.
     If host.Length = 0 Then
 
-      classType = classType.OpenSubKey(x_Excel, True)
+      classType = classType.OpenSubKey(x_Excel)
       office_version = classType.GetValue(a_Vacio)
 
     Else
@@ -151,15 +153,16 @@ Partial Public Class Searcher
       Dim token As IntPtr = New IntPtr(0)
       LogonUser(o_user, dominio, o_Password, 9, 3, token)
 
-      ' The remote registry is opened under the impersonated account, and impersonation ends at
-      ' End Using.
-      Using impersonatedUser As WindowsImpersonationContext = New WindowsIdentity(token).Impersonate()
+      ' The remote registry is opened under the impersonated account when the logon succeeds, and
+      ' impersonation ends at End Using.
+      Using impersonatedUser As WindowsImpersonationContext = If(token = IntPtr.Zero, Nothing, New WindowsIdentity(token).Impersonate())
+        If token <> IntPtr.Zero Then CloseLogonToken(token)
 
         Try
 
-          Dim remoteMachineRegistry = RegistryKey.OpenRemoteBaseKey(Microsoft.Win32.RegistryHive.ClassesRoot, host, Microsoft.Win32.RegistryView.Registry32)
+          Using remoteMachineRegistry = RegistryKey.OpenRemoteBaseKey(Microsoft.Win32.RegistryHive.ClassesRoot, host, Microsoft.Win32.RegistryView.Registry32)
 
-          Using subkey = remoteMachineRegistry.OpenSubKey(x_Excel, True)
+          Using subkey = remoteMachineRegistry.OpenSubKey(x_Excel)
 
             office_version = subkey.GetValue(a_Vacio)
 
@@ -195,6 +198,7 @@ Partial Public Class Searcher
 
             End If
 
+          End Using
           End Using
 
         Catch ex As Exception
@@ -325,7 +329,7 @@ Partial Public Class Searcher
         Dim startup_user As String = objItem.User
         Dim interfasename As String = objItem.InterfaceName
 
-        st = New Startup(Nothing, path, display_name, interfasename, name, state, user, DateTime.Now())
+        st = New Startup(Nothing, path, display_name, interfasename, name, state, startup_user, DateTime.Now())
         If st.Name IsNot Nothing Then
 
           startups.Add(st)
@@ -356,9 +360,10 @@ Partial Public Class Searcher
     Dim token As IntPtr = New IntPtr(0)
     LogonUser(o_user, dominio, o_Password, 9, 3, token)
 
-    Using impersonatedUser As WindowsImpersonationContext = New WindowsIdentity(token).Impersonate()
+    Using impersonatedUser As WindowsImpersonationContext = If(token = IntPtr.Zero, Nothing, New WindowsIdentity(token).Impersonate())
+      If token <> IntPtr.Zero Then CloseLogonToken(token)
 
-      Dim remoteMachineRegistry = RegistryKey.OpenRemoteBaseKey(RegistryHive.LocalMachine, Host, Microsoft.Win32.RegistryView.Registry64)
+      Using remoteMachineRegistry = RegistryKey.OpenRemoteBaseKey(RegistryHive.LocalMachine, Host, Microsoft.Win32.RegistryView.Registry64)
       Dim rutaRegistro = REGISTRY_RUN
       Try
         ' A missing key leaves subkey as Nothing. The exception is caught, and the WMI entries
@@ -385,6 +390,7 @@ Partial Public Class Searcher
       Catch ex As Exception
 
       End Try
+      End Using
 
     End Using
 
