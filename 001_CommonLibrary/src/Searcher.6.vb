@@ -148,7 +148,7 @@ Partial Public Class Searcher
         Dim m_objSWbemServices As Object = m_colNuovoItemsAdd.ConnectServer(host, "ROOT\CIMV2", user, password, , "NTLMDOMAIN:" + dominio)
         ' ASSOCIATORS OF with ResultRole=GroupComponent lists the members of the host's local
         ' Administrators group.
-        runas = "ASSOCIATORS OF {Win32_Group.Domain='" & host & "',Name='Administrators'} Where ResultRole=GroupComponent" & """"c
+        runas = "ASSOCIATORS OF {Win32_Group.Domain='" & host & "',Name='Administrators'} Where ResultRole=GroupComponent"
         utenti_rows = m_objSWbemServices.ExecQuery(runas)
 
         Dim row_tmp As Object
@@ -166,10 +166,9 @@ Partial Public Class Searcher
 
             utente_domain = Replace(Split(chunk(0), "=")(1), """", "")
 
-            ' This is a case-insensitive substring match, so a partial name such as "adm" also
-            ' matches "Administrator". The function returns True on the first hit and False if no
-            ' member matches.
-            If utente_tmp.ToString.ToUpper.Contains(utente_da_verificare.ToString.ToUpper) Then
+            ' This is a case-insensitive match on the whole name. The function returns True on the
+            ' first hit and False if no member matches.
+            If utente_tmp.ToString.ToUpper = utente_da_verificare.ToString.ToUpper Then
                 GetAdministrators_local = True
                 Exit Function
             End If
@@ -317,15 +316,18 @@ Partial Public Class Searcher
         Try
             Using root = New System.DirectoryServices.DirectoryEntry("LDAP://" + dominio)
 
-                Dim search = New System.DirectoryServices.DirectorySearcher(root)
+                Using search = New System.DirectoryServices.DirectorySearcher(root)
 
-                search.Filter = "(&(objectCategory=person)(sAMAccountName=" & nome_utente & "))"
-                ' With several matches, the last result's value wins.
-                For Each r As System.DirectoryServices.SearchResult In search.FindAll()
-                    ' PwdLastSet is a Windows file time, counted in 100-nanosecond ticks since
-                    ' 1601. FromFileTime turns it into local time.
-                    DataCambioPWD = ManagementDate.DateTimeToEpoch(System.DateTime.FromFileTime(r.Properties("PwdLastSet")(0).ToString()).ToString())
-                Next
+                    search.Filter = "(&(objectCategory=person)(sAMAccountName=" & nome_utente.Substring(nome_utente.LastIndexOf("\"c) + 1) & "))"
+                    ' With several matches, the last result's value wins.
+                    Using risultati = search.FindAll()
+                        For Each r As System.DirectoryServices.SearchResult In risultati
+                            ' PwdLastSet is a Windows file time, counted in 100-nanosecond ticks since
+                            ' 1601. FromFileTime turns it into local time.
+                            DataCambioPWD = ManagementDate.DateTimeToEpoch(System.DateTime.FromFileTime(r.Properties("PwdLastSet")(0).ToString()).ToString())
+                        Next
+                    End Using
+                End Using
 
             End Using
         Catch ex As Exception
@@ -353,7 +355,7 @@ Partial Public Class Searcher
             Dim isLocal As String = False
 
             ' The check is a substring test of U_LOCALAREA against the IPv4 text.
-            If IndirizzoRete.ToString.Contains(ITAssetTool.GLOBAL.U_LOCALAREA) Then
+            If IndirizzoRete IsNot Nothing AndAlso IndirizzoRete.Contains(ITAssetTool.GLOBAL.U_LOCALAREA) Then
                 isLocal = True
 
             End If
@@ -361,7 +363,7 @@ Partial Public Class Searcher
                 nome_utente,
                 descrizione,
                 ComputerDomainName,
-                IndirizzoRete.ToString(),
+                If(IndirizzoRete, ITAssetTool.GLOBAL.U_UNKNOWN),
                 DataCambioPWD,
                 isLocal)
 
