@@ -63,6 +63,7 @@ Public Class SocketClient
     Catch se As SocketException
       Disconnect()
       Connect(m_ip, m_port.ToString())
+      Throw
 
     End Try
 
@@ -87,6 +88,10 @@ Public Class SocketClient
     Try
       Dim theSockId As SocketPacket = CType(asyn.AsyncState, SocketPacket)
       Dim iRx As Integer = theSockId.ThisSocket.EndReceive(asyn)
+      If iRx = 0 Then
+        theSockId.ThisSocket.Close()
+        Return
+      End If
 
       If (OnDataReceived IsNot Nothing) Then
         Dim tempData As Byte()
@@ -100,6 +105,8 @@ Public Class SocketClient
     Catch ex As ObjectDisposedException
       System.Diagnostics.Debugger.Log(0, "1", "[CLIENT] - InternalOnDataReceived - ObjectDisposedException")
     Catch se As SocketException
+      Disconnect()
+      Connect(m_ip, m_port.ToString())
     End Try
   End Sub
 
