@@ -19,6 +19,7 @@ Public Class SocketServer
       Dim myCallback As AsyncCallback = New AsyncCallback(AddressOf InternalOnClientConnect)
       m_mainSocket.BeginAccept(myCallback, Nothing)
     Catch se As SocketException
+      If m_mainSocket IsNot Nothing Then m_mainSocket.Close()
       Return False
     End Try
 
@@ -31,7 +32,9 @@ Public Class SocketServer
 
       Interlocked.Increment(m_clientCount)
 
-      m_workerSocketList.Add(m_clientCount, workerSocket)
+      SyncLock m_workerSocketList
+        m_workerSocketList.Add(m_clientCount, workerSocket)
+      End SyncLock
       WaitForData(workerSocket, m_clientCount)
       RaiseEvent OnClientConnect(m_clientCount)
 
@@ -40,6 +43,10 @@ Public Class SocketServer
     Catch ex As ObjectDisposedException
       System.Diagnostics.Debugger.Log(0, "1", "[SERVER] - InternalOnClientConnect - ObjectDisposedException")
     Catch se As SocketException
+      Try
+        m_mainSocket.BeginAccept(New AsyncCallback(AddressOf InternalOnClientConnect), Nothing)
+      Catch
+      End Try
     End Try
   End Sub
 
@@ -62,6 +69,12 @@ Public Class SocketServer
       If (iRx = 0) Then
         Dim nDisconnectionEvent As Integer = 0
         nDisconnectionEvent += 1
+        theSockId.Socket.Close()
+        SyncLock m_workerSocketList
+          m_workerSocketList.Remove(theSockId.ConnectionNumber)
+        End SyncLock
+        RaiseEvent OnClientDisconnect(theSockId.ConnectionNumber)
+        Return
       End If
       If (iRx > 0) Then
         Dim tempData As Byte()
@@ -76,8 +89,11 @@ Public Class SocketServer
     Catch se As SocketException
       If se.ErrorCode = &H2746 Then
         Dim msg As String = "CLIENT [" & theSockId.ConnectionNumber & "] DISCONNECTED VOLONTARIAMENTE O INVOLONTARIAMENTE" & Environment.NewLine
-        m_workerSocketList(theSockId.ConnectionNumber) = Nothing
-        m_workerSocketList.Remove(theSockId.ConnectionNumber)
+        theSockId.Socket.Close()
+        SyncLock m_workerSocketList
+          m_workerSocketList(theSockId.ConnectionNumber) = Nothing
+          m_workerSocketList.Remove(theSockId.ConnectionNumber)
+        End SyncLock
         Console.WriteLine(Now & msg)
         RaiseEvent OnClientDisconnect(theSockId.ConnectionNumber)
       End If
@@ -94,8 +110,10 @@ Public Class SocketServer
 
   Public Sub CloseConnection(ByVal ConnectionNumber As Integer)
     Try
-      m_workerSocketList(ConnectionNumber).Close()
-      m_workerSocketList.Remove(ConnectionNumber)
+      SyncLock m_workerSocketList
+        m_workerSocketList(ConnectionNumber).Close()
+        m_workerSocketList.Remove(ConnectionNumber)
+      End SyncLock
       RaiseEvent OnClientDisconnect(ConnectionNumber)
       Logger.Log(Logger.ErrorLevel.LOG_DEBUG, String.Format("{0} CLIENT [{2}] {3} {1} CURRENT TIME : {1:MM-dd-yyyy HH:mm:ss}", Environment.NewLine, DateTime.Now, ConnectionNumber, "DISCONNECTED VOLONTARIAMENTE"))
     Catch e As Exception
