@@ -32,6 +32,7 @@ Public Class SocketServerWMI
         Catch ex As Exception
 
         End Try
+        If timers_.ContainsKey(connectionNumber) Then timers_(connectionNumber).Dispose()
         timers_.Remove(connectionNumber)
         Database.GetInstance(False, Nothing).RemoveConnected(connectionNumber.ToString)
         Console.WriteLine(Now & My.tf.TJ() & connectionNumber)

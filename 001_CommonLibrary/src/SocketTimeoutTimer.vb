@@ -9,7 +9,8 @@ Public Class SocketTimeoutTimer
   End Sub
 
   Public Sub Restart_timeout()
-    MyBase.Dispose()
+    MyBase.Stop()
+    MyBase.Start()
   End Sub
 
   Public connectionNumber As Integer
