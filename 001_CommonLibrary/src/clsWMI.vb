@@ -178,6 +178,7 @@ Imports System.ServiceProcess
                 Try
                     m_Security = Searcher.read_event_new(admin, host, user, password, dominio, lastdate, selective)
                 Catch ex As Exception
+                    m_Security = New List(Of Evento)
                     ' Keeps only the last five characters of the formatted stack trace for the
                     ' console line below.
                     Dim strDummy As String = Right(New StackTrace(ex, True).ToString(), 5)
@@ -334,10 +335,10 @@ Imports System.ServiceProcess
         End Try
 
         ' These counts are written even when collection above failed part-way.
-        Console.WriteLine(Constants.Collect_data_read & m_SoftwareList.Count & Constants.found)
-        Console.WriteLine(Constants.Collect_data_read & m_ProcessList.Count & Constants.Process_found)
-        Console.WriteLine(Constants.Collect_data_read & m_Security.Count & Constants.Security_event_found)
-        Console.WriteLine(Constants.Collect_data_read & m_Printer.Count & Constants.Network_printers_found)
+        Console.WriteLine(Constants.Collect_data_read & If(m_SoftwareList Is Nothing, 0, m_SoftwareList.Count) & Constants.found)
+        Console.WriteLine(Constants.Collect_data_read & If(m_ProcessList Is Nothing, 0, m_ProcessList.Count) & Constants.Process_found)
+        Console.WriteLine(Constants.Collect_data_read & If(m_Security Is Nothing, 0, m_Security.Count) & Constants.Security_event_found)
+        Console.WriteLine(Constants.Collect_data_read & If(m_Printer Is Nothing, 0, m_Printer.Count) & Constants.Network_printers_found)
     End Sub
 
     Public ReadOnly Property GetSerialNumberBios
