@@ -120,6 +120,7 @@ Partial Public Class ComputerDataGrid
                 End If
                 Me.InternalComputerList = dataRecords
                 updating = False
+                MsgBox(ex.Message, MsgBoxStyle.OkOnly, Texts.WarningCaption)
             End Try
 
         End If
@@ -319,6 +320,7 @@ Partial Public Class ComputerDataGrid
                 End If
                 Me.InternalComputerList = dataRecords
                 updating = False
+                MsgBox(ex.Message, MsgBoxStyle.OkOnly, Texts.WarningCaption)
             End Try
             FormServer.Instance.Bt_excel.Enabled = True
         End If
@@ -534,7 +536,7 @@ Partial Public Class ComputerDataGrid
     Protected Overrides Sub OnRowsRemoved(ByVal e As DataGridViewRowsRemovedEventArgs)
 
         Try
-            If ComputerSelected <> Nothing And Me.Enabled And Me.Visible Then
+            If ComputerSelected <> Nothing And Me.Enabled And Me.Visible And updating = False Then
                 If MessageBox.Show(Texts.ErasePcQuestion & ComputerSelected & Texts.ErasePcQuestionEnd,
                                    Texts.ConfirmCaption,
                                    MessageBoxButtons.YesNo) = System.Windows.Forms.DialogResult.Yes Then
@@ -551,7 +553,7 @@ Partial Public Class ComputerDataGrid
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, Texts.WarningCaption)
         End Try
 
 
@@ -581,8 +583,11 @@ Partial Public Class ComputerDataGrid
 
 
     Protected Overrides Sub OnCellEnter(e As DataGridViewCellEventArgs)
+        MyBase.OnCellEnter(e)
         Try
-            Me.OnCellClick(e)
+            If (e.ColumnIndex <> MassiveApprovedSoftwareColumnIndex And e.ColumnIndex <> EnableColumnIndex) Or Control.MouseButtons = MouseButtons.None Then
+                Me.OnCellClick(e)
+            End If
 
         Catch ex As Exception
 
