@@ -22,6 +22,7 @@ Partial Public Class FormServer
         Catch ex As Exception
             MsgBox(baa.bai.kM(), MsgBoxStyle.OkOnly, baa.bai.dI())
         End Try
+        g01p.Dispose()
         Thread.Sleep(2500)
         Dim Stato As String = StatoServizio(baa.bai.iS())
         If Stato = baa.bai.BN() Then
@@ -237,6 +238,9 @@ Partial Public Class FormServer
                 Return
             End If
             Dim comput() = db.GetComputer(baa.bai.bB() & CodiceHAshSelezionato & baa.bai.bb(), True)
+            If comput Is Nothing OrElse comput.Length = 0 Then
+                Return
+            End If
             Dim ultimoutente As String = db.Get_Last_User_Used_a_Computer(db.Get_Last_Id_ComputerName(CodiceHAshSelezionato)).ToString
 
             Dim userInfo() As ITAssetTool.DataType.ZALVAVIAUser
@@ -335,6 +339,9 @@ Partial Public Class FormServer
         End If
         Dim CodiceHAshSelezionato As String = ListBox2.SelectedItems(0).ToString
         Dim comput() = db.GetComputer(baa.bai.KI() & CodiceHAshSelezionato & baa.bai.bb(), True)
+        If comput Is Nothing OrElse comput.Length = 0 Then
+            Return
+        End If
         Dim ultimoutente As String = db.Get_Last_User_Used_a_Computer(db.Get_Last_Id_ComputerName(CodiceHAshSelezionato)).ToString
         Dim userInfo() As ITAssetTool.DataType.ZALVAVIAUser
         If config.SQLUser.Length > 0 Then
@@ -472,6 +479,9 @@ Partial Public Class FormServer
             Exit Sub
         End If
         If TextBox3.Text.Length > 7 Then
+            If ExclusionDatagrid.CurrentRow Is Nothing Then
+                Exit Sub
+            End If
             Dim CodiceHash As String = ExclusionDatagrid.Rows(ExclusionDatagrid.CurrentRow.Index).Cells(0).Value.ToString
             If Not CodiceHash = baa.bai.Ew() Then
                 If Not CodiceHash = baa.bai.Ff() Then
