@@ -112,6 +112,7 @@ Partial Public Class FormServer
         Try
             Dim user As String = AES_Encrypt(Trim(ListBox14.SelectedItem), pippa)
             TextBox15.Text = ListBox14.SelectedItem
+            If AES_Decrypt(LoginForm.role, pippa) = bae.Eu Then Exit Sub
             Dim type As String = AES_Encrypt(ComboBox22.Text, pippa)
 
             Dim pass As String = db.GetCredentialPass(user)
@@ -306,7 +307,7 @@ Partial Public Class FormServer
             Exit Sub
         End If
 
-        If TextBox21.Text.Length < 4 And ComboBox26.Text = bae.ML Then
+        If (TextBox21.Text.Length < 4 And ComboBox26.Text = bae.ML) Or Trim(TextBox21.Text).Length = 0 Then
             MsgBox(bae.MM, , bae.MD)
             Exit Sub
         End If
