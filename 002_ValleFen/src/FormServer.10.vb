@@ -16,6 +16,7 @@ Partial Public Class FormServer
     Private alert_update, populate_alert_update As Object
 
     Private Sub CheckBox11_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox11.CheckedChanged
+        If DataGridView2.CurrentRow Is Nothing OrElse DataGridView2.CurrentCell Is Nothing Then Exit Sub
         If CheckBox11.Checked = True Then
             DatagridViewUserReportSam.Rows.Clear()
             Dim y = DataGridView2.CurrentRow.Index
@@ -137,6 +138,9 @@ Partial Public Class FormServer
             success = Not (Results Is Nothing)
         Catch ex As Exception
             success = False
+        Finally
+            Searcher.Dispose()
+            entry.Dispose()
         End Try
         Return success
     End Function
@@ -323,6 +327,7 @@ Partial Public Class FormServer
         ListBox9.ClearSelected()
     End Sub
     Private Sub ListBox8_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBox8.SelectedIndexChanged
+        If ListBox8.SelectedItem Is Nothing Then Exit Sub
         AlertItem = ListBox8.SelectedItem.ToString & Localization.backslash_n
 
         If ListBox8.SelectedItem.ToString = ITAssetTool.CL.Asset_Comp_DiskSpaceLeftPercent Or ListBox8.SelectedItem.ToString = ITAssetTool.CL.TotalRam Or ListBox8.SelectedItem.ToString = ITAssetTool.CL.Asset_Mobile_IMEI Or ListBox8.SelectedItem.ToString = ITAssetTool.CL.Asset_Mobile_IMSI Or ListBox8.SelectedItem.ToString = ITAssetTool.CL.Asset_Mobile_OS Or ListBox8.SelectedItem.ToString = ITAssetTool.CL.Asset_Domain_State Or ListBox8.SelectedItem.ToString = ITAssetTool.CL.Asset_Pers_Name Or ListBox8.SelectedItem.ToString = ITAssetTool.CL.Asset_Pers_Role Or ListBox8.SelectedItem.ToString = ITAssetTool.CL.Asset_Pers_WorkerID Then
