@@ -115,6 +115,7 @@ Partial Public Class FormServer
         For i As Integer = 0 To ListBox19.SelectedItems.Count - 1
             DComputerName = ListBox19.SelectedIndices(i).ToString
         Next
+        If ListBox19.SelectedItems.Count = 0 Then Exit Sub
         DComputerName = ListBox19.SelectedItems(0).ToString
         If DComputerName.ToString.Length Then
             Dim temp = ListBox19.SelectedItems(0).ToString
@@ -288,7 +289,7 @@ Partial Public Class FormServer
                     count = count + 1
                 End If
             Next
-            If Flag And count >= 1 Then
+            If Flag And count > 1 Then
                 MsgBox(LocalStrings.Duplicate_Alert, MsgBoxStyle.OkOnly, ALertText)
                 Exit Sub
             End If
@@ -316,6 +317,7 @@ Partial Public Class FormServer
 
         End If
 
+        If DataGridView4.SelectedCells.Count < 3 Then Exit Sub
         Dim alert_value As String = DataGridView4.SelectedCells(2).Value.ToString.Split("'")(0) & WhereString & TextBox7.Text & WhereString
         DataGridView4.SelectedCells(2).Value = alert_value
         DataGridView4.SelectedCells(0).Value = ComboBox15.Text
