@@ -279,7 +279,7 @@ Partial Public Class FormServer
                     Dim cur6 As String = DataGridView3.Rows(DataGridView3.CurrentRow.Index).Cells(5).Value
                     Dim cur7 As String = DataGridView3.Rows(DataGridView3.CurrentRow.Index).Cells(6).Value
                     Dim l_alert As New List(Of ITAssetTool.DataType.Alert)
-                    l_alert = db.GetAlert(My.Resources.concatenation_name & cur1 & My.Resources.apice)
+                    l_alert = db.GetAlert(My.Resources.concatenation_name & cur1.Replace("'", "''") & My.Resources.apice)
                     Dim contains_event As Boolean = False
                     For Each alert In l_alert
                         DataGridView4.Rows.Add(alert.Concatenation, alert.ObjectTM, alert.Query)
@@ -329,7 +329,7 @@ Partial Public Class FormServer
 
 
                 Dim l_alert As New List(Of ITAssetTool.DataType.Alert)
-                l_alert = db.GetAlert(My.Resources.concatenation_name & cur1 & My.Resources.apice)
+                l_alert = db.GetAlert(My.Resources.concatenation_name & cur1.Replace("'", "''") & My.Resources.apice)
                 Dim contains_event As Boolean = False
                 For Each alert In l_alert
                     DataGridView4.Rows.Add(alert.Concatenation, alert.ObjectTM, alert.Query)
