@@ -46,8 +46,8 @@ Partial Public Class FormServer
                     ' Single quotes in the IP are doubled so the value cannot end the SQL string
                     ' literal early.
                     Dim ListOfSnmpData As OID() = db.GetOID("(SR Like '%" & Replace(snmpD.IP, "'", "''") & "%')")
-                    ' With no stored rows the labels stay blank and nothing below runs, so the
-                    ' tables and Button50 keep whatever state they had before.
+                    ' With no stored rows the labels stay blank, the tables are cleared and hidden
+                    ' and Button50 is disabled.
                     If ListOfSnmpData.Length > 0 Then
                         ' The first returned row's Datepc is taken as the scan to show; the second
                         ' query keeps only rows from that scan, so older scans cannot override its
@@ -157,7 +157,7 @@ Partial Public Class FormServer
                             If SnmpOID.OID = "1.3.6.1.4.1.4413.1.1.1.1.4.2.1.3.0" Then memoryUsed = CDec(SnmpOID.Value / 1000 / 1000)
                             If SnmpOID.OID = "1.3.6.1.4.1.674.10892.5.4.1100.30.1.5.1" Then memoryTotal = CDec(SnmpOID.Value / 1000 / 1000)
                             If SnmpOID.OID = "1.3.6.1.4.1.674.10892.5.4.1100.30.1.11.1" Then memorySupercacheTotal = CDec(SnmpOID.Value / 1000 / 1000)
-                            If SnmpOID.OID = "1.3.6.1.4.1.674.10892.5.4.1100.30.1.11.1" Or SnmpOID.OID = "1.3.6.1.4.1.674.10892.5.4.1100.30.1.4.1" Then memoryDataDate = SnmpOID.Datepc
+                            If SnmpOID.OID = "1.3.6.1.4.1.674.10892.5.4.1100.30.1.11.1" Or SnmpOID.OID = "1.3.6.1.4.1.674.10892.5.4.1100.30.1.4.1" Or SnmpOID.OID = "1.3.6.1.4.1.4413.1.1.1.1.4.2.1.2.0" Or SnmpOID.OID = "1.3.6.1.4.1.4413.1.1.1.1.4.2.1.3.0" Then memoryDataDate = SnmpOID.Datepc
                         Next
                         For Each mibOne As MIB In ListOfMIB
                             If mibOne.Vendor = snmpD.OIDDescription And mibOne.Type = "Memory" Then
@@ -210,15 +210,15 @@ Partial Public Class FormServer
                                 If mibOne.Vendor = snmpD.OIDDescription And mibOne.Type = "Storage" Then
                                     For Each SnmpOID As OID In ListOfSnmpData  'scan the oid on this device
                                         If mibOne.NewOID = SnmpOID.OID And mibOne.Options = "name" Then
-                                            If memoryDataDate = 0 Then memoryDataDate = SnmpOID.Datepc
+                                            If storageDataDate = 0 Then storageDataDate = SnmpOID.Datepc
                                             storageName = SnmpOID.Value
                                         End If
                                         If mibOne.NewOID = SnmpOID.OID And mibOne.Options = "total" Then
-                                            If memoryDataDate = 0 Then memoryDataDate = SnmpOID.Datepc
+                                            If storageDataDate = 0 Then storageDataDate = SnmpOID.Datepc
                                             storageTotal = SnmpOID.Value
                                         End If
                                         If mibOne.NewOID = SnmpOID.OID And mibOne.Options = "used" Then
-                                            If memoryDataDate = 0 Then memoryDataDate = SnmpOID.Datepc
+                                            If storageDataDate = 0 Then storageDataDate = SnmpOID.Datepc
                                             storageUsed = SnmpOID.Value
                                         End If
                                     Next
@@ -251,65 +251,68 @@ Partial Public Class FormServer
                             Dim networkInterfaceNextbit As String = ""  'nextbit
                             Dim networkDataDate As Integer
                             For Each SnmpOID As OID In ListOfSnmpData  'scan the oid on this device
-                                If SnmpOID.OID.Contains("1.3.6.1.4.1.4413.1.1.43.1.8.1.2." & t) Then networkInterfaceNO = SnmpOID.Value
-                                If SnmpOID.OID.Contains("1.3.6.1.2.1.2.2.1.1." & t) Then netwoprIndex = CInt(SnmpOID.Value)
-                                If SnmpOID.OID.Contains("1.3.6.1.2.1.2.2.1.3." & t) Then networkInterfaceType = SnmpOID.Value
-                                If SnmpOID.OID.Contains("1.3.6.1.4.1.4413.1.1.43.1.8.1.5." & t) Then networkInterfaceStatus = SnmpOID.Value
-                                If SnmpOID.OID.Contains("1.3.6.1.4.1.4413.1.1.43.1.8.1.6." & t) Then networkInterfaceLast = SnmpOID.Value
-                                If SnmpOID.OID.Contains("1.3.6.1.4.1.4413.1.1.43.1.8.1.7." & t) Then networkInterfaceAddress = SnmpOID.Value
-                                If SnmpOID.OID.Contains("1.3.6.1.2.1.2.2.1.7." & t) Then networkadminStatus = CInt(SnmpOID.Value)
-                                If SnmpOID.OID.Contains("1.3.6.1.4.1.4413.1.1.43.1.8.1.16." & t) Then networkInterfaceLastbit = SnmpOID.Value
-                                If SnmpOID.OID.Contains("1.3.6.1.4.1.4413.1.1.43.1.8.1.17." & t) Then networkInterfaceNextbit = SnmpOID.Value
-                                If SnmpOID.OID.Contains("1.3.6.1.4.1.4413.1.1.43.1.8.1.7." & t) Then networkDataDate = SnmpOID.Datepc
+                                If SnmpOID.OID = "1.3.6.1.4.1.4413.1.1.43.1.8.1.2." & t Then networkInterfaceNO = SnmpOID.Value
+                                If SnmpOID.OID = "1.3.6.1.2.1.2.2.1.1." & t Then netwoprIndex = CInt(SnmpOID.Value)
+                                If SnmpOID.OID = "1.3.6.1.2.1.2.2.1.3." & t Then networkInterfaceType = SnmpOID.Value
+                                If SnmpOID.OID = "1.3.6.1.4.1.4413.1.1.43.1.8.1.5." & t Then networkInterfaceStatus = SnmpOID.Value
+                                If SnmpOID.OID = "1.3.6.1.4.1.4413.1.1.43.1.8.1.6." & t Then networkInterfaceLast = SnmpOID.Value
+                                If SnmpOID.OID = "1.3.6.1.4.1.4413.1.1.43.1.8.1.7." & t Then networkInterfaceAddress = SnmpOID.Value
+                                If SnmpOID.OID = "1.3.6.1.2.1.2.2.1.7." & t Then networkadminStatus = CInt(SnmpOID.Value)
+                                If SnmpOID.OID = "1.3.6.1.4.1.4413.1.1.43.1.8.1.16." & t Then networkInterfaceLastbit = SnmpOID.Value
+                                If SnmpOID.OID = "1.3.6.1.4.1.4413.1.1.43.1.8.1.17." & t Then networkInterfaceNextbit = SnmpOID.Value
+                                If SnmpOID.OID = "1.3.6.1.4.1.4413.1.1.43.1.8.1.7." & t Then networkDataDate = SnmpOID.Datepc
                             Next
                             For Each mibOne As MIB In ListOfMIB
                                 If mibOne.Vendor = snmpD.OIDDescription And mibOne.Type = "Network" Then
                                     For Each SnmpOID As OID In ListOfSnmpData  'scan the oid on this device
                                         If mibOne.NewOID = SnmpOID.OID And mibOne.Options = "name" Then
-                                            If memoryDataDate = 0 Then memoryDataDate = SnmpOID.Datepc
+                                            If networkDataDate = 0 Then networkDataDate = SnmpOID.Datepc
                                             networkInterfaceNO = SnmpOID.Value
                                         End If
                                         If mibOne.NewOID = SnmpOID.OID And mibOne.Options = "type" Then
-                                            If memoryDataDate = 0 Then memoryDataDate = SnmpOID.Datepc
+                                            If networkDataDate = 0 Then networkDataDate = SnmpOID.Datepc
                                             networkInterfaceType = SnmpOID.Value
                                         End If
                                         If mibOne.NewOID = SnmpOID.OID And mibOne.Options = "status" Then
-                                            If memoryDataDate = 0 Then memoryDataDate = SnmpOID.Datepc
+                                            If networkDataDate = 0 Then networkDataDate = SnmpOID.Datepc
                                             networkInterfaceStatus = SnmpOID.Value
                                         End If
                                         If mibOne.NewOID = SnmpOID.OID And mibOne.Options = "laststate" Then
-                                            If memoryDataDate = 0 Then memoryDataDate = SnmpOID.Datepc
+                                            If networkDataDate = 0 Then networkDataDate = SnmpOID.Datepc
                                             networkInterfaceLast = SnmpOID.Value
                                         End If
                                         If mibOne.NewOID = SnmpOID.OID And mibOne.Options = "address" Then
-                                            If memoryDataDate = 0 Then memoryDataDate = SnmpOID.Datepc
+                                            If networkDataDate = 0 Then networkDataDate = SnmpOID.Datepc
                                             networkInterfaceAddress = SnmpOID.Value
                                         End If
                                         If mibOne.NewOID = SnmpOID.OID And mibOne.Options = "admin" Then
-                                            If memoryDataDate = 0 Then memoryDataDate = SnmpOID.Datepc
+                                            If networkDataDate = 0 Then networkDataDate = SnmpOID.Datepc
                                             networkadminStatus = SnmpOID.Value
                                         End If
                                         If mibOne.NewOID = SnmpOID.OID And mibOne.Options = "lastbit" Then
-                                            If memoryDataDate = 0 Then memoryDataDate = SnmpOID.Datepc
+                                            If networkDataDate = 0 Then networkDataDate = SnmpOID.Datepc
                                             networkInterfaceLastbit = SnmpOID.Value
                                         End If
                                         If mibOne.NewOID = SnmpOID.OID And mibOne.Options = "nextbit" Then
-                                            If memoryDataDate = 0 Then memoryDataDate = SnmpOID.Datepc
+                                            If networkDataDate = 0 Then networkDataDate = SnmpOID.Datepc
                                             networkInterfaceNextbit = SnmpOID.Value
                                         End If
                                     Next
                                 End If
                             Next 'mibOne
-                            ' A row is added only when an interface type was found. CInt throws on
-                            ' a type that is not numeric text.
-                            If networkInterfaceType.Length > 0 Then DatagridviewNetworkSNMP.Rows.Add(netwoprIndex, networkInterfaceNO, InterfaceType(CInt(networkInterfaceType)), networkInterfaceStatus, networkInterfaceLast, networkInterfaceAddress,
+                            ' A row is added only when an interface type was found. A type that is
+                            ' not numeric text is shown as it was read.
+                            Dim networkTypeNumber As Integer
+                            If networkInterfaceType.Length > 0 Then DatagridviewNetworkSNMP.Rows.Add(netwoprIndex, networkInterfaceNO, If(Integer.TryParse(networkInterfaceType, networkTypeNumber), CObj(InterfaceType(networkTypeNumber)), networkInterfaceType), networkInterfaceStatus, networkInterfaceLast, networkInterfaceAddress,
                                                                                                      networkadminStatus, networkInterfaceLastbit, networkInterfaceNextbit, ManagementDate.EpochToDateTime(networkDataDate))
                         Next
                         If DatagridviewNetworkSNMP.Rows.Count > 0 Then
                             DatagridviewNetworkSNMP.Visible = True
+                            GroupBoxNetworkSNMP.Visible = True
                             GroupBoxNetworkSNMP.Height = DatagridviewNetworkSNMP.Rows.Count * 22 + 50
                         Else
                             DatagridviewNetworkSNMP.Visible = False
+                            GroupBoxNetworkSNMP.Visible = False
                         End If
                         'NETWORK Table Done
                         'FAN Table
@@ -328,19 +331,19 @@ Partial Public Class FormServer
                                 If mibOne.Vendor = snmpD.OIDDescription And mibOne.Type = "Fan" Then
                                     For Each SnmpOID As OID In ListOfSnmpData  'scan the oid on this device
                                         If mibOne.NewOID = SnmpOID.OID And mibOne.Options = "type" Then
-                                            If memoryDataDate = 0 Then memoryDataDate = SnmpOID.Datepc
+                                            If fanDataDate = 0 Then fanDataDate = SnmpOID.Datepc
                                             fanRPM = SnmpOID.Value
                                         End If
                                         If mibOne.NewOID = SnmpOID.OID And mibOne.Options = "temperature" Then
-                                            If memoryDataDate = 0 Then memoryDataDate = SnmpOID.Datepc
+                                            If fanDataDate = 0 Then fanDataDate = SnmpOID.Datepc
                                             fanCurrent = SnmpOID.Value
                                         End If
                                     Next 'SnmpOID
                                 End If
                             Next 'mibOne
-                            ' fanRPM is a Decimal, so its text is never empty. Every index 1 to 8
-                            ' therefore gets a row, zero included, unless the value is exactly -1.
-                            If fanRPM.ToString.Length > 0 And Not fanRPM = "-1" Then DatagridviewFanSNMP.Rows.Add(fanRPM, fanCurrent, ManagementDate.EpochToDateTime(fanDataDate))
+                            ' An index gets a row only when it has a non-zero value and the RPM is
+                            ' not exactly -1.
+                            If (fanRPM <> 0 Or fanCurrent <> 0) And Not fanRPM = "-1" Then DatagridviewFanSNMP.Rows.Add(fanRPM, fanCurrent, ManagementDate.EpochToDateTime(fanDataDate))
                         Next
                         If DatagridviewFanSNMP.Rows.Count > 0 Then
                             GroupBoxFanSNMP.Visible = True
@@ -372,15 +375,15 @@ Partial Public Class FormServer
                                 If mibOne.Vendor = snmpD.OIDDescription And mibOne.Type = "PrinterSupplies" Then
                                     For Each SnmpOID As OID In ListOfSnmpData  'scan the oid on this device
                                         If mibOne.NewOID = SnmpOID.OID And mibOne.Options = "name" Then
-                                            If memoryDataDate = 0 Then memoryDataDate = SnmpOID.Datepc
+                                            If printerSuppliesDataDate = 0 Then printerSuppliesDataDate = SnmpOID.Datepc
                                             printerSuppliesName = SnmpOID.Value
                                         End If
                                         If mibOne.NewOID = SnmpOID.OID And mibOne.Options = "type" Then
-                                            If memoryDataDate = 0 Then memoryDataDate = SnmpOID.Datepc
+                                            If printerSuppliesDataDate = 0 Then printerSuppliesDataDate = SnmpOID.Datepc
                                             printerSuppliesUnit = SnmpOID.Value
                                         End If
                                         If mibOne.NewOID = SnmpOID.OID And mibOne.Options = "levelCurrent" Then
-                                            If memoryDataDate = 0 Then memoryDataDate = SnmpOID.Datepc
+                                            If printerSuppliesDataDate = 0 Then printerSuppliesDataDate = SnmpOID.Datepc
                                             printerSuppliesValue = CDec(SnmpOID.Value)
                                         End If
                                     Next 'SnmpOID
@@ -418,15 +421,15 @@ Partial Public Class FormServer
                                 If mibOne.Vendor = snmpD.OIDDescription And mibOne.Type = "Temperature" Then
                                     For Each SnmpOID As OID In ListOfSnmpData  'scan the oid on this device
                                         If mibOne.NewOID = SnmpOID.OID And mibOne.Options = "name" Then
-                                            If memoryDataDate = 0 Then memoryDataDate = SnmpOID.Datepc
+                                            If DataDate = 0 Then DataDate = SnmpOID.Datepc
                                             TempCurrent = SnmpOID.Value
                                         End If
                                         If mibOne.NewOID = SnmpOID.OID And mibOne.Options = "type" Then
-                                            If memoryDataDate = 0 Then memoryDataDate = SnmpOID.Datepc
+                                            If DataDate = 0 Then DataDate = SnmpOID.Datepc
                                             TempCapability = SnmpOID.Value
                                         End If
                                         If mibOne.NewOID = SnmpOID.OID And mibOne.Options = "temperature" Then
-                                            If memoryDataDate = 0 Then memoryDataDate = SnmpOID.Datepc
+                                            If DataDate = 0 Then DataDate = SnmpOID.Datepc
                                             TempUnit = SnmpOID.Value
                                         End If
                                     Next 'SnmpOID
@@ -441,6 +444,22 @@ Partial Public Class FormServer
                         Else
                             GroupBoxTemperatureSNMP.Visible = False
                         End If
+                    Else
+                        Button50.Enabled = False
+                        DatagridviewProcessorSNMP.Rows.Clear()
+                        GroupBoxProcessorSNMP.Visible = False
+                        DatagridviewMemorySNMP.Rows.Clear()
+                        GroupBoxMemorySNMP.Visible = False
+                        DatagridviewStorageSNMP.Rows.Clear()
+                        GroupBoxStorageSNMP.Visible = False
+                        DatagridviewNetworkSNMP.Rows.Clear()
+                        GroupBoxNetworkSNMP.Visible = False
+                        DatagridviewFanSNMP.Rows.Clear()
+                        GroupBoxFanSNMP.Visible = False
+                        DatagridviewPrinterSNMP.Rows.Clear()
+                        GroupBoxPrinterSuppliesSNMP.Visible = False
+                        DatagridviewTemperatureSNMP.Rows.Clear()
+                        GroupBoxTemperatureSNMP.Visible = False
                     End If
                 End If
             Next
