@@ -50,8 +50,8 @@ Partial Public Class FormServer
                     Try
                         ' The field is split on single spaces: words(0) later selects the ListBox8
                         ' entry and words(1) the ListBox9 entry. A field with no space makes
-                        ' words(1) throw, and the bare Catch ends the load before any control
-                        ' changes.
+                        ' words(1) throw, and the Catch reports it and ends the load before any
+                        ' control changes.
                         Dim words As String() = field.ToString.Split(New Char() {" "c})
                         Dim word1 As String = words(1)
                         Dim word0 As String = words(0)
@@ -256,15 +256,16 @@ Partial Public Class FormServer
                             found_i += 1
                         Next
 
-                    Catch ' parse error
-
+                    Catch ex As Exception ' parse error
+                        MsgBox(ex.Message, MsgBoxStyle.OkOnly, baa.bai.dJ)
                     End Try
                 End If
             End If
 
         Else
-            ' Unprompted load: the same steps as the confirmed branch, without the row-count
-            ' check.
+            ' Unprompted load: the same steps as the confirmed branch, with a current-row check
+            ' in place of the row-count check.
+            If DataGridView4.CurrentRow Is Nothing Then Exit Sub
             alert_update = False
             populate_alert_update = True
             Timer1.Enabled = True
@@ -272,7 +273,7 @@ Partial Public Class FormServer
             Dim object1 As String = DataGridView4.Rows(DataGridView4.CurrentRow.Index).Cells(1).Value
             Dim field As String = DataGridView4.Rows(DataGridView4.CurrentRow.Index).Cells(2).Value
 
-            ' Any failure from here on is swallowed by the bare Catch, leaving the controls partly
+            ' Any failure from here on is reported by the Catch, leaving the controls partly
             ' filled. For example, TextBox7 and ComboBox15 may already show the new row while
             ' ListBox8 and ListBox9 still hold older items.
             Try
@@ -455,8 +456,8 @@ Partial Public Class FormServer
                 populate_alert_update = True
                 Timer1.Enabled = True
 
-            Catch ' parse error
-
+            Catch ex As Exception ' parse error
+                MsgBox(ex.Message, MsgBoxStyle.OkOnly, baa.bai.dJ)
             End Try
         End If
 
