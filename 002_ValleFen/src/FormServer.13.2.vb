@@ -20,6 +20,8 @@ Partial Public Class FormServer
     ''' </summary>
     Private Declare Auto Function LogonUser Lib "advapi32.dll" (ByVal un As String, ByVal domain As String, ByVal pw As String, ByVal LogonType As Integer, ByVal LogonProvider As Integer, ByRef Token As IntPtr) As Boolean
 
+    Private Declare Function CloseHandle Lib "kernel32.dll" (ByVal handle As IntPtr) As Boolean
+
     'OBTENER NOMBRE DEL TIPO DE INTERFAZ
     Private Function InterfaceType(ByVal [type] As Integer) As Object
         ' Any value from 1 to 272 returns the text "ifType" followed by the same number. Zero,
@@ -631,7 +633,7 @@ Partial Public Class FormServer
             objRemoto = objReg.ConnectServer(Host)
         Else
             'objeto WMI apuntando al host remoto
-            objRemoto = objReg.ConnectServer(Host, "rootdefault", user, password, "MS_409", "Kerberos:" & dominio)
+            objRemoto = objReg.ConnectServer(Host, "root\cimv2", user, password, "MS_409", "Kerberos:" & dominio)
         End If
 
         'Consulta WMI sobre el host
@@ -658,13 +660,14 @@ Partial Public Class FormServer
                     ' OpenRemoteBaseKey goes through the remote registry path even for the local
                     ' name, so that service has to be reachable. Registry32 selects the 32-bit
                     ' view of HKLM.
-                    Dim msTsProtectHKLM As Microsoft.Win32.RegistryKey = Microsoft.Win32.RegistryKey.OpenRemoteBaseKey(Microsoft.Win32.RegistryHive.LocalMachine, Host, Microsoft.Win32.RegistryView.Registry32)
+                    Using msTsProtectHKLM As Microsoft.Win32.RegistryKey = Microsoft.Win32.RegistryKey.OpenRemoteBaseKey(Microsoft.Win32.RegistryHive.LocalMachine, Host, Microsoft.Win32.RegistryView.Registry32)
                     Dim folder As String = "SOFTWARE"
                     ' The Using block closes the subkey before the next loop pass.
                     Using msTsProtectHKLMSub As Microsoft.Win32.RegistryKey = msTsProtectHKLM.OpenSubKey(folder)
 
                         FormServer.ListBox20.Items.Add("Accesed to Host")
 
+                    End Using
                     End Using
                 Catch ex As Exception
                     ' FormServer here is the form's default instance, because a Shared method has
@@ -676,7 +679,7 @@ Partial Public Class FormServer
             Else
                 ' The same WMI credentials are used again here. A failure on this line is outside
                 ' the Try below and propagates to the caller.
-                objRemoto = objReg.ConnectServer(Host, "rootdefault", user, password, "MS_409", "Kerberos:" & dominio)
+                objRemoto = objReg.ConnectServer(Host, "root\cimv2", user, password, "MS_409", "Kerberos:" & dominio)
 
                 ' NEW_CREDENTIALS makes the token use the given account only for outbound network
                 ' access. Local access stays with the current identity. That logon type must be
@@ -694,7 +697,8 @@ Partial Public Class FormServer
                     Dim loggedOn As Boolean = LogonUser(un, dominio, pw, LOGON32_LOGON_NEW_CREDENTIALS, LOGON32_PROVIDER_WINNT50, hToken)
 
                     ' Use the token to create a new WindowsIdentity object.
-                    Dim newId As New WindowsIdentity(hToken)
+                    Using newId As New WindowsIdentity(hToken)
+                    CloseHandle(hToken)
                     'Impersonate user
                     Using impersonatedUser As WindowsImpersonationContext = newId.Impersonate()
 
@@ -703,12 +707,13 @@ Partial Public Class FormServer
                         ' disposes the context and reverts to the original identity before the
                         ' function returns.
                         Try
-                            Dim msTsProtectHKLM As Microsoft.Win32.RegistryKey = Microsoft.Win32.RegistryKey.OpenRemoteBaseKey(Microsoft.Win32.RegistryHive.LocalMachine, Host, Microsoft.Win32.RegistryView.Registry32)
+                            Using msTsProtectHKLM As Microsoft.Win32.RegistryKey = Microsoft.Win32.RegistryKey.OpenRemoteBaseKey(Microsoft.Win32.RegistryHive.LocalMachine, Host, Microsoft.Win32.RegistryView.Registry32)
                             Dim folder As String = "SOFTWARE"
                             Using msTsProtectHKLMSub As Microsoft.Win32.RegistryKey = msTsProtectHKLM.OpenSubKey(folder)
 
                                 FormServer.ListBox20.Items.Add("Accesed to Host")
 
+                            End Using
                             End Using
                         Catch ex As Exception
                             ' This catches registry errors raised while the identity is
@@ -717,6 +722,7 @@ Partial Public Class FormServer
                             FormServer.ListBox20.Items.Add("Access to Host " & Host & " : " & ex.Message)
                             Return False
                         End Try
+                    End Using
                     End Using
                 Catch ex As Exception
                     ' This reports failures from LogonUser, WindowsIdentity or Impersonate using
@@ -762,15 +768,15 @@ Partial Public Class FormServer
             Query_event = wrapper.ConnectServer(Host)
         Else
             'objeto WMI apuntando al host
-            Query_event = wrapper.ConnectServer(Host, "rootdefault", user, password, "MS_409", "Kerberos:" & dominio)
+            Query_event = wrapper.ConnectServer(Host, "root\cimv2", user, password, "MS_409", "Kerberos:" & dominio)
         End If
         Dim last_month As Date = Now.AddDays(-1)
 
         Dim last_month_full As String = last_month.ToString("yyyyMMdd") & "000000.000000-***"
 
         ' The filter matches only error events from that source with code 4011 in the Application
-        ' log.
-        Dim stringo As String = "SELECT *  FROM Win32_NTLogEvent  where Logfile='Application' and Type='Error' and SourceName='MSExchangeMailboxAssistants'  and EventCode=4011"
+        ' log, generated since the computed date.
+        Dim stringo As String = "SELECT *  FROM Win32_NTLogEvent  where Logfile='Application' and Type='Error' and SourceName='MSExchangeMailboxAssistants'  and EventCode=4011 and TimeGenerated >= '" & last_month_full & "'"
 
 
         ' Enumeration is inside the Try as well as ExecQuery, because WMI can report query errors
