@@ -570,6 +570,9 @@ Partial Public Class FormServer
         If CheckBox16.Checked Then
             app_vis = My.Resources.Resource1.ENABLE
         End If
+        If ListBox12.SelectedItems.Count = 0 Then
+            Exit Sub
+        End If
         ' check holds the count of rows matching GROUP_NAME_SYSLOG for the selected name, with
         ' apostrophes doubled; it is kept as Object and compared with 0 below.
         Dim check As Object = my_db.AlreadyExist(TableList.TabVar, My.Resources.Resource1.GROUP_NAME_SYSLOG & CStr(ListBox12.SelectedItems(0)).Replace("'", "''") & My.Resources.Resource1.SINGLE_COMMA, Nothing, Nothing)
