@@ -246,7 +246,7 @@ Partial Public Class FormServer
         Dim arr_Template As New List(Of String)
         Dim contieneLogMask As Boolean = False
         Dim host As String = DataGridView6.CurrentRow.Cells(0).Value
-        If host.Length = 0 Then
+        If String.IsNullOrEmpty(host) Then
             MsgBox(Traduci.NoRowSelected, MsgBoxStyle.OkOnly, Traduci.Errore)
             Exit Sub
         End If
@@ -268,7 +268,10 @@ Partial Public Class FormServer
             Dim TabVar_id_w As List(Of TabVar) = dbpp.GetTabVar(Traduci.MainConfig, Nothing, ComboBox19.Text, Nothing, Traduci.SyslogDescription_Group)
             ' Single quotes in the description are doubled so that one typed in TextBox12 stays
             ' inside the SQL string literal of the filter.
-            Dim Syslogconfigs As List(Of SyslogConfig) = dbpp.GetSyslogConfig(("idTabVar = " & TabVar_id_w.Item(0).Id & Traduci.SearchByDescription & TextBox12.Text.Replace("'", "''") & Traduci.SearchByTemplate), 0)
+            Dim Syslogconfigs As New List(Of SyslogConfig)
+            If TabVar_id_w.Count > 0 Then
+                Syslogconfigs = dbpp.GetSyslogConfig(("idTabVar = " & TabVar_id_w.Item(0).Id & Traduci.SearchByDescription & TextBox12.Text.Replace("'", "''") & Traduci.SearchByTemplate), 0)
+            End If
 
             Dim t1 As New DataGridViewComboBoxColumn
             t1.Name = Traduci.Template
@@ -342,7 +345,10 @@ Partial Public Class FormServer
             ' With no rows, the stored column names are loaded into the grid and arr_Template, and
             ' the flag is cleared so the recommendation prompt below can appear.
             Dim TabVar_id_w As List(Of TabVar) = dbpp.GetTabVar(Traduci.MainConfig, Nothing, ComboBox19.Text, Nothing, Traduci.SyslogDescription_Group)
-            Dim Syslogconfigs As List(Of SyslogConfig) = dbpp.GetSyslogConfig(("idTabVar = " & TabVar_id_w.Item(0).Id & Traduci.SearchByDescription & TextBox12.Text.Replace("'", "''") & Traduci.SearchByTemplate), 0)
+            Dim Syslogconfigs As New List(Of SyslogConfig)
+            If TabVar_id_w.Count > 0 Then
+                Syslogconfigs = dbpp.GetSyslogConfig(("idTabVar = " & TabVar_id_w.Item(0).Id & Traduci.SearchByDescription & TextBox12.Text.Replace("'", "''") & Traduci.SearchByTemplate), 0)
+            End If
             If Syslogconfigs.Count > 0 Then
                 Dim arr_col As Object = Syslogconfigs.Item(0).Colums.Split("|")
                 DataGridView7.Rows.Clear()
@@ -395,11 +401,13 @@ Partial Public Class FormServer
                             ' falls back to Traduci.LogMask & j after that. Example: two names and
                             ' three groups give rows name0, name1, Traduci.LogMask & 2.
                             If arr_Template.Count > j - 1 And j < arr_Template.Count Then 'se ho esistenti già...
-                                With DirectCast(DataGridView7.Columns(0), DataGridViewComboBoxColumn)
-                                    If .Items.Contains(arr_Template(j)) = False Then
-                                        .Items.Add(arr_Template(j))
-                                    End If
-                                End With
+                                If CheckBox15.Checked = True Then
+                                    With DirectCast(DataGridView7.Columns(0), DataGridViewComboBoxColumn)
+                                        If .Items.Contains(arr_Template(j)) = False Then
+                                            .Items.Add(arr_Template(j))
+                                        End If
+                                    End With
+                                End If
 
                                 DataGridView7.Rows.Add(arr_Template(j), grp.Value)
                             Else
@@ -474,7 +482,13 @@ Partial Public Class FormServer
             ' A pattern of up to two characters reaches the else branch and gets the length
             ' message; longer patterns go on to the save.
             If TextBox10.Text.Length > 2 Then
-                Dim hostMatch As Match = Regex.Match(host, TextBox10.Text)
+                Dim hostMatch As Match
+                Try
+                    hostMatch = Regex.Match(host, TextBox10.Text)
+                Catch ex As ArgumentException
+                    MsgBox(Traduci.regExpErrorException & ex.Message, MsgBoxStyle.OkOnly, Traduci.Errore)
+                    Exit Sub
+                End Try
                 ' Thanks to OrElse, the prompt appears only when the host does not match; the save
                 ' continues unless the user answers No.
                 If hostMatch.Success = True OrElse MsgBox(Traduci.RegExpError, MsgBoxStyle.YesNo, Traduci.Errore) <> MsgBoxResult.No Then
@@ -531,6 +545,9 @@ Partial Public Class FormServer
                         End If
 
 
+                    Else
+                        MsgBox(Traduci.EmptyHostConfig, MsgBoxStyle.OkOnly, Traduci.Errore)
+                        Exit Sub
                     End If
                     ' Reports whether the config was inserted or updated, using insert_update.
                     MsgBox(Traduci.Syslog + insert_update + Traduci.HostDBModified, MsgBoxStyle.OkOnly, Traduci.Errore)
