@@ -258,7 +258,7 @@ Partial Public Class FormServer
                                                 ' loop. A header that only appears as part of a
                                                 ' longer name passes this test, but its slot is not
                                                 ' written.
-                                                If ConfColumnsString.Contains(Dcolumn.HeaderText) Then
+                                                If count_d > 0 AndAlso ConfColumnsString.Contains(Dcolumn.HeaderText) Then
 
                                                     Try
 
@@ -405,7 +405,7 @@ Partial Public Class FormServer
                                                 ' Starts at 1; slot 0 is only read as the first
                                                 ' clause's column name, through Code_Position - 1.
                                                 ' The loop ends at the first empty slot.
-                                                For i = 1 To NewSearchArray.Count
+                                                For i = 1 To NewSearchArray.Count - 1
 
                                                     Col_Check = False
 
@@ -446,7 +446,8 @@ Partial Public Class FormServer
 
                                                         ' Chooses the operator for the clause. It scans the
                                                         ' tokens for VarEq, SignEq or VarLike and stops at
-                                                        ' the one whose index equals Code_Code; otherwise it
+                                                        ' the one of clause Code_Code + 1, at index
+                                                        ' Code_Code * 4 + 1; otherwise it
                                                         ' ends on the last operator found. Example: Host,
                                                         ' VarEq, srv1 has Code_Code 0 and its operator at
                                                         ' index 1, so Code_Position ends as 1.
@@ -457,7 +458,7 @@ Partial Public Class FormServer
 
                                                             If word = VarEq Or word = SignEq Or word.ToUpper = VarLike Then
                                                                 Code_Position = code_cd
-                                                                If Code_Code = code_cd Then Exit For
+                                                                If Code_Code * 4 + 1 = code_cd Then Exit For
                                                             End If
 
                                                             code_cd += 1
@@ -501,12 +502,12 @@ Partial Public Class FormServer
                                                             ' and VarEb removed, chooses the mode: a leading
                                                             ' VarPoc means StartsWith and a trailing one means
                                                             ' EndsWith. When both apply, the EndsWith result is
-                                                            ' kept. The text and value compared are both taken
-                                                            ' at position i - 1.
+                                                            ' kept. That token, with VarPoc also removed, is
+                                                            ' compared with the slot value d.
                                                             If Trim(NewSearchArray(Code_Position)).ToUpper.Contains(VarLike) Then
 
                                                                 If Trim(NewSearchArray(Code_Position + 1)).Replace("_col", "").Replace(VarEb, "").StartsWith(VarPoc) Then
-                                                                    If Messg_Values(i - 1).StartsWith(Trim(NewSearchArray(i - 1)).Replace("_col", "").Replace(VarEb, "").Replace(VarPoc, "")) Then
+                                                                    If If(Messg_Values(d), "").StartsWith(Trim(NewSearchArray(Code_Position + 1)).Replace("_col", "").Replace(VarEb, "").Replace(VarPoc, "")) Then
                                                                         FindItem3 = True
                                                                     Else
                                                                         FindItem3 = False
@@ -514,7 +515,7 @@ Partial Public Class FormServer
                                                                 End If
 
                                                                 If Trim(NewSearchArray(Code_Position + 1)).Replace("_col", "").Replace(VarEb, "").EndsWith(VarPoc) Then
-                                                                    If Messg_Values(i - 1).EndsWith(Trim(NewSearchArray(i - 1)).Replace("_col", "").Replace(VarEb, "").Replace(VarPoc, "")) Then
+                                                                    If If(Messg_Values(d), "").EndsWith(Trim(NewSearchArray(Code_Position + 1)).Replace("_col", "").Replace(VarEb, "").Replace(VarPoc, "")) Then
                                                                         FindItem3 = True
                                                                     Else
                                                                         FindItem3 = False
@@ -525,11 +526,11 @@ Partial Public Class FormServer
                                                             End If
 
                                                             ' With three-token clauses and one connective
-                                                            ' between them, the operators of the first, second
-                                                            ' and third clause sit at positions 1, 5 and 9. The
-                                                            ' running result is only updated at these positions,
-                                                            ' so clauses beyond the third change nothing.
-                                                            If i = 1 Or i = 5 Or i = 9 Then
+                                                            ' between them, the operators of the first, second,
+                                                            ' third and fourth clause sit at positions 1, 5, 9
+                                                            ' and 13. The running result is only updated at
+                                                            ' these positions.
+                                                            If (i - 1) Mod 4 = 0 Then
 
                                                                 ' After a connective, the stored FindAlert is
                                                                 ' combined with the clause result using And or Or;
@@ -563,6 +564,9 @@ Partial Public Class FormServer
 
                                             Catch ex As Exception
 
+                                                ' A query that cannot be evaluated keeps no row.
+                                                find_Columns_Logic = False
+
                                             End Try
 
                                         Else
@@ -576,43 +580,50 @@ Partial Public Class FormServer
 
                                             ' One branch per MaxColsCount. Each adds syslogcount
                                             ' as the Id, then Messg_Values(0) through
-                                            ' Messg_Values(MaxColsCount), then the converted
-                                            ' Datepc as the final value, which lands in the
-                                            ' Message column. The same values without Id, joined
-                                            ' by VarTab, go to the file as one line.
+                                            ' Messg_Values(MaxColsCount), then the message text
+                                            ' as the final value, which lands in the Message
+                                            ' column. The same values without Id and message,
+                                            ' joined by VarTab, go to the file as one line.
+                                            If MaxColsCount = 0 Then
+
+                                                DataGridView5.Rows.Add(syslogcount, Messg_Values(0), SyslogItem.Message)
+                                                CurServerIDTyp.WriteLine(Messg_Values(0))
+
+                                            End If
+
                                             If MaxColsCount = 1 Then
 
-                                                DataGridView5.Rows.Add(syslogcount, Messg_Values(0), Messg_Values(1), EpochToDateTime(SyslogItem.Datepc))
-                                                CurServerIDTyp.WriteLine(Messg_Values(0) & VarTab & Messg_Values(1) & VarTab & EpochToDateTime(SyslogItem.Datepc))
+                                                DataGridView5.Rows.Add(syslogcount, Messg_Values(0), Messg_Values(1), SyslogItem.Message)
+                                                CurServerIDTyp.WriteLine(Messg_Values(0) & VarTab & Messg_Values(1))
 
                                             End If
 
 
                                             If MaxColsCount = 2 Then
 
-                                                DataGridView5.Rows.Add(syslogcount, Messg_Values(0), Messg_Values(1), Messg_Values(2), EpochToDateTime(SyslogItem.Datepc))
-                                                CurServerIDTyp.WriteLine(Messg_Values(0) & VarTab & Messg_Values(1) & VarTab & Messg_Values(2) & VarTab & EpochToDateTime(SyslogItem.Datepc))
+                                                DataGridView5.Rows.Add(syslogcount, Messg_Values(0), Messg_Values(1), Messg_Values(2), SyslogItem.Message)
+                                                CurServerIDTyp.WriteLine(Messg_Values(0) & VarTab & Messg_Values(1) & VarTab & Messg_Values(2))
 
                                             End If
 
                                             If MaxColsCount = 3 Then
 
-                                                DataGridView5.Rows.Add(syslogcount, Messg_Values(0), Messg_Values(1), Messg_Values(2), Messg_Values(3), EpochToDateTime(SyslogItem.Datepc))
-                                                CurServerIDTyp.WriteLine(Messg_Values(0) & VarTab & Messg_Values(1) & VarTab & Messg_Values(2) & VarTab & Messg_Values(3) & VarTab & EpochToDateTime(SyslogItem.Datepc))
+                                                DataGridView5.Rows.Add(syslogcount, Messg_Values(0), Messg_Values(1), Messg_Values(2), Messg_Values(3), SyslogItem.Message)
+                                                CurServerIDTyp.WriteLine(Messg_Values(0) & VarTab & Messg_Values(1) & VarTab & Messg_Values(2) & VarTab & Messg_Values(3))
 
                                             End If
 
                                             If MaxColsCount = 4 Then
 
-                                                DataGridView5.Rows.Add(syslogcount, Messg_Values(0), Messg_Values(1), Messg_Values(2), Messg_Values(3), Messg_Values(4), EpochToDateTime(SyslogItem.Datepc))
-                                                CurServerIDTyp.WriteLine(Messg_Values(0) & VarTab & Messg_Values(1) & VarTab & Messg_Values(2) & VarTab & Messg_Values(3) & VarTab & Messg_Values(4) & VarTab & EpochToDateTime(SyslogItem.Datepc))
+                                                DataGridView5.Rows.Add(syslogcount, Messg_Values(0), Messg_Values(1), Messg_Values(2), Messg_Values(3), Messg_Values(4), SyslogItem.Message)
+                                                CurServerIDTyp.WriteLine(Messg_Values(0) & VarTab & Messg_Values(1) & VarTab & Messg_Values(2) & VarTab & Messg_Values(3) & VarTab & Messg_Values(4))
 
                                             End If
 
                                             If MaxColsCount = 5 Then
 
-                                                DataGridView5.Rows.Add(syslogcount, Messg_Values(0), Messg_Values(1), Messg_Values(2), Messg_Values(3), Messg_Values(4), Messg_Values(5), EpochToDateTime(SyslogItem.Datepc))
-                                                CurServerIDTyp.WriteLine(Messg_Values(0) & VarTab & Messg_Values(1) & VarTab & Messg_Values(2) & VarTab & Messg_Values(3) & VarTab & Messg_Values(4) & VarTab & Messg_Values(5) & VarTab & EpochToDateTime(SyslogItem.Datepc))
+                                                DataGridView5.Rows.Add(syslogcount, Messg_Values(0), Messg_Values(1), Messg_Values(2), Messg_Values(3), Messg_Values(4), Messg_Values(5), SyslogItem.Message)
+                                                CurServerIDTyp.WriteLine(Messg_Values(0) & VarTab & Messg_Values(1) & VarTab & Messg_Values(2) & VarTab & Messg_Values(3) & VarTab & Messg_Values(4) & VarTab & Messg_Values(5))
 
                                             End If
 
@@ -626,8 +637,8 @@ Partial Public Class FormServer
                                                                 Messg_Values(4),
                                                                 Messg_Values(5),
                                                                 Messg_Values(6),
-                                                                EpochToDateTime(SyslogItem.Datepc))
-                                                CurServerIDTyp.WriteLine(Messg_Values(0) & VarTab & Messg_Values(1) & VarTab & Messg_Values(2) & VarTab & Messg_Values(3) & VarTab & Messg_Values(4) & VarTab & Messg_Values(5) & VarTab & Messg_Values(6) & VarTab & EpochToDateTime(SyslogItem.Datepc))
+                                                                SyslogItem.Message)
+                                                CurServerIDTyp.WriteLine(Messg_Values(0) & VarTab & Messg_Values(1) & VarTab & Messg_Values(2) & VarTab & Messg_Values(3) & VarTab & Messg_Values(4) & VarTab & Messg_Values(5) & VarTab & Messg_Values(6))
 
                                             End If
 
@@ -642,8 +653,8 @@ Partial Public Class FormServer
                                                                 Messg_Values(5),
                                                                 Messg_Values(6),
                                                                 Messg_Values(7),
-                                                                EpochToDateTime(SyslogItem.Datepc))
-                                                CurServerIDTyp.WriteLine(Messg_Values(0) & VarTab & Messg_Values(1) & VarTab & Messg_Values(2) & VarTab & Messg_Values(3) & VarTab & Messg_Values(4) & VarTab & Messg_Values(5) & VarTab & Messg_Values(6) & VarTab & Messg_Values(7) & VarTab & EpochToDateTime(SyslogItem.Datepc))
+                                                                SyslogItem.Message)
+                                                CurServerIDTyp.WriteLine(Messg_Values(0) & VarTab & Messg_Values(1) & VarTab & Messg_Values(2) & VarTab & Messg_Values(3) & VarTab & Messg_Values(4) & VarTab & Messg_Values(5) & VarTab & Messg_Values(6) & VarTab & Messg_Values(7))
 
                                             End If
 
@@ -659,8 +670,8 @@ Partial Public Class FormServer
                                                                 Messg_Values(6),
                                                                 Messg_Values(7),
                                                                 Messg_Values(8),
-                                                                EpochToDateTime(SyslogItem.Datepc))
-                                                CurServerIDTyp.WriteLine(Messg_Values(0) & VarTab & Messg_Values(1) & VarTab & Messg_Values(2) & VarTab & Messg_Values(3) & VarTab & Messg_Values(4) & VarTab & Messg_Values(5) & VarTab & Messg_Values(6) & VarTab & Messg_Values(7) & VarTab & Messg_Values(8) & VarTab & EpochToDateTime(SyslogItem.Datepc))
+                                                                SyslogItem.Message)
+                                                CurServerIDTyp.WriteLine(Messg_Values(0) & VarTab & Messg_Values(1) & VarTab & Messg_Values(2) & VarTab & Messg_Values(3) & VarTab & Messg_Values(4) & VarTab & Messg_Values(5) & VarTab & Messg_Values(6) & VarTab & Messg_Values(7) & VarTab & Messg_Values(8))
 
                                             End If
 
@@ -677,8 +688,8 @@ Partial Public Class FormServer
                                                                 Messg_Values(7),
                                                                 Messg_Values(8),
                                                                 Messg_Values(9),
-                                                                EpochToDateTime(SyslogItem.Datepc))
-                                                CurServerIDTyp.WriteLine(Messg_Values(0) & VarTab & Messg_Values(1) & VarTab & Messg_Values(2) & VarTab & Messg_Values(3) & VarTab & Messg_Values(4) & VarTab & Messg_Values(5) & VarTab & Messg_Values(6) & VarTab & Messg_Values(7) & VarTab & Messg_Values(8) & VarTab & Messg_Values(9) & VarTab & EpochToDateTime(SyslogItem.Datepc))
+                                                                SyslogItem.Message)
+                                                CurServerIDTyp.WriteLine(Messg_Values(0) & VarTab & Messg_Values(1) & VarTab & Messg_Values(2) & VarTab & Messg_Values(3) & VarTab & Messg_Values(4) & VarTab & Messg_Values(5) & VarTab & Messg_Values(6) & VarTab & Messg_Values(7) & VarTab & Messg_Values(8) & VarTab & Messg_Values(9))
 
                                             End If
 
@@ -696,8 +707,8 @@ Partial Public Class FormServer
                                                                 Messg_Values(8),
                                                                 Messg_Values(9),
                                                                 Messg_Values(10),
-                                                                EpochToDateTime(SyslogItem.Datepc))
-                                                CurServerIDTyp.WriteLine(Messg_Values(0) & VarTab & Messg_Values(1) & VarTab & Messg_Values(2) & VarTab & Messg_Values(3) & VarTab & Messg_Values(4) & VarTab & Messg_Values(5) & VarTab & Messg_Values(6) & VarTab & Messg_Values(7) & VarTab & Messg_Values(8) & VarTab & Messg_Values(9) & VarTab & Messg_Values(10) & VarTab & EpochToDateTime(SyslogItem.Datepc))
+                                                                SyslogItem.Message)
+                                                CurServerIDTyp.WriteLine(Messg_Values(0) & VarTab & Messg_Values(1) & VarTab & Messg_Values(2) & VarTab & Messg_Values(3) & VarTab & Messg_Values(4) & VarTab & Messg_Values(5) & VarTab & Messg_Values(6) & VarTab & Messg_Values(7) & VarTab & Messg_Values(8) & VarTab & Messg_Values(9) & VarTab & Messg_Values(10))
 
                                             End If
 
@@ -716,8 +727,8 @@ Partial Public Class FormServer
                                                                 Messg_Values(9),
                                                                 Messg_Values(10),
                                                                 Messg_Values(11),
-                                                                EpochToDateTime(SyslogItem.Datepc))
-                                                CurServerIDTyp.WriteLine(Messg_Values(0) & VarTab & Messg_Values(1) & VarTab & Messg_Values(2) & VarTab & Messg_Values(3) & VarTab & Messg_Values(4) & VarTab & Messg_Values(5) & VarTab & Messg_Values(6) & VarTab & Messg_Values(7) & VarTab & Messg_Values(8) & VarTab & Messg_Values(9) & VarTab & Messg_Values(10) & VarTab & Messg_Values(11) & VarTab & EpochToDateTime(SyslogItem.Datepc))
+                                                                SyslogItem.Message)
+                                                CurServerIDTyp.WriteLine(Messg_Values(0) & VarTab & Messg_Values(1) & VarTab & Messg_Values(2) & VarTab & Messg_Values(3) & VarTab & Messg_Values(4) & VarTab & Messg_Values(5) & VarTab & Messg_Values(6) & VarTab & Messg_Values(7) & VarTab & Messg_Values(8) & VarTab & Messg_Values(9) & VarTab & Messg_Values(10) & VarTab & Messg_Values(11))
 
                                             End If
 
@@ -737,8 +748,8 @@ Partial Public Class FormServer
                                                                 Messg_Values(10),
                                                                 Messg_Values(11),
                                                                 Messg_Values(12),
-                                                                EpochToDateTime(SyslogItem.Datepc))
-                                                CurServerIDTyp.WriteLine(Messg_Values(0) & VarTab & Messg_Values(1) & VarTab & Messg_Values(2) & VarTab & Messg_Values(3) & VarTab & Messg_Values(4) & VarTab & Messg_Values(5) & VarTab & Messg_Values(6) & VarTab & Messg_Values(7) & VarTab & Messg_Values(8) & VarTab & Messg_Values(9) & VarTab & Messg_Values(10) & VarTab & Messg_Values(11) & VarTab & Messg_Values(12) & VarTab & EpochToDateTime(SyslogItem.Datepc))
+                                                                SyslogItem.Message)
+                                                CurServerIDTyp.WriteLine(Messg_Values(0) & VarTab & Messg_Values(1) & VarTab & Messg_Values(2) & VarTab & Messg_Values(3) & VarTab & Messg_Values(4) & VarTab & Messg_Values(5) & VarTab & Messg_Values(6) & VarTab & Messg_Values(7) & VarTab & Messg_Values(8) & VarTab & Messg_Values(9) & VarTab & Messg_Values(10) & VarTab & Messg_Values(11) & VarTab & Messg_Values(12))
 
                                             End If
 
@@ -759,8 +770,8 @@ Partial Public Class FormServer
                                                                 Messg_Values(11),
                                                                 Messg_Values(12),
                                                                 Messg_Values(13),
-                                                                EpochToDateTime(SyslogItem.Datepc))
-                                                CurServerIDTyp.WriteLine(Messg_Values(0) & VarTab & Messg_Values(1) & VarTab & Messg_Values(2) & VarTab & Messg_Values(3) & VarTab & Messg_Values(4) & VarTab & Messg_Values(5) & VarTab & Messg_Values(6) & VarTab & Messg_Values(7) & VarTab & Messg_Values(8) & VarTab & Messg_Values(9) & VarTab & Messg_Values(10) & VarTab & Messg_Values(11) & VarTab & Messg_Values(12) & VarTab & Messg_Values(13) & VarTab & EpochToDateTime(SyslogItem.Datepc))
+                                                                SyslogItem.Message)
+                                                CurServerIDTyp.WriteLine(Messg_Values(0) & VarTab & Messg_Values(1) & VarTab & Messg_Values(2) & VarTab & Messg_Values(3) & VarTab & Messg_Values(4) & VarTab & Messg_Values(5) & VarTab & Messg_Values(6) & VarTab & Messg_Values(7) & VarTab & Messg_Values(8) & VarTab & Messg_Values(9) & VarTab & Messg_Values(10) & VarTab & Messg_Values(11) & VarTab & Messg_Values(12) & VarTab & Messg_Values(13))
 
                                             End If
 
@@ -782,8 +793,8 @@ Partial Public Class FormServer
                                                                 Messg_Values(12),
                                                                 Messg_Values(13),
                                                                 Messg_Values(14),
-                                                                EpochToDateTime(SyslogItem.Datepc))
-                                                CurServerIDTyp.WriteLine(Messg_Values(0) & VarTab & Messg_Values(1) & VarTab & Messg_Values(2) & VarTab & Messg_Values(3) & VarTab & Messg_Values(4) & VarTab & Messg_Values(5) & VarTab & Messg_Values(6) & VarTab & Messg_Values(7) & VarTab & Messg_Values(8) & VarTab & Messg_Values(9) & VarTab & Messg_Values(10) & VarTab & Messg_Values(11) & VarTab & Messg_Values(12) & VarTab & Messg_Values(13) & VarTab & Messg_Values(14) & VarTab & EpochToDateTime(SyslogItem.Datepc))
+                                                                SyslogItem.Message)
+                                                CurServerIDTyp.WriteLine(Messg_Values(0) & VarTab & Messg_Values(1) & VarTab & Messg_Values(2) & VarTab & Messg_Values(3) & VarTab & Messg_Values(4) & VarTab & Messg_Values(5) & VarTab & Messg_Values(6) & VarTab & Messg_Values(7) & VarTab & Messg_Values(8) & VarTab & Messg_Values(9) & VarTab & Messg_Values(10) & VarTab & Messg_Values(11) & VarTab & Messg_Values(12) & VarTab & Messg_Values(13) & VarTab & Messg_Values(14))
 
                                             End If
 
@@ -806,8 +817,8 @@ Partial Public Class FormServer
                                                                 Messg_Values(13),
                                                                 Messg_Values(14),
                                                                 Messg_Values(15),
-                                                                EpochToDateTime(SyslogItem.Datepc))
-                                                CurServerIDTyp.WriteLine(Messg_Values(0) & VarTab & Messg_Values(1) & VarTab & Messg_Values(2) & VarTab & Messg_Values(3) & VarTab & Messg_Values(4) & VarTab & Messg_Values(5) & VarTab & Messg_Values(6) & VarTab & Messg_Values(7) & VarTab & Messg_Values(8) & VarTab & Messg_Values(9) & VarTab & Messg_Values(10) & VarTab & Messg_Values(11) & VarTab & Messg_Values(12) & VarTab & Messg_Values(13) & VarTab & Messg_Values(14) & VarTab & Messg_Values(15) & VarTab & EpochToDateTime(SyslogItem.Datepc))
+                                                                SyslogItem.Message)
+                                                CurServerIDTyp.WriteLine(Messg_Values(0) & VarTab & Messg_Values(1) & VarTab & Messg_Values(2) & VarTab & Messg_Values(3) & VarTab & Messg_Values(4) & VarTab & Messg_Values(5) & VarTab & Messg_Values(6) & VarTab & Messg_Values(7) & VarTab & Messg_Values(8) & VarTab & Messg_Values(9) & VarTab & Messg_Values(10) & VarTab & Messg_Values(11) & VarTab & Messg_Values(12) & VarTab & Messg_Values(13) & VarTab & Messg_Values(14) & VarTab & Messg_Values(15))
 
                                             End If
 
@@ -821,9 +832,9 @@ Partial Public Class FormServer
 
                                 Catch ex As Exception
 
-                                    ' An exception for one message and pattern closes the writer
-                                    ' here, and the loops move on to the next pattern.
-                                    If CurServerIDTyp IsNot Nothing Then CurServerIDTyp.Close()
+                                    ' An exception for one message and pattern flushes the writer
+                                    ' here, which stays open, and the loops move on to the next pattern.
+                                    If CurServerIDTyp IsNot Nothing Then CurServerIDTyp.Flush()
 
                                 End Try
 
@@ -853,10 +864,10 @@ Partial Public Class FormServer
 
                         If DataGridView5.Rows.Count > 0 Then
 
-                            ' Selects the first grid cell and shows the text of SysLogList(0), the
-                            ' first fetched record.
+                            ' Selects the first grid cell and shows the text held in that row's
+                            ' Message column.
                             DataGridView5.Rows(0).Cells(0).Selected = True
-                            RichTextBox3.Text = SysLogList(0).Message
+                            RichTextBox3.Text = CStr(DataGridView5.Rows(0).Cells("SyslogMessage").Value)
 
                         Else
 
