@@ -47,7 +47,7 @@ Partial Public Class FormServer
                     index = ListBox11.Items.Count - 1
                 End If
             Next
-            ListBox11.SetSelected(ListBox11.Items.Count - 1 - index, True)
+            If ListBox11.Items.Count > 0 Then ListBox11.SetSelected(index, True)
             DataGridView6.Rows.Clear()
             sourcedateList = db.GetSyslog(baa.bai.mm & selectedI & baa.bai.bb,
                     ComboBox20.Text, baa.bai.JC)
@@ -115,7 +115,7 @@ Partial Public Class FormServer
             ComboBox19.Text = listTvar(0).Value
             TextBox10.Text = syco(0).RegEx
             Dim syncb, enab As Boolean
-            If Trim(syco(0).Sync) = baa.bai.bH Or Trim(syco(0).Sync) = 0 Then
+            If Trim(syco(0).Sync) = baa.bai.bH OrElse Trim(syco(0).Sync) = 0 Then
                 syncb = False
             Else
                 syncb = True
@@ -172,7 +172,7 @@ Partial Public Class FormServer
             If DataGridView8.Rows.Count > 0 Then
                 Try
                     DataGridView8.Rows(0).Cells(0).Selected = True
-                    DataGridView8.CurrentCell = DataGridView4.Rows(0).Cells(0)
+                    DataGridView8.CurrentCell = DataGridView8.Rows(0).Cells(0)
                     DataGridView8_CellClick(sender, New DataGridViewCellEventArgs(0, 0))
                 Catch ex As Exception
 
