@@ -87,7 +87,8 @@ Partial Public Class FormServer
         ' one written, so saving acts as insert-or-replace.
         Dim check As Object = db.AlreadyExist(TableList.credentials, ZALVAVIAConst.SELECT_USER + hash_user + ZALVAVIAConst.EXT_CRED, Nothing, Nothing)
         If check <> 0 Then
-            db.DeleteCredentialNoAudit(hash_user, hash_type)
+            Dim old_pass As String = db.GetCredentialPass(hash_user)
+            db.DeleteCredentialNoAudit(hash_user, db.GetCredentialType(hash_user, old_pass))
         End If
 
         db.SetCredential(hash_user, hash_pass, hash_type, targetProtocol, ZALVAVIAConst.empty)
@@ -123,9 +124,8 @@ Partial Public Class FormServer
             MsgBox(ZALVAVIAString.select_imp, MsgBoxStyle.OkOnly, ZALVAVIAString.err)
         Else
             If MsgBox(ZALVAVIAString.erase_info & ListBox14.SelectedItem & ZALVAVIAString.terase_info, MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
-                ' The delete key pairs the encrypted user with the encrypted text of ComboBox26,
-                ' not ComboBox22.
-                db.DeleteCredentialNoAudit(aC_username, AES.AES_Encrypt(ComboBox26.Text, pippa))
+                ' The delete key pairs the encrypted user with the encrypted text of ComboBox22.
+                db.DeleteCredentialNoAudit(aC_username, AES.AES_Encrypt(ComboBox22.Text, pippa))
                 MsgBox(ZALVAVIAString.cred_erased, MsgBoxStyle.OkOnly, ZALVAVIAString.err)
 
                 ' After a delete, the list is rebuilt from the database rather than edited in
@@ -438,6 +438,11 @@ Partial Public Class FormServer
         Else
             ' All other protocols are stored as credentials, always with the global protocol.
             Dim targetProtocol = ZALVAVIAConst.global
+
+            If Trim(TextBox21.Text).Length = 0 Then
+                MsgBox(ZALVAVIAString.user_length_vpn, MsgBoxStyle.OkOnly, ZALVAVIAString.err)
+                Exit Sub
+            End If
 
             Dim hash_user_VPN As String = AES.AES_Encrypt(Trim(TextBox21.Text), pippa)
             Dim hash_type_VPN As String = AES.AES_Encrypt(ComboBox26.Text, pippa)
