@@ -216,7 +216,7 @@ Partial Public Class FormServer
             Exit Sub
         End If
 
-        If IPAddress.Parse(TextBox22.Text.Replace(bai.FW, bai.bH)).Address > IPAddress.Parse(TextBox23.Text.Replace(bai.FW, bai.bH)).Address Then
+        If CompareIpBytes(TextBox22.Text.Replace(bai.FW, bai.bH), TextBox23.Text.Replace(bai.FW, bai.bH)) > 0 Then
             MsgBox(bai.NY, , bai.dJ)
             Exit Sub
         End If
@@ -238,6 +238,15 @@ Partial Public Class FormServer
         End If
         MsgBox(bai.Nz, , bai.dJ)
     End Sub
+
+    Private Function CompareIpBytes(a As String, b As String) As Integer
+        Dim x As Byte() = IPAddress.Parse(a).GetAddressBytes()
+        Dim y As Byte() = IPAddress.Parse(b).GetAddressBytes()
+        For i As Integer = 0 To Math.Min(x.Length, y.Length) - 1
+            If x(i) <> y(i) Then Return x(i).CompareTo(y(i))
+        Next
+        Return x.Length.CompareTo(y.Length)
+    End Function
 
     Private Sub ListBox18_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBox18.SelectedIndexChanged
         If ListBox18.SelectedItem Is Nothing Then Exit Sub
@@ -296,7 +305,8 @@ Partial Public Class FormServer
                 Instance.ComputerDataGrid2.PopulatingBIOS(bai.gR & Records(0).Id & bai.bb)
 
             Catch ex As Exception
-
+                populate_computer_extra.Enabled = 0
+                MsgBox(ex.Message, , bai.dJ)
             End Try
 
         Else
@@ -312,7 +322,8 @@ Partial Public Class FormServer
                 Instance.ComputerDataGrid2.PopulatingBIOS(bai.gR & Records(0).Id & bai.bb)
 
             Catch ex As Exception
-
+                populate_computer_extra.Enabled = 0
+                MsgBox(ex.Message, , bai.dJ)
             End Try
 
         End If
@@ -370,6 +381,7 @@ Partial Public Class FormServer
 
         Next
 
+        If ListBox19.SelectedItems.Count = 0 Then Exit Sub
         DComputerName = ListBox19.SelectedItems(0).ToString()
         If DComputerName.ToString().Length = 0 Then
         Else
