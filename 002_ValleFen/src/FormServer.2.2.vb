@@ -232,11 +232,10 @@ Partial Public Class FormServer
                         win_admin_list.Clear()
                         win_system_list.Clear()
 
-                        ' If any entry in Win has no matching software, the whole handler returns
-                        ' here. Later entries are not listed, and the export buttons stay disabled
-                        ' as set above.
+                        ' An entry in Win with no matching software is skipped here, and the
+                        ' remaining entries are still listed.
                         If sw.Length = 0 Then
-                            Exit Sub
+                            Continue For
                         End If
 
                         ReportDataGrid2.Rows.Add(sw(0).NomeSoftware, sw(0).Vendor, sw(0).VersioneSoftware, CInt(tmpstr(0)), CInt(tmpstr(1)), CInt(tmpstr(2)), True)
@@ -302,8 +301,8 @@ Partial Public Class FormServer
                         rs.SetIdSoftware(sw(0).Id_Software)
                         ReportDataGrid.InternalSoftwareReportList.Add(rs)
                     Next
-                    ' Export and print are re-enabled only after every Win entry has been turned
-                    ' into a row and a ReportSoftware entry.
+                    ' Export and print are re-enabled only after every Win entry has been
+                    ' processed.
                     Bt_excel.Enabled = True
                     Bt_print.Enabled = True
                 End If
