@@ -87,9 +87,7 @@ Partial Public Class FormServer
             MsgBox(My.Resources.Item(2401) + My.Resources.Item(147) + My.Resources.Item(148), MsgBoxStyle.OkOnly, My.Resources.Item(1))
             Exit Sub
         End If
-        ' At this point AlertValue still holds the value from the earlier selection; it is
-        ' replaced from TextBox7 further down.
-        If AlertValue.ToString.Length = 0 Then
+        If TextBox7.Text.ToString.Length = 0 Then
             MsgBox(My.Resources.Item(2160), MsgBoxStyle.OkOnly, My.Resources.Item(1))
             Exit Sub
         End If
@@ -111,9 +109,8 @@ Partial Public Class FormServer
             End If
         End If
 
-        ' Repeats the same scan. Any matching row makes Duplicate_server true and the count at
-        ' least 1, so one matching row stops the update here with a message even after a Yes
-        ' above.
+        ' Repeats the same scan. More than one matching row stops the update here with a message
+        ' even after a Yes above.
         If DataGridView4.Rows.Count > 0 And ComboBox15.Text.Trim().Length = 0 Then
             Dim Duplicate_server As Boolean = False
             For Each row In DataGridView4.Rows
@@ -130,7 +127,7 @@ Partial Public Class FormServer
                 End If
             Next
 
-            If Duplicate_server = True And file_result_Count >= 1 Then
+            If Duplicate_server = True And file_result_Count > 1 Then
                 MsgBox(My.Resources.Item(2403), MsgBoxStyle.OkOnly, My.Resources.Item(1))
                 Exit Sub
             End If
@@ -197,7 +194,7 @@ Partial Public Class FormServer
         If DataGridView3.Rows.Count > 0 Then
             Try
                 DataGridView3.Rows(index).Cells(0).Selected = True
-                DataGridView3.Rows(0).Cells(0).Selected = False
+                If index <> 0 Then DataGridView3.Rows(0).Cells(0).Selected = False
             Catch ex As Exception
 
                 DataGridView3.Rows(0).Cells(0).Selected = True
