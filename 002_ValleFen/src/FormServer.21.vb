@@ -346,42 +346,41 @@ Partial Public Class FormServer
                             Dim InterfaceStatus As Integer = 2
                             Dim DateNetwork As Integer
                             For Each L In ListOFOid_DB
-                                ' Matching uses Contains rather than equality, so the key for
-                                ' index 1 is also found inside OIDs whose index is 10 to 19 or 100
-                                ' and up; the last such record in list order sets the value.
-                                If L.OID.Contains(txa_InterfaceNameOID & CounterNetwork) Then
+                                ' Matching uses equality, as in the other sections, so each
+                                ' index only takes the records keyed with exactly that index.
+                                If L.OID = txa_InterfaceNameOID & CounterNetwork Then
                                     NetworkName = L.Value
                                 End If
-                                If L.OID.Contains(txa_InterfaceNumberOID & CounterNetwork) Then
+                                If L.OID = txa_InterfaceNumberOID & CounterNetwork Then
                                     ' Value is converted implicitly to Integer here, so
                                     ' non-numeric text in this record raises a cast error and
                                     ' stops the handler.
                                     InterfaceNumber = L.Value
                                 End If
-                                If L.OID.Contains(txa_InterfaceDISCRIOID & CounterNetwork) Then
+                                If L.OID = txa_InterfaceDISCRIOID & CounterNetwork Then
                                     InterfaceName = L.Value
                                 End If
-                                If L.OID.Contains(txa_InterfaceTypeOID & CounterNetwork) Then
+                                If L.OID = txa_InterfaceTypeOID & CounterNetwork Then
                                     InterfaceTypeName = L.Value
                                 End If
-                                If L.OID.Contains(txa_InterfaceMacOID & CounterNetwork) Then
+                                If L.OID = txa_InterfaceMacOID & CounterNetwork Then
                                     InterfaceMAC = L.Value
                                 End If
-                                If L.OID.Contains(txa_InterfaceTransmittedOID & CounterNetwork) Then
+                                If L.OID = txa_InterfaceTransmittedOID & CounterNetwork Then
                                     InterfaceTrasmitted = L.Value
                                 End If
-                                If L.OID.Contains(txa_InterfaceStatusOID & CounterNetwork) Then
+                                If L.OID = txa_InterfaceStatusOID & CounterNetwork Then
                                     InterfaceStatus = L.Value
                                 End If
-                                If L.OID.Contains(txa_InterfaceReceivedOID & CounterNetwork) Then
+                                If L.OID = txa_InterfaceReceivedOID & CounterNetwork Then
                                     InterfaceReceived = L.Value
                                 End If
-                                If L.OID.Contains(txa_InterfaceDateInstalledOID & CounterNetwork) Then
+                                If L.OID = txa_InterfaceDateInstalledOID & CounterNetwork Then
                                     InterfaceDateInstalled = L.Value
                                 End If
                                 ' The interface date is taken from the transmitted record, not
                                 ' from the name or status records.
-                                If L.OID.Contains(txa_InterfaceTransmittedOID & CounterNetwork) Then
+                                If L.OID = txa_InterfaceTransmittedOID & CounterNetwork Then
                                     DateNetwork = L.Datepc
                                 End If
                             Next
@@ -440,13 +439,13 @@ Partial Public Class FormServer
                                 DatagridviewNetworkSNMP.Rows.Add(InterfaceNumber, NetworkName, InterfaceType(CInt(InterfaceName)), InterfaceTypeName, InterfaceMAC, InterfaceTrasmitted, InterfaceStatus, InterfaceReceived, InterfaceDateInstalled, EpochToDateTime(DateNetwork))
                             End If
                         Next
-                        ' In this section the grid itself is shown or hidden, while the group box
-                        ' height still follows the row count.
+                        ' As in the other sections, the group box is shown or hidden and its
+                        ' height follows the row count.
                         If DatagridviewNetworkSNMP.Rows.Count > 0 Then
-                            DatagridviewNetworkSNMP.Visible = True
+                            GroupBoxNetworkSNMP.Visible = True
                             GroupBoxNetworkSNMP.Height = DatagridviewNetworkSNMP.Rows.Count * 22 + 50
                         Else
-                            DatagridviewNetworkSNMP.Visible = False
+                            GroupBoxNetworkSNMP.Visible = False
                         End If
 
                         'fan SNMP/MIB
