@@ -217,9 +217,9 @@ Partial Public Class FormServer
         SamSoftware.Columns.Add(bae.bw, bae.bw)
         SamSoftware.Columns.Add(bae.cg, bae.cg)
 
-        DatagridViewUserReportSam.RowsDefaultCellStyle.BackColor = Color.Azure
-        DatagridViewUserReportSam.AlternatingRowsDefaultCellStyle.BackColor = Color.White
-        DatagridViewUserReportSam.RowsDefaultCellStyle.SelectionBackColor = Color.SkyBlue
+        SamSoftware.RowsDefaultCellStyle.BackColor = Color.Azure
+        SamSoftware.AlternatingRowsDefaultCellStyle.BackColor = Color.White
+        SamSoftware.RowsDefaultCellStyle.SelectionBackColor = Color.SkyBlue
         DataGridView2.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
 
         '' mac as work pc 
