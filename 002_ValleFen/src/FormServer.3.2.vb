@@ -253,9 +253,9 @@ Partial Public Class FormServer
     End Sub
 
     Private Sub TextBox1_KeyUp(sender As Object, e As KeyEventArgs) Handles TextBox1.KeyUp
-        ' Both conditions are evaluated, and Enter refreshes only while the form itself reports
+        ' Both conditions are evaluated, and Enter refreshes only while the text box has
         ' focus. Tabs 9 and above do nothing here.
-        If e.KeyCode = Keys.Enter And Me.Focused Then
+        If e.KeyCode = Keys.Enter And TextBox1.Focused Then
             If ShareGridReportPCSoftware.SelectedIndex = 1 Then
                 PopolaDatagrid()
             End If
