@@ -260,6 +260,7 @@ Partial Public Class FormServer
         PopulatedAudit.Clear()
         Displayed_event_security = Nothing
 
+        Try
         Dim loop_1 = 0
         Dim to_refresh_start As Integer = 0
         Dim last_id As Integer = db.GetLastId(Event_Sec.tab_sec)
@@ -283,7 +284,7 @@ Partial Public Class FormServer
                         next_in_row = db.GetEventoUnencrypted(where2, Nothing, ComboBox14.Text, to_refresh_start * CDbl(ComboBox14.Text), to_refresh_start * CDbl(ComboBox14.Text) + CDbl(ComboBox14.Text))
 
                     End If
-                    Displayed_event_security.Union(next_in_row)
+                    Displayed_event_security = Displayed_event_security.Union(next_in_row).ToArray()
                 End If
 
 
@@ -326,12 +327,12 @@ Partial Public Class FormServer
                 End If
 
 
-                If freq_output = ManagementDate.manMese.ToString And rec.Datepc > data_search Then
+                If freq_output = ManagementDate.manMese.ToString And rec.Datepc > data_search And Not En_Dis_ified_date Then
                     DataGridView1.Rows.Add(rec.id_order, rec.Id_Computer, rec.IdEvent, rec.Type, rec.Description, rec.UserName, rec.Domain, rec.AuthProcess, rec.Source, ManagementDate.EpochToDateTime(rec.Datepc))
                     sr.WriteLine(rec.Id_Computer & log_separator & rec.IdEvent & log_separator & rec.Type & log_separator & rec.Description & log_separator & rec.UserName & log_separator & rec.Domain & log_separator & rec.Source & log_separator & ManagementDate.EpochToDateTime(rec.Datepc))
                     Me.PopulatedAudit.Add(rec)
                 End If
-                If freq_output = ManagementDate.manAnno.ToString And rec.Datepc < data_search Then
+                If freq_output = ManagementDate.manAnno.ToString And rec.Datepc < data_search And Not En_Dis_ified_date Then
                     DataGridView1.Rows.Add(rec.id_order, rec.Id_Computer, rec.IdEvent, rec.Type, rec.Description, rec.UserName, rec.Domain, rec.AuthProcess, rec.Source, ManagementDate.EpochToDateTime(rec.Datepc))
                     sr.WriteLine(rec.Id_Computer & log_separator & rec.IdEvent & log_separator & rec.Type & log_separator & rec.Description & log_separator & rec.UserName & log_separator & rec.Domain & log_separator & rec.Source & log_separator & ManagementDate.EpochToDateTime(rec.Datepc))
                     Me.PopulatedAudit.Add(rec)
@@ -366,7 +367,9 @@ Partial Public Class FormServer
             If NonEncryptAudit Then Exit Do
         Loop
 
-        sr.Close()
+        Finally
+            sr.Close()
+        End Try
         If DataGridView1.Rows.Count > 0 Then
             DataGridView1.Rows(0).Selected = True
         End If
@@ -397,6 +400,7 @@ Partial Public Class FormServer
         PopulatedAudit.Clear()
         Displayed_event_security = Nothing
 
+        Try
         Displayed_event_security = db.GetEventoUnencrypted(CommonLibrary.ManagementDate.ManagementDate(where, Nothing, CBool(AuditUndecrypted.Item(0).Value)), Nothing, ComboBox14.Text, 0, 100)
         For Each rec In Displayed_event_security
             If DataGridView1.Rows.Count >= CDbl(ComboBox14.Text) Then Exit For
@@ -416,7 +420,9 @@ Partial Public Class FormServer
             Me.Last_Refresh = Now()
             Exit Sub
         End If
-        sr.Close()
+        Finally
+            sr.Close()
+        End Try
         If DataGridView1.Rows.Count > 0 Then
             DataGridView1.Rows(0).Selected = True
         End If
