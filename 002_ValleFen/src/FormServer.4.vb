@@ -48,7 +48,7 @@ Partial Public Class FormServer
                 If parola.ToString.ToUpper.Contains("[ID_ORDER]") Then
                     Dim minima As String = whereSplitted(i + 1)
                     If minima_keyword.Length = 0 Then
-                        parola = parola.ToUpper.Replace("id_order >=", "")
+                        parola = parola.ToUpper.Replace("ID_ORDER >=", "")
                         parola = parola.ToUpper.Replace("WHERE", "")
                     End If
                     If AuditUndecryptedIS_Undecrypted = False Then
@@ -63,7 +63,7 @@ Partial Public Class FormServer
                 If parola.ToString.ToUpper.Contains("[ID_COMPUTER]") Then
                     Dim minima As String = whereSplitted(i + 1)
                     If minima_keyword.Length = 0 Then
-                        parola = parola.ToUpper.Replace("id_order >=", "")
+                        parola = parola.ToUpper.Replace("ID_ORDER >=", "")
                         parola = parola.ToUpper.Replace("WHERE", "")
                     End If
                     If AuditUndecryptedIS_Undecrypted = False Then
@@ -78,7 +78,7 @@ Partial Public Class FormServer
                 If parola.ToString.ToUpper.Contains("[IDEVENT]") Then
                     Dim minima As String = whereSplitted(i + 1)
                     If minima_keyword.Length = 0 Then
-                        parola = parola.ToUpper.Replace("id_order >=", "")
+                        parola = parola.ToUpper.Replace("ID_ORDER >=", "")
                         parola = parola.ToUpper.Replace("WHERE", "")
                     End If
                     If AuditUndecryptedIS_Undecrypted = False Then
@@ -93,7 +93,7 @@ Partial Public Class FormServer
                 If parola.ToString.ToUpper.Contains("[USERPHASE]") Then
                     Dim minima As String = whereSplitted(i + 1)
                     If minima_keyword.Length = 0 Then
-                        parola = parola.ToUpper.Replace("id_order >=", "")
+                        parola = parola.ToUpper.Replace("ID_ORDER >=", "")
                         parola = parola.ToUpper.Replace("WHERE", "")
                     End If
                     If AuditUndecryptedIS_Undecrypted = False Then
@@ -107,7 +107,7 @@ Partial Public Class FormServer
                 If parola.ToString.ToUpper.Contains("[DOMAIN]") Then
                     Dim minima As String = whereSplitted(i + 1)
                     If minima_keyword.Length = 0 Then
-                        parola = parola.ToUpper.Replace("id_order >=", "")
+                        parola = parola.ToUpper.Replace("ID_ORDER >=", "")
                         parola = parola.ToUpper.Replace("WHERE", "")
                     End If
                     If AuditUndecryptedIS_Undecrypted = False Then
@@ -121,7 +121,7 @@ Partial Public Class FormServer
                 If parola.ToString.ToUpper.Contains("[AUTHPROCESS]") Then
                     Dim minima As String = whereSplitted(i + 1)
                     If minima_keyword.Length = 0 Then
-                        parola = parola.ToUpper.Replace("id_order >=", "")
+                        parola = parola.ToUpper.Replace("ID_ORDER >=", "")
                         parola = parola.ToUpper.Replace("WHERE", "")
                     End If
                     If AuditUndecryptedIS_Undecrypted = False Then
@@ -135,7 +135,7 @@ Partial Public Class FormServer
                 If parola.ToString.ToUpper.Contains("[FILETRANSFERPROTOCOL]") Then
                     Dim minima As String = whereSplitted(i + 1)
                     If minima_keyword.Length = 0 Then
-                        parola = parola.ToUpper.Replace("id_order >=", "")
+                        parola = parola.ToUpper.Replace("ID_ORDER >=", "")
                         parola = parola.ToUpper.Replace("WHERE", "")
                     End If
                     If AuditUndecryptedIS_Undecrypted = False Then
@@ -149,7 +149,7 @@ Partial Public Class FormServer
                 If parola.ToString.ToUpper.Contains("[SOURCE]") Then
                     Dim minima As String = whereSplitted(i + 1)
                     If minima_keyword.Length = 0 Then
-                        parola = parola.ToUpper.Replace("id_order >=", "")
+                        parola = parola.ToUpper.Replace("ID_ORDER >=", "")
                         parola = parola.ToUpper.Replace("WHERE", "")
                     End If
                     If AuditUndecryptedIS_Undecrypted = False Then
@@ -177,7 +177,7 @@ Partial Public Class FormServer
                         first_date_from = ManagementDate.DateTimeToEpoch(CDate(whereSplitted(i + 1) & " 23:59:00"))
                     End If
                     If minima_keyword.Length = 0 Then
-                        parola = parola.ToUpper.Replace("id_order >=", "")
+                        parola = parola.ToUpper.Replace("ID_ORDER >=", "")
                         parola = parola.ToUpper.Replace("WHERE", "")
                     End If
                     If AuditUndecryptedIS_Undecrypted = True Then
@@ -233,6 +233,7 @@ Partial Public Class FormServer
             sw.Close()
             Exit Sub
         End If
+        Try
         While DataGridView1.Rows.Count < ComboBox14.Text
             If times_of_5 * ComboBox14.Text >= lastval Then
                 Exit While
@@ -253,7 +254,7 @@ Partial Public Class FormServer
                     Else
                         DisplayedEvent = db.GetEventoUnencrypted(minima_keyword, Nothing, ComboBox14.Text, (times_of_5 * ComboBox14.Text), (times_of_5 * ComboBox14.Text) + ComboBox14.Text)
                     End If
-                    Displayed_event_security.Union(DisplayedEvent)
+                    Displayed_event_security = Displayed_event_security.Union(DisplayedEvent).ToArray()
                 End If
                 If DisplayedEvent.Count = 0 Then
                     sw.Close()
@@ -288,12 +289,12 @@ Partial Public Class FormServer
                         PopulatedAudit.Add(Evento)
                     End If
                 End If
-                If tipo_first_date = "MAGGIORE DI" And Evento.Datepc > first_date Then
+                If tipo_first_date = "MAGGIORE DI" And Evento.Datepc > first_date And minima_date_from = False Then
                     DataGridView1.Rows.Add(Evento.id_order, Evento.Id_Computer, Evento.IdEvent, Evento.Type, Evento.Description, Evento.UserName, Evento.Domain, Evento.AuthProcess, Evento.Source, ManagementDate.EpochToDateTime(Evento.Datepc))
                     sw.WriteLine(Evento.Id_Computer & "|" & Evento.IdEvent & "|" & Evento.Type & "|" & Evento.Description & "|" & Evento.UserName & "|" & Evento.Domain & "|" & Evento.Source & "|" & ManagementDate.EpochToDateTime(Evento.Datepc))
                     PopulatedAudit.Add(Evento)
                 End If
-                If tipo_first_date = "MINORE DI" And Evento.Datepc < first_date Then
+                If tipo_first_date = "MINORE DI" And Evento.Datepc < first_date And minima_date_from = False Then
                     DataGridView1.Rows.Add(Evento.id_order, Evento.Id_Computer, Evento.IdEvent, Evento.Type, Evento.Description, Evento.UserName, Evento.Domain, Evento.AuthProcess, Evento.Source, ManagementDate.EpochToDateTime(Evento.Datepc))
                     sw.WriteLine(Evento.Id_Computer & "|" & Evento.IdEvent & "|" & Evento.Type & "|" & Evento.Description & "|" & Evento.UserName & "|" & Evento.Domain & "|" & Evento.Source & "|" & ManagementDate.EpochToDateTime(Evento.Datepc))
                     PopulatedAudit.Add(Evento)
@@ -323,6 +324,9 @@ Partial Public Class FormServer
             Next
             If AuditUndecryptedIS_Undecrypted = True Then Exit While
         End While
+        Finally
+            sw.Close()
+        End Try
 
         sw.Close()
         If DataGridView1.Rows.Count > 0 Then
@@ -358,6 +362,7 @@ Partial Public Class FormServer
         PopulatedAudit.Clear()
         Erase Displayed_event_security
 
+        Try
         Dim DisplayedEvent() As CommonLibrary.ITAssetTool.DataType.Evento = db.GetEventoUnencrypted(ManagementDate.ManagementDate(where, Nothing, CBool(AuditUndecrypted(0).Value)), Nothing, ComboBox14.Text, 0, 100)
 
         Displayed_event_security = DisplayedEvent
@@ -381,7 +386,9 @@ Partial Public Class FormServer
             Return
         End If
 
-        sw.Close()
+        Finally
+            sw.Close()
+        End Try
         If DataGridView1.Rows.Count > 0 Then
             DataGridView1.Rows(0).Selected = True
         End If
