@@ -130,7 +130,7 @@ Partial Public Class FormServer
 
 
         If tbFilterSam.Text.ToString.Length() > 7 Then 'filtro inserito
-            If tbNameRuleSam.ToString.Length() > 5 Then 'regola inserita
+            If tbNameRuleSam.Text.Length() > 5 Then 'regola inserita
                 Dim checkedCount As Integer = 0
                 Dim index As Integer = 0
                 Dim checkedMode As String = My.Resources.TUTI
@@ -239,7 +239,7 @@ Partial Public Class FormServer
                             ' AddSAM together with the filter, name, description, type, multiplier
                             ' values and mode.
                             If tbFilterSam.Text.Contains(My.Resources.OS_TYPE_KEY) Then doppio = True
-                            db.AddSAM(tbFilterSam.Text, CheckBox7.Enabled, tbNameRuleSam.Text, doppio, TextBox6.Text, Mult, insert_cal_multiplier, multiplierValue, mode) 'check anche isOs
+                            db.AddSAM(tbFilterSam.Text, CheckBox7.Checked, tbNameRuleSam.Text, doppio, TextBox6.Text, Mult, insert_cal_multiplier, multiplierValue, mode) 'check anche isOs
                             Dim ctrl As New List(Of SAM)
                             ' The rule names are reloaded grouped and ordered by post, so ListBox4
                             ' shows each name once and in order.
@@ -301,7 +301,7 @@ Partial Public Class FormServer
                         Mode_ck = mode
                         ' The rule is read again by name, so the id and OS flag of a just-inserted
                         ' rule are known.
-                        lista_sam = db.GetSAM("post Like '" + Escape(tbNameRuleSam.Text) + My.Resources.Quote, My.Resources.TUTI)
+                        lista_sam = db.GetSAM("post = '" + Escape(tbNameRuleSam.Text) + My.Resources.Quote, My.Resources.TUTI)
                         If Not CBool(lista_sam(0).OS) Then 'SOFTWARE
 
                             ' Every installed software record matching the filter is passed along,
@@ -347,10 +347,10 @@ Partial Public Class FormServer
                             End If
 
                         Else 'OS
-                            ' For operating system rules the id comes from a lookup built on the
-                            ' filter text, and targets are always added with the EJECTED flag
+                            ' For operating system rules the id comes from a lookup by the rule
+                            ' name, and targets are always added with the EJECTED flag
                             ' against the matching OS records.
-                            Dim lista_sam_tmp As List(Of SAM) = db.GetSAM("post Like '%" + Escape(tbFilterSam.Text) + My.Resources.Quote, My.Resources.TUTI)
+                            Dim lista_sam_tmp As List(Of SAM) = db.GetSAM("post = '" + Escape(tbNameRuleSam.Text) + My.Resources.Quote, My.Resources.TUTI)
                             Dim All_software As ZALVAVIAOperatingSystem() = db.GetOs(tbFilterSam.Text, Nothing)
                             db.AddTargetIfNotExists(lista_sam_tmp(0).Id, All_software, My.Resources.EJECTED, lista_target, lista_sam(0).OS)
 
@@ -394,7 +394,7 @@ Partial Public Class FormServer
     ''' <summary>
     ''' Loads the rule named by the ListBox4 text into the form. It fills the fields and radio
     ''' groups, the snapshot fields, the software or OS rows matched by the filter and the target
-    ''' grid, then calls PopulateReference. Any exception ends the load silently, possibly with the
+    ''' grid, then calls PopulateReference. Any exception ends the load with a message, possibly with the
     ''' form only partly filled.
     ''' </summary>
     Private Sub Listbox4_changer()
@@ -586,6 +586,7 @@ Partial Public Class FormServer
                 PopulateReference()
             End If
         Catch ex As Exception
+            MsgBox(My.Resources.ERRORE_COMPLETAMENTE_GENERICO + ex.ToString, vbOKOnly, My.Resources.SAM_EDITING)
         End Try
     End Sub
 
