@@ -48,7 +48,7 @@ Partial Public Class FormServer
                         Dim sLength As Integer = 0
                         ' The alert type is read as "<check> <condition> ...", with token 0 going
                         ' to find2 and token 1 to find1. A type with no space throws here, and the
-                        ' empty Catch leaves the editor exactly as it was.
+                        ' Catch reports the failure.
                         strArr = Al_type.ToString.Split(" ")
                         find1 = strArr(1)
                         find2 = strArr(0)
@@ -185,8 +185,8 @@ Partial Public Class FormServer
 
 
                         ' These checks get the eight-entry condition list and all others get four.
-                        ' The same test in the Else branch also includes DXERR.ku.
-                        If ListBox8.SelectedItem.ToString = DXERR.Ed Or ListBox8.SelectedItem.ToString = DXERR.dN Or ListBox8.SelectedItem.ToString = DXERR.BT Or ListBox8.SelectedItem.ToString = DXERR.BU Or ListBox8.SelectedItem.ToString = DXERR.kU Or ListBox8.SelectedItem.ToString = DXERR.CY Or ListBox8.SelectedItem.ToString = DXERR.fh Or ListBox8.SelectedItem.ToString = DXERR.CX Then
+                        ' The same test is used in the Else branch.
+                        If ListBox8.SelectedItem.ToString = DXERR.Ed Or ListBox8.SelectedItem.ToString = DXERR.dN Or ListBox8.SelectedItem.ToString = DXERR.BT Or ListBox8.SelectedItem.ToString = DXERR.BU Or ListBox8.SelectedItem.ToString = DXERR.kU Or ListBox8.SelectedItem.ToString = DXERR.CY Or ListBox8.SelectedItem.ToString = DXERR.fh Or ListBox8.SelectedItem.ToString = DXERR.CX Or ListBox8.SelectedItem.ToString = DXERR.ku Then
                             ListBox9.Items.Clear()
                             ListBox9.Items.Add(DXERR.Jx)
                             ListBox9.Items.Add(DXERR.kV)
@@ -216,6 +216,7 @@ Partial Public Class FormServer
                             found += 1
                         Next
                     Catch ex As Exception
+                        MsgBox(ex.Message, MsgBoxStyle.OkOnly, DXERR.dQ)
                     End Try
 
                 End If
@@ -223,6 +224,7 @@ Partial Public Class FormServer
         Else
             ' The flags and timer are set before loading, so they hold these values even when the
             ' Try below fails.
+            If DataGridView4.CurrentRow Is Nothing Then Exit Sub
             alert_update = False
             populate_alert_update = True
             Timer1.Enabled = True
@@ -385,6 +387,7 @@ Partial Public Class FormServer
                 populate_alert_update = True
                 Timer1.Enabled = True
             Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.OkOnly, DXERR.dQ)
             End Try
 
         End If
@@ -401,9 +404,9 @@ Partial Public Class FormServer
         If TextBox4.Text.Length > 2 Then
             Dim found As Boolean = False
             For Each itm As Object In ListBox5.Items
-                ' The duplicate test ignores case and compares the text as typed. The store
-                ' receives the trimmed value, while the list receives the untrimmed one.
-                If itm.ToString.ToUpper = TextBox4.Text.ToUpper Then
+                ' The duplicate test ignores case and compares the trimmed text. The store
+                ' and the list both receive the trimmed value.
+                If Trim(itm.ToString).ToUpper = Trim(TextBox4.Text).ToUpper Then
                     found = True
                 End If
             Next
@@ -411,7 +414,7 @@ Partial Public Class FormServer
                 ' The store is written before the list, so if SetCredential throws, the list keeps
                 ' its old entries.
                 db.SetCredential(Trim(TextBox4.Text), DXERR.bb, DXERR.hq, DXERR.Bi)
-                ListBox5.Items.Add(TextBox4.Text)
+                ListBox5.Items.Add(Trim(TextBox4.Text))
                 ListBox5.Enabled = True
                 TextBox4.Text = DXERR.bb
                 ' The list now holds at least one entry, so removal can be offered.
