@@ -90,8 +90,9 @@ Partial Public Class FormServer
 
                             Else
                                 'Foreach Computer, count number of cpu 
+                                cpuanused = 0
                                 For Each c As Computer In res
-                                    cpuanused = db.GetCountCPU(My.Resources.Str.LO & c.Id)
+                                    cpuanused += db.GetCountCPU(My.Resources.Str.LO & c.Id)
 
                                 Next
                                 usedCount += cpuanused
@@ -144,6 +145,7 @@ Partial Public Class FormServer
                             Else
                                 'Foreach Computer, count number of cpu 
                                 res = db.GetResulSAM(My.Resources.Str.Ln & soft.Id_Software & My.Resources.Str.bb)
+                                cpuanused = 0
                                 For Each c As Computer In res
                                     cpuanused += db.GetCountCPU(My.Resources.Str.LO & c.Id)
 
@@ -280,9 +282,9 @@ Partial Public Class FormServer
 
 
                         Else
-                            DataGridView2.Rows.Add(samrecord.Name, samrecord.Type, cost, maincost, ListauserOs.Count, sum * multi, sum - ListauserOs.Count * multi)
-                            writer.WriteLine(samrecord.Name & My.Resources.Str.eJ & samrecord.Type & My.Resources.Str.eJ & ListauserOs.Count & My.Resources.Str.eJ & sum * multi & My.Resources.Str.eJ & sum - ListauserOs.Count * multi)
-                            If sum - ListauserOs.Count * multi >= 0 Then
+                            DataGridView2.Rows.Add(samrecord.Name, samrecord.Type, cost, maincost, ListauserOs.Count, sum * multi, sum * multi - ListauserOs.Count)
+                            writer.WriteLine(samrecord.Name & My.Resources.Str.eJ & samrecord.Type & My.Resources.Str.eJ & ListauserOs.Count & My.Resources.Str.eJ & sum * multi & My.Resources.Str.eJ & sum * multi - ListauserOs.Count)
+                            If sum * multi - ListauserOs.Count >= 0 Then
 
                                 DataGridView2.Rows(DataGridView2.Rows.Count - 1).DefaultCellStyle.ForeColor = Color.Black
 
@@ -335,6 +337,7 @@ Partial Public Class FormServer
             If a.Key = SamSoftware.CurrentRow.Index Then
                 For Each d In a.Value
                     If IsNumeric(d) Then
+                        If TargetDatagridSam.Columns.Count = 0 Then
                         TargetDatagridSam.Columns.Add(My.Resources.Str.eE, My.Resources.Str.eE)
                         TargetDatagridSam.Columns.Add(My.Resources.Str.Bz, My.Resources.Str.Bz)
 
@@ -345,6 +348,7 @@ Partial Public Class FormServer
                         TargetDatagridSam.Columns.Add(My.Resources.Str.el, My.Resources.Str.el)
 
                         TargetDatagridSam.Columns.Add(My.Resources.Str.bA, My.Resources.Str.bA)
+                        End If
 
                         TargetDatagridSam.RowsDefaultCellStyle.BackColor = Color.Azure
                         TargetDatagridSam.AlternatingRowsDefaultCellStyle.BackColor = Color.White
@@ -357,6 +361,7 @@ Partial Public Class FormServer
 
                     Else
 
+                        If TargetDatagridSam.Columns.Count = 0 Then
                         TargetDatagridSam.Columns.Add(My.Resources.Str.eE, My.Resources.Str.eE)
                         TargetDatagridSam.Columns.Add(My.Resources.Str.Bz, My.Resources.Str.Bz)
 
@@ -367,6 +372,7 @@ Partial Public Class FormServer
                         TargetDatagridSam.Columns.Add(My.Resources.Str.el, My.Resources.Str.el)
 
                         TargetDatagridSam.Columns.Add(My.Resources.Str.bA, My.Resources.Str.bA)
+                        End If
 
                         TargetDatagridSam.RowsDefaultCellStyle.BackColor = Color.Azure
                         TargetDatagridSam.AlternatingRowsDefaultCellStyle.BackColor = Color.White
