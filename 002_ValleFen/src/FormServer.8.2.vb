@@ -13,11 +13,16 @@ Partial Public Class FormServer
         ' previous server's rows.
         DataGridView6.Rows.Clear()
         If ListBox11.SelectedItem IsNot Nothing AndAlso ListBox11.SelectedItem.ToString.Length > 0 Then
+            Try
+                Dim check As New Regex(TextBox14.Text)
+            Catch ex As ArgumentException
+                Return
+            End Try
             Dim list As New List(Of DataType.Syslog)
             list = db.GetSyslog("" & ListBox11.SelectedItem & "", ComboBox20.Text, "")
             For Each item As DataType.Syslog In list
-                ' An empty pattern keeps every message, and a malformed pattern throws
-                ' ArgumentException from this handler.
+                ' An empty pattern keeps every message, and a malformed pattern leaves
+                ' the grid empty.
                 If System.Text.RegularExpressions.Regex.Match(item.Message, TextBox14.Text).Success Then
                     ' CInt throws when Datepc cannot convert to a value within the Int32 range.
                     DataGridView6.Rows.Add(item.Message, DateTime.Parse(CStr(CommonLibrary.ManagementDate.EpochToDateTime(CInt(item.Datepc)))))
