@@ -163,7 +163,7 @@ Partial Public Class FormServer
                                         ' per-computer check in the branch above.
                                         If listmanagedUser.Contains(user(0)) = False Then
                                             If hasFound Then
-                                                DatagridViewUserReportSam.Rows.Add(user(0).Id_Computer, user(0).Username, FoundSoftware.NomeSoftware, FoundSoftware.VersioneSoftware, FoundSoftware.DatePC)
+                                                DatagridViewUserReportSam.Rows.Add(user(0).Id_Computer, user(0).Username, FoundSoftware.NomeSoftware, FoundSoftware.VersioneSoftware, ManagementDate.EpochToDateTime(FoundSoftware.DatePC))
                                             End If
                                             listmanagedUser.Add(user(0))
                                         End If
@@ -384,9 +384,15 @@ Partial Public Class FormServer
                 If tbMantenanceCostSam.Text = p.bg Or Not IsNumeric(tbMantenanceCostSam.Text) Then tbMantenanceCostSam.Text = 0
                 ' At least one of the two costs must be above zero, otherwise p.lz is shown.
                 If CDbl(tbPurchaseCostSam.Text) > CDbl(0) Or CDbl(tbMantenanceCostSam.Text) > CDbl(0) Then
-                    ' Unlike PopulateReference, this lookup uses only the filter text and no type,
-                    ' and takes the first SAM found.
-                    Dim Sam As List(Of SAM) = db.GetSAM(p.LV + Escape(tbFilterSam.Text) + p.bg, p.bg)
+                    ' Like PopulateReference, this lookup uses the filter text and the type from
+                    ' the mode radio buttons, and takes the first SAM found.
+                    Dim mode As String = p.bg
+                    For Each r As RadioButton In GroupBox13.Controls.OfType(Of RadioButton)()
+                        If r.Checked Then mode = r.Text
+                    Next
+                    Dim typeM As String = If(mode = p.cn, p.cn, p.cj)
+                    Dim Sam As List(Of SAM) = db.GetSAM(p.LV + Escape(tbFilterSam.Text) + p.Lv + typeM + p.bg, p.bg)
+                    If Sam.Count = 0 Then Exit Sub
                     ' The contract number is unique within a SAM: a count of 0 means add, and
                     ' anything else means overwrite.
                     Dim resultReference As Integer = db.AlreadyExist(TableList.Reference, p.Lx & Sam(0).Id & p.lZ & Escape(tbContractNumberSam.Text) & p.bg, Nothing, Nothing)
