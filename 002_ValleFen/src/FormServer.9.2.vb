@@ -67,11 +67,11 @@ Partial Public Class FormServer
                 If flag_add = False Then
                     ListBox11.Items.Add(Sy.Source.ToString)
                 End If
-                If Sy.Source = CurrentSyslogHost And index = 0 Then
-                    index = ListBox11.Items.Count - 1
+                If Sy.Source = CurrentSyslogHost Then
+                    index = ListBox11.Items.IndexOf(Sy.Source.ToString)
                 End If
             Next
-            ListBox11.SetSelected(ListBox11.Items.Count - 1 - index, True)
+            ListBox11.SetSelected(index, True)
 
             'populating syslog
 
@@ -246,7 +246,7 @@ Partial Public Class FormServer
             If DataGridView8.Rows.Count > 0 Then
                 Try
                     DataGridView8.Rows(0).Cells(0).Selected = True
-                    DataGridView8.CurrentCell = DataGridView4.Rows(0).Cells(0)
+                    DataGridView8.CurrentCell = DataGridView8.Rows(0).Cells(0)
                     DataGridView8_CellClick(sender, New DataGridViewCellEventArgs(0, 0))
                 Catch ex As Exception
 
@@ -280,6 +280,10 @@ Partial Public Class FormServer
                 Syslog_Name_remove = ""
                 DataGridView8.CurrentCell = Nothing
                 Exit Sub
+            Else
+                Syslog_Name_remove = ""
+                PopulatingSyslog()
+                DataGridView8.CurrentCell = Nothing
             End If
         Else
             If (MsgBox("You are deleting since you don't have other Key that have the same reference for the name: " & Syslog_Name_remove & ", do you want to continue deleting it?", vbYesNo, "Deleting tabobjects") = vbYes) Then
@@ -314,6 +318,9 @@ Partial Public Class FormServer
     End Sub
 
     Private Sub DataGridView5_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView5.SelectionChanged
+        If ListBox10.SelectedItem Is Nothing OrElse DataGridView5.CurrentRow Is Nothing Then
+            Exit Sub
+        End If
         Dim H As String = ListBox10.SelectedItem.ToString
         If H.Length > 0 Then
             Dim msg As String = SyslogList_Message(DataGridView5.Rows(DataGridView5.CurrentRow.Index).Cells(0).Value.ToString)
@@ -522,7 +529,7 @@ Partial Public Class FormServer
 
                         'Interpretation the values
                         If Not temp.Length = 4 And Not temp(1) = DesGroup Then
-                            tabs.Add(temp(1) & "SyslogHostIdGroup" & GroupId)
+                            tabs.Add(temp(1) & "§" & GroupId)
                             Dim result = db.AlreadyExist(TableList.SyslogHost, "SyslogHostName" & temp(1) & "_Name_and_IdGroup" & CType(GroupId, String) & "_IdGroup", Nothing, Nothing)
                             If result = 0 Then
                                 db.AddSyslogConfig(temp(1), GroupId, 1, temp(4), temp(5), 1, "")
