@@ -26,7 +26,7 @@ Public Class ProcessDataGrid
 
     Private InternalProcessList As List(Of ReportProcess)
     ''' <summary>
-    ''' Runs each time the parent changes outside design mode. The column order set here is the cell
+    ''' Runs when the parent changes outside design mode and no columns exist yet. The column order set here is the cell
     ''' order that OnCellClick relies on.
     ''' </summary>
     Public Sub inizializza_Datagrid()
@@ -172,7 +172,7 @@ Public Class ProcessDataGrid
 
     Protected Overrides Sub OnParentChanged(ByVal e As System.EventArgs)
         MyBase.OnParentChanged(e)
-        If Me.DesignMode = False Then
+        If Me.DesignMode = False AndAlso Me.Columns.Count = 0 Then
             inizializza_Datagrid()
 
         End If
@@ -185,7 +185,7 @@ Public Class ProcessDataGrid
     Protected Overrides Sub OnCellClick(e As DataGridViewCellEventArgs)
 
         'SE IL DATAGRID NON E' VUOTO POPOLA LA LISTA DEI PC
-        If Me.Rows.Count <> 0 Then
+        If Me.Rows.Count <> 0 AndAlso Me.CurrentRow IsNot Nothing AndAlso Not Me.CurrentRow.IsNewRow Then
             FormServer.Update_process_report = True
 
             Dim CurrentRowIndex As Integer
@@ -214,9 +214,10 @@ Public Class ProcessDataGrid
             End If
             ' Column 4 is Approved. If the decrypted role equals RRM.Manager, a message is shown
             ' and nothing is changed.
-            If e.ColumnIndex = 4 Then
+            If e.ColumnIndex = 4 AndAlso e.RowIndex >= 0 Then
                 If FormServer.AES.AES_Decrypt(LoginForm.role, FormServer.pippa) = RRM.Manager Then
                     MsgBox(RRM.Manager_notr, , RRM.Alert_manager)
+                    FormServer.Update_process_report = False
                     Exit Sub
                 End If
                 For Each Process As ReportProcess In InternalProcessList
