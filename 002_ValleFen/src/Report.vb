@@ -691,10 +691,10 @@ Public Class Report
         pdfRenderer.Document = docum
         pdfRenderer.RenderDocument()
 
-        ' File name: a fixed prefix, then day, month and year, a fixed separator, minute and
-        ' second, then a fixed ending. The numbers are not zero-padded and the hour is not part of
-        ' the name. For example, day 5 and month 11 appear as 511.
-        Dim filename As String = bai.GF & CStr(DateTime.Today.Day) & CStr(DateTime.Today.Month) & CStr(DateTime.Today.Year) & bai.CH & CStr(DateTime.Now.Minute) & CStr(DateTime.Now.Second) & bai.Ch
+        ' File name: a fixed prefix, then day, month and year, a fixed separator, hour, minute and
+        ' second, then a fixed ending. Every number is zero-padded to two digits (four for the
+        ' year). For example, day 5 and month 11 appear as 0511.
+        Dim filename As String = bai.GF & DateTime.Now.ToString("ddMMyyyy") & bai.CH & DateTime.Now.ToString("HHmmss") & bai.Ch
 
         ' The path is Application.StartupPath joined to the file name through a fixed string, so
         ' the process must be able to write there.
@@ -929,9 +929,9 @@ Public Class Report
         pdfRenderer.Document = docum
         pdfRenderer.RenderDocument()
 
-        ' The same name pattern as the other reports (day, month, year, minute, second without
-        ' padding), with this report's own fixed prefix.
-        Dim filename As String = bai.GM & CStr(DateTime.Today.Day) & CStr(DateTime.Today.Month) & CStr(DateTime.Today.Year) & bai.CH & CStr(DateTime.Now.Minute) & CStr(DateTime.Now.Second) & bai.Ch
+        ' The same name pattern as the other reports (day, month, year, hour, minute, second,
+        ' zero-padded), with this report's own fixed prefix.
+        Dim filename As String = bai.GM & DateTime.Now.ToString("ddMMyyyy") & bai.CH & DateTime.Now.ToString("HHmmss") & bai.Ch
 
 
         ' Saved under the startup folder like the other reports.
@@ -1145,9 +1145,9 @@ Public Class Report
         pdfRenderer.Document = docum
         pdfRenderer.RenderDocument()
 
-        ' This report's fixed prefix followed by the usual unpadded day, month, year, minute and
-        ' second.
-        Dim filename As String = bai.Go & CStr(DateTime.Today.Day) & CStr(DateTime.Today.Month) & CStr(DateTime.Today.Year) & bai.CH & CStr(DateTime.Now.Minute) & CStr(DateTime.Now.Second) & bai.Ch
+        ' This report's fixed prefix followed by the usual zero-padded day, month, year, hour,
+        ' minute and second.
+        Dim filename As String = bai.Go & DateTime.Now.ToString("ddMMyyyy") & bai.CH & DateTime.Now.ToString("HHmmss") & bai.Ch
 
 
         Dim percorso As String = Application.StartupPath & bai.CI & filename
@@ -1285,10 +1285,11 @@ Public Class Report
                         ' The query text is a fixed prefix, the computer Id and a fixed suffix.
                         tmplist = tmpDb.GetComputer(bai.Gp + sof.Id_Computer + bai.bb, True)
 
-                        ' The first result's name is used, so the service's computer must exist.
-                        ' An empty result ends the method with an exception, and no PDF is
-                        ' produced.
-                        rig.Cells(j).AddParagraph().AddFormattedText(tmplist(0).ComputerName)
+                        ' The first result's name is used. An empty result leaves the computer
+                        ' cell blank, and the rest of the row is still written.
+                        If tmplist.Length > 0 Then
+                            rig.Cells(j).AddParagraph().AddFormattedText(tmplist(0).ComputerName)
+                        End If
 
                     Case 1
                         ' Name, caption, started state and start mode are written as strings.
@@ -1370,8 +1371,8 @@ Public Class Report
         pdfRenderer.RenderDocument()
 
 
-        ' This report's prefix followed by the shared unpadded date and time pattern.
-        Dim filename As String = bai.Gq & CStr(DateTime.Today.Day) & CStr(DateTime.Today.Month) & CStr(DateTime.Today.Year) & bai.CH & CStr(DateTime.Now.Minute) & CStr(DateTime.Now.Second) & bai.Ch
+        ' This report's prefix followed by the shared zero-padded date and time pattern.
+        Dim filename As String = bai.Gq & DateTime.Now.ToString("ddMMyyyy") & bai.CH & DateTime.Now.ToString("HHmmss") & bai.Ch
 
 
         Dim percorso As String = Application.StartupPath & bai.CI & filename
@@ -1519,11 +1520,13 @@ Public Class Report
 
                         Dim tmplist() As CommonLibrary.ITAssetTool.DataType.Computer
 
-                        ' The first result's name is read, so each printer's computer must exist
-                        ' in the database.
+                        ' The first result's name is read. An empty result leaves the computer
+                        ' cell blank, and the rest of the row is still written.
                         tmplist = tmpDb.GetComputer(bai.Gp + sof.Id_Computer + bai.bb, True)
 
-                        rig.Cells(j).AddParagraph().AddFormattedText(tmplist(0).ComputerName)
+                        If tmplist.Length > 0 Then
+                            rig.Cells(j).AddParagraph().AddFormattedText(tmplist(0).ComputerName)
+                        End If
 
                     ' The remaining fields are written as strings, in the same order as the header
                     ' titles.
@@ -1616,8 +1619,8 @@ Public Class Report
         pdfRenderer.RenderDocument()
 
 
-        ' This report's prefix followed by the usual unpadded date and time digits.
-        Dim filename As String = bai.GU & CStr(DateTime.Today.Day) & CStr(DateTime.Today.Month) & CStr(DateTime.Today.Year) & bai.CH & CStr(DateTime.Now.Minute) & CStr(DateTime.Now.Second) & bai.Ch
+        ' This report's prefix followed by the usual zero-padded date and time digits.
+        Dim filename As String = bai.GU & DateTime.Now.ToString("ddMMyyyy") & bai.CH & DateTime.Now.ToString("HHmmss") & bai.Ch
 
 
         Dim percorso As String = Application.StartupPath & bai.CI & filename
@@ -1740,11 +1743,13 @@ Public Class Report
 
                         Dim tmplist() As CommonLibrary.ITAssetTool.DataType.Computer
 
-                        ' The first result's name is read, so every share's computer must be
-                        ' present.
+                        ' The first result's name is read. An empty result leaves the computer
+                        ' cell blank, and the rest of the row is still written.
                         tmplist = tmpDb.GetComputer(bai.Gp + sof.Id_Computer + bai.bb, True)
 
-                        rig.Cells(j).AddParagraph().AddFormattedText(tmplist(0).ComputerName)
+                        If tmplist.Length > 0 Then
+                            rig.Cells(j).AddParagraph().AddFormattedText(tmplist(0).ComputerName)
+                        End If
 
                     Case 1
                         Dim name As String = sof.Name
@@ -1819,8 +1824,8 @@ Public Class Report
         pdfRenderer.RenderDocument()
 
 
-        ' This report's prefix followed by the shared unpadded date and time digits.
-        Dim filename As String = bai.GW & CStr(DateTime.Today.Day) & CStr(DateTime.Today.Month) & CStr(DateTime.Today.Year) & bai.CH & CStr(DateTime.Now.Minute) & CStr(DateTime.Now.Second) & bai.Ch
+        ' This report's prefix followed by the shared zero-padded date and time digits.
+        Dim filename As String = bai.GW & DateTime.Now.ToString("ddMMyyyy") & bai.CH & DateTime.Now.ToString("HHmmss") & bai.Ch
 
 
         Dim percorso As String = Application.StartupPath & bai.CI & filename
@@ -2024,8 +2029,8 @@ Public Class Report
         pdfRenderer.RenderDocument()
 
 
-        ' This report's prefix followed by the shared unpadded date and time digits.
-        Dim filename As String = bai.GX & CStr(DateTime.Today.Day) & CStr(DateTime.Today.Month) & CStr(DateTime.Today.Year) & bai.CH & CStr(DateTime.Now.Minute) & CStr(DateTime.Now.Second) & bai.Ch
+        ' This report's prefix followed by the shared zero-padded date and time digits.
+        Dim filename As String = bai.GX & DateTime.Now.ToString("ddMMyyyy") & bai.CH & DateTime.Now.ToString("HHmmss") & bai.Ch
 
 
         Dim percorso As String = Application.StartupPath & bai.CI & filename
@@ -2210,8 +2215,8 @@ Public Class Report
         pdfRenderer.RenderDocument()
 
 
-        ' This report's prefix followed by the usual unpadded date and time digits.
-        Dim filename As String = bai.gA & CStr(DateTime.Today.Day) & CStr(DateTime.Today.Month) & CStr(DateTime.Today.Year) & bai.CH & CStr(DateTime.Now.Minute) & CStr(DateTime.Now.Second) & bai.Ch
+        ' This report's prefix followed by the usual zero-padded date and time digits.
+        Dim filename As String = bai.gA & DateTime.Now.ToString("ddMMyyyy") & bai.CH & DateTime.Now.ToString("HHmmss") & bai.Ch
 
 
         Dim percorso As String = Application.StartupPath & bai.CI & filename
@@ -2418,8 +2423,8 @@ Public Class Report
         pdfRenderer.Document = docum
         pdfRenderer.RenderDocument()
 
-        ' This report's prefix followed by the usual unpadded date and time digits.
-        Dim filename As String = bai.gc & CStr(DateTime.Today.Day) & CStr(DateTime.Today.Month) & CStr(DateTime.Today.Year) & bai.CH & CStr(DateTime.Now.Minute) & CStr(DateTime.Now.Second) & bai.Ch
+        ' This report's prefix followed by the usual zero-padded date and time digits.
+        Dim filename As String = bai.gc & DateTime.Now.ToString("ddMMyyyy") & bai.CH & DateTime.Now.ToString("HHmmss") & bai.Ch
 
 
         Dim percorso As String = Application.StartupPath & bai.CI & filename
@@ -2582,8 +2587,8 @@ Public Class Report
         pdfRenderer.Document = docum
         pdfRenderer.RenderDocument()
 
-        ' This report's prefix followed by the usual unpadded date and time digits.
-        Dim filename As String = bai.ge & CStr(DateTime.Today.Day) & CStr(DateTime.Today.Month) & CStr(DateTime.Today.Year) & bai.CH & CStr(DateTime.Now.Minute) & CStr(DateTime.Now.Second) & bai.Ch
+        ' This report's prefix followed by the usual zero-padded date and time digits.
+        Dim filename As String = bai.ge & DateTime.Now.ToString("ddMMyyyy") & bai.CH & DateTime.Now.ToString("HHmmss") & bai.Ch
 
 
         Dim percorso As String = Application.StartupPath & bai.CI & filename
@@ -2755,8 +2760,8 @@ Public Class Report
         pdfRenderer.Document = docum
         pdfRenderer.RenderDocument()
 
-        ' This report's prefix followed by the usual unpadded date and time digits.
-        Dim filename As String = bai.gg & CStr(DateTime.Today.Day) & CStr(DateTime.Today.Month) & CStr(DateTime.Today.Year) & bai.CH & CStr(DateTime.Now.Minute) & CStr(DateTime.Now.Second) & bai.Ch
+        ' This report's prefix followed by the usual zero-padded date and time digits.
+        Dim filename As String = bai.gg & DateTime.Now.ToString("ddMMyyyy") & bai.CH & DateTime.Now.ToString("HHmmss") & bai.Ch
 
 
         Dim percorso As String = Application.StartupPath & bai.CI & filename
@@ -2953,8 +2958,8 @@ Public Class Report
         pdfRenderer.RenderDocument()
 
 
-        ' This report's prefix followed by the usual unpadded date and time digits.
-        Dim filename As String = bai.gL & CStr(DateTime.Today.Day) & CStr(DateTime.Today.Month) & CStr(DateTime.Today.Year) & bai.CH & CStr(DateTime.Now.Minute) & CStr(DateTime.Now.Second) & bai.Ch
+        ' This report's prefix followed by the usual zero-padded date and time digits.
+        Dim filename As String = bai.gL & DateTime.Now.ToString("ddMMyyyy") & bai.CH & DateTime.Now.ToString("HHmmss") & bai.Ch
 
 
         Dim percorso As String = Application.StartupPath & bai.CI & filename
@@ -3218,8 +3223,8 @@ Public Class Report
         pdfRenderer.Document = docum
         pdfRenderer.RenderDocument()
 
-        ' This report's prefix followed by the usual unpadded date and time digits.
-        Dim filename As String = bai.gO & CStr(DateTime.Today.Day) & CStr(DateTime.Today.Month) & CStr(DateTime.Today.Year) & bai.CH & CStr(DateTime.Now.Minute) & CStr(DateTime.Now.Second) & bai.Ch
+        ' This report's prefix followed by the usual zero-padded date and time digits.
+        Dim filename As String = bai.gO & DateTime.Now.ToString("ddMMyyyy") & bai.CH & DateTime.Now.ToString("HHmmss") & bai.Ch
 
         Dim percorso As String = Application.StartupPath & bai.CI & filename
         pdfRenderer.PdfDocument.Save(percorso)
