@@ -138,11 +138,12 @@ Public Class ReportDataGrid
     ''' <param name="e"></param>
     Protected Overrides Sub OnSelectionChanged(ByVal e As System.EventArgs)
 
+        If Me.CurrentRow Is Nothing Then Exit Sub
         Dim i = Me.CurrentRow.Index
 
 
-        ' Any exception ends the handler silently, for example a cell whose Value is Nothing. In
-        ' that case the second grid may be left already cleared.
+        ' Any exception ends the handler with a message, for example a cell whose Value is Nothing.
+        ' In that case the second grid may be left already cleared.
         Try
             Dim contatore As Integer
             Dim colone_key As String
@@ -218,6 +219,7 @@ Public Class ReportDataGrid
             ReportPCDataGrid.last_string_pc_software = FormServer.Instance.string_pc_software
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly)
         End Try
 
 
@@ -246,13 +248,13 @@ Public Class ReportDataGrid
         ' tron(a + 1).
         tron = Split(stringavelocepc, AppStrings.QuickSearchSeparator())
         For Each elemento In tron
-            If Trim(elemento) = AppStrings.QuickSearchPcKey() Then
+            If Trim(elemento) = AppStrings.QuickSearchPcKey() AndAlso a + 1 < tron.Length Then
                 pcforvelocemode = Replace(tron(a + 1), AppStrings.QuickSearchStrip(), AppStrings.DefaultText())
             End If
-            If Trim(elemento) = AppStrings.QuickSearchManufacturerKey() Then
+            If Trim(elemento) = AppStrings.QuickSearchManufacturerKey() AndAlso a + 1 < tron.Length Then
                 manufacturervelocemode = Replace(tron(a + 1), AppStrings.QuickSearchStrip(), AppStrings.DefaultText())
             End If
-            If Trim(elemento) = AppStrings.QuickSearchModelKey() Then
+            If Trim(elemento) = AppStrings.QuickSearchModelKey() AndAlso a + 1 < tron.Length Then
                 modelvelocemode = Replace(tron(a + 1), AppStrings.QuickSearchStrip(), AppStrings.DefaultText())
             End If
             a = a + 1
@@ -383,9 +385,8 @@ Public Class ReportDataGrid
                 End If
             End If
         Next
-        ' Only the first element is added for lookups. Rows for any later elements are shown, but
-        ' clicking them finds no match.
-        If SoftwareReportList.Count > 0 Then InternalSoftwareReportList.Add(SoftwareReportList(0))
+        ' Every element is added for lookups, so clicking any shown row finds its entry.
+        If SoftwareReportList.Count > 0 Then InternalSoftwareReportList.AddRange(SoftwareReportList)
 
     End Sub
 
