@@ -13,9 +13,8 @@ Public Class ReportDataGrid
     Inherits DataGridView
     ''' <summary>
     ''' Shared by every instance of the grid and cleared by inizializza_Datagrid and
-    ''' ClearReportPCSoftware. PopulatingReportSoftware appends only element 0 of each list it
-    ''' receives, so the handlers can resolve a row only if its software was that first element of
-    ''' some earlier call.
+    ''' ClearReportPCSoftware. PopulatingReportSoftware appends every element of each list it
+    ''' receives, so the handlers can resolve any row whose software came from some earlier call.
     ''' </summary>
     Public Shared InternalSoftwareReportList As New List(Of ReportSoftware)
 
@@ -142,8 +141,8 @@ Public Class ReportDataGrid
     ''' </summary>
     Public Shared columselected As Integer = 0
     ''' <summary>
-    ''' Reassigned only when the selected column is 3, 4 or 5. For any other column it keeps the
-    ''' value from an earlier selection.
+    ''' Set to 3, 4 or 5 when the selected column is one of those, and to 0 for any other
+    ''' column.
     ''' </summary>
     Dim colonna As Integer = 0
 
@@ -209,6 +208,7 @@ Public Class ReportDataGrid
 
             ' Maps the selected column onto one of the three PC lists: 3 is current installs, 4 is
             ' new installs and 5 is removed.
+            colonna = 0
             If (Indexcolumselected = 5) Then
                 colonna = 5
             End If
@@ -293,7 +293,7 @@ Public Class ReportDataGrid
     ''' <summary>
     ''' Adds one row per software that has at least one PC in any list and passes the text filter.
     ''' It flags installed and removed PCs, stores totals and PC id lists when the key is verified,
-    ''' and finally appends the first list element to the shared lookup list.
+    ''' and finally appends every list element to the shared lookup list.
     ''' </summary>
     Public Sub PopulatingReportSoftware(SoftwareReportList As List(Of ReportSoftware))
 
@@ -312,20 +312,20 @@ Public Class ReportDataGrid
 
         ' The filter text is a comma-separated list of keywords, each followed by its value. For
         ' example, serial,"PC01",model,"X2" sets serialfiltro to PC01 and modelfiltro to X2. Each
-        ' keyword must have a following element, or the index past the array end throws. Values
-        ' lose their quotes but are not trimmed.
+        ' keyword without a following element is ignored. Values lose their quotes but are not
+        ' trimmed.
         Dim array_filtro = Split(serial_filtro, ",")
 
         For Each Element1 As String In array_filtro
-            If Trim(Element1) = "serial" Then
+            If Trim(Element1) = "serial" AndAlso posizione + 1 < array_filtro.Length Then
                 serialfiltro = Replace(array_filtro(posizione + 1), """", String.Empty)
             End If
 
-            If Trim(Element1) = "vendor" Then
+            If Trim(Element1) = "vendor" AndAlso posizione + 1 < array_filtro.Length Then
                 vendorfiltro = Replace(array_filtro(posizione + 1), """", String.Empty)
             End If
 
-            If Trim(Element1) = "model" Then
+            If Trim(Element1) = "model" AndAlso posizione + 1 < array_filtro.Length Then
                 modelfiltro = Replace(array_filtro(posizione + 1), """", String.Empty)
             End If
 
@@ -481,9 +481,9 @@ Public Class ReportDataGrid
 
         Next
 
-        ' Only the first software of this batch becomes resolvable by the click handlers.
+        ' Every software of this batch becomes resolvable by the click handlers.
         If SoftwareReportList.Count > 0 Then
-            InternalSoftwareReportList.Add(SoftwareReportList(0))
+            InternalSoftwareReportList.AddRange(SoftwareReportList)
         End If
 
     End Sub
@@ -702,8 +702,8 @@ Public Class ReportDataGrid
                         ' In the ungrouped layout column 4 holds the removed count, so the removed
                         ' PCs are listed.
                         If e.ColumnIndex = NewInstallColumnIndex Then
+                            Dim i As Integer = 0
                             For Each pc In listremovedpc
-                                Dim i As Integer = 0
                                 If FormServer.CheckBox24.Checked Then
                                     FormServer.Instance.ReportPCDataGrid2.PopulatingReportPCSoftware(pc, SingleSoftware.Id_Software, v3)
                                 Else
@@ -721,9 +721,8 @@ Public Class ReportDataGrid
                         ' In the ungrouped layout column 2 holds the current-install count, so the
                         ' currently installed PCs are listed.
                         If e.ColumnIndex = 2 Then
+                            Dim j As Integer = 0
                             For Each pc2 In listcurrentlyinstallpc
-
-                                Dim j As Integer = 0
                                 If FormServer.CheckBox24.Checked Then
                                     FormServer.Instance.ReportPCDataGrid2.PopulatingReportPCSoftware(pc2, SingleSoftware.Id_Software, v3)
                                 Else
@@ -785,7 +784,9 @@ Public Class ReportDataGrid
                 ' it.
                 ReportPCDataGrid.last_string_pc_software = FormServer.Instance.string_pc_software
             End If
+        Catch ex As NullReferenceException
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
     End Sub
