@@ -188,7 +188,7 @@ Partial Public Class Database
             If Not Is_MSSQL Then
                 tail = tf.Io() & LIMIT & tf.GU()
                 If GroupBY <> Nothing Then
-                    sql &= tf.LP() & GroupBY & tf.LW() & tail
+                    sql &= tf.LW() & tail
                 Else
                     sql &= tf.Lw() & tail
                 End If
