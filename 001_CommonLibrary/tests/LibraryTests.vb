@@ -237,6 +237,15 @@ Public Class DatabaseTests
     End Sub
 
     <Fact>
+    Public Sub SoftwareIsReadWithoutAFilter()
+        Exec("CREATE TABLE Software (Id INTEGER PRIMARY KEY, Name TEXT, Version TEXT, Vendor TEXT)",
+             "CREATE TABLE SoftwarePc (Id INTEGER PRIMARY KEY, Id_Software INTEGER, Id_Computer INTEGER, RegID INTEGER, DatePC INTEGER)",
+             "INSERT INTO Software VALUES (1, '7-Zip', '19.00', 'Igor Pavlov')",
+             "INSERT INTO SoftwarePc (Id_Software, Id_Computer, RegID, DatePC) VALUES (1, 4, 0, 1700000000)")
+        Assert.Equal({"7-Zip"}, db.GetSoftware().Select(Function(s) s.NomeSoftware).ToArray())
+    End Sub
+
+    <Fact>
     Public Sub PrinterStoredIsReadBack()
         Assert.True(db.AddPrinter(3, "HP LaserJet", "Office printer", "Floor 2", "OK", "IP_10.0.0.5", "True", "HPLJ", "6.1", "False", 1614834367))
         Dim printers = db.GetPrinter()
