@@ -137,6 +137,22 @@ Public Class PurgeTests
         Assert.True(IO.File.Exists(today))
         If old IsNot Nothing Then Assert.False(IO.File.Exists(old))
     End Sub
+
+    ' With the default of twelve months kept, an archive of two years ago is deleted.
+    <Fact>
+    Sub Purge_DeletesAnArchiveOfTwoYearsAgo()
+        SetField("db", NewDatabase(TempFile("purge2.sqlite"), ComputerTable, TabVarTable))
+        SetField("config", NewConfig(25))
+        SetField("db_occupato", False)
+        Dim archive = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(Database).Assembly.Location), "Archive")
+        IO.Directory.CreateDirectory(archive)
+        Dim old = IO.Path.Combine(archive, "software__" & Date.Today.AddYears(-2).ToString("ddMMyyyy") & ".db3")
+        IO.File.WriteAllText(old, "")
+
+        Invoke("Purge_Tick", Nothing, Nothing)
+
+        Assert.False(IO.File.Exists(old))
+    End Sub
 End Class
 
 <Collection("listener")>
