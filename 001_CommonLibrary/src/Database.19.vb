@@ -11,7 +11,7 @@ Partial Public Class Database
         Dim V As Object = Nothing
         Dim Already As Integer = -1
         Dim Table As TableList = TableList.Login
-        Dim reason As String = ta.tf.Qj & username & ta.tf.QK & Tpy & ta.tf.Qk & Enable & ta.tf.as
+        Dim reason As String = ta.tf.Qj & Replace(username, "'", "''") & ta.tf.QK & Tpy & ta.tf.Qk & Enable & ta.tf.as
         Dim column As New Dictionary(Of String, Object) From {
             {ta.tf.QL, username},
             {ta.tf.Ql, Passwd},
@@ -20,9 +20,9 @@ Partial Public Class Database
         }
         Already = AlreadyExist(Table, reason, column, Nothing)
         If Already <= 0 Or Already = 999999 Then
-            V = Query(ta.tf.QN & username & ta.tf.dg & Passwd & ta.tf.dg & Tpy & ta.tf.dg & Enable & ta.tf.Qn)
+            V = Query(ta.tf.QN & Replace(username, "'", "''") & ta.tf.dg & Passwd & ta.tf.dg & Tpy & ta.tf.dg & Enable & ta.tf.Qn)
         Else
-            V = Query(ta.tf.QO & username & ta.tf.Qo & Passwd & ta.tf.QP & Tpy & ta.tf.Qp & Enable & ta.tf.QQ & username & ta.tf.Qq & Tpy & ta.tf.as)
+            V = Query(ta.tf.QO & Replace(username, "'", "''") & ta.tf.Qo & Passwd & ta.tf.QP & Tpy & ta.tf.Qp & Enable & ta.tf.QQ & Replace(username, "'", "''") & ta.tf.Qq & Tpy & ta.tf.as)
         End If
         Logger.Log(Logger.ErrorLevel.LOG_INFO, ta.tf.QR, 0)
         If V Is Nothing Then
