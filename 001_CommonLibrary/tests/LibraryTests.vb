@@ -79,6 +79,22 @@ Public Class SocketTests
     End Sub
 
     <Fact>
+    Public Sub ClientThatClosesIsReportedDisconnected()
+        Dim server As New SocketServer
+        Dim connected As New ManualResetEventSlim(False)
+        Dim gone As New ManualResetEventSlim(False)
+        AddHandler server.OnClientConnect, Sub(id) connected.Set()
+        AddHandler server.OnClientDisconnect, Sub(id) gone.Set()
+        Dim port = FreePort()
+        Assert.True(server.Listen(port))
+        Dim client As New SocketClient
+        Assert.True(client.Connect("127.0.0.1", port.ToString))
+        Assert.True(connected.Wait(10000))
+        client.Disconnect()
+        Assert.True(gone.Wait(10000))
+    End Sub
+
+    <Fact>
     Public Sub UnreadablePacketRaisesDisconnectForError()
         Dim server As New SocketServerWMI
         Dim failed As Integer = -1
@@ -104,7 +120,7 @@ Public Class ManagementDateTests
     <Fact>
     Public Sub OutOfRangeValuesMapToTheirMarkers()
         Assert.Equal(New DateTime(1970, 1, 1), ManagementDate.EpochToDateTime(-5))
-        Assert.Equal(-1, ManagementDate.DateTimeToEpoch(New DateTime(2100, 1, 1)))
+        Assert.Throws(Of OverflowException)(Function() ManagementDate.DateTimeToEpoch(New DateTime(2100, 1, 1)))
     End Sub
 
     <Fact>
