@@ -82,7 +82,7 @@ namespace ImportLog.Tests
         [Fact]
         public void LogsAndSkipsAMalformedLine()
         {
-            Logger.SetLogLevel(5);
+            Logger.SetLogLevel(1);
             var n = Analyse("10.0.0.5,no date,err,disk sdb failed",
                             "10.0.0.5,2026-12-18 10:02:00,err,disk sdc failed");
             Assert.Equal(1, n);
