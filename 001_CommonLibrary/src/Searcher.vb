@@ -461,6 +461,7 @@ Partial Public Class Searcher
                 ' A logoff is reported only for an account that an accepted logon recorded earlier
                 ' in this pass. It is reported once per account: listkeys blocks every later
                 ' logoff of the same name. The entry carries Host rather than a source address.
+                Dim conteggio_prima_logoff As Integer = ev_list.Count
                 If (CallByName(event1, tf.s(), CallType.Get) = 538 Or CallByName(event1, tf.s(), CallType.Get) = 551 Or CallByName(event1, tf.s(), CallType.Get) = 4647) AndAlso Not CallByName(event1, tf.R(), CallType.Get).ToString.Contains(tf.W()) Then
 
                     Try
@@ -594,10 +595,9 @@ Partial Public Class Searcher
                 End If
 
 
-                ' A 551 record can also produce an entry in the logoff block above. This adds a
-                ' further entry named by the tf.ah() value cut at the first '.', so
-                ' "pc01.example.local" becomes "pc01".
-                If CallByName(event1, tf.s(), CallType.Get) = 551 Then
+                ' A 551 record that the logoff block above did not add is added here, named by
+                ' the tf.ah() value cut at the first '.', so "pc01.example.local" becomes "pc01".
+                If CallByName(event1, tf.s(), CallType.Get) = 551 And ev_list.Count = conteggio_prima_logoff Then
 
                     Dim evt_logoff As CommonLibrary.ITAssetTool.DataType.Evento = Nothing
                     Dim computer_name As String = CallByName(event1, tf.ah(), CallType.Get)
