@@ -75,7 +75,7 @@ Partial Module listener
     ' The Windows product key of a host, read from its registry through WMI (StdRegProv).
     Private Function GetRemoteCDKey(host As String, user As String, password As String, domain As String) As String
         Dim locator As Object = CreateObject("WbemScripting.SWbemLocator")
-        Dim service As Object = locator.ConnectServer(host, "ROOT\DEFAULT", user, password, "", "MS_409\NTLM:" + domain)
+        Dim service As Object = locator.ConnectServer(host, "ROOT\DEFAULT", user, password, "", "ntlmdomain:" + domain)
         Dim registry As Object = service.Get("StdRegProv")
         Dim digitalId As Object = Nothing
         registry.GetBinaryValue(&H80000002UI, "SOFTWARE\Microsoft\Windows NT\CurrentVersion", "DigitalProductId", digitalId)
