@@ -117,7 +117,7 @@ Partial Public Class Searcher
         For Each objItem In ConnectWmi(Host, user, password, dominio).ExecQuery("Select * from Win32_SystemEnclosure")
             Try
                 For Each chassis In objItem.ChassisTypes
-                    If chassis = 12 Then Return True
+                    If chassis = 8 Or chassis = 9 Or chassis = 10 Or chassis = 14 Then Return True
                 Next
             Catch ex As Exception
             End Try
