@@ -18,6 +18,9 @@ Partial Public Class FormServer
     <Runtime.InteropServices.DllImport("advapi32.dll", SetLastError:=True, CharSet:=Runtime.InteropServices.CharSet.Auto)>
     Private Shared Function LogonUser(<Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.VBByRefStr)> ByRef un As [String], <Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.VBByRefStr)> ByRef domain As [String], <Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.VBByRefStr)> ByRef pw As [String], ByVal LogonType As Integer, ByVal LogonProvider As Integer, ByRef Token As IntPtr) As Boolean
     End Function
+    <Runtime.InteropServices.DllImport("kernel32.dll", EntryPoint:="CloseHandle")>
+    Private Shared Function CloseLogonToken(ByVal handle As IntPtr) As Boolean
+    End Function
 
 
 #End Region
@@ -695,11 +698,10 @@ Partial Public Class FormServer
                 objSWbemServices = objSWbemLocator.ConnectServer()
                 'con el objeto registrykey con metodo openremotebase podemos abrir una clave del registro remota a si la clave sera la clave remota del equipo que le indiquemos con Host
                 Try
-                Dim key As Microsoft.Win32.RegistryKey
                 ' Opens HKLM on Host through the remote-registry API with the 32-bit view. This
                 ' applies even when Host is the local machine, and it runs under the current
                 ' process identity.
-                key = Microsoft.Win32.RegistryKey.OpenRemoteBaseKey(Microsoft.Win32.RegistryHive.LocalMachine, Host, RegistryView.Registry32)
+                Using key = Microsoft.Win32.RegistryKey.OpenRemoteBaseKey(Microsoft.Win32.RegistryHive.LocalMachine, Host, RegistryView.Registry32)
 
 
                     'probamos a abrir la clave del registro con openrmotebasekey que tenemos abierta de forma remota con el metodo openremtubasekey
@@ -712,6 +714,7 @@ Partial Public Class FormServer
                     ' Catch, such as an unreachable host or denied access.
                     FormServer.ListBox20.Items.Add(SNMP.Error.conectado)
 
+                End Using
                 End Using
                 Catch ex As Exception
                     ' The failure line is built as SNMP.Error.tried, then Host, then
@@ -747,15 +750,15 @@ Partial Public Class FormServer
 
                     'Create a WindowsImpersonation context by impersonating the new user
                     Using impersonatedUser = New System.Security.Principal.WindowsIdentity(newUserHandle).Impersonate()
+                        CloseLogonToken(newUserHandle)
 
                         'En este paso leemos la clave del registro, lo hacemos abriendo la clave del registro
                         Try
 
-                            Dim key As Microsoft.Win32.RegistryKey
                             ' Same remote HKLM open as the local branch. Here it runs while
                             ' impersonating, so remote access uses the logged-on user's
                             ' credentials.
-                            key = Microsoft.Win32.RegistryKey.OpenRemoteBaseKey(Microsoft.Win32.RegistryHive.LocalMachine, Host, RegistryView.Registry32)
+                            Using key = Microsoft.Win32.RegistryKey.OpenRemoteBaseKey(Microsoft.Win32.RegistryHive.LocalMachine, Host, RegistryView.Registry32)
 
 
                             'probamos a abrir la clave del registro con openrmotebasekey que tenemos abierta de forma remota con el metodo openremtubasekey
@@ -766,6 +769,7 @@ Partial Public Class FormServer
                                 ' Added whenever the base key opened, by the same OpenSubKey rule
                                 ' as the local branch.
                                 FormServer.ListBox20.Items.Add(SNMP.Error.conectado)
+                            End Using
                             End Using
                         Catch ex As Exception
                             ' Registry failures under impersonation use the same message format as
