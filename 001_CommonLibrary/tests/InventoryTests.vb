@@ -83,4 +83,17 @@ Public Class InventoryTests
             File.Delete(empty)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub ActiveUpToDateAntivirusIsReportedSo()
+        Dim host = Path.Combine(Path.GetTempPath(), "av-host-" & Guid.NewGuid().ToString("N") & ".wmi.txt")
+        File.WriteAllLines(host, {"[AntiVirusProduct]", "displayName=Defender", "productState=397568"})
+        Environment.SetEnvironmentVariable("WMI_STANDIN_FILE", host)
+        Try
+            Dim av = CType(Searcher.GetAntivirus_new("scanned-host", "user", "pw", "DOMAIN"), List(Of ITAssetTool.DataType.Antivirus)).Single()
+            Assert.Equal({"Defender", "True", "True"}, {av.Name, av.Enabled, av.Updated})
+        Finally
+            File.Delete(host)
+        End Try
+    End Sub
 End Class
