@@ -412,6 +412,7 @@ Partial Public Class ComputerDataGrid
             End If
             InternalComputerList = computers_found
             updating = False
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, _attention)
         End Try
 
         FormServer.Instance.Bt_excel.Enabled = True
@@ -624,7 +625,7 @@ Partial Public Class ComputerDataGrid
                 Return ' Non fare nulla se stiamo ordinando le colonne
             End If
 
-            If ComputerSelected <> Nothing And Enabled And Visible Then
+            If ComputerSelected <> Nothing And Enabled And Visible And Not updating Then
 
                 If MessageBox.Show(confirme_delete_machine & ComputerSelected & check_message, _attention, MessageBoxButtons.YesNo) = System.Windows.Forms.DialogResult.Yes Then
 
@@ -640,7 +641,7 @@ Partial Public Class ComputerDataGrid
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, _attention)
         End Try
     End Sub
 
@@ -674,8 +675,9 @@ Partial Public Class ComputerDataGrid
     End Sub
 
     Protected Overrides Sub OnCellEnter(ByVal e As DataGridViewCellEventArgs)
+        MyBase.OnCellEnter(e)
         Try
-            Me.OnCellClick(e)
+            If (e.ColumnIndex <> MassiveApprovedSoftwareColumnIndex And e.ColumnIndex <> EnableColumnIndex) Or Control.MouseButtons = MouseButtons.None Then Me.OnCellClick(e)
         Catch ex As Exception
 
         End Try
