@@ -65,8 +65,9 @@ Partial Public Class FormServer
         ' A filter longer than 7 characters must be present before any exclusion change. This is
         ' the same threshold Button24_Click uses to treat a filter as entered.
         If (TextBox3.Text.Length > 7) Then
-            ' Precondition: ExclusionDatagrid must have a current row with non-empty cells, since
-            ' both values are read from it directly.
+            ' ExclusionDatagrid must have a current row with non-empty cells, since both values
+            ' are read from it directly; with no current row nothing is changed.
+            If ExclusionDatagrid.CurrentRow Is Nothing Then Exit Sub
             Dim nomeesclusion As String = ExclusionDatagrid.Rows(ExclusionDatagrid.CurrentRow.Index).Cells(1).Value.ToString()
             Dim scope As String = ExclusionDatagrid.Rows(ExclusionDatagrid.CurrentRow.Index).Cells(0).Value.ToString()
 
