@@ -12,13 +12,13 @@ Partial Public Class FormServer
     Inherits System.Windows.Forms.Form
 
     Private Sub CheckBox11_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox11.CheckedChanged
+        If DataGridView2.CurrentRow Is Nothing OrElse DataGridView2.CurrentCell Is Nothing Then Exit Sub
         If CheckBox11.Checked Then
             DatagridViewUserReportSam.Rows.Clear()
             Dim SelectedRow As Integer
             SelectedRow = DataGridView2.CurrentRow.Index
             Dim CurrentSAM As List(Of SAM)
             ' Single quotes in the SAM name are doubled so it fits inside the quoted literal.
-            ' DataGridView2 must have a current cell, or this throws.
             CurrentSAM = db.GetSAM("Where SAM = '" & Replace(DataGridView2.Rows(DataGridView2.CurrentCell.RowIndex).Cells(0).Value.ToString, "'", "''") & strings.FieldEqualsClose, "")
             For Each entry In CurrentSAM
                 Dim CurrentSoftware() As Software = db.GetSoftware(entry.Filter)
