@@ -148,6 +148,7 @@ Partial Public Class FormServer
             ' resets ComboBox22. The password and type must therefore be filled in after this
             ' line, or they would be wiped.
             TextBox15.Text = CStr(ListBox14.SelectedItem)
+            If AES.AES_Decrypt(LoginForm.role, pippa) = ZALVAVIAString.interne Then Exit Sub
 
             Dim aC_password As String = db.GetCredentialPass(aC_username)
 
