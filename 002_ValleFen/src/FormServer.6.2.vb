@@ -285,7 +285,7 @@ Partial Public Class FormServer
                     Dim F As String = DataGridView3.Rows(DataGridView3.CurrentRow.Index).Cells(6).Value
 
                     Dim alerts As List(Of Alert) = New List(Of Alert)
-                    alerts = db.GetAlert(AlertFilterPrefix() + A + ValueDelimiter())
+                    alerts = db.GetAlert(AlertFilterPrefix() + A.Replace("'", "''") + ValueDelimiter())
                     Dim and_condition_exists As Boolean = False
                     For Each d1 As Alert In alerts
                         DataGridView4.Rows.Add(d1.Concatenation, d1.ObjectTM, d1.Query)
@@ -343,7 +343,7 @@ Partial Public Class FormServer
                 Dim F As String = CBool(DataGridView3.Rows(DataGridView3.CurrentRow.Index).Cells(6).Value)
 
                 Dim alerts As List(Of Alert) = New List(Of Alert)
-                alerts = db.GetAlert(AlertFilterPrefix() + A + ValueDelimiter())
+                alerts = db.GetAlert(AlertFilterPrefix() + A.Replace("'", "''") + ValueDelimiter())
                 Dim and_condition_exists As Boolean = False
                 For Each d1 As Alert In alerts
                     DataGridView4.Rows.Add(d1.Concatenation, d1.ObjectTM, d1.Query)
