@@ -161,6 +161,7 @@ Partial Public Class FormServer
         ' Keeps the text before the first apostrophe in the third selected cell and wraps the new
         ' value in resource 1360 on each side. For a cell holding A'5', the prefix A is kept and
         ' the new value replaces 5.
+        If DataGridView4.SelectedCells.Count < 3 Then Exit Sub
         Dim File_name() As String = DataGridView4.SelectedCells(2).Value.ToString.Split("'")
         Dim AlertResult As String = File_name(0) + My.Resources.Item(1360) + TextBox7.Text + My.Resources.Item(1360)
         ' The grid cells are changed in place before the database write, so the row shows the new
