@@ -26,8 +26,8 @@ Partial Public Class FormServer
     ''' supplies, temperatures) is cleared, then filled by scanning the readings for standard OID
     ''' keys made of a prefix plus an index. Vendor mappings from ListOfMIB whose Vendor equals the
     ''' device's OIDDescription are then laid over those values. Each section finally shows or hides
-    ''' its box and sizes it to its rows, and the memory date variable tempSWAPID is shared by every
-    ''' later vendor branch, which only writes it while it is still zero.
+    ''' its box and sizes it to its rows; each vendor branch writes its section's date only while it
+    ''' is still zero.
     ''' </summary>
     Private Sub ListView2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListView2.SelectedIndexChanged
 
@@ -54,8 +54,8 @@ Partial Public Class FormServer
                     ' The first query reads the management-date record for this IP; its Datepc
                     ' field, not its Value, supplies the ID for the second query.
                     Dim ListOFOid_DB() As OID = db.GetOID(txa_DBServerOID & S.IP & txa_SuffixMgmtDateOID)
-                    ' With no management-date record the device is skipped entirely, so labels
-                    ' stay at the placeholder and the grids are not touched.
+                    ' With no management-date record the labels stay at the placeholder, the
+                    ' grids are cleared and hidden and Button50 is disabled.
                     If ListOFOid_DB.Length > 0 Then
                         DeviceID = CInt(ListOFOid_DB(0).Datepc)
                         ' The array is replaced by the device's readings keyed by prefix, IP, ID
@@ -219,10 +219,10 @@ Partial Public Class FormServer
                             If L.OID = txa_SwapSizeOID Then
                                 SWAPSize = CDec(L.Value / 1000 / 1000)
                             End If
-                            ' Both memory rows share one date taken from the swap size or memory
-                            ' total record; when several records match, the last one in list order
-                            ' wins.
-                            If L.OID = txa_SwapSizeOID Or L.OID = txa_MemoryTotalOID Then
+                            ' Both memory rows share one date taken from the swap size, memory
+                            ' total, RAM size or RAM usage record; when several records match, the
+                            ' last one in list order wins.
+                            If L.OID = txa_SwapSizeOID Or L.OID = txa_MemoryTotalOID Or L.OID = txa_RAMSizeOID Or L.OID = txa_RAMUsageOID Then
                                 tempSWAPID = CInt(L.Datepc)
                             End If
                         Next
@@ -233,8 +233,8 @@ Partial Public Class FormServer
                                 For Each L In ListOFOid_DB
                                     If OIDToCheck.NewOID = L.OID And OIDToCheck.Options = txa_OptionGroupValue Then
                                         ' The vendor record's date is used only when no standard
-                                        ' record supplied one, and the same zero test is kept by
-                                        ' every later vendor branch that writes tempSWAPID.
+                                        ' record supplied one, and every later vendor branch keeps
+                                        ' the same zero test for its own date.
                                         If tempSWAPID = 0 Then tempSWAPID = CInt(L.Datepc)
                                         RAMusage = CDec(L.Value)
                                     End If
@@ -299,17 +299,17 @@ Partial Public Class FormServer
                                     For Each L In ListOFOid_DB
 
                                         If OIDToCheck.NewOID = L.OID And OIDToCheck.Options = txa_OptionStorageName Then
-                                            If tempSWAPID = 0 Then tempSWAPID = L.Datepc
+                                            If DateStorage = 0 Then DateStorage = L.Datepc
                                             DiskName = L.Value
                                         End If
 
                                         If OIDToCheck.NewOID = L.OID And OIDToCheck.Options = txa_OptionStorageSize Then
-                                            If tempSWAPID = 0 Then tempSWAPID = L.Datepc
+                                            If DateStorage = 0 Then DateStorage = L.Datepc
                                             DiskSizeMB = CDec(L.Value)
                                         End If
 
                                         If OIDToCheck.NewOID = L.OID And OIDToCheck.Options = txa_OptionStorageUsed Then
-                                            If tempSWAPID = 0 Then tempSWAPID = L.Datepc
+                                            If DateStorage = 0 Then DateStorage = L.Datepc
                                             DiskFreeMB = CDec(L.Value)
                                         End If
                                     Next
@@ -394,37 +394,37 @@ Partial Public Class FormServer
                                         ' storage name, and each other field has its own option
                                         ' constant below.
                                         If OIDToCheck.NewOID = L.OID And OIDToCheck.Options = txa_OptionStorageName Then
-                                            If tempSWAPID = 0 Then tempSWAPID = L.Datepc
+                                            If DateNetwork = 0 Then DateNetwork = L.Datepc
                                             NetworkName = L.Value
                                         End If
                                         If OIDToCheck.NewOID = L.OID And OIDToCheck.Options = txa_OptionInterfaceName Then
-                                            If tempSWAPID = 0 Then tempSWAPID = L.Datepc
+                                            If DateNetwork = 0 Then DateNetwork = L.Datepc
                                             InterfaceName = L.Value
                                         End If
                                         If OIDToCheck.NewOID = L.OID And OIDToCheck.Options = txa_OptionInterfaceType Then
-                                            If tempSWAPID = 0 Then tempSWAPID = L.Datepc
+                                            If DateNetwork = 0 Then DateNetwork = L.Datepc
                                             InterfaceTypeName = L.Value
                                         End If
                                         If OIDToCheck.NewOID = L.OID And OIDToCheck.Options = txa_OptionInterfaceMAC Then
-                                            If tempSWAPID = 0 Then tempSWAPID = L.Datepc
+                                            If DateNetwork = 0 Then DateNetwork = L.Datepc
                                             InterfaceMAC = L.Value
                                         End If
                                         If OIDToCheck.NewOID = L.OID And OIDToCheck.Options = txa_OptionInterfaceTrasmitted Then
-                                            If tempSWAPID = 0 Then tempSWAPID = L.Datepc
+                                            If DateNetwork = 0 Then DateNetwork = L.Datepc
                                             InterfaceTrasmitted = L.Value
                                         End If
                                         If OIDToCheck.NewOID = L.OID And OIDToCheck.Options = txa_OptionInterfaceStatus Then
-                                            If tempSWAPID = 0 Then tempSWAPID = L.Datepc
+                                            If DateNetwork = 0 Then DateNetwork = L.Datepc
                                             InterfaceStatus = L.Value
                                         End If
 
                                         If OIDToCheck.NewOID = L.OID And OIDToCheck.Options = txa_OptionInterfaceReceived Then
-                                            If tempSWAPID = 0 Then tempSWAPID = L.Datepc
+                                            If DateNetwork = 0 Then DateNetwork = L.Datepc
                                             InterfaceReceived = L.Value
                                         End If
 
                                         If OIDToCheck.NewOID = L.OID And OIDToCheck.Options = txa_OptionInterfaceDateInstalled Then
-                                            If tempSWAPID = 0 Then tempSWAPID = L.Datepc
+                                            If DateNetwork = 0 Then DateNetwork = L.Datepc
                                             InterfaceDateInstalled = L.Value
                                         End If
 
@@ -432,11 +432,11 @@ Partial Public Class FormServer
                                 End If
                             Next
                             ' A row is added when InterfaceName is not empty; that value comes
-                            ' from txa_InterfaceDISCRIOID and goes through CInt into
-                            ' InterfaceType, so it has to be numeric text or the conversion
-                            ' throws.
+                            ' from txa_InterfaceDISCRIOID and goes into InterfaceType when it is
+                            ' numeric text, else it is shown as it was read.
+                            Dim InterfaceTypeNumber As Integer
                             If InterfaceName.Length > 0 Then
-                                DatagridviewNetworkSNMP.Rows.Add(InterfaceNumber, NetworkName, InterfaceType(CInt(InterfaceName)), InterfaceTypeName, InterfaceMAC, InterfaceTrasmitted, InterfaceStatus, InterfaceReceived, InterfaceDateInstalled, EpochToDateTime(DateNetwork))
+                                DatagridviewNetworkSNMP.Rows.Add(InterfaceNumber, NetworkName, If(Integer.TryParse(InterfaceName, InterfaceTypeNumber), CObj(InterfaceType(InterfaceTypeNumber)), InterfaceName), InterfaceTypeName, InterfaceMAC, InterfaceTrasmitted, InterfaceStatus, InterfaceReceived, InterfaceDateInstalled, EpochToDateTime(DateNetwork))
                             End If
                         Next
                         ' As in the other sections, the group box is shown or hidden and its
@@ -477,20 +477,19 @@ Partial Public Class FormServer
                                         ' the current reading, and the option named for a minimum
                                         ' fills the maximum column.
                                         If OIDToCheck.NewOID = L.OID And OIDToCheck.Options = txa_OptionInterfaceName Then
-                                            If tempSWAPID = 0 Then tempSWAPID = L.Datepc
+                                            If DateFan = 0 Then DateFan = L.Datepc
                                             FanTemperature = CDec(L.Value)
                                         End If
                                         If OIDToCheck.NewOID = L.OID And OIDToCheck.Options = txa_OptionMin Then
-                                            If tempSWAPID = 0 Then tempSWAPID = L.Datepc
+                                            If DateFan = 0 Then DateFan = L.Datepc
                                             FanTemperatureMax = CDec(L.Value)
                                         End If
                                     Next
                                 End If
                             Next
-                            ' Decimal.ToString never returns an empty string, so only the
-                            ' comparison with "40" can skip a row; with no fan records at all,
-                            ' each of the eight indexes still adds a row of zeros.
-                            If FanTemperature.ToString.Length > 0 And Not FanTemperature = "40" Then
+                            ' An index gets a row only when it has a non-zero reading and the
+                            ' current reading is not exactly 40.
+                            If (FanTemperature <> 0 Or FanTemperatureMax <> 0) And Not FanTemperature = "40" Then
                                 DatagridviewFanSNMP.Rows.Add(FanTemperature, FanTemperatureMax, EpochToDateTime(DateFan))
                             End If
                         Next
@@ -533,18 +532,18 @@ Partial Public Class FormServer
                                 If OIDToCheck.Vendor = S.OIDDescription And OIDToCheck.Type = txa_PrinterType Then
                                     For Each L In ListOFOid_DB
                                         If OIDToCheck.NewOID = L.OID And OIDToCheck.Options = txa_OptionStorageName Then
-                                            If tempSWAPID = 0 Then tempSWAPID = L.Datepc
+                                            If DatePrinter = 0 Then DatePrinter = L.Datepc
                                             PrinterName = L.Value
                                         End If
                                         ' A vendor mapping can set the state directly from a
                                         ' stored value, which lets a row through the filter even
                                         ' when the standard name tests fail.
                                         If OIDToCheck.NewOID = L.OID And OIDToCheck.Options = txa_OptionInterfaceName Then
-                                            If tempSWAPID = 0 Then tempSWAPID = L.Datepc
+                                            If DatePrinter = 0 Then DatePrinter = L.Datepc
                                             PrinterState = L.Value
                                         End If
                                         If OIDToCheck.NewOID = L.OID And OIDToCheck.Options = txa_OptionPrinterLevellHP Then
-                                            If tempSWAPID = 0 Then tempSWAPID = L.Datepc
+                                            If DatePrinter = 0 Then DatePrinter = L.Datepc
                                             PrinterPercent = CDec(L.Value)
                                         End If
                                     Next
@@ -595,15 +594,15 @@ Partial Public Class FormServer
                                 If OIDToCheck.Vendor = S.OIDDescription And OIDToCheck.Type = txa_TemperatureType Then
                                     For Each L In ListOFOid_DB
                                         If OIDToCheck.NewOID = L.OID And OIDToCheck.Options = txa_OptionStorageName Then
-                                            If tempSWAPID = 0 Then tempSWAPID = L.Datepc
+                                            If DateTemperature = 0 Then DateTemperature = L.Datepc
                                             TemperatureName = L.Value
                                         End If
                                         If OIDToCheck.NewOID = L.OID And OIDToCheck.Options = txa_OptionInterfaceName Then
-                                            If tempSWAPID = 0 Then tempSWAPID = L.Datepc
+                                            If DateTemperature = 0 Then DateTemperature = L.Datepc
                                             TemperatureCurrent = CDec(L.Value)
                                         End If
                                         If OIDToCheck.NewOID = L.OID And OIDToCheck.Options = txa_OptionMin Then
-                                            If tempSWAPID = 0 Then tempSWAPID = L.Datepc
+                                            If DateTemperature = 0 Then DateTemperature = L.Datepc
                                             TemperatureMin = CDec(L.Value)
                                         End If
                                     Next
@@ -622,6 +621,22 @@ Partial Public Class FormServer
                             GroupBoxTemperatureSNMP.Visible = False
                         End If
 
+                    Else
+                        Button50.Enabled = False
+                        DatagridviewProcessorSNMP.Rows.Clear()
+                        GroupBoxProcessorSNMP.Visible = False
+                        DatagridviewMemorySNMP.Rows.Clear()
+                        GroupBoxMemorySNMP.Visible = False
+                        DatagridviewStorageSNMP.Rows.Clear()
+                        GroupBoxStorageSNMP.Visible = False
+                        DatagridviewNetworkSNMP.Rows.Clear()
+                        GroupBoxNetworkSNMP.Visible = False
+                        DatagridviewFanSNMP.Rows.Clear()
+                        GroupBoxFanSNMP.Visible = False
+                        DatagridviewPrinterSNMP.Rows.Clear()
+                        GroupBoxPrinterSuppliesSNMP.Visible = False
+                        DatagridviewTemperatureSNMP.Rows.Clear()
+                        GroupBoxTemperatureSNMP.Visible = False
                     End If
                 End If
             Next
