@@ -144,4 +144,13 @@ Public Class FormServerEventTests
         End Using
         FormServerTests.UseAsDefaultInstance(Nothing)
     End Sub
+
+    <Fact>
+    Public Sub The_unused_software_box_with_no_category_chosen_lists_nothing()
+        Using f = FormServerTests.FormServerBehindTheWall()
+            f.CheckBox11 = New CheckBox()
+            f.CheckBox11.Checked = True
+            Assert.Empty(FormServerTests.DataRows(f.DatagridViewUserReportSam))
+        End Using
+    End Sub
 End Class
