@@ -224,7 +224,7 @@ Partial Public Class FormServer
 
     Private Sub DataGridView5_SelectionChanged(sender As Object, e As EventArgs) Handles DataGridView5.SelectionChanged
         If ListBox10.SelectedItem.ToString.Length > 0 Then
-            RichTextBox3.Text = SyslogList_Message(DataGridView5.Rows(DataGridView5.CurrentRow.Index).Cells(0).Value.ToString)
+            RichTextBox3.Text = CStr(DataGridView5.CurrentRow.Cells("SyslogMessage").Value)
 
         End If
     End Sub
