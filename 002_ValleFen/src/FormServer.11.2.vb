@@ -338,7 +338,7 @@ Partial Public Class FormServer
         If DataGridView3.Rows.Count > 0 Then
             Try
                 DataGridView3.Rows(remember_current_row).Cells(0).Selected = True
-                DataGridView3.Rows(0).Cells(0).Selected = False
+                If remember_current_row <> 0 Then DataGridView3.Rows(0).Cells(0).Selected = False
             Catch ex As Exception
                 DataGridView3.Rows(0).Cells(0).Selected = True
                 DataGridView3_CellClick(Nothing, New DataGridViewCellEventArgs(0, 0))
