@@ -216,17 +216,14 @@ Partial Public Class FormServer
         ' This sets DataGridView2 to the value it already holds from above, so its layout does not
         ' change.
         DataGridView2.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
-        ' SamSoftware gets three columns; no colour lines name it, so its rows keep the grid's own
-        ' default colours.
+        ' SamSoftware gets three columns and the row colours of the other grids.
         SamSoftware.Columns.Add(cBase.CB, cBase.CB)
         SamSoftware.Columns.Add(cBase.Cc, cBase.Cc)
         SamSoftware.Columns.Add(cBase.cq, cBase.cq)
 
-        ' Reapplies the colours already given to DatagridViewUserReportSam, so that grid looks the
-        ' same as before these lines.
-        DatagridViewUserReportSam.RowsDefaultCellStyle.BackColor = Color.Azure
-        DatagridViewUserReportSam.AlternatingRowsDefaultCellStyle.BackColor = Color.White
-        DatagridViewUserReportSam.RowsDefaultCellStyle.SelectionBackColor = Color.SkyBlue
+        SamSoftware.RowsDefaultCellStyle.BackColor = Color.Azure
+        SamSoftware.AlternatingRowsDefaultCellStyle.BackColor = Color.White
+        SamSoftware.RowsDefaultCellStyle.SelectionBackColor = Color.SkyBlue
         DataGridView2.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
 
         ' DataGridView3 and DataGridView4 receive only their colours here, no columns.
