@@ -99,13 +99,14 @@ Partial Public Class FormServer
         Try
             Using entry As System.DirectoryServices.DirectoryEntry =
                 New System.DirectoryServices.DirectoryEntry(strings.ldap + Domain_structure)
-                Dim mySearcher As System.DirectoryServices.DirectorySearcher =
+                Using mySearcher As System.DirectoryServices.DirectorySearcher =
                 New System.DirectoryServices.DirectorySearcher(entry)
                 mySearcher.Filter = strings.ObjectLdap
                 Dim pc As System.DirectoryServices.SearchResult
                 ' Every path through this loop body leaves the Sub, so only the first computer
                 ' returned is ever tried and pc_count ends at 0 or 1.
-                For Each pc In mySearcher.FindAll
+                Using pcResults As System.DirectoryServices.SearchResultCollection = mySearcher.FindAll
+                For Each pc In pcResults
                     ' Count the Pc in domain to  use in the error message if not added
                     pc_count = pc_count + 1
                     ' DirectoryEntry.Name is the relative name such as "CN=PC01"; dropping the
@@ -146,6 +147,8 @@ Partial Public Class FormServer
                         Exit Sub
                     End If
                 Next
+                End Using
+                End Using
             End Using
             ' Reached only when the search returned no computers; a processed computer always
             ' leaves the Sub earlier.
@@ -154,11 +157,13 @@ Partial Public Class FormServer
                 Exit Sub
             End If
         Catch ex As Exception
-            ' The message is shown only when the failure came before any computer was counted.
+            ' The domain message is shown when the failure came before any computer was counted;
+            ' otherwise the error itself is reported.
             If pc_count = 0 Then
                 MsgBox(strings.TheDomain + TB_Domain.Text, , strings.SuccessNotice)
                 Exit Sub
             End If
+            MsgBox(ex.Message, , strings.NotAdded)
         End Try
     End Sub
 End Class
