@@ -153,4 +153,23 @@ Public Class FormServerEventTests
             Assert.Empty(FormServerTests.DataRows(f.DatagridViewUserReportSam))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub Saving_a_credential_with_an_empty_user_name_asks_for_one()
+        Using f = GridAndDialogTests.MainWindow()
+            GridAndDialogTests.SignedInAs(ZALVAVIA_PWX.ToolRoles.Admin.ToString())
+            f.ComboBox26.Text = ZALVAVIAString.protocol7
+            f.TextBox21.Text = ""
+            Assert.Equal({ZALVAVIAString.user_length_vpn}, GridAndDialogTests.Click(f, "Button38_Click"))
+        End Using
+        FormServerTests.UseAsDefaultInstance(Nothing)
+    End Sub
+
+    <Fact>
+    Public Sub A_double_click_on_the_empty_computer_list_does_nothing()
+        Using f = GridAndDialogTests.MainWindow()
+            FormServerTests.Invoke(f, "ListBox19_DoubleClick", f, EventArgs.Empty)
+        End Using
+        FormServerTests.UseAsDefaultInstance(Nothing)
+    End Sub
 End Class
