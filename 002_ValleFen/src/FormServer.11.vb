@@ -185,7 +185,7 @@ Partial Public Class FormServer
             If DataGridView3.Rows.Count > 0 Then
                 Try
                     DataGridView3.Rows(current_selected_raw).Cells(0).Selected = True
-                    DataGridView3.Rows(0).Cells(0).Selected = False
+                    If current_selected_raw <> 0 Then DataGridView3.Rows(0).Cells(0).Selected = False
                 Catch ex As Exception
                     DataGridView3.Rows(0).Cells(0).Selected = True 'when add an alert already present in database update it
                     DataGridView3_CellClick(Nothing, New System.Windows.Forms.DataGridViewCellEventArgs(0, 0))
