@@ -41,9 +41,9 @@ Partial Public Class FormServer
         If TextBox4.Text.Length > 2 Then
             Dim found As Boolean = False
             For Each itm As Object In ListBox5.Items
-                ' The duplicate test ignores case and compares the text as typed. The store
-                ' receives the trimmed value, while the list receives the untrimmed one.
-                If itm.ToString.ToUpper = TextBox4.Text.ToUpper Then
+                ' The duplicate test ignores case and compares the trimmed text. The store
+                ' and the list both receive the trimmed value.
+                If Trim(itm.ToString).ToUpper = Trim(TextBox4.Text).ToUpper Then
                     found = True
                 End If
             Next
@@ -51,7 +51,7 @@ Partial Public Class FormServer
                 ' The store is written before the list, so if SetCredential throws, the list keeps
                 ' its old entries.
                 db.SetCredential(Trim(TextBox4.Text), DXERR.bb, DXERR.hq, DXERR.Bi)
-                ListBox5.Items.Add(TextBox4.Text)
+                ListBox5.Items.Add(Trim(TextBox4.Text))
                 ListBox5.Enabled = True
                 TextBox4.Text = DXERR.bb
                 ' The list now holds at least one entry, so removal can be offered.
