@@ -1077,6 +1077,7 @@ Public Class Report
                         Else
                             ' For Type GetText120 the count is CPUs, summed over every computer
                             ' that has the software.
+                            licenze_utilizzate = 0
                             For Each vm As CommonLibrary.ITAssetTool.DataType.Computer In vm_obj
                                 licenze_utilizzate += db.GetCountCPU(StringTable.GetText121() & vm.Id)
 
@@ -1123,6 +1124,7 @@ Public Class Report
 
                         Else
                             vm_obj = db.GetResulSAM(StringTable.GetText118() & sam.Id_Software & StringTable.GetText119())
+                            licenze_utilizzate = 0
                             For Each vm As CommonLibrary.ITAssetTool.DataType.Computer In vm_obj
                                 licenze_utilizzate += db.GetCountCPU(StringTable.GetText121() & vm.Id)
 
