@@ -753,13 +753,13 @@ Public Class Report
         ' 256.
         Dim randomNumber As Integer
         randomNumber = CInt(Int((256 * Rnd()) + 1))
-        ' Day, month and year are appended without zero padding, so day 1 of month 11 and day 11
-        ' of month 1 both give 111 before the year. After that come only the minute, the second
-        ' and the random suffix. This default name is kept when print_option is not 0, 1 or 2.
-        Dim filename As String = StringTable.GetText089() & DateTime.Today.Day & DateTime.Today.Month & DateTime.Today.Year & StringTable.GetText090() & DateTime.Now.Minute & DateTime.Now.Second & randomNumber & StringTable.GetText091()
-        If print_option = 0 Then filename = StringTable.GetText092() & DateTime.Today.Day & DateTime.Today.Month & DateTime.Today.Year & StringTable.GetText090() & DateTime.Now.Minute & DateTime.Now.Second & randomNumber & StringTable.GetText091()
-        If print_option = 1 Then filename = StringTable.GetText093() & DateTime.Today.Day & DateTime.Today.Month & DateTime.Today.Year & StringTable.GetText090() & DateTime.Now.Minute & DateTime.Now.Second & randomNumber & StringTable.GetText091()
-        If print_option = 2 Then filename = StringTable.GetText094() & DateTime.Today.Day & DateTime.Today.Month & DateTime.Today.Year & StringTable.GetText090() & DateTime.Now.Minute & DateTime.Now.Second & randomNumber & StringTable.GetText091()
+        ' Day, month and year are zero-padded (0111 and 1101 stay apart), then come the hour,
+        ' minute, second and the random suffix. This default name is kept when print_option is
+        ' not 0, 1 or 2.
+        Dim filename As String = StringTable.GetText089() & DateTime.Now.ToString("ddMMyyyy") & StringTable.GetText090() & DateTime.Now.ToString("HHmmss") & randomNumber & StringTable.GetText091()
+        If print_option = 0 Then filename = StringTable.GetText092() & DateTime.Now.ToString("ddMMyyyy") & StringTable.GetText090() & DateTime.Now.ToString("HHmmss") & randomNumber & StringTable.GetText091()
+        If print_option = 1 Then filename = StringTable.GetText093() & DateTime.Now.ToString("ddMMyyyy") & StringTable.GetText090() & DateTime.Now.ToString("HHmmss") & randomNumber & StringTable.GetText091()
+        If print_option = 2 Then filename = StringTable.GetText094() & DateTime.Now.ToString("ddMMyyyy") & StringTable.GetText090() & DateTime.Now.ToString("HHmmss") & randomNumber & StringTable.GetText091()
         ' Files are written under the application base directory plus GetText095. Nothing here
         ' deletes them after mailing.
         Dim allegato = AppDomain.CurrentDomain.BaseDirectory & StringTable.GetText095() & filename
@@ -931,7 +931,7 @@ Public Class Report
         Randomize()
         Dim randomNumber As Integer
         randomNumber = CInt(Int((256 * Rnd()) + 1))
-        Dim filename As String = StringTable.GetText105() & DateTime.Today.Day & DateTime.Today.Month & DateTime.Today.Year & StringTable.GetText090() & DateTime.Now.Minute & DateTime.Now.Second & randomNumber & StringTable.GetText091()
+        Dim filename As String = StringTable.GetText105() & DateTime.Now.ToString("ddMMyyyy") & StringTable.GetText090() & DateTime.Now.ToString("HHmmss") & randomNumber & StringTable.GetText091()
         Dim allegato = AppDomain.CurrentDomain.BaseDirectory & StringTable.GetText095() & filename
         renderer.PdfDocument.Save(allegato)
 
@@ -1360,7 +1360,7 @@ Public Class Report
         Dim renderer As New PdfDocumentRenderer(True)
         renderer.Document = document
         renderer.RenderDocument()
-        Dim filename As String = StringTable.GetText130() & DateTime.Today.Day & DateTime.Today.Month & DateTime.Today.Year & StringTable.GetText090() & DateTime.Now.Minute & DateTime.Now.Second & randomNumber & StringTable.GetText091()
+        Dim filename As String = StringTable.GetText130() & DateTime.Now.ToString("ddMMyyyy") & StringTable.GetText090() & DateTime.Now.ToString("HHmmss") & randomNumber & StringTable.GetText091()
         Dim allegato = AppDomain.CurrentDomain.BaseDirectory & StringTable.GetText095() & filename
         renderer.PdfDocument.Save(allegato)
 
@@ -1527,7 +1527,7 @@ Public Class Report
         Randomize()
         Dim randomNumber As Integer
         randomNumber = CInt(Int((256 * Rnd()) + 1))
-        Dim filename As String = StringTable.GetText137() & DateTime.Today.Day & DateTime.Today.Month & DateTime.Today.Year & StringTable.GetText090() & DateTime.Now.Minute & DateTime.Now.Second & randomNumber & StringTable.GetText091()
+        Dim filename As String = StringTable.GetText137() & DateTime.Now.ToString("ddMMyyyy") & StringTable.GetText090() & DateTime.Now.ToString("HHmmss") & randomNumber & StringTable.GetText091()
         Dim allegato = AppDomain.CurrentDomain.BaseDirectory & StringTable.GetText095() & filename
         renderer.PdfDocument.Save(allegato)
 
@@ -1672,7 +1672,7 @@ Public Class Report
         Randomize()
         Dim randomNumber As Integer
         randomNumber = CInt(Int((256 * Rnd()) + 1))
-        Dim filename As String = StringTable.GetText141() & DateTime.Today.Day & DateTime.Today.Month & DateTime.Today.Year & StringTable.GetText090() & DateTime.Now.Minute & DateTime.Now.Second & randomNumber & StringTable.GetText091()
+        Dim filename As String = StringTable.GetText141() & DateTime.Now.ToString("ddMMyyyy") & StringTable.GetText090() & DateTime.Now.ToString("HHmmss") & randomNumber & StringTable.GetText091()
         Dim allegato = AppDomain.CurrentDomain.BaseDirectory & StringTable.GetText095() & filename
         renderer.PdfDocument.Save(allegato)
 
@@ -1833,7 +1833,7 @@ Public Class Report
         Randomize()
         Dim randomNumber As Integer
         randomNumber = CInt(Int((256 * Rnd()) + 1))
-        Dim filename As String = StringTable.GetText149() & DateTime.Today.Day & DateTime.Today.Month & DateTime.Today.Year & StringTable.GetText090() & DateTime.Now.Minute & DateTime.Now.Second & randomNumber & StringTable.GetText091()
+        Dim filename As String = StringTable.GetText149() & DateTime.Now.ToString("ddMMyyyy") & StringTable.GetText090() & DateTime.Now.ToString("HHmmss") & randomNumber & StringTable.GetText091()
         Dim allegato = AppDomain.CurrentDomain.BaseDirectory & StringTable.GetText095() & filename
         renderer.PdfDocument.Save(allegato)
 
@@ -2010,7 +2010,7 @@ Public Class Report
         randomNumber = CInt(Int((256 * Rnd()) + 1))
         Dim filename As String
 
-        filename = StringTable.GetText156() & DateTime.Today.Day & DateTime.Today.Month & DateTime.Today.Year & StringTable.GetText090() & DateTime.Now.Minute & DateTime.Now.Second & randomNumber & StringTable.GetText091()
+        filename = StringTable.GetText156() & DateTime.Now.ToString("ddMMyyyy") & StringTable.GetText090() & DateTime.Now.ToString("HHmmss") & randomNumber & StringTable.GetText091()
         Dim allegato = AppDomain.CurrentDomain.BaseDirectory & StringTable.GetText095() & filename
 
         renderer.PdfDocument.Save(allegato)
@@ -2242,7 +2242,7 @@ Public Class Report
         Randomize()
         Dim randomNumber As Integer
         randomNumber = CInt(Int((256 * Rnd()) + 1))
-        Dim filename As String = StringTable.GetText166() & DateTime.Today.Day & DateTime.Today.Month & DateTime.Today.Year & StringTable.GetText090() & DateTime.Now.Minute & DateTime.Now.Second & randomNumber & StringTable.GetText091()
+        Dim filename As String = StringTable.GetText166() & DateTime.Now.ToString("ddMMyyyy") & StringTable.GetText090() & DateTime.Now.ToString("HHmmss") & randomNumber & StringTable.GetText091()
         Dim allegato = AppDomain.CurrentDomain.BaseDirectory & StringTable.GetText095() & filename
         renderer.PdfDocument.Save(allegato)
 
