@@ -83,10 +83,14 @@ Partial Public Class FormServer
             syslogMessage = db.GetSyslog("Message" & CurrentSyslogHost & "_IdGroup", ComboBox20.Text, "")
 
 
+            Try
+                Dim check As New Regex(TextBox14.Text)
+            Catch ex As ArgumentException
+                Exit Sub
+            End Try
             For Each S As Syslog In syslogMessage
                 ' TextBox14 is used as a regular expression, not as plain text. An empty pattern
-                ' matches every message. An invalid pattern makes Regex throw ArgumentException,
-                ' which is not caught here.
+                ' matches every message. An invalid pattern leaves the grid empty.
                 If Regex.Match(S.Message, TextBox14.Text).Success Then
                     ' Datepc is epoch based. It is converted to text and parsed back, so the parse
                     ' follows the current culture.
