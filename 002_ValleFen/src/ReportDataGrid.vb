@@ -284,7 +284,9 @@ Public Class ReportDataGrid
             Next
             ' Remembers the key so the repeat check above can skip the next identical selection.
             ReportPCDataGrid.last_string_pc_software = FormServer.Instance.string_pc_software
+        Catch ex As NullReferenceException
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
 
