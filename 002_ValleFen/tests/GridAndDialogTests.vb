@@ -50,6 +50,13 @@ Public Class GridAndDialogTests
     End Sub
 
     <Fact>
+    Public Sub Credential_profile_grid_ignores_a_click_on_its_empty_list()
+        Dim f As New RdpShellLogin
+        FormServerTests.Invoke(f, "DataGridView1_CellClick", f.DataGridView1, New DataGridViewCellEventArgs(0, -1))
+        Assert.Equal("", f.TextBox3.Text)
+    End Sub
+
+    <Fact>
     Public Sub Computer_grid_fills_the_disks_of_the_clicked_computer()
         Dim fs = MainWindow("CREATE TABLE Disk (Id_Computer INTEGER, Label TEXT, Size REAL, Free REAL, DatePC INTEGER)")
         fs.ShareGridReportPCSoftware.TabPages.Add(fs.TabPage1) ' the Computers tab and the disk grid's columns, as the designer makes them
