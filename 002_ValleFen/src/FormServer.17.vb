@@ -44,7 +44,7 @@ Partial Public Class FormServer
                 Next
                 If Not found Then ListBox11.Items.Add(i.Source.ToString)
                 If i.Source = selectedI And index = 0 Then
-                    index = ListBox11.Items.Count - 1
+                    index = ListBox11.Items.IndexOf(i.Source.ToString)
                 End If
             Next
             If ListBox11.Items.Count > 0 Then ListBox11.SetSelected(index, True)
@@ -200,6 +200,10 @@ Partial Public Class FormServer
                 db.RemoveSyslogConfig_DescGroup(Syslog_Name_remove, _TabVar(0).Id)
                 Syslog_Name_remove = baa.bai.bH
                 DataGridView8.CurrentCell = Nothing
+            Else
+                Syslog_Name_remove = baa.bai.bH
+                PopulatingSyslog()
+                DataGridView8.CurrentCell = Nothing
             End If
         Else
             Dim Msg As MsgBoxResult = MsgBox(baa.bai.mW & Syslog_Name_remove & baa.bai.LJ, MsgBoxStyle.YesNo, baa.bai.MO)
@@ -223,6 +227,7 @@ Partial Public Class FormServer
     End Sub
 
     Private Sub DataGridView5_SelectionChanged(sender As Object, e As EventArgs) Handles DataGridView5.SelectionChanged
+        If ListBox10.SelectedItem Is Nothing OrElse DataGridView5.CurrentRow Is Nothing Then Exit Sub
         If ListBox10.SelectedItem.ToString.Length > 0 Then
             RichTextBox3.Text = CStr(DataGridView5.CurrentRow.Cells("SyslogMessage").Value)
 
