@@ -434,7 +434,7 @@ Partial Public Class FormServer
         If ListView2.SelectedItems.Count <> 1 Then Exit Sub
         For Each S In SNMPDeviceList.ToArray
             If S.IP = ListView2.SelectedItems(0).Text Then
-                db.DeleteSMNP(S.Name)
+                If Not db.DeleteSMNP(S.Name) Then Exit Sub
                 SNMPDeviceList.Remove(S)
             End If
         Next
