@@ -387,6 +387,8 @@ Partial Public Class FormServer
                     'non raggiungibile
                     Return False
                 End Try
+            Finally
+                tcp.Close()
             End Try
         End If
         Return False
