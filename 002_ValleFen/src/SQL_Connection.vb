@@ -36,6 +36,8 @@ Public Class SQL_Connection
 
             Catch ex As Exception
                 result = False
+            Finally
+                client.Close()
             End Try
         Else
             result = False
