@@ -272,4 +272,12 @@ Public Class DatabaseTests
         Assert.Equal("HPLJ", p.SharedName)
         Assert.Equal("6.1", p.DriverVersion)
     End Sub
+
+    <Fact>
+    Public Sub PasswordChangeEventKeepsItsCategory()
+        ' Not ciphertext: AES_Decrypt hands the message back as it is.
+        Dim message = String.Join(vbCrLf, Enumerable.Range(0, 14).Select(Function(i) "Field" & i & ": v" & i))
+        Dim ev = db.Convert_event_to_new_Unencrypted("PC-04", "Security" & vbCrLf & "4723", message, 1700000000)
+        Assert.Equal("v13", ev.Source)
+    End Sub
 End Class
