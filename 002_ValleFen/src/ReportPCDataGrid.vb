@@ -287,7 +287,12 @@ Public Class ReportPCDataGrid
     Private Function IsPortOpen(ByVal Host As String, ByVal PortNumber As Integer) As Boolean
         Dim client As New TcpClient
         Try
-            Return client.BeginConnect(Host, PortNumber, Nothing, Nothing).AsyncWaitHandle.WaitOne(TimeSpan.FromSeconds(0.5))
+            Dim ar As IAsyncResult = client.BeginConnect(Host, PortNumber, Nothing, Nothing)
+            If Not ar.AsyncWaitHandle.WaitOne(TimeSpan.FromSeconds(0.5)) Then
+                Return False
+            End If
+            client.EndConnect(ar)
+            Return True
         Catch ex As SocketException
             Return False
         Finally
@@ -378,6 +383,10 @@ Public Class ReportPCDataGrid
             Dim produttore As String = CType(Rows(indice).Cells(2).Value, String)
             Dim modello As String = CType(Rows(indice).Cells(3).Value, String)
 
+            If e.ColumnIndex < 0 Then
+                Exit Sub
+            End If
+
             Dim old_status As Object = Rows(e.RowIndex).Cells(e.ColumnIndex).Value
 
             Dim c As Integer = e.ColumnIndex
@@ -457,13 +466,13 @@ Public Class ReportPCDataGrid
                                 If ReportDataGrid.columselected = 5 Then
                                     If fullsw1.Length > 0 Then
 
-                                        db.UpdateTabVar(baa.bai.ft, fullsw1(0).Id_Software, FormServer.ReportDataGrid2.Rows(i3).Cells(3).Value & baa.bai.HO & FormServer.ReportDataGrid2.Rows(i3).Cells(4).Value & baa.bai.Ho, baa.bai.bH)
+                                        db.UpdateTabVar(baa.bai.ft, fullsw1(0).Id_Software, FormServer.ReportDataGrid2.Rows(rigaNomeSoftware1).Cells(3).Value & baa.bai.HO & FormServer.ReportDataGrid2.Rows(rigaNomeSoftware1).Cells(4).Value & baa.bai.Ho, baa.bai.bH)
 
                                     End If
                                 Else
                                     If fullsw1.Length > 0 Then
 
-                                        db.UpdateTabVar(baa.bai.ft, fullsw1(0).Id_Software, FormServer.ReportDataGrid2.Rows(i3).Cells(3).Value & baa.bai.HP & FormServer.ReportDataGrid2.Rows(i3).Cells(5).Value, baa.bai.bH)
+                                        db.UpdateTabVar(baa.bai.ft, fullsw1(0).Id_Software, FormServer.ReportDataGrid2.Rows(rigaNomeSoftware1).Cells(3).Value & baa.bai.HP & FormServer.ReportDataGrid2.Rows(rigaNomeSoftware1).Cells(5).Value, baa.bai.bH)
 
                                     End If
                                 End If
@@ -473,14 +482,14 @@ Public Class ReportPCDataGrid
                                         differenza1 += 1
                                     End If
 
-                                    Rows(i3).Cells(5).Value = False
+                                    Rows(i3).Cells(5 + differenza).Value = False
                                     FormServer.force_update = True
                                 Else
                                     If Rows(i3).Cells(5 + differenza).Value <> True Then
                                         differenza1 += 1
                                     End If
 
-                                    Rows(i3).Cells(5).Value = True
+                                    Rows(i3).Cells(5 + differenza).Value = True
                                     FormServer.force_update = True
 
                                 End If
@@ -513,7 +522,7 @@ Public Class ReportPCDataGrid
 
                             If colonna = 4 Then
 
-                                If Rows(i3 - 1).Cells(5).Value = True Then
+                                If Rows(i3 - 1).Cells(5 + differenza).Value = True Then
 
                                     FormServer.ReportDataGrid2.Rows(rigaNomeSoftware1).Cells(colonna).Value = CInt(FormServer.ReportDataGrid2.Rows(rigaNomeSoftware1).Cells(colonna).Value) - differenza1
 
@@ -522,7 +531,7 @@ Public Class ReportPCDataGrid
                                     End If
 
                                     If fullsw1.Length > 0 Then
-                                        db.UpdateTabVar(baa.bai.ft, fullsw1(0).Id_Software, FormServer.ReportDataGrid2.Rows(rigaNomeSoftware1).Cells(3).Value & baa.bai.HO & FormServer.ReportDataGrid2.Rows(rigaNomeSoftware1).Cells(4).Value - 1 & baa.bai.HO & FormServer.ReportDataGrid2.Rows(rigaNomeSoftware1).Cells(5).Value, baa.bai.bH)
+                                        db.UpdateTabVar(baa.bai.ft, fullsw1(0).Id_Software, FormServer.ReportDataGrid2.Rows(rigaNomeSoftware1).Cells(3).Value & baa.bai.HO & FormServer.ReportDataGrid2.Rows(rigaNomeSoftware1).Cells(4).Value & baa.bai.HO & FormServer.ReportDataGrid2.Rows(rigaNomeSoftware1).Cells(5).Value, baa.bai.bH)
                                     End If
 
                                 Else
@@ -530,7 +539,7 @@ Public Class ReportPCDataGrid
                                     FormServer.ReportDataGrid2.Rows(rigaNomeSoftware1).Cells(colonna).Value = CInt(FormServer.ReportDataGrid2.Rows(rigaNomeSoftware1).Cells(colonna).Value) + differenza1
 
                                     If fullsw1.Length > 0 Then
-                                        db.UpdateTabVar(baa.bai.ft, fullsw1(0).Id_Software, FormServer.Instance.ReportDataGrid2.Rows(rigaNomeSoftware1).Cells(3).Value & baa.bai.HO & FormServer.ReportDataGrid2.Rows(rigaNomeSoftware1).Cells(4).Value + 1 & baa.bai.HO & FormServer.ReportDataGrid2.Rows(rigaNomeSoftware1).Cells(5).Value, baa.bai.bH)
+                                        db.UpdateTabVar(baa.bai.ft, fullsw1(0).Id_Software, FormServer.Instance.ReportDataGrid2.Rows(rigaNomeSoftware1).Cells(3).Value & baa.bai.HO & FormServer.ReportDataGrid2.Rows(rigaNomeSoftware1).Cells(4).Value & baa.bai.HO & FormServer.ReportDataGrid2.Rows(rigaNomeSoftware1).Cells(5).Value, baa.bai.bH)
                                     End If
 
                                 End If
@@ -538,7 +547,7 @@ Public Class ReportPCDataGrid
 
                             If colonna = 3 Then
 
-                                If Rows(i3 - 1).Cells(5).Value = True Then
+                                If Rows(i3 - 1).Cells(5 + differenza).Value = True Then
 
                                     FormServer.ReportDataGrid2.Rows(rigaNomeSoftware1).Cells(colonna + 1).Value = CInt(FormServer.ReportDataGrid2.Rows(rigaNomeSoftware1).Cells(colonna + 1).Value) - differenza1
 
@@ -558,7 +567,7 @@ Public Class ReportPCDataGrid
                             If colonna = 5 Then
 
 
-                                If Rows(i3 - 1).Cells(5).Value = True Then
+                                If Rows(i3 - 1).Cells(5 + differenza).Value = True Then
 
                                     FormServer.ReportDataGrid2.Rows(rigaNomeSoftware1).Cells(colonna).Value = CInt(FormServer.ReportDataGrid2.Rows(rigaNomeSoftware1).Cells(colonna).Value) - differenza1
 
@@ -567,7 +576,7 @@ Public Class ReportPCDataGrid
                                     End If
 
                                     If fullsw1.Length > 0 Then
-                                        db.UpdateTabVar(baa.bai.ft, fullsw1(0).Id_Software, FormServer.ReportDataGrid2.Rows(i3).Cells(3).Value & baa.bai.HO & FormServer.ReportDataGrid2.Rows(i3).Cells(4).Value & baa.bai.HO & FormServer.ReportDataGrid2.Rows(i3).Cells(5).Value - 1, baa.bai.bH)
+                                        db.UpdateTabVar(baa.bai.ft, fullsw1(0).Id_Software, FormServer.ReportDataGrid2.Rows(rigaNomeSoftware1).Cells(3).Value & baa.bai.HO & FormServer.ReportDataGrid2.Rows(rigaNomeSoftware1).Cells(4).Value & baa.bai.HO & FormServer.ReportDataGrid2.Rows(rigaNomeSoftware1).Cells(5).Value, baa.bai.bH)
                                     End If
                                 Else
 
@@ -575,7 +584,7 @@ Public Class ReportPCDataGrid
 
                                     If fullsw1.Length > 0 Then
 
-                                        db.UpdateTabVar(baa.bai.ft, fullsw1(0).Id_Software, FormServer.ReportDataGrid2.Rows(i3).Cells(3).Value & baa.bai.HO & FormServer.ReportDataGrid2.Rows(i3).Cells(4).Value & baa.bai.HO & FormServer.ReportDataGrid2.Rows(i3).Cells(5).Value + 1, baa.bai.bH)
+                                        db.UpdateTabVar(baa.bai.ft, fullsw1(0).Id_Software, FormServer.ReportDataGrid2.Rows(rigaNomeSoftware1).Cells(3).Value & baa.bai.HO & FormServer.ReportDataGrid2.Rows(rigaNomeSoftware1).Cells(4).Value & baa.bai.HO & FormServer.ReportDataGrid2.Rows(rigaNomeSoftware1).Cells(5).Value, baa.bai.bH)
                                     End If
                                 End If
                             End If
@@ -837,10 +846,10 @@ Public Class ReportPCDataGrid
 
                                 If ReportDataGrid.columselected = 5 - differenza Then
                                     If stato = baa.bai.Hc Then
-                                        db.ChangeApprovedSoftware(comp_inst, id_software_, True, True)
+                                        db.ChangeApprovedSoftware(comp_inst, id_software_, False, True)
                                     End If
                                     If stato = baa.bai.HC Then
-                                        db.ChangeApprovedSoftware(comp_inst, id_software_, True, True)
+                                        db.ChangeApprovedSoftware(comp_inst, id_software_, 1, True)
                                     End If
                                 Else
                                     If stato = baa.bai.Hc Then
