@@ -155,7 +155,7 @@ Public Class SoftwareDataGrid
 
         Dim valoreName As String = Me.Columns(clickedcol).Name
 
-        If e.ColumnIndex = 4 Then
+        If e.ColumnIndex = 4 AndAlso e.RowIndex >= 0 Then
             ' If the decrypted role matches baa.bae.Eu, the method shows a message and changes
             ' nothing.
             If ValleFen.FormServer.AES.AES_Decrypt(LoginForm.role, FormServer.pippa) = baa.bae.Eu Then
@@ -238,9 +238,10 @@ Public Class SoftwareDataGrid
                                 Toggle = False
                                 Me.CurrentCell.Value = False
                             End If
+                            db.CangeSoftwareMonitor(mysoft.Id_Software, Toggle)
                         Catch ex As Exception
+                            MsgBox(ex.Message, , baa.bae.dQ)
                         End Try
-                        db.CangeSoftwareMonitor(mysoft.Id_Software, Toggle)
 
                     End If
                 Next
