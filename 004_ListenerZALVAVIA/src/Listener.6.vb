@@ -59,6 +59,7 @@ Partial Module listener
             Dim countAlertForGroup As Integer = 0
             notice_list = nome
             SkipNotification = False
+            calculate_notice = False
             Dim lista_tabvar As New List(Of TabVar)
             ' This row is the repeat counter for this computer and group. Its Value is compared
             ' with Recurrence below to stop further notices.
@@ -69,9 +70,9 @@ Partial Module listener
                 If lista_tabvar.Count > 0 Then
                     Verificacount = lista_tabvar(0).Value
                 End If
-                ' And binds tighter than Or. Any disabled alert in AlertList, or a counter that
+                ' And binds tighter than Or. Any disabled alert of this group, or a counter that
                 ' has reached Recurrence, ends the group's evaluation with result_notice False.
-                If Not CBool(avv.Enabled) Or Verificacount >= avv.Recurrence And lista_tabvar.Count > 0 Then
+                If avv.Name = nome And (Not CBool(avv.Enabled) Or Verificacount >= avv.Recurrence And lista_tabvar.Count > 0) Then
 
                     result_notice = False
 
@@ -221,8 +222,8 @@ Partial Module listener
                         ' both the notice and the recovery message.
                         email = avv.Email
                         ' The first alert of the group sets the result and later alerts combine
-                        ' into it. result_notice and calculate_notice are not reset between
-                        ' groups, so they start from the previous group's values.
+                        ' into it. result_notice is not reset between groups; calculate_notice
+                        ' starts False for each group.
                         If countAlertForGroup = 0 Then
                             result_notice = result_query
                         Else
@@ -237,7 +238,7 @@ Partial Module listener
                                     result_notice = False
                                 End If
                             Else
-                                If Not result_notice Or result_query Then
+                                If result_notice Or result_query Then
                                     result_notice = True
                                 End If
                             End If
