@@ -36,6 +36,7 @@ Partial Module listener
             Dim i As Integer = 0
             ind_a = nome_alert
             Dim alert_found As Boolean = False
+            Dim capped As Boolean = False
             ' Send counter for this computer and alert. The var name is "alert_c_" plus the
             ' computer name, and its Value holds the number of at-risk mails already sent.
             Dim t_v = db.GetTabVar("alert_c_" & Computer.ComputerName, ind_a, Nothing, Nothing, "")
@@ -45,11 +46,10 @@ Partial Module listener
                 If t_v.Count > 0 Then
                     c_r = t_v(0).Value
                 End If
-                ' And binds tighter than Or, so this reads as: the row is disabled, or (a counter
-                ' exists and has reached Recurrence). It runs before the name test, so it applies
-                ' to every row of AlertList.
-                If a.Enabled = False Or c_r >= a.Recurrence And t_v.Count > 0 Then
-                    check = False
+                ' A row of this alert that is disabled, or whose Recurrence a counter has reached,
+                ' marks the alert as capped; check is cleared after all of its rows are read.
+                If a.Name = nome_alert And (a.Enabled = False Or c_r >= a.Recurrence And t_v.Count > 0) Then
+                    capped = True
                 End If
 
 
@@ -241,8 +241,8 @@ Partial Module listener
                                 End If
                         End Select
                     End If
-                    ' PhisycalMemory is compared as a string against v_a. The ordering operators
-                    ' therefore compare text, not numbers: "9" > "10" is true. Start and NotStart
+                    ' PhisycalMemory is compared as a string against v_a for = and <>. The ordering
+                    ' operators compare the numeric values. Start and NotStart
                     ' here are case-sensitive.
                     If lista_parametri(0) = "PhisycalMemoryPerc" Then
                         Select Case sconj
@@ -255,19 +255,19 @@ Partial Module listener
                                     boo_chek = True
                                 End If
                             Case ">"
-                                If Computer.PhisycalMemory > v_a Then
+                                If Val(Computer.PhisycalMemory) > Val(v_a) Then
                                     boo_chek = True
                                 End If
                             Case ">="
-                                If Computer.PhisycalMemory >= v_a Then
+                                If Val(Computer.PhisycalMemory) >= Val(v_a) Then
                                     boo_chek = True
                                 End If
                             Case "<"
-                                If Computer.PhisycalMemory < v_a Then
+                                If Val(Computer.PhisycalMemory) < Val(v_a) Then
                                     boo_chek = True
                                 End If
                             Case "<="
-                                If Computer.PhisycalMemory <= v_a Then
+                                If Val(Computer.PhisycalMemory) <= Val(v_a) Then
                                     boo_chek = True
                                 End If
                             Case "Start"
@@ -311,29 +311,27 @@ Partial Module listener
                                 If Computer.WinFirewall.ToUpper <> v_a.ToUpper Then
                                     boo_chek = True
                                 End If
-                            ' Start and NotStart on WinFirewall compare without ToUpper, so they
-                            ' are case-sensitive, unlike = and <>.
                             Case "Start"
-                                Dim v_c As String = v_a.Replace("%", "")
+                                Dim v_c As String = v_a.ToUpper.Replace("%", "")
                                 If v_a.StartsWith("%") Then
-                                    If Computer.WinFirewall.EndsWith(v_c) Then
+                                    If Computer.WinFirewall.ToUpper.EndsWith(v_c) Then
                                         boo_chek = True
                                     End If
                                 End If
                                 If v_a.EndsWith("%") Then
-                                    If Computer.WinFirewall.StartsWith(v_c) Then
+                                    If Computer.WinFirewall.ToUpper.StartsWith(v_c) Then
                                         boo_chek = True
                                     End If
                                 End If
                             Case "NotStart"
-                                Dim v_c As String = v_a.Replace("%", "")
+                                Dim v_c As String = v_a.ToUpper.Replace("%", "")
                                 If v_a.StartsWith("%") Then
-                                    If Not Computer.WinFirewall.EndsWith(v_c) Then
+                                    If Not Computer.WinFirewall.ToUpper.EndsWith(v_c) Then
                                         boo_chek = True
                                     End If
                                 End If
                                 If v_a.EndsWith("%") Then
-                                    If Not Computer.WinFirewall.StartsWith(v_c) Then
+                                    If Not Computer.WinFirewall.ToUpper.StartsWith(v_c) Then
                                         boo_chek = True
                                     End If
                                 End If
@@ -452,8 +450,12 @@ Partial Module listener
 
                     End If
                 End If
-                i += 1
+                If a.Name = nome_alert Then i += 1
             Next
+            var_to_rem = Not check
+            If capped Then
+                check = False
+            End If
             ' Marker that this computer is currently flagged for the alert. Its key is
             ' id_computer, and its name is the alert name twice, as in "Disk_c_Disk" for alert
             ' "Disk". Its presence gates the recovery notice.
