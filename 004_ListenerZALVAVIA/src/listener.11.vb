@@ -37,6 +37,8 @@ Partial Module listener
         For Each nome As String In List_Alert
             i = 0
             Module_Find = False
+            triggerConcat = False
+            Dim capped As Boolean = False
             nome_alert = nome
 
             Dim tabvar As New List(Of CommonLibrary.ITAssetTool.DataType.TabVar)
@@ -49,8 +51,8 @@ Partial Module listener
 
                 ' And binds tighter than Or, so this reads Not Enabled Or (recurrence >=
                 ' a.Recurrence And tabvar.Count > 0). Both sides are always evaluated, and the
-                ' test runs for every alert in AlertList, not only rows named nome.
-                If Not CBool(a.Enabled) Or recurrence >= a.Recurrence And tabvar.Count > 0 Then row_true = False
+                ' test applies only to rows named nome. It holds back the alert mail of this pass.
+                If a.Name = nome AndAlso (Not CBool(a.Enabled) Or recurrence >= a.Recurrence And tabvar.Count > 0) Then capped = True
                 If a.Name = nome Then
                     If a.ObjectTM = da.dg.Ce() Then
                         Dim triggerModule As Boolean = False
@@ -187,8 +189,9 @@ Partial Module listener
                         ' True, which works as AND.
                         If i = 0 Then
                             row_true = triggerModule
+                            email = a.Email
                         Else
-                            ' email is only replaced when a combining branch runs, so the address
+                            ' email is replaced on the first row and when a combining branch runs, so the address
                             ' used is the one from the last row that changed the result.
                             If a.Concatenation = da.dg.Bq() Then
                                 If row_true = False And triggerModule = True Then
@@ -201,7 +204,7 @@ Partial Module listener
                                 End If
 
                             Else
-                                If row_true = False Or triggerModule = True Then
+                                If triggerModule = True Then
                                     row_true = True
                                     email = a.Email
                                 End If
@@ -210,7 +213,7 @@ Partial Module listener
 
                     ElseIf a.ObjectTM = da.dg.BQ() Then
                         ' triggerConcat is set only for rows after the first of this type, and it
-                        ' is never reset between names. The recovery notice at the end depends on
+                        ' is reset for each name. The recovery notice at the end depends on
                         ' it.
                         trigger = VerificaAlertComputer(a, Computer)
                         Module_Find = False
@@ -230,7 +233,7 @@ Partial Module listener
                                     triggerConcat = True
                                 End If
                             Else
-                                row_true = False
+                                If a.Concatenation = da.dg.Bq() Then row_true = False
                                 triggerConcat = False
                             End If
                         End If
@@ -243,7 +246,7 @@ Partial Module listener
             ' This marker row exists between an alert mail and its recovery notice. It is keyed by
             ' computer id, alert name and OS Id.
             Dim user_used As List(Of CommonLibrary.ITAssetTool.DataType.TabVar) = db.GetTabVar(da.dg.Bt(), id_computer, nome_alert & da.dg.BU() & OperatingSystem.Id)
-            If row_true = True And Module_Find = True Then
+            If row_true = True And Module_Find = True And Not capped Then
                 Console.WriteLine(Now & da.dg.Bu() & nome_alert)
                 Dim Expression As String = da.dg.A()
                 ' The mail lists every row with this name in AlertList order, including disabled
