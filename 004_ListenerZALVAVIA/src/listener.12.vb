@@ -23,14 +23,23 @@ Partial Module listener
     Private ScheduleList As List(Of SCHEDULE)
     Private ConnectedClientList As Dictionary(Of Integer, String)
     Public Is_MSSQL As Boolean
+    Private ReadOnly db_occupato_lock As New Object
+    Private Function TryOccupyDb() As Boolean
+        SyncLock db_occupato_lock
+            If db_occupato Then
+                Return False
+            End If
+            db_occupato = True
+            Return True
+        End SyncLock
+    End Function
     ''' <summary>
     ''' Drops in-memory clients whose last stamp is too old, then deletes database connection
     ''' records that no longer have an in-memory entry.
     ''' </summary>
     Private Sub CheckConnectedTimer_Tick(ByVal sender As System.Object, ByVal e As System.Timers.ElapsedEventArgs)
         Logger.Log(ErrorLevel.INFO, ml.check_connected_start, 0)
-        If Not db_occupato Then
-            db_occupato = True
+        If TryOccupyDb() Then
             Dim RemoveConnectedList = New ArrayList
             Dim pun
             Dim ComputerId As Integer
@@ -93,8 +102,11 @@ Partial Module listener
                     toBeRemoved.Add(rec)
                 End If
             Next
-            db.DeleteConnected(toBeRemoved)
-            db_occupato = False
+            Try
+                db.DeleteConnected(toBeRemoved)
+            Finally
+                db_occupato = False
+            End Try
             Logger.Log(ErrorLevel.INFO, ml.ended, 0)
             Console.WriteLine(Now & ml.check_new)
         Else
@@ -104,9 +116,8 @@ Partial Module listener
     End Sub
     Private Sub Purge_Tick(ByVal sender As System.Object, ByVal e As System.Timers.ElapsedEventArgs)
         Try
-            If Not db_occupato Then
+            If TryOccupyDb() Then
                 Console.WriteLine(Now & ml.start_purge)
-                db_occupato = True
                 ' On first use, the database is chosen as MSSQL only when both the instance and
                 ' the user are non-empty. The configuration is then reloaded from that database.
                 If config Is Nothing Then
@@ -168,6 +179,7 @@ Partial Module listener
             Console.WriteLine(Now & ml.conteggio_app)
         End Try
         Dim conn = db.GetDBMemoryBackupConnection()
+        Try
         db.Prepare_Report()
         Dim cpt() As Computer = db.GetComputer(Nothing, True)
         ' Software ids are probed from 1 to the row count. If the count query fails, app_num stays
@@ -202,15 +214,17 @@ Partial Module listener
                 End If
             End If
         Next
-        ' The backup connection is closed before the collected rows are written.
-        db.CloseConnection(conn)
+        Finally
+            ' The backup connection is closed before the collected rows are written.
+            db.CloseConnection(conn)
+        End Try
         db.AddDashboardIfNotExists(dashboard_table)
         Return installed_software
     End Function
     Private Sub tick(ByVal sender As System.Object, ByVal e As System.Timers.ElapsedEventArgs)
-        If Not db_occupato Then
+        If TryOccupyDb() Then
             Console.WriteLine(Now & ml.schedule_start)
-            db_occupato = True
+            Try
             If config Is Nothing Then
                 config = dbpw.GetConfig
                 If (config.MSSqlIstance.ToString.Length > 0 And config.SQLUser.Length > 0) Then
@@ -260,13 +274,10 @@ Partial Module listener
                                 Logger.Log(ErrorLevel.NOTICE, ml.report_done, 0)
                             Catch ex As Exception
                                 Console.WriteLine(Now & ml.report_failed)
-                                db_occupato = False
                                 Logger.Log(ErrorLevel.NOTICE, ml.report_upd_err, 0)
                             End Try
-                            db_occupato = False
                         Catch ex As Exception
                             Logger.Log(ErrorLevel.ERR, ml.Starting & import_exe, 0)
-                            db_occupato = False
                             Logger.Log(ErrorLevel.NOTICE, ml.report_upd_err, 0)
                         End Try
                     End If
@@ -298,7 +309,9 @@ Partial Module listener
                     End If
                 End If
             Next
-            db_occupato = False
+            Finally
+                db_occupato = False
+            End Try
         Else
             Logger.Log(ErrorLevel.ERR, ml.schedule_db_busy, 0)
             Console.WriteLine(Now & ml.schedule_skipped)
