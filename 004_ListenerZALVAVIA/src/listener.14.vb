@@ -18,8 +18,7 @@ Imports System.Net.Mail
 Partial Module listener
 
     Public Sub esegui_queue()
-        If db_occupato = False And poller_occupato = False Then
-            db_occupato = True
+        If poller_occupato = False AndAlso TryOccupyDb() Then
             poller_occupato = True
             While queueOBJList.Count > 0
                 Try
@@ -85,6 +84,7 @@ Partial Module listener
                                 Logger.Log(Logger.ErrorLevel.Critical, String.Format(Now & " non posso inserire nuovi computer: limite licenze raggiunto"), 0)
 
                                 db_occupato = False
+                                poller_occupato = False
 
                                 Exit Sub
                             End If
@@ -101,7 +101,7 @@ Partial Module listener
                     audit_antivirus = db.GetTabVar(ENABLE_AUDIT_AV, elimina, Nothing, Nothing, TABLE.EMPTY)
                     antivirus_versione = db.GetTabVar(ENABLE_AUDIT_AV, enable_version, Nothing, Nothing, TABLE.EMPTY)
                     'Attivato su richiesta solo se è presente e attivato solo Avira
-                    If listaAV.Count > 0 And List_antivirus.Count > 0 And antivirus_versione.Count > 0 Then
+                    If listaAV.Count > 0 And List_antivirus.Count > 0 And antivirus_versione.Count > 0 And audit_antivirus.Count > 0 Then
                         If audit_antivirus(0).Value = enable Then
 
                             For Each antivir As Antivirus In listantivirus
@@ -147,6 +147,8 @@ Partial Module listener
                                                    oWmi.PurchaseDate, Computer.Warranty, Computer.BIOSManufacturer, Computer.BIOSVersion, Computer.BIOSDate, 0, 0)
                     Device.UpTime = Computer.UpTime
                     If Not db.AddComputer(Device, listantivirus, data, IenumUser) Then
+                        db_occupato = False
+                        poller_occupato = False
 
                         Exit Sub
                     End If
@@ -237,7 +239,7 @@ Partial Module listener
                     If ListaEventi.Count > 0 Then
                         For Each evento_salvato As Evento In db.GetEvento(sqlevento, Nothing, 0, 0, 100)
                             cr_pippa = AES.AES_Decrypt(evento_salvato.Datepc, pippa)
-                            data = CInt(cr_pippa)
+                            Dim data_evento As Integer = CInt(cr_pippa)
                             Dim data_r = ManagementDate.DateTimeToEpoch(datamin)
                             SavedEvento.Add(evento_salvato)
                         Next
@@ -279,7 +281,8 @@ Partial Module listener
                                     db.FastSecurityWrite(cr_sed)
                                 End If
                             Catch ex As Exception
-                                ConsoleLog(Now & " partita vuota")
+                                ConsoleLog(Now & " " & ex.ToString)
+                                Logger.Log(Logger.ErrorLevel.Error, ex.Message, 0)
                             End Try
 
 
@@ -294,6 +297,7 @@ Partial Module listener
 
                                     solrivio_cp = Nothing
                                     Console.WriteLine(" errore di conversione evento")
+                                    Continue For
 
                                 End Try
                                 Dim doubleevento As Object = 0
@@ -338,7 +342,8 @@ Partial Module listener
                                     db.FastSecurityWrite(cr_sed)
                                 End If
                             Catch ex As Exception
-                                Console.WriteLine(Now & " partita vuota")
+                                ConsoleLog(Now & " " & ex.ToString)
+                                Logger.Log(Logger.ErrorLevel.Error, ex.Message, 0)
                             End Try
 
                         End If
@@ -437,13 +442,10 @@ Partial Module listener
                                 Catch ex As Exception
                                     Console.WriteLine(Now & " Errore durante l elaborazione dei report " & ex.Message, 203)
 
-                                    db_occupato = False
-
                                 End Try
                             Catch ex As Exception
 
                                 Logger.Log(Logger.ErrorLevel.Critical, conn(impossibile_iniziare_download) & parziale, 208)
-                                db_occupato = False
                             End Try
                         End If
                         If task.frequency = conn(tempo_dalle_alle_settimane) Then
@@ -465,14 +467,13 @@ Partial Module listener
 
 
                                 Catch ex As Exception
-                                    db_occupato = False
                                     Logger.Log(Logger.ErrorLevel.Critical, conn(impossibile_iniziare_download) & dest, 208)
                                 End Try
                             End If
                         End If
                         If task.frequency = conn(ogni_mese) Then
 
-                            If task.day = Now.Day And task.hour = Now.Hour And task.minute = Now.Minute Then
+                            If task.day = Now.Day And check_time > date_prepolling_free And check_time < Now Then
                                 Dim dir_to_find As String = conn(files)
                                 Dim parziale As String = conn(verso) & AppDomain.CurrentDomain.BaseDirectory & dir_to_find & conn(verso)
 
@@ -487,7 +488,6 @@ Partial Module listener
                                     Console.WriteLine(Now & " eseguo " & task.destination & conn(tabulazione) & type_task & conn(tabulazione) & task.Id)
 
                                 Catch ex As Exception
-                                    db_occupato = False
                                     Logger.Log(Logger.ErrorLevel.Critical, conn(impossibile_iniziare_download) & parziale, 208)
                                 End Try
                             End If
@@ -495,15 +495,9 @@ Partial Module listener
                     Next
                     Logger.Log(Logger.ErrorLevel.Information, conn(esecuzione_POLLING_terminata_con_successo), 209)
                     date_prepolling_free = Now
-                    db_occupato = False
-                    db_occupato = False
-                    poller_occupato = False
 
                 Catch ex As Exception
                     Console.WriteLine(Now & conn(errore_worker) & ex.ToString)
-
-                    db_occupato = False
-                    poller_occupato = False
                 End Try
 
             End While
