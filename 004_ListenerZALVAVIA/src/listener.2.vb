@@ -236,10 +236,6 @@ Partial Module listener
                     db.AddNetwork(idpcagg, s.Name, s.Enabled, s.DHCPEnabled, s.IPAddress, s.IPSubnet, s.DefaultIPGateway, s.DNS, s.MACAddress, date_instant)
                 Next
 
-                For Each s As DataType.Startup In startups
-                    db.AddStartup(idpcagg, s.Name, s.Caption, s.Description, s.Command, s.Location, s.User, date_instant)
-                Next
-
                 If Not localUsers Is Nothing Then
                     For Each s As DataType.ZALVAVIAUser In localUsers
                         db.AddUser(idpcagg, s.Username, s.Domain, s.DomainRole, s.IP, date_instant, s.LastPasswdSet, s.Enabled)
@@ -319,6 +315,7 @@ Partial Module listener
                             NewValueSecurity = Nothing
                             evento = Nothing
                             ConsoleLog(cKeys.text0171)
+                            Continue For
                         End Try
 
 
