@@ -129,19 +129,19 @@ Partial Module listener
                 Case AlertQueryText.HigherOperator()
                     '-- Higher
 
-                    If (Computer.PhisycalMemory > value) Then status = True
+                    If (Val(Computer.PhisycalMemory) > Val(value)) Then status = True
                 Case AlertQueryText.EqualHigherOperator()
                     '-- Equal Higher
 
-                    If (Computer.PhisycalMemory >= value) Then status = True
+                    If (Val(Computer.PhisycalMemory) >= Val(value)) Then status = True
                 Case AlertQueryText.LowerOperator()
                     '-- Majors
 
-                    If (Computer.PhisycalMemory < value) Then status = True
+                    If (Val(Computer.PhisycalMemory) < Val(value)) Then status = True
                 Case AlertQueryText.EqualLowerOperator()
                     '-- Equal Majors
 
-                    If (Computer.PhisycalMemory <= value) Then status = True
+                    If (Val(Computer.PhisycalMemory) <= Val(value)) Then status = True
                 Case AlertQueryText.EqualOperator()
                     '-- Equal
 
@@ -177,9 +177,9 @@ Partial Module listener
                     status = True
                 Case AlertQueryText.LikeOperator()
                     '-- Begin
-                    Dim varFilter As String = value.Replace(AlertQueryText.WildcardSymbol(), AlertQueryText.EmptyText())
-                    If ((value.StartsWith(AlertQueryText.WildcardSymbol())) AndAlso (Computer.WinFirewall.EndsWith(varFilter))) Then status = True
-                    If ((value.EndsWith(AlertQueryText.WildcardSymbol())) AndAlso (Computer.WinFirewall.StartsWith(varFilter))) Then status = True
+                    Dim varFilter As String = value.ToUpper().Replace(AlertQueryText.WildcardSymbol(), AlertQueryText.EmptyText())
+                    If ((value.StartsWith(AlertQueryText.WildcardSymbol())) AndAlso (Computer.WinFirewall.ToUpper().EndsWith(varFilter))) Then status = True
+                    If ((value.EndsWith(AlertQueryText.WildcardSymbol())) AndAlso (Computer.WinFirewall.ToUpper().StartsWith(varFilter))) Then status = True
             End Select
         End If
         '--------Verificao antivirus BASE----------'
