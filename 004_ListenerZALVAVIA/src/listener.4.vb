@@ -52,8 +52,9 @@ Partial Module listener
             'Senza questo mi ritrovo di averne diversi e non saprei quale scegliere
             For Each name_Al_Act As String In list_alert_enabled
                 Dim list_alert_act As New List(Of TabVar)
-                list_alert_act = db.GetTabVar(GlobalString.AlertPrefixTab + Computer.ComputerName, email, Nothing, Nothing, GlobalString.empty)
+                list_alert_act = db.GetTabVar(GlobalString.AlertPrefixTab + Computer.ComputerName, name_Al_Act, Nothing, Nothing, GlobalString.empty)
                 Dim n_bc As Integer = 0
+                Dim limite_raggiunto As Boolean = False
                 ' From here email holds the alert name, not an address. It keys the counter, the
                 ' notification record and the mail subject, while actual_email holds the
                 ' recipient.
@@ -68,8 +69,8 @@ Partial Module listener
                     End If
                     'Questo controllo serve per capire se ho ragguinto o no il numero di occorrenze minime prima di mandare
                     'la mail
-                    If Not Al.Enabled Or actual_occurence >= Al.Recurrence And list_alert_act.Count > 0 Then
-                        Da_Alertare = False
+                    If Al.Name = name_Al_Act And (Not CBool(Al.Enabled) Or actual_occurence >= Al.Recurrence And list_alert_act.Count > 0) Then
+                        limite_raggiunto = True
                     End If
 
                     If Al.Name = name_Al_Act Then
@@ -348,7 +349,7 @@ Partial Module listener
                                 Else
                                     'In questo caso avrei diversi OR all'interno della condizione
 
-                                    If Not Da_Alertare Or monitor Then
+                                    If Da_Alertare Or monitor Then
                                         Da_Alertare = True
                                     End If
 
@@ -356,14 +357,15 @@ Partial Module listener
                             End If
                         End If
                     End If
-                    ' n_bc counts every entry of AlertList, matching or not. So the seeding
-                    ' branches (n_bc = 0) run only when the first entry of AlertList carries this
-                    ' alert name.
-                    n_bc += 1
+                    ' n_bc counts only the entries of AlertList that carry this alert name, so the
+                    ' seeding branches (n_bc = 0) run on the first rule of this alert.
+                    If Al.Name = name_Al_Act Then
+                        n_bc += 1
+                    End If
                 Next
                 Dim List_Find As List(Of TabVar) = db.GetTabVar(GlobalString.AlertNotification, id_computer, email + GlobalString.underscore + Sw.Id_Software.ToString, Nothing, GlobalString.empty)
 
-                If Da_Alertare And calc_modulo Then
+                If Da_Alertare And calc_modulo And Not limite_raggiunto Then
                     Console.WriteLine(Now & " - Congratulation you have an Open Alert : " & email)
                     Dim description_notification As String = GlobalString.empty
                     For Each Alert1 In AlertList
