@@ -71,17 +71,16 @@ Partial Module listener
                                 ElseIf verifica Then
                                     If (a.Concatenation = OrClause) Then
                                         If verifica Then
-                                            If verifica_query Then
+                                            If Not verifica_query Then
                                                 verifica_query = True
                                             End If
                                             verifica_concat = True
                                         End If
                                     Else
-                                        verifica_query = True
                                         verifica_concat = True
                                     End If
                                 Else
-                                    verifica_query = False
+                                    If a.Concatenation <> OrClause Then verifica_query = False
                                     verifica_concat = False
                                 End If
                             End If
@@ -113,7 +112,7 @@ Partial Module listener
                                             test = True
                                         End If
                                     Case WildCardNotBetween
-                                        If Row.Caption.ToUpper = valoredefault.ToUpper Then
+                                        If Not Row.Name.ToUpper = valoredefault.ToUpper Then
                                             test = True
                                         End If
                                     Case WildCardStart
@@ -284,19 +283,20 @@ Partial Module listener
                             email = a.Email
                             If aa = 0 Then
                                 verifica_query = test
+                                verifica_concat = True
                             Else
                                 If (a.Concatenation = OrClause) Then
                                     If (verifica_query = False And test = True) Then
-                                        verifica_query = False
+                                        verifica_query = True
                                         verifica_concat = False
                                     End If
                                     If (verifica_query = True And test = False) Then
-                                        verifica_query = False
+                                        verifica_query = True
                                         verifica_concat = False
                                     End If
                                 Else
-                                    If (verifica_query = False Or test = True) Then
-                                        verifica_query = True
+                                    If (verifica_query = True And test = False) Then
+                                        verifica_query = False
                                         verifica_concat = True
                                     End If
                                 End If
