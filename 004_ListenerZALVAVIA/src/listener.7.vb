@@ -71,11 +71,11 @@ Partial Module listener
                     If TabVarList.Count > 0 Then
                         counter = TabVarList.Item(0).Value
                     End If
-                    ' This runs for every rule in AlertList, not only the rows named Alert. Any
+                    ' This runs only for the rule rows named Alert. Any
                     ' disabled rule, or a stored counter at or above a rule's Recurrence, clears
                     ' the result merged so far. With no counter record, counter stays 0 and only
                     ' the Enabled test applies.
-                    If (Not alt.Enabled) Or (counter >= alt.Recurrence And TabVarList.Count > 0) Then
+                    If alt.Name = Alert And ((Not CBool(alt.Enabled)) Or (counter >= alt.Recurrence And TabVarList.Count > 0)) Then
                         trovato_concatenazione_and = False
                     End If
 
@@ -151,9 +151,10 @@ Partial Module listener
 
                                     Case ListenerTexts.OpNotLike()
                                         Dim config_contains As String = valore.ToUpper.Replace(ListenerTexts.Wildcard(), ListenerTexts.EmptyText())
-                                        If ((valore.StartsWith(ListenerTexts.Wildcard()) = False) AndAlso ev.IdEvent.ToUpper.EndsWith(config_contains)) Then trovato_campo = True
-                                        If ((valore.ToUpper.EndsWith(ListenerTexts.Wildcard()) = False) AndAlso ev.IdEvent.ToUpper.StartsWith(config_contains)) Then trovato_campo = True
-                                        If ((valore.Contains(ListenerTexts.Wildcard()) = False) AndAlso ev.IdEvent.ToUpper <> config_contains) Then trovato_campo = True
+                                        trovato_campo = True
+                                        If (valore.StartsWith(ListenerTexts.Wildcard()) AndAlso ev.IdEvent.ToUpper.EndsWith(config_contains)) Then trovato_campo = False
+                                        If (valore.ToUpper.EndsWith(ListenerTexts.Wildcard()) AndAlso ev.IdEvent.ToUpper.StartsWith(config_contains)) Then trovato_campo = False
+                                        If ((valore.Contains(ListenerTexts.Wildcard()) = False) AndAlso ev.IdEvent.ToUpper = config_contains) Then trovato_campo = False
 
                                 End Select
 
@@ -202,9 +203,10 @@ Partial Module listener
 
                                     Case ListenerTexts.OpNotLike()
                                         Dim config_contains As String = valore.ToUpper.Replace(ListenerTexts.Wildcard(), ListenerTexts.EmptyText())
-                                        If ((valore.StartsWith(ListenerTexts.Wildcard()) = False) AndAlso ev.Type.ToUpper.EndsWith(config_contains)) Then trovato_campo = True
-                                        If ((valore.ToUpper.EndsWith(ListenerTexts.Wildcard()) = False) AndAlso ev.Type.ToUpper.StartsWith(config_contains)) Then trovato_campo = True
-                                        If ((valore.Contains(ListenerTexts.Wildcard()) = False) AndAlso ev.Type.ToUpper <> config_contains) Then trovato_campo = True
+                                        trovato_campo = True
+                                        If (valore.StartsWith(ListenerTexts.Wildcard()) AndAlso ev.Type.ToUpper.EndsWith(config_contains)) Then trovato_campo = False
+                                        If (valore.ToUpper.EndsWith(ListenerTexts.Wildcard()) AndAlso ev.Type.ToUpper.StartsWith(config_contains)) Then trovato_campo = False
+                                        If ((valore.Contains(ListenerTexts.Wildcard()) = False) AndAlso ev.Type.ToUpper = config_contains) Then trovato_campo = False
 
                                 End Select
 
@@ -238,9 +240,10 @@ Partial Module listener
 
                                     Case ListenerTexts.OpNotLike()
                                         Dim config_contains As String = valore.ToUpper.Replace(ListenerTexts.Wildcard(), ListenerTexts.EmptyText())
-                                        If ((valore.StartsWith(ListenerTexts.Wildcard()) = False) AndAlso ev.Description.ToUpper.EndsWith(config_contains)) Then trovato_campo = True
-                                        If ((valore.ToUpper.EndsWith(ListenerTexts.Wildcard()) = False) AndAlso ev.Description.ToUpper.StartsWith(config_contains)) Then trovato_campo = True
-                                        If ((valore.Contains(ListenerTexts.Wildcard()) = False) AndAlso ev.Description.ToUpper <> config_contains) Then trovato_campo = True
+                                        trovato_campo = True
+                                        If (valore.StartsWith(ListenerTexts.Wildcard()) AndAlso ev.Description.ToUpper.EndsWith(config_contains)) Then trovato_campo = False
+                                        If (valore.ToUpper.EndsWith(ListenerTexts.Wildcard()) AndAlso ev.Description.ToUpper.StartsWith(config_contains)) Then trovato_campo = False
+                                        If ((valore.Contains(ListenerTexts.Wildcard()) = False) AndAlso ev.Description.ToUpper = config_contains) Then trovato_campo = False
 
                                 End Select
 
@@ -269,9 +272,10 @@ Partial Module listener
 
                                     Case ListenerTexts.OpNotLike()
                                         Dim config_contains As String = valore.ToUpper.Replace(ListenerTexts.Wildcard(), ListenerTexts.EmptyText())
-                                        If ((valore.StartsWith(ListenerTexts.Wildcard()) = False) AndAlso ev.UserName.ToUpper.EndsWith(config_contains)) Then trovato_campo = True
-                                        If ((valore.ToUpper.EndsWith(ListenerTexts.Wildcard()) = False) AndAlso ev.UserName.ToUpper.StartsWith(config_contains)) Then trovato_campo = True
-                                        If ((valore.Contains(ListenerTexts.Wildcard()) = False) AndAlso ev.UserName.ToUpper <> config_contains) Then trovato_campo = True
+                                        trovato_campo = True
+                                        If (valore.StartsWith(ListenerTexts.Wildcard()) AndAlso ev.UserName.ToUpper.EndsWith(config_contains)) Then trovato_campo = False
+                                        If (valore.ToUpper.EndsWith(ListenerTexts.Wildcard()) AndAlso ev.UserName.ToUpper.StartsWith(config_contains)) Then trovato_campo = False
+                                        If ((valore.Contains(ListenerTexts.Wildcard()) = False) AndAlso ev.UserName.ToUpper = config_contains) Then trovato_campo = False
 
                                 End Select
 
@@ -300,9 +304,10 @@ Partial Module listener
 
                                     Case ListenerTexts.OpNotLike()
                                         Dim config_contains As String = valore.ToUpper.Replace(ListenerTexts.Wildcard(), ListenerTexts.EmptyText())
-                                        If ((valore.StartsWith(ListenerTexts.Wildcard()) = False) AndAlso ev.Domain.ToUpper.EndsWith(config_contains)) Then trovato_campo = True
-                                        If ((valore.ToUpper.EndsWith(ListenerTexts.Wildcard()) = False) AndAlso ev.Domain.ToUpper.StartsWith(config_contains)) Then trovato_campo = True
-                                        If ((valore.Contains(ListenerTexts.Wildcard()) = False) AndAlso ev.Domain.ToUpper <> config_contains) Then trovato_campo = True
+                                        trovato_campo = True
+                                        If (valore.StartsWith(ListenerTexts.Wildcard()) AndAlso ev.Domain.ToUpper.EndsWith(config_contains)) Then trovato_campo = False
+                                        If (valore.ToUpper.EndsWith(ListenerTexts.Wildcard()) AndAlso ev.Domain.ToUpper.StartsWith(config_contains)) Then trovato_campo = False
+                                        If ((valore.Contains(ListenerTexts.Wildcard()) = False) AndAlso ev.Domain.ToUpper = config_contains) Then trovato_campo = False
 
                                 End Select
 
@@ -332,9 +337,10 @@ Partial Module listener
 
                                     Case ListenerTexts.OpNotLike()
                                         Dim config_contains As String = valore.ToUpper.Replace(ListenerTexts.Wildcard(), ListenerTexts.EmptyText())
-                                        If ((valore.StartsWith(ListenerTexts.Wildcard()) = False) AndAlso ev.Source.ToUpper.EndsWith(config_contains)) Then trovato_campo = True
-                                        If ((valore.ToUpper.EndsWith(ListenerTexts.Wildcard()) = False) AndAlso ev.Source.ToUpper.StartsWith(config_contains)) Then trovato_campo = True
-                                        If ((valore.Contains(ListenerTexts.Wildcard()) = False) AndAlso ev.Source.ToUpper <> config_contains) Then trovato_campo = True
+                                        trovato_campo = True
+                                        If (valore.StartsWith(ListenerTexts.Wildcard()) AndAlso ev.Source.ToUpper.EndsWith(config_contains)) Then trovato_campo = False
+                                        If (valore.ToUpper.EndsWith(ListenerTexts.Wildcard()) AndAlso ev.Source.ToUpper.StartsWith(config_contains)) Then trovato_campo = False
+                                        If ((valore.Contains(ListenerTexts.Wildcard()) = False) AndAlso ev.Source.ToUpper = config_contains) Then trovato_campo = False
 
                                 End Select
 
@@ -343,9 +349,9 @@ Partial Module listener
                             'se si vuole recuperare solo un evento in una determinata posizione (Primo, Secondo...) 
                             If arr(0) = ListenerTexts.FieldPosition() Then
                                 ' count is raised before the comparison, so the first position row
-                                ' evaluated compares 1. With equal and not equal, valore is
-                                ' converted to a number, so non-numeric text throws. The other
-                                ' operators compare count.ToString against valore as strings.
+                                ' evaluated compares 1. With equal, not equal, greater and less, valore is
+                                ' converted to a number, so non-numeric text throws. Like and not
+                                ' like compare count.ToString against valore as strings.
                                 count += 1
                                 Select Case info
                                     Case ListenerTexts.OpEqual()
@@ -355,22 +361,22 @@ Partial Module listener
                                         End If
 
                                     Case ListenerTexts.OpGreater()
-                                        If count.ToString > valore Then
+                                        If count > CDbl(valore) Then
                                             trovato_campo = True
                                         End If
 
                                     Case ListenerTexts.OpGreaterOrEqual()
-                                        If count.ToString >= valore Then
+                                        If count >= CDbl(valore) Then
                                             trovato_campo = True
                                         End If
 
                                     Case ListenerTexts.OpLess()
-                                        If count.ToString < valore Then
+                                        If count < CDbl(valore) Then
                                             trovato_campo = True
                                         End If
 
                                     Case ListenerTexts.OpLessOrEqual()
-                                        If count.ToString <= valore Then
+                                        If count <= CDbl(valore) Then
                                             trovato_campo = True
                                         End If
 
@@ -383,14 +389,15 @@ Partial Module listener
                                     Case ListenerTexts.OpLike()
                                         Dim config_contains As String = valore.ToUpper.Replace(ListenerTexts.Wildcard(), ListenerTexts.EmptyText())
                                         If (valore.StartsWith(ListenerTexts.Wildcard()) AndAlso count.ToString.EndsWith(config_contains)) Then trovato_campo = True
-                                        If ((count.ToString.EndsWith(ListenerTexts.Wildcard())) AndAlso (count.ToString.StartsWith(config_contains))) Then trovato_campo = True
-                                        If ((count.ToString.Contains(ListenerTexts.Wildcard()) = False) AndAlso (count.ToString = config_contains)) Then trovato_campo = True
+                                        If ((valore.EndsWith(ListenerTexts.Wildcard())) AndAlso (count.ToString.StartsWith(config_contains))) Then trovato_campo = True
+                                        If ((valore.Contains(ListenerTexts.Wildcard()) = False) AndAlso (count.ToString = config_contains)) Then trovato_campo = True
 
                                     Case ListenerTexts.OpNotLike()
                                         Dim config_contains As String = valore.ToUpper.Replace(ListenerTexts.Wildcard(), ListenerTexts.EmptyText())
-                                        If ((count.ToString.StartsWith(ListenerTexts.Wildcard()) = False) AndAlso count.ToString.EndsWith(config_contains)) Then trovato_campo = True
-                                        If ((count.ToString.EndsWith(ListenerTexts.Wildcard()) = False) AndAlso count.ToString.StartsWith(config_contains)) Then trovato_campo = True
-                                        If ((count.ToString.Contains(ListenerTexts.Wildcard()) = False) AndAlso count.ToString.ToUpper <> config_contains) Then trovato_campo = True
+                                        trovato_campo = True
+                                        If (valore.StartsWith(ListenerTexts.Wildcard()) AndAlso count.ToString.EndsWith(config_contains)) Then trovato_campo = False
+                                        If (valore.EndsWith(ListenerTexts.Wildcard()) AndAlso count.ToString.StartsWith(config_contains)) Then trovato_campo = False
+                                        If ((valore.Contains(ListenerTexts.Wildcard()) = False) AndAlso count.ToString = config_contains) Then trovato_campo = False
 
                                 End Select
 
@@ -408,6 +415,7 @@ Partial Module listener
                             ' false row leaves it unchanged.
                             If count_recovery = 0 Then
                                 trovato_concatenazione_and = trovato_campo
+                                trovato_concatenazione_or = True
                             Else
                                 If alt.Concatenation = ListenerTexts.ConcatenationAnd() Then
                                     If trovato_concatenazione_and = False And trovato_campo = True Then
