@@ -72,6 +72,7 @@ Partial Module listener
                                 str = da.dg.bA & Computer.ComputerName & da.dg.ba & AlertName & da.dg.bB & Query & da.dg.bb & db.Get_Last_User_Used_a_Computer(c)
                                 Send_Mail(Alert_.Email, da.dg.bC & AlertName, str)
                                 db.RemoveTabVar(da.dg.A(), c, AlertName)
+                                Exit For
                             End If
                         End If
                     Next
@@ -82,11 +83,12 @@ Partial Module listener
                         If s.Count = 2 Then
                             ListaIdEseguiti.Add(s(1))
                             If Sent <= Alert_.Recurrence Then
-                                If listTabQ.Count > 0 Then
+                                If listTabQ.Count > 0 OrElse Sent > 0 Then
                                     db.UpdateTabVar(da.dg.bn() & Computer.ComputerName, AlertName, Sent + 1, da.dg.A)
                                 Else
                                     db.AddTabVar(da.dg.bn() & Computer.ComputerName, AlertName, 1)
                                 End If
+                                Sent += 1
                                 Dim str As String = da.dg.A()
                                 If Not Query.Contains(da.dg.bX) Then
                                     str = da.dg.bQ & Computer.ComputerName & da.dg.bB & Query & da.dg.bx & db.Get_Last_User_Used_a_Computer(c)
