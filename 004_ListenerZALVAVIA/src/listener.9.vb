@@ -47,6 +47,7 @@ Partial Module listener
                 Dim ind As Integer = 0
                 AlertName = v
                 num_state_call_result = False
+                Dim limite_raggiunto As Boolean = False
 
                 ' The notification counter is keyed by computer name and alert name, so all disks
                 ' of the computer share it. When no row exists, val below stays 0.
@@ -56,11 +57,10 @@ Partial Module listener
                     If lista_call.Count > 0 Then val = lista_call(0).Value
 
                     ' And binds tighter than Or, so this reads: the alert is disabled, or a
-                    ' counter row exists and its value has reached Recurrence. It runs for every
-                    ' alert in AlertList before the name filter, so an entry later in the list can
-                    ' clear a result already set for this name.
-                    If a.Enabled = False Or val >= a.Recurrence And lista_call.Count > 0 Then
-                        DeviceToSend = False
+                    ' counter row exists and its value has reached Recurrence. It applies only to
+                    ' the alerts of this name and holds back the alert mail of this cycle.
+                    If a.Name = v And (a.Enabled = False Or val >= a.Recurrence And lista_call.Count > 0) Then
+                        limite_raggiunto = True
                     End If
 
 
@@ -84,6 +84,7 @@ Partial Module listener
                             Value = Value.Remove(0, 1)
                             Value = Value.Remove(Value.Length - 1)
                             num_state_call_result = True
+                            DeviceToSendRecover = True
 
                             If ls(0) = ITAssetTool.Label.Label_Descrizione Then
                                 Select Case op
@@ -143,19 +144,19 @@ Partial Module listener
                                             outalert = True
                                         End If
                                     Case ITAssetTool.Function.Maggiore
-                                        If d.Size > Value Then
+                                        If CDbl(d.Size) > CDbl(Value) Then
                                             outalert = True
                                         End If
                                     Case ITAssetTool.Function.Maggiore_uguale
-                                        If d.Size >= Value Then
+                                        If CDbl(d.Size) >= CDbl(Value) Then
                                             outalert = True
                                         End If
                                     Case ITAssetTool.Function.Minore_uguale
-                                        If d.Size <= Value Then
+                                        If CDbl(d.Size) <= CDbl(Value) Then
                                             outalert = True
                                         End If
                                     Case ITAssetTool.Function.Minore
-                                        If d.Size < Value Then
+                                        If CDbl(d.Size) < CDbl(Value) Then
                                             outalert = True
 
                                         End If
@@ -206,19 +207,19 @@ Partial Module listener
                                             outalert = True
                                         End If
                                     Case ITAssetTool.Function.Maggiore
-                                        If d.Free > Value Then
+                                        If CDbl(d.Free) > CDbl(Value) Then
                                             outalert = True
                                         End If
                                     Case ITAssetTool.Function.Maggiore_uguale
-                                        If d.Free >= Value Then
+                                        If CDbl(d.Free) >= CDbl(Value) Then
                                             outalert = True
                                         End If
                                     Case ITAssetTool.Function.Minore_uguale
-                                        If d.Free <= Value Then
+                                        If CDbl(d.Free) <= CDbl(Value) Then
                                             outalert = True
                                         End If
                                     Case ITAssetTool.Function.Minore
-                                        If d.Free < Value Then
+                                        If CDbl(d.Free) < CDbl(Value) Then
                                             outalert = True
                                         End If
                                     Case ITAssetTool.Function.Inizia_por
@@ -308,7 +309,7 @@ Partial Module listener
                                         DeviceToSend = False
                                     End If
                                 Else
-                                    If DeviceToSend = False Or outalert = True Then
+                                    If outalert = True Then
                                         DeviceToSend = True
                                     End If
                                 End If
@@ -321,9 +322,8 @@ Partial Module listener
                                 DeviceToSend = AlertToSend
                             Else
                                 If AlertToSend Then
-                                    ' Only this branch sets DeviceToSendRecover, and only from the
-                                    ' second rule of a name onward. A recovery notice needs such a
-                                    ' rule after the first one.
+                                    ' This branch sets DeviceToSendRecover only from the second
+                                    ' rule of a name onward. Free-space rules also set it.
                                     If a.Concatenation = ITAssetTool.Alert.Concat.And_Concat Then
                                         If DeviceToSend And AlertToSend Then
                                             DeviceToSend = True
@@ -350,7 +350,7 @@ Partial Module listener
 
                 ' An alert mail is sent on every cycle in which the combined result is true. The
                 ' address comes from the last rule of this name that was evaluated.
-                If DeviceToSend And num_state_call_result Then
+                If DeviceToSend And num_state_call_result And Not limite_raggiunto Then
                     Console.WriteLine(Now & ITAssetTool.Log.AlertDiskSend & AlertName)
                     mailtext = ""
                     ' The mail lists every rule of the name in AlertList order, each prefixed by
