@@ -80,7 +80,7 @@ Partial Module listener
                 Next
             End Using
         Catch ex As Exception
-
+            ConsoleLog(AppText.SearchErrorPrefix() & SearchDomain & AppText.SearchErrorSeparator() & ex.Message.ToString())
         End Try
 
         'se non trova nulla prova la ricerca come "campo" di OU esempio OU=DMZ,DC=ente,DC=regione,DC=local
@@ -248,7 +248,7 @@ Partial Module listener
                 Dim generic_antivirus As New List(Of TabVar)
                 generic_antivirus = db.GetTabVar(AppText.AntivirusVarSection(), AppText.GenericAntivirusField())
 
-                If antivirusList.Count > 0 And AntiList.Count > 0 And generic_antivirus.Count > 0 Then
+                If antivirusList.Count > 0 And AntiList.Count > 0 And generic_antivirus.Count > 0 And antivirus_siem.Count > 0 Then
                     If antivirus_siem(0).Value = AppText.FlagTrue() AndAlso antivirusList(0).Name = AntiList(0) Then
                         antivirusList.Clear()
 
@@ -571,6 +571,7 @@ Partial Module listener
                                 EventDecript = Nothing
                                 EventCript = Nothing
                                 ConsoleLog(AppText.DecryptError())
+                                Continue For
                             End Try
 
 
@@ -727,7 +728,7 @@ Partial Module listener
 
                     End If
                     If tc.frequency = AppText.FrequencyMonthly() Then
-                        If tc.day = Now.Day And tc.hour = Now.Hour And tc.minute = Now.Minute Then
+                        If tc.day = Now.Day And scheduleTimer > date_prepolling And scheduleTimer < Now Then
                             Dim argument21 = AppText.ReportExecutable()
                             Dim messageLog1 = AppText.PathQuote() & AppDomain.CurrentDomain.BaseDirectory & argument21 & AppText.PathQuote()
                             Logger.Log(Logger.ErrorLevel.Notice, messageLog1 & AppText.ArgumentSeparator() & tc.destination & AppText.ArgumentSeparator() & action, 206)
@@ -775,6 +776,7 @@ Partial Module listener
                 End If
             End If
             giornoAlert = Now.Day
+            Dim MesePrecedente = MeseAlert
             MeseAlert = Now.Month
             db_occupato = False
 
@@ -783,8 +785,7 @@ Partial Module listener
 
                 'start script
                 Dim resultScript As New List(Of TabVar)
-                If db_occupato = False Then
-                    db_occupato = True
+                If TryOccupyDb() Then
                     resultScript = db.GetTabVar(AppText.ScriptVarSection())
                     If resultScript.Count > 0 Then
                         Dim argument21 = AppText.SyslogExecutable()
@@ -822,7 +823,7 @@ Partial Module listener
                     db.PurgeTabVarAlert(AppText.NoValue(), AppText.NoValue(), alr.Name)
                 End If
 
-                Dim Go As Boolean = MeseAlert <> Now.Month And Trim(alr.Reset) = AppText.ResetMonthly()
+                Dim Go As Boolean = MesePrecedente <> Now.Month And Trim(alr.Reset) = AppText.ResetMonthly()
                 If Go And Now.Day = 1 And Now.Hour < 2 Then
                     db.PurgeTabVarAlert(AppText.NoValue(), AppText.NoValue(), alr.Name)
                 End If
