@@ -185,7 +185,7 @@ Module Syslog
         Dim lst_pass As List(Of TabVar) = db.GetTabVar(ai.aj.n(), ai.aj.o(), Nothing, Nothing, ai.aj.a())
 
         If lst_user.Count > 0 And lst_pass.Count > 0 Then
-            Console.WriteLine(ai.aj.P() & lst_user(0).Value & ai.aj.p() & lst_pass(0).Value)
+            Console.WriteLine(ai.aj.P() & "****" & ai.aj.p() & "****")
         End If
 
         Dim SyslogPort As List(Of TabVar) = New List(Of TabVar)
