@@ -739,7 +739,7 @@ Partial Public Class ComputerDataGrid
                     FormServer.Instance.TextBox1.Text = FormServer.Instance.computer
                 End If
 
-                If e.ColumnIndex = MassiveApprovedSoftwareColumnIndex Then
+                If e.ColumnIndex = MassiveApprovedSoftwareColumnIndex AndAlso e.RowIndex >= 0 Then
                     If FormServer.AES.AES_Decrypt(LoginForm.role, FormServer.pippa) = Texts.RestrictedRole Then
                         MsgBox(Texts.NotAdminMessage, MsgBoxStyle.OkOnly, Texts.WarningCaption)
                         Exit Sub
@@ -778,7 +778,7 @@ Partial Public Class ComputerDataGrid
                     End If
                 End If
 
-                If e.ColumnIndex = EnableColumnIndex Then
+                If e.ColumnIndex = EnableColumnIndex AndAlso e.RowIndex >= 0 Then
                     If CurrentCell.Value.ToString <> Texts.FlagTextA And CurrentCell.Value.ToString <> Texts.FlagTextB Then
                         Exit Sub
                     End If
