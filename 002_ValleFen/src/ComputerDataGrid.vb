@@ -821,7 +821,7 @@ Partial Public Class ComputerDataGrid
 
             End If
 
-            If e.ColumnIndex = MassiveApprovedSoftwareColumnIndex Then
+            If e.ColumnIndex = MassiveApprovedSoftwareColumnIndex AndAlso e.RowIndex >= 0 Then
                 If FormServer.AES.AES_Decrypt(LoginForm.role, FormServer.pippa) = sola_lettura Then
                     MsgBox(no_user_role, MsgBoxStyle.OkOnly, Attenzione)
                     Return
@@ -865,7 +865,7 @@ Partial Public Class ComputerDataGrid
             End If
 
 
-            If e.ColumnIndex = EnableColumnIndex Then
+            If e.ColumnIndex = EnableColumnIndex AndAlso e.RowIndex >= 0 Then
                 If CurrentCell.Value.ToString <> _enable Then
                     If CurrentCell.Value.ToString <> _disable Then
                         Return
