@@ -622,7 +622,7 @@ Public Class ReportDataGrid
                         End If
 
 
-                        If e.ColumnIndex = MonitorColumnIndex Then
+                        If e.ColumnIndex = MonitorColumnIndex AndAlso e.RowIndex >= 0 Then
 
 
                             ' A decrypted role equal to "view" may not change monitoring. The
@@ -740,7 +740,7 @@ Public Class ReportDataGrid
                         End If
                         ' In the ungrouped layout the monitor flag sits in column 5. The role
                         ' check and the toggle rule are the same as in the grouped branch.
-                        If e.ColumnIndex = 5 Then
+                        If e.ColumnIndex = 5 AndAlso e.RowIndex >= 0 Then
                             If FormServer.AES.AES_Decrypt(LoginForm.role, FormServer.pippa) = "view" Then
                                 MsgBox("Role insufficient...")
                                 Exit Sub
