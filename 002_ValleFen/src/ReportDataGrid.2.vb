@@ -492,7 +492,7 @@ Public Class ReportDataGrid
                         End If
 
 
-                        If e.ColumnIndex = 6 Then
+                        If e.ColumnIndex = 6 AndAlso e.RowIndex >= 0 Then
                             ' A user whose decrypted role equals DeniedRole gets a message, and
                             ' the handler exits before the monitor flag or last_string_pc_software
                             ' is changed.
