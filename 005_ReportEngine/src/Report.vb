@@ -85,6 +85,7 @@ Public Class Report
                         If config.SSLTSL Then
                             'Use SSL/TSL
                             client.Connect(config.SmtpServer, Int(config.SmtpPort), MailKit.Security.SecureSocketOptions.Auto)
+                            If Not client.IsSecure Then Throw New System.Security.Authentication.AuthenticationException()
                         Else
                             'No SSL required
                             client.Connect(config.SmtpServer, Int(config.SmtpPort), MailKit.Security.SecureSocketOptions.None)
@@ -1281,7 +1282,7 @@ Public Class Report
                     ' both strings to numbers.
                     licenze_disp = StringTable.GetText123() & licenze_acquistate - totale_licenze
                 Else
-                    mult = software.Multiplier
+                    If software.Multiplier <> StringTable.GetText000() Then mult = software.Multiplier
                     totale_licenze = StringTable.GetText123() & warning_Counter
                     licenze_acquistate = StringTable.GetText124()
                     licenze_disp = StringTable.GetText124()
