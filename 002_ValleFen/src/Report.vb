@@ -104,9 +104,9 @@ Public Class Report
                     ' read from the form on every call.
                     client.LocalDomain = FormServer.Instance.TB_Domain.Text
 
-                    ' A checked SSL/TLS box selects SecureSocketOptions.Auto, so MailKit chooses
-                    ' between SSL on connect and STARTTLS based on the port and what the server
-                    ' offers. An unchecked box selects None, a plain connection with no TLS.
+                    ' A checked SSL/TLS box selects SecureSocketOptions.Auto: MailKit chooses SSL on
+                    ' connect or STARTTLS by the port and what the server offers, and a server with
+                    ' neither is refused. An unchecked box selects None, a plain connection with no TLS.
                     Dim ssl As SecureSocketOptions
                     If FormServer.Instance.CB_SSLTSL.Checked Then
                         ssl = SecureSocketOptions.Auto
@@ -118,6 +118,7 @@ Public Class Report
                     ' connection and is handled by the Catch below. A text such as 587.9 is
                     ' floored to 587.
                     client.Connect(FormServer.Instance.TB_SmtpServer.Text, Int(FormServer.Instance.TB_SmtpPort.Text), ssl)
+                    If ssl = SecureSocketOptions.Auto AndAlso Not client.IsSecure Then Throw New System.Security.Authentication.AuthenticationException()
 
                     ' In case of username/password scenario
                     If Not String.IsNullOrEmpty(utente) Then
