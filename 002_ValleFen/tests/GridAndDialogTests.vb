@@ -99,4 +99,24 @@ Public Class GridAndDialogTests
         Assert.Equal(True, grid.Rows(0).Cells(15).Value)
         Assert.Equal("PC-1", fs.DComputerName)
     End Sub
+
+    <Fact>
+    Public Sub Software_grid_leaves_monitoring_alone_on_a_click_on_the_monitor_header()
+        Dim fs = MainWindow("CREATE TABLE Software (Id INTEGER PRIMARY KEY, Name TEXT, Version TEXT, Vendor TEXT, Monitor INTEGER)",
+                            "CREATE TABLE SoftwarePc (Id_Software INTEGER, Id_Computer INTEGER, RegID TEXT, DatePC INTEGER)",
+                            "INSERT INTO Software VALUES (1, 'Editor', '1.0', 'Acme', 0)",
+                            "INSERT INTO SoftwarePc VALUES (1, 7, '12', 1700000000)")
+        SignedInAs(ZALVAVIA_PWX.ToolRoles.Admin.ToString())
+        Dim grid = fs.SoftwareDataGrid1
+        fs.Controls.Add(grid) ' the grid makes its columns when it gets its parent
+        grid.Rows.Add("Editor", "Acme", "1.0", Now, False)
+        grid.CurrentCell = grid.Rows(0).Cells(4)
+        FormServerTests.Invoke(grid, "OnCellClick", New DataGridViewCellEventArgs(4, -1))
+        Using dr = fs.db.QueryReaderStart("SELECT Monitor FROM Software WHERE Id = 1")
+            dr.Read()
+            Assert.Equal(0L, CLng(dr(0)))
+        End Using
+        Assert.Equal(False, grid.Rows(0).Cells(4).Value)
+    End Sub
+
 End Class
