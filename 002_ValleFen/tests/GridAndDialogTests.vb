@@ -119,4 +119,13 @@ Public Class GridAndDialogTests
         Assert.Equal(False, grid.Rows(0).Cells(4).Value)
     End Sub
 
+    <Fact>
+    Public Sub Pc_report_grid_finds_a_closed_port_closed()
+        Dim listener As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        listener.Start()
+        Dim port = CType(listener.LocalEndpoint, Net.IPEndPoint).Port
+        listener.Stop()
+        Dim open = GetType(ReportPCDataGrid).GetMethod("IsPortOpen", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(New ReportPCDataGrid, {"127.0.0.1", port})
+        Assert.False(CBool(open))
+    End Sub
 End Class
