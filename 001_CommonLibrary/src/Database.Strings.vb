@@ -235,7 +235,7 @@ Partial Public Class Database
     Friend Const CONST_SEPARATOR_C_ACTIVE As String = "ACTIVE"
     Friend Const CONST_SEPARATOR_C_DELETABLE As String = "DELETABLE"
     Friend Const CHANGEIT_ENABLED As String = "1"
-    Friend Const FORCE_REMOVED As String = "REMOVED"
+    Friend Const FORCE_REMOVED As String = "0"
     Friend Const RemovedS As String = "-"
     Friend Const MAKE_AA_SOFTWARE_MONITOR_TRUE_START As String = "UPDATE software SET Monitor='"
     Friend Const MAKE_AA_PROCESSS_APPROVED_END As String = "' WHERE Id="
