@@ -249,9 +249,9 @@ Partial Module listener
 
                         result_alert = VerificaAlertComputer(avv, Computer)
                         email = avv.Email
-                        ' A later computer alert that does not match clears both flags whatever
-                        ' its Concatenation. calculate_notice becomes True only when a later alert
-                        ' matches.
+                        ' A later computer alert that does not match clears result_notice under
+                        ' da.dg.Bq, and calculate_notice always. calculate_notice becomes True only
+                        ' when a later alert matches.
                         If countAlertForGroup = 0 Then
                             result_notice = result_alert
                         ElseIf result_alert Then
@@ -270,7 +270,7 @@ Partial Module listener
 
                             End If
                         Else
-                            result_notice = False
+                            If avv.Concatenation = da.dg.Bq Then result_notice = False
                             calculate_notice = False
 
 
