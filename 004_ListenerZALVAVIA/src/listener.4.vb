@@ -60,6 +60,7 @@ Partial Module listener
                 ' recipient.
                 email = name_Al_Act
                 calc_modulo = False
+                Send = False
                 'Ciclo gli alert che ho, il primo di tipo con la cat_Al 1, in base al suo ObjectTM applico
                 'il filtro tra computer o software
                 For Each Al In AlertList
@@ -103,7 +104,7 @@ Partial Module listener
 
                                     Else
                                         Send = False
-                                        Da_Alertare = False
+                                        If Al.Concatenation = GlobalString.ConcatenationAnd Then Da_Alertare = False
                                     End If
                                 End If
 
