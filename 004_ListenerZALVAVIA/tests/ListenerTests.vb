@@ -78,6 +78,15 @@ Public Class AlertTests
             SoftwareRule("old-tools", "Name Start 'Old%'", enabled:=False)})
         Assert.Contains("Open Alert : acme-watch", output)
     End Sub
+
+    ' The repeat counter that limits an alert is the alert's own: another alert's counter at its
+    ' limit does not hold this one back.
+    <Fact>
+    Sub SoftwareAlert_IsSentWhenAnotherAlertsCounterIsAtTheLimit()
+        Dim output = SoftwareAlertOutput(New List(Of Alert) From {SoftwareRule("acme-watch", "Name Start 'Acme%'")},
+                                         "INSERT INTO tabvar (Code, Field, Value) VALUES ('alert_c_PC1', 'old-tools', '5')")
+        Assert.Contains("Open Alert : acme-watch", output)
+    End Sub
 End Class
 
 <Collection("listener")>
