@@ -87,6 +87,15 @@ Public Class AlertTests
                                          "INSERT INTO tabvar (Code, Field, Value) VALUES ('alert_c_PC1', 'old-tools', '5')")
         Assert.Contains("Open Alert : acme-watch", output)
     End Sub
+
+    ' A computer rule joined by OR that does not match leaves the matching software rule's result.
+    <Fact>
+    Sub SoftwareAlert_IsSentWhenAnOrJoinedComputerRuleDoesNotMatch()
+        Dim output = SoftwareAlertOutput(New List(Of Alert) From {
+            SoftwareRule("acme-watch", "Name Start 'Acme%'"),
+            New Alert("Computer", "acme-watch", "Name = 'OTHER-PC'", "ops@test.local", "OR", True, 5, "Daily", False)})
+        Assert.Contains("Open Alert : acme-watch", output)
+    End Sub
 End Class
 
 <Collection("listener")>
