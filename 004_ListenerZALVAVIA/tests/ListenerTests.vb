@@ -213,6 +213,18 @@ Public Class PurgeTests
 
         Assert.False(IO.File.Exists(old))
     End Sub
+
+    ' A connection check that fails (it fires before the database is set up) still frees the busy
+    ' flag, so the next purge or check runs.
+    <Fact>
+    Sub ConnectionCheck_ThatFails_FreesTheBusyFlag()
+        SetField("db", Nothing)
+        SetField("config", NewConfig(25))
+        SetField("db_occupato", False)
+        SetField("ConnectedClientList", New Dictionary(Of Integer, String))
+        Assert.ThrowsAny(Of NullReferenceException)(Sub() Invoke("CheckConnectedTimer_Tick", Nothing, Nothing))
+        Assert.False(CBool(GetField("db_occupato")))
+    End Sub
 End Class
 
 <Collection("listener")>
