@@ -53,7 +53,7 @@ Partial Module listener
                     If (rec.Count > 0) Then
                         tv = rec(0).Value
                     End If
-                    If Not CBool(a.Enabled) Or (tv >= a.Recurrence And rec.Count > 0) Then
+                    If a.Name = avt And (Not CBool(a.Enabled) Or (tv >= a.Recurrence And rec.Count > 0)) Then
                         verifica_query = False
                     End If
                     If a.Name = avt Then
