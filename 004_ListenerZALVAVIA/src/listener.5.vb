@@ -41,6 +41,7 @@ Partial Module listener
                 Dim aa As Integer = 0
                 alert_name = avt
                 ci = False
+                Dim limite_raggiunto As Boolean = False
                 Dim rec As New List(Of TabVar)
                 ' rec holds the repeat counter for this alert name on this computer. The key is
                 ' Conn followed by the computer name. Only the first row is read.
@@ -49,12 +50,12 @@ Partial Module listener
                     Dim tv As Integer = 0
                     ' tv stays 0 when no counter exists, and the check below also requires
                     ' rec.Count > 0. Without a recorded count the Recurrence limit never applies.
-                    ' With Recurrence 3 and a stored count of 3, verifica_query is forced false.
+                    ' With Recurrence 3 and a stored count of 3, the alert mail is held back.
                     If (rec.Count > 0) Then
                         tv = rec(0).Value
                     End If
                     If a.Name = avt And (Not CBool(a.Enabled) Or (tv >= a.Recurrence And rec.Count > 0)) Then
-                        verifica_query = False
+                        limite_raggiunto = True
                     End If
                     If a.Name = avt Then
                         If (Row.Caption = TestComputer And a.Name = TestAlert0) Then
@@ -312,7 +313,7 @@ Partial Module listener
                 Dim list_tab As List(Of TabVar) = db.GetTabVar(LabelServices, id_computer, alert_name & Underscore2 & Row.Caption, Nothing, String.Empty)
                 ' While the condition holds, a mail goes out on every pass. The marker is added
                 ' only once, and repeats are counted in the Conn counter.
-                If verifica_query = True And ci = True Then
+                If verifica_query = True And ci = True And Not limite_raggiunto Then
                     Console.WriteLine(Now & AlertEnabled & alert_name)
                     query = String.Empty
                     ' The rule text for the mail is rebuilt from every rule with this name, in
