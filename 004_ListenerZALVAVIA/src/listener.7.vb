@@ -62,6 +62,7 @@ Partial Module listener
                 Dim count_recovery As Integer = 0
                 CurrentAudit = Alert
                 filtro_type = False
+                Dim limite_raggiunto As Boolean = False
                 Dim TabVarList As New List(Of TabVar)
                 ' This is the counter record for this computer and alert. The Value of its first
                 ' entry is compared against Recurrence below.
@@ -72,11 +73,11 @@ Partial Module listener
                         counter = TabVarList.Item(0).Value
                     End If
                     ' This runs only for the rule rows named Alert. Any
-                    ' disabled rule, or a stored counter at or above a rule's Recurrence, clears
-                    ' the result merged so far. With no counter record, counter stays 0 and only
+                    ' disabled rule, or a stored counter at or above a rule's Recurrence, holds
+                    ' back this alert's mail. With no counter record, counter stays 0 and only
                     ' the Enabled test applies.
                     If alt.Name = Alert And ((Not CBool(alt.Enabled)) Or (counter >= alt.Recurrence And TabVarList.Count > 0)) Then
-                        trovato_concatenazione_and = False
+                        limite_raggiunto = True
                     End If
 
                     If alt.Name = Alert Then
@@ -468,7 +469,7 @@ Partial Module listener
                 ' the computer id.
                 TabVarList_unique = db.GetTabVar(ListenerTexts.AlertedEventKey(), CStr(id_computer), CurrentAudit & ListenerTexts.KeySeparator() & CType(ev, DbRecord).Id, Nothing, ListenerTexts.EmptyText())
                 'se trovato==1 e il log non ha già generato alert, aggiorna/inserisci record in tabvar per il pc corrente e alert corrente e valore del record
-                If trovato_concatenazione_and = True And filtro_type = True Then
+                If trovato_concatenazione_and = True And filtro_type = True And Not limite_raggiunto Then
                     ' This lists every rule row of the alert with its concatenation, object type
                     ' and query, so the mail shows the full criteria.
                     email_content = ListenerTexts.EmptyText()
