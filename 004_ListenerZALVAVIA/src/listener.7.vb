@@ -442,8 +442,8 @@ Partial Module listener
                                 If trovato Then
                                     If alt.Concatenation = ListenerTexts.ConcatenationAnd() Then
                                         ' Under And, a true computer row only confirms a result
-                                        ' that is already true. A false computer row, under either
-                                        ' setting, clears both flags.
+                                        ' that is already true. A false computer row clears both
+                                        ' flags under And only.
                                         If trovato_concatenazione_and And trovato Then
                                             trovato_concatenazione_and = True
                                             trovato_concatenazione_or = True
@@ -452,7 +452,7 @@ Partial Module listener
                                         trovato_concatenazione_and = True
                                         trovato_concatenazione_or = True
                                     End If
-                                Else
+                                ElseIf alt.Concatenation = ListenerTexts.ConcatenationAnd() Then
                                     trovato_concatenazione_and = False
                                     trovato_concatenazione_or = False
                                 End If
