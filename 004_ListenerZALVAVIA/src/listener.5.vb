@@ -32,15 +32,15 @@ Partial Module listener
             Dim query As String = String.Empty
             alert_name = String.Empty
             Dim ci As Boolean = False
-            ' verifica_query and verifica_concat are declared per service row, not per alert name,
-            ' so their values carry from one name into the next. ci and aa are reset for each
-            ' name.
+            ' verifica_query is declared per service row, not per alert name, so its value carries
+            ' from one name into the next. ci, aa and verifica_concat are reset for each name.
             For Each avt As String In lista_servizi_alert
                 ' aa counts the rules of this name handled so far. The first one sets the result
                 ' outright, and later ones are folded in through their Concatenation.
                 Dim aa As Integer = 0
                 alert_name = avt
                 ci = False
+                verifica_concat = False
                 Dim limite_raggiunto As Boolean = False
                 Dim rec As New List(Of TabVar)
                 ' rec holds the repeat counter for this alert name on this computer. The key is
