@@ -96,6 +96,12 @@ Public Class AlertTests
             New Alert("Computer", "acme-watch", "Name = 'OTHER-PC'", "ops@test.local", "OR", True, 5, "Daily", False)})
         Assert.Contains("Open Alert : acme-watch", output)
     End Sub
+
+    ' A memory rule compares amounts: 8192 MB is not more than 10000 MB.
+    <Fact>
+    Sub MemoryRule_ComparesTheAmountsAsNumbers()
+        Assert.False(Invoke("VerificaAlertComputer", Rule("m", "PhisycalMemoryPerc > '10000'"), Pc))
+    End Sub
 End Class
 
 <Collection("listener")>
