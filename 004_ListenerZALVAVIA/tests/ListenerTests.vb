@@ -102,6 +102,16 @@ Public Class AlertTests
     Sub MemoryRule_ComparesTheAmountsAsNumbers()
         Assert.False(Invoke("VerificaAlertComputer", Rule("m", "PhisycalMemoryPerc > '10000'"), Pc))
     End Sub
+
+    ' A disabled rule of another alert does not hold back a computer alert that matches.
+    <Fact>
+    Sub ComputerAlert_IsNotHeldBackByAnotherAlertsDisabledRule()
+        SetField("db", NewDatabase(TempFile("alert-computer.sqlite"), ComputerTable, TabVarTable))
+        SetField("AlertList", New List(Of Alert) From {
+            Rule("vendor-watch", "Manufacturer = 'acme'"),
+            New Alert("Computer", "retired", "Model = 'M9'", "ops@test.local", "", False, 5, "Daily", False)})
+        Assert.True(ReachesTheMail("AlertComputer", New List(Of String) From {"vendor-watch", "retired"}, Pc, 1))
+    End Sub
 End Class
 
 <Collection("listener")>

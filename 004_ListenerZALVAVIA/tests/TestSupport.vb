@@ -31,6 +31,22 @@ Module TestSupport
         End Try
     End Function
 
+    ' Runs an alert routine on its own thread and tells whether it went as far as its mail: there it
+    ' stops at Get_Last_User_Used_a_Computer (a hidden query). A routine that sends nothing goes on to
+    ' Database.GetAlert, whose Catch waits on a message box, so the wait is bounded.
+    Function ReachesTheMail(routine As String, ParamArray args() As Object) As Boolean
+        Dim stopped As Exception = Nothing
+        Dim t As New Threading.Thread(Sub()
+                                          Try
+                                              Invoke(routine, args)
+                                          Catch ex As Exception
+                                              stopped = ex
+                                          End Try
+                                      End Sub) With {.IsBackground = True}
+        t.Start()
+        Return t.Join(30000) AndAlso stopped IsNot Nothing AndAlso stopped.StackTrace.Contains("Get_Last_User_Used_a_Computer")
+    End Function
+
     ' A Database on a SQLite file of the test's own: only what its constructor would have set.
     Function NewDatabase(file As String, ParamArray tables() As String) As Database
         Using c As New SQLiteConnection("Data Source=" & file)
