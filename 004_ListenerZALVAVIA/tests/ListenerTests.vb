@@ -112,6 +112,16 @@ Public Class AlertTests
             New Alert("Computer", "retired", "Model = 'M9'", "ops@test.local", "", False, 5, "Daily", False)})
         Assert.True(ReachesTheMail("AlertComputer", New List(Of String) From {"vendor-watch", "retired"}, Pc, 1))
     End Sub
+
+    ' A free-space rule compares amounts: 5 000 000 000 bytes free is less than 10 000 000 000.
+    <Fact>
+    Sub DiskAlert_ComparesFreeSpaceAsNumbers()
+        SetField("db", NewDatabase(TempFile("alert-disk.sqlite"), ComputerTable, TabVarTable))
+        SetField("AlertList", New List(Of Alert) From {
+            New Alert("Disk", "low-space", "Free < '10000000000'", "ops@test.local", "", True, 5, "Daily", False)})
+        Dim disks As New List(Of Disk) From {New Disk(1, "C:", 20000000000.0, 5000000000.0, 0.0)}
+        Assert.True(ReachesTheMail("AlertDisk", New List(Of String) From {"low-space"}, disks, Pc, 1))
+    End Sub
 End Class
 
 <Collection("listener")>
