@@ -333,7 +333,7 @@ Partial Module listener
                                         DeviceToSend = True
                                         DeviceToSendRecover = True
                                     End If
-                                Else
+                                ElseIf a.Concatenation = ITAssetTool.Alert.Concat.And_Concat Then
                                     DeviceToSend = False
                                     DeviceToSendRecover = False
                                 End If
