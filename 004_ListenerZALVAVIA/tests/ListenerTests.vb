@@ -39,62 +39,40 @@ Public Class AlertTests
 
     Shared ReadOnly AcmeTools As New Software(7, "Acme Tools", "1.0", "Acme", False, "0")
 
-    Shared Function SoftwareRule(name As String, query As String, Optional concatenation As String = "", Optional enabled As Boolean = True) As Alert
-        Return New Alert("Software", name, query, "ops@test.local", concatenation, enabled, 5, "Daily", False)
+    Shared Function SoftwareRule(name As String, query As String, Optional enabled As Boolean = True) As Alert
+        Return New Alert("Software", name, query, "ops@test.local", "", enabled, 5, "Daily", False)
     End Function
 
-    ' Runs AlertSoftware on PC1 with Acme Tools installed and returns what it wrote. An alert that is
-    ' sent writes its "Open Alert" line and then stops at Get_Last_User_Used_a_Computer (a hidden
-    ' query); one that is not sent goes on to the recovery lookup, whose query fails into a message
-    ' box, so the run is left after 20 seconds.
-    Shared Function SoftwareAlertOutput(rules As List(Of Alert), ParamArray tabvarRows() As String) As String
+    ' Runs AlertSoftware on PC1 with Acme Tools installed: tells whether the alert went as far as its mail.
+    Shared Function SoftwareAlertReachesTheMail(rules As List(Of Alert), ParamArray tabvarRows() As String) As Boolean
         SetField("db", NewDatabase(TempFile("alerts.sqlite"), {ComputerTable, TabVarTable}.Concat(tabvarRows).ToArray()))
         SetField("config", NewConfig(25))
         SetField("AlertList", rules)
-        Dim output As New IO.StringWriter
-        Dim console0 = Console.Out
-        Console.SetOut(TextWriter.Synchronized(output))
-        Try
-            Dim run As New Threading.Thread(
-                Sub()
-                    Try
-                        Invoke("AlertSoftware", rules.Select(Function(r) r.Name).Distinct().ToList(), New List(Of Software) From {AcmeTools}, Pc, 1)
-                    Catch ex As Exception ' where the run stops (the hidden query of the last user)
-                    End Try
-                End Sub) With {.IsBackground = True}
-            run.Start()
-            run.Join(20000)
-        Finally
-            Console.SetOut(console0)
-        End Try
-        Return output.ToString()
+        Return ReachesTheMail("AlertSoftware", rules.Select(Function(r) r.Name).Distinct().ToList(), New List(Of Software) From {AcmeTools}, Pc, 1)
     End Function
 
     ' A disabled alert of another name later in the list leaves the alert before it alone.
     <Fact>
     Sub SoftwareAlert_IsSentAlthoughADisabledAlertFollows()
-        Dim output = SoftwareAlertOutput(New List(Of Alert) From {
+        Assert.True(SoftwareAlertReachesTheMail(New List(Of Alert) From {
             SoftwareRule("acme-watch", "Name Start 'Acme%'"),
-            SoftwareRule("old-tools", "Name Start 'Old%'", enabled:=False)})
-        Assert.Contains("Open Alert : acme-watch", output)
+            SoftwareRule("old-tools", "Name Start 'Old%'", enabled:=False)}))
     End Sub
 
     ' The repeat counter that limits an alert is the alert's own: another alert's counter at its
     ' limit does not hold this one back.
     <Fact>
     Sub SoftwareAlert_IsSentWhenAnotherAlertsCounterIsAtTheLimit()
-        Dim output = SoftwareAlertOutput(New List(Of Alert) From {SoftwareRule("acme-watch", "Name Start 'Acme%'")},
-                                         "INSERT INTO tabvar (Code, Field, Value) VALUES ('alert_c_PC1', 'old-tools', '5')")
-        Assert.Contains("Open Alert : acme-watch", output)
+        Assert.True(SoftwareAlertReachesTheMail(New List(Of Alert) From {SoftwareRule("acme-watch", "Name Start 'Acme%'")},
+                                         "INSERT INTO tabvar (Code, Field, Value) VALUES ('alert_c_PC1', 'old-tools', '5')"))
     End Sub
 
     ' A computer rule joined by OR that does not match leaves the matching software rule's result.
     <Fact>
     Sub SoftwareAlert_IsSentWhenAnOrJoinedComputerRuleDoesNotMatch()
-        Dim output = SoftwareAlertOutput(New List(Of Alert) From {
+        Assert.True(SoftwareAlertReachesTheMail(New List(Of Alert) From {
             SoftwareRule("acme-watch", "Name Start 'Acme%'"),
-            New Alert("Computer", "acme-watch", "Name = 'OTHER-PC'", "ops@test.local", "OR", True, 5, "Daily", False)})
-        Assert.Contains("Open Alert : acme-watch", output)
+            New Alert("Computer", "acme-watch", "Name = 'OTHER-PC'", "ops@test.local", "OR", True, 5, "Daily", False)}))
     End Sub
 
     ' A memory rule compares amounts: 8192 MB is not more than 10000 MB.
