@@ -1,4 +1,4 @@
-' Stand-in for hidden strings that esegui_queue (004_ListenerZALVAVIA, listener.14.vb) reads
+' Stand-in for hidden strings that esegui_queue (004_ListenerZALVAVIA, listener.InventoryQueue.vb) reads
 ' under names that give no true hint of their text (the same name serves as a file name, a
 ' separator and SQL). It holds no text: every member is String.Empty (cts: no table).
 Module ListenerHiddenNames

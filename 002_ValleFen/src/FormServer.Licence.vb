@@ -4,7 +4,7 @@ Imports CommonLibrary
 Imports CommonLibrary.Logger
 Imports CommonLibrary.ITAssetTool.DataType
 
-' The licence check, joined from the listener's copy (004_ListenerZALVAVIA, listener.12.vb). The
+' The licence check, joined from the listener's copy (004_ListenerZALVAVIA, listener.TimersAndKey.vb). The
 ' licence server's address is the setting key_url (ValleFen.exe.config).
 Partial Public Class FormServer
     Inherits System.Windows.Forms.Form
