@@ -53,7 +53,7 @@ namespace ImportLog
             dbpw = DatabasePassword.GetInstance();
             try
             {
-                dbpw.UpdateDB((object)dbpw.GetDbVersion());
+                dbpw.UpdateDB(dbpw.GetDbVersion());
                 config = dbpw.GetConfig();
                 Key = AES.AES_Decrypt(config.KEY, ewe);
                 if (config.SQLUser.Length > 0 & config.SQLPassword.Length > 0)
@@ -64,7 +64,7 @@ namespace ImportLog
                 CommonLibrary.Logger.Log(CommonLibrary.Logger.ErrorLevel.FAIL, DateAndTime.Now + " - " + ex.Message, 0);
             }
             db = Database.GetInstance(Is_MSSQL, config);
-            db.UpdateDB((object)db.GetDbVersion());
+            db.UpdateDB(db.GetDbVersion());
             var timeSpan = DateAndTime.Now.Subtract(data);
             timeSpan.TotalMinutes.ToString("0");
             var tabVarList = new List<TabVar>();
@@ -74,10 +74,10 @@ namespace ImportLog
             data_import = args[0];
             try
             {
-                tabVarList = db.GetTabVar("Hosts", (string)null, (string)null, (string)null, "");
-                syslogConfigList = db.GetSyslogConfig((object)("Regex_" + Id_rule), (object)0);
+                tabVarList = db.GetTabVar("Hosts", null, null, null, "");
+                syslogConfigList = db.GetSyslogConfig("Regex_" + Id_rule, 0);
                 if (syslogConfigList.Count > 0)
-                    tabVarList1 = db.GetTabVar("Regex", (string)null, (string)null, syslogConfigList[0].IdGroup, "");
+                    tabVarList1 = db.GetTabVar("Regex", null, null, syslogConfigList[0].IdGroup, "");
             }
             catch (Exception ex)
             {
@@ -103,7 +103,7 @@ namespace ImportLog
                 }
                 else
                 {
-                    db.PurgeSyslogPIUrecenti((object)ManagementDate.DateTimeToEpoch(data), (object)Id_rule.Replace("Regex_", ""));
+                    db.PurgeSyslogPIUrecenti(ManagementDate.DateTimeToEpoch(data), Id_rule.Replace("Regex_", ""));
                 }
                 var now = DateAndTime.Now;
                 var num1 = 0;
@@ -238,7 +238,7 @@ namespace ImportLog
                     str1 = reader.ReadLine();
                     str1 = AES.AES_Decrypt(str1, "YOUR_LOG_FILE_KEY_PLACEHOLDER");
                     if (str1 != null) {
-                        arrayList.Add((object)str1);
+                        arrayList.Add(str1);
                         checked { ++num1; }
                         try {
                             var strArray = str1.Split(',');
@@ -265,7 +265,7 @@ namespace ImportLog
                                             if (Operators.CompareString(syslogConfig1.IdGroup, tabVar.Field, false) == 0) {
                                                 var input = syslogConfig1.RegEx;
                                                 if (Regex.Match(value2, input).Success) {
-                                                    value1 += db.AddSyslog((object)strArray[0], (object)("'" + Conversions.ToString(syslogConfig1.IdInterno) + "'"), (object)strArray[2], (object)1, (object)(value2), (object)ManagementDate.DateTimeToEpoch(Conversions.ToDate(strArray[1])));
+                                                    value1 += db.AddSyslog(strArray[0], "'" + syslogConfig1.IdInterno + "'", strArray[2], 1, value2, ManagementDate.DateTimeToEpoch(Conversions.ToDate(strArray[1])));
                                                     ++num;
                                                 }
                                             }
