@@ -106,22 +106,22 @@ namespace ImportLog
                     db.PurgeSyslogPIUrecenti(ManagementDate.DateTimeToEpoch(data), Id_rule.Replace("Regex_", ""));
                 }
                 var now = DateAndTime.Now;
-                var num1 = 0;
+                var imported = 0;
                 var day = data.Date;
                 while (day <= now.Date)
                 {
-                    var index1 = day.Year;
-                    var num4 = day.Month;
-                    var num5_1 = day.Day;
-                    var num5 = 0;
+                    var year = day.Year;
+                    var month = day.Month;
+                    var dayOfMonth = day.Day;
+                    var hour = 0;
                     do
                     {
-                        var num6 = 0;
+                        var minute = 0;
                         do
                         {
-                            num1 = 0;
-                            var filepath = Environment.CurrentDirectory + "\\import\\log" + num6.ToString().PadLeft(2, '0') + num5.ToString().PadLeft(2, '0') + num5_1.ToString().PadLeft(2, '0') + num4.ToString().PadLeft(2, '0') + index1.ToString().PadLeft(2, '0') + ".zip";
-                            var path = Environment.CurrentDirectory + "\\import\\log" + num6.ToString().PadLeft(2, '0') + num5.ToString().PadLeft(2, '0') + num5_1.ToString().PadLeft(2, '0') + num4.ToString().PadLeft(2, '0') + index1.ToString().PadLeft(2, '0') + ".csv";
+                            imported = 0;
+                            var filepath = Environment.CurrentDirectory + "\\import\\log" + minute.ToString().PadLeft(2, '0') + hour.ToString().PadLeft(2, '0') + dayOfMonth.ToString().PadLeft(2, '0') + month.ToString().PadLeft(2, '0') + year.ToString().PadLeft(2, '0') + ".zip";
+                            var path = Environment.CurrentDirectory + "\\import\\log" + minute.ToString().PadLeft(2, '0') + hour.ToString().PadLeft(2, '0') + dayOfMonth.ToString().PadLeft(2, '0') + month.ToString().PadLeft(2, '0') + year.ToString().PadLeft(2, '0') + ".csv";
                             var destinationDirectoryName = Environment.CurrentDirectory + "\\import\\";
                             try
                             {
@@ -131,11 +131,11 @@ namespace ImportLog
                                     Thread.Sleep(50);
                                     if (File.Exists(path))
                                     {
-                                        num1 = Conversions.ToInteger(AnalizzaLogFile(path, tabVarList, syslogConfigList));
+                                        imported = Conversions.ToInteger(AnalizzaLogFile(path, tabVarList, syslogConfigList));
                                         Thread.Sleep(500);
                                         My.MyProject.Computer.FileSystem.DeleteFile(path);
                                         Thread.Sleep(500);
-                                        Console.WriteLine(num5_1.ToString().PadLeft(2, '0') + "/" + num4.ToString().PadLeft(2, '0') + "/" + Conversions.ToString(index1) + " - " + num5.ToString().PadLeft(2, '0') + ":" + num6.ToString().PadLeft(2, '0') + " - " + Conversions.ToString(num1) + " importati");
+                                        Console.WriteLine(dayOfMonth.ToString().PadLeft(2, '0') + "/" + month.ToString().PadLeft(2, '0') + "/" + Conversions.ToString(year) + " - " + hour.ToString().PadLeft(2, '0') + ":" + minute.ToString().PadLeft(2, '0') + " - " + Conversions.ToString(imported) + " importati");
                                     }
                                 }
                             }
@@ -148,12 +148,12 @@ namespace ImportLog
                                     My.MyProject.Computer.FileSystem.DeleteFile(path);
                                 }
                             }
-                            num6 = num6 + 1;
+                            minute = minute + 1;
                         }
-                        while (num6 <= 59);
-                        num5 = num5 + 1;
+                        while (minute <= 59);
+                        hour = hour + 1;
                     }
-                    while (num5 <= 23);
+                    while (hour <= 23);
                     Thread.Sleep(100);
                     day = day.AddDays(1);
                 }
@@ -227,31 +227,31 @@ namespace ImportLog
         }
 
         public static object AnalizzaLogFile(string filepath, List<TabVar> SyslogHost, List<SyslogConfig> syslogConfig) {
-            var num = 0;
-            string str1;
+            var imported = 0;
+            string line;
             using (StreamReader reader = new StreamReader(filepath)) {
-                str1 = "";
+                line = "";
                 var arrayList = new ArrayList();
-                int num1 = 0;
-                var value1 = "";
+                int lineCount = 0;
+                var queries = "";
                 do {
-                    str1 = reader.ReadLine();
-                    str1 = AES.AES_Decrypt(str1, "YOUR_LOG_FILE_KEY_PLACEHOLDER");
-                    if (str1 != null) {
-                        arrayList.Add(str1);
-                        checked { ++num1; }
+                    line = reader.ReadLine();
+                    line = AES.AES_Decrypt(line, "YOUR_LOG_FILE_KEY_PLACEHOLDER");
+                    if (line != null) {
+                        arrayList.Add(line);
+                        checked { ++lineCount; }
                         try {
-                            var strArray = str1.Split(',');
-                            var value2 = "";
-                            int upperBound = strArray.Length - 1;
+                            var fields = line.Split(',');
+                            var message = "";
+                            int upperBound = fields.Length - 1;
                             checked {
                                 for (int index = 1; index <= upperBound; ++index) {
                                     try {
                                         if (index >= 3) {
-                                            if (value2.Length == 0) {
-                                                value2 = strArray[index];
+                                            if (message.Length == 0) {
+                                                message = fields[index];
                                             } else {
-                                                value2 = value2 + "," + strArray[index];
+                                                message = message + "," + fields[index];
                                             }
                                         }
                                     } catch (Exception ex) {
@@ -260,13 +260,13 @@ namespace ImportLog
                                     }
                                 }
                                 foreach (TabVar tabVar in SyslogHost) {
-                                    if (Operators.CompareString(strArray[0], tabVar.Value, false) == 0 & Operators.CompareString(tabVar.Field, "", false) != 0) {
+                                    if (Operators.CompareString(fields[0], tabVar.Value, false) == 0 & Operators.CompareString(tabVar.Field, "", false) != 0) {
                                         foreach (SyslogConfig syslogConfig1 in syslogConfig) {
                                             if (Operators.CompareString(syslogConfig1.IdGroup, tabVar.Field, false) == 0) {
                                                 var input = syslogConfig1.RegEx;
-                                                if (Regex.Match(value2, input).Success) {
-                                                    value1 += db.AddSyslog(strArray[0], "'" + syslogConfig1.IdInterno + "'", strArray[2], 1, value2, ManagementDate.DateTimeToEpoch(Conversions.ToDate(strArray[1])));
-                                                    ++num;
+                                                if (Regex.Match(message, input).Success) {
+                                                    queries += db.AddSyslog(fields[0], "'" + syslogConfig1.IdInterno + "'", fields[2], 1, message, ManagementDate.DateTimeToEpoch(Conversions.ToDate(fields[1])));
+                                                    ++imported;
                                                 }
                                             }
                                         }
@@ -281,12 +281,12 @@ namespace ImportLog
                         }
                     }
                 }
-                while (str1 != null);
+                while (line != null);
                 reader.Close();
-                if (value1.Length > 0)
-                    db.AddSyslogFile(value1);
+                if (queries.Length > 0)
+                    db.AddSyslogFile(queries);
             }
-            return num;
+            return imported;
         }
 
         public static bool VerificaKey(string mail, bool no_internet_chk = false) {
