@@ -201,9 +201,9 @@ Module Syslog
         If Now.Minute Mod 5 = 0 Then
             ret = Now.Minute
         Else
-            For jjjj As Integer = 1 To 4 Step 1
-                If Now.AddMinutes(-jjjj).Minute Mod 5 = 0 Then
-                    ret = Now.AddMinutes(-jjjj).Minute
+            For minutesBack As Integer = 1 To 4 Step 1
+                If Now.AddMinutes(-minutesBack).Minute Mod 5 = 0 Then
+                    ret = Now.AddMinutes(-minutesBack).Minute
                 End If
             Next
         End If
@@ -223,9 +223,9 @@ Module Syslog
                 syslog = Encoding.ASCII.GetString(buffer)
                 Dim sFromIp As String = sIpAddress.Address.ToString
                 min = RetMOd5()
-                Dim Syslogg As String = FillLog(syslog, sFromIp, min)
-                If Not Syslogg Is Nothing Then
-                    sSyslogRow(c) = Syslogg
+                Dim encryptedRow As String = FillLog(syslog, sFromIp, min)
+                If Not encryptedRow Is Nothing Then
+                    sSyslogRow(c) = encryptedRow
                     c = c + 1
                 End If
                 If c > NUMERO_RIGHE Or min <> MinCheck Then
@@ -239,8 +239,8 @@ Module Syslog
                  & datt.Year & ai.aj.R()
                     Using sLog As StreamWriter = New StreamWriter(sFile, True)
                         Try
-                            For iiii As Integer = 0 To c - 1 Step 1
-                                sLog.WriteLine(sSyslogRow(iiii))
+                            For i As Integer = 0 To c - 1 Step 1
+                                sLog.WriteLine(sSyslogRow(i))
                             Next
                             c = 0
                             Erase sSyslogRow
