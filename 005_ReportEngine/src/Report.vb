@@ -877,8 +877,8 @@ Public Class Report
                         row.Cells(i).AddParagraph.AddFormattedText(software.VersioneSoftware)
                     Case 3
                         ' Dates are stored as epoch values and converted here for display.
-                        Dim id_pc As String = CommonLibrary.ManagementDate.EpochToDateTime(software.DatePC).ToString
-                        row.Cells(i).AddParagraph.AddFormattedText(id_pc)
+                        Dim date_pc As String = CommonLibrary.ManagementDate.EpochToDateTime(software.DatePC).ToString
+                        row.Cells(i).AddParagraph.AddFormattedText(date_pc)
                     Case 4
                         row.Cells(i).AddParagraph.AddFormattedText(software.Monitor.ToString)
                 End Select
