@@ -248,23 +248,23 @@ Partial Module listener
                     If Not ListaEventi Is Nothing Then
                         If Unencrypted = True Then
                             For Each evento_letto As Evento In ListaEventi
-                                Dim solrivio_cp As Evento = db.Convert_event_to_new_Unencrypted(evento_letto.Id_Computer, evento_letto.Type, evento_letto.Message, evento_letto.Datepc)
+                                Dim converted_event As Evento = db.Convert_event_to_new_Unencrypted(evento_letto.Id_Computer, evento_letto.Type, evento_letto.Message, evento_letto.Datepc)
                                 Dim doubleevento As Object = 0
                                 For Each savedev In SavedEvento
-                                    If savedev.IdEvent = solrivio_cp.IdEvent And savedev.Id_Computer = solrivio_cp.Id_Computer And savedev.Datepc = solrivio_cp.Datepc And evento_letto.Source = savedev.Source And evento_letto.Message = savedev.Message Then
+                                    If savedev.IdEvent = converted_event.IdEvent And savedev.Id_Computer = converted_event.Id_Computer And savedev.Datepc = converted_event.Datepc And evento_letto.Source = savedev.Source And evento_letto.Message = savedev.Message Then
                                         doubleevento = 111089
                                         Exit For
                                     End If
 
                                 Next
                                 If doubleevento <= 0 Then
-                                    doubleevento = db.AlreadyExist(cts, nome_campo_id_computer & Escape(solrivio_cp.Id_Computer) & nome_campo_e_source & Escape(solrivio_cp.Source) & nome_campo_e_type & Escape(solrivio_cp.Type) & nome_campo_e_idEvent & Escape(solrivio_cp.IdEvent) & nome_campo_e_message & Escape(solrivio_cp.Message) & nome_campo_e_datapc & Escape(solrivio_cp.Datepc) & conn(chiude_tonda), Nothing, Nothing)
+                                    doubleevento = db.AlreadyExist(cts, nome_campo_id_computer & Escape(converted_event.Id_Computer) & nome_campo_e_source & Escape(converted_event.Source) & nome_campo_e_type & Escape(converted_event.Type) & nome_campo_e_idEvent & Escape(converted_event.IdEvent) & nome_campo_e_message & Escape(converted_event.Message) & nome_campo_e_datapc & Escape(converted_event.Datepc) & conn(chiude_tonda), Nothing, Nothing)
                                 End If
                                 If doubleevento <= 0 Then
                                     Try
-                                        SavedEvento.Add(solrivio_cp)
-                                        List_Evento_Compressed.Add(solrivio_cp)
-                                        List_Evento_Compressed_interzionale.Add(solrivio_cp)
+                                        SavedEvento.Add(converted_event)
+                                        List_Evento_Compressed.Add(converted_event)
+                                        List_Evento_Compressed_interzionale.Add(converted_event)
                                     Catch ex As Exception
                                         ConsoleLog(ex.ToString)
                                     End Try
@@ -290,22 +290,22 @@ Partial Module listener
 
                             For Each evento_letto As Evento In ListaEventi
 
-                                Dim solrivio_cp As Evento
+                                Dim converted_event As Evento
                                 Try
-                                    solrivio_cp = db.Convert_event_to_new(evento_letto.Id_Computer, evento_letto.Type, evento_letto.Message, evento_letto.Datepc)
+                                    converted_event = db.Convert_event_to_new(evento_letto.Id_Computer, evento_letto.Type, evento_letto.Message, evento_letto.Datepc)
                                 Catch ex As Exception
 
-                                    solrivio_cp = Nothing
+                                    converted_event = Nothing
                                     Console.WriteLine(" errore di conversione evento")
                                     Continue For
 
                                 End Try
                                 Dim doubleevento As Object = 0
                                 For Each savedev In SavedEvento
-                                    Dim hereD As String = AES.AES_Decrypt(solrivio_cp.Type, pippa)
-                                    Dim hereDi As String = AES.AES_Decrypt(solrivio_cp.IdEvent, pippa)
-                                    Dim hereDs As String = AES.AES_Decrypt(solrivio_cp.Source, pippa)
-                                    Dim hereDd As String = AES.AES_Decrypt(solrivio_cp.Datepc, pippa)
+                                    Dim hereD As String = AES.AES_Decrypt(converted_event.Type, pippa)
+                                    Dim hereDi As String = AES.AES_Decrypt(converted_event.IdEvent, pippa)
+                                    Dim hereDs As String = AES.AES_Decrypt(converted_event.Source, pippa)
+                                    Dim hereDd As String = AES.AES_Decrypt(converted_event.Datepc, pippa)
 
                                     If hereD = savedev.Type And hereDi = savedev.IdEvent And hereDs = savedev.Source And hereDd = savedev.Datepc Then
                                         doubleevento = 1015240
@@ -313,14 +313,14 @@ Partial Module listener
                                     End If
                                 Next
                                 For Each calnetia In List_Evento_Compressed
-                                    If solrivio_cp.Type = calnetia.Type And solrivio_cp.IdEvent = calnetia.IdEvent And solrivio_cp.Source = calnetia.Source And solrivio_cp.Datepc = calnetia.Datepc Then
+                                    If converted_event.Type = calnetia.Type And converted_event.IdEvent = calnetia.IdEvent And converted_event.Source = calnetia.Source And converted_event.Datepc = calnetia.Datepc Then
                                         doubleevento = 1015240
                                         Exit For
                                     End If
                                 Next
                                 If doubleevento <= 0 Then
                                     Try
-                                        List_Evento_Compressed.Add(solrivio_cp)
+                                        List_Evento_Compressed.Add(converted_event)
                                     Catch ex As Exception
                                         Console.WriteLine(ex.ToString)
 

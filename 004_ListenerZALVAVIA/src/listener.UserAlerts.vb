@@ -36,14 +36,14 @@ Partial Module listener
         Dim email As String = da.dg.A()
 
         Dim notice_list As String = da.dg.A()
-        Dim listaajaf As New List(Of String)
+        Dim user_alert_names As New List(Of String)
         For Each nome In lista_nomi_alert
             For Each alertt In AlertList
                 ' Only enabled alerts whose ObjectTM equals da.dg.bi start a group. Each name is
                 ' kept once, so a group is evaluated at most once per call.
                 If alertt.ObjectTM = da.dg.bi And nome = alertt.Name And alertt.Enabled Then
-                    If Not listaajaf.Contains(nome) Then
-                        listaajaf.Add(nome)
+                    If Not user_alert_names.Contains(nome) Then
+                        user_alert_names.Add(nome)
                     End If
                 End If
             Next
@@ -55,7 +55,7 @@ Partial Module listener
         Dim alert_message As String = da.dg.A()
         notice_list = da.dg.A()
         Dim SkipNotification As Boolean = False
-        For Each nome In listaajaf
+        For Each nome In user_alert_names
             Dim countAlertForGroup As Integer = 0
             notice_list = nome
             SkipNotification = False

@@ -210,10 +210,10 @@ Partial Module listener
 
             ConsoleLog(Now() & AppText.AuditStartMessage() & ip)
             Logger.Log(Logger.ErrorLevel.Info, AppText.AuditStartLog() & ip, 121)
-            Dim zalvavia_r As String = Nothing
+            Dim remote_cd_key As String = Nothing
             Try
 
-                zalvavia_r = GetRemoteCDKey(ip, Domain, Password, NetworkTarget)
+                remote_cd_key = GetRemoteCDKey(ip, Domain, Password, NetworkTarget)
             Catch ex As Exception
                 Logger.Log(Logger.ErrorLevel.Info, AppText.CdKeyErrorLog() & ex.ToString & ip, 122)
             End Try
@@ -223,9 +223,9 @@ Partial Module listener
 
             Dim comp() As Computer = db.GetComputer(AppText.ComputerByNameFilter() & EscapeLiteral(ip) & AppText.Delimiter(), True)
             If comp.Count > 0 Then
-                cls.CollectData_new(ip, CREDENTIALS, Domain, Password, NetworkTarget, zalvavia_r, AntiList, comp(0).PcDate, config, db, UnencryptedTest)
+                cls.CollectData_new(ip, CREDENTIALS, Domain, Password, NetworkTarget, remote_cd_key, AntiList, comp(0).PcDate, config, db, UnencryptedTest)
             Else
-                cls.CollectData_new(ip, CREDENTIALS, Domain, Password, NetworkTarget, zalvavia_r, AntiList, AppText.NoValue(), config, db, UnencryptedTest)
+                cls.CollectData_new(ip, CREDENTIALS, Domain, Password, NetworkTarget, remote_cd_key, AntiList, AppText.NoValue(), config, db, UnencryptedTest)
             End If
 
             If cls.GetComputer IsNot Nothing Then
