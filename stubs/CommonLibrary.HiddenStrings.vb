@@ -198,7 +198,7 @@ Friend Module HiddenStrings
     Public Function sq55() As String
         Return String.Empty
     End Function
-    ' The licence query and key store of Database.5 (GetIfIsLicensed, the key sender): no hint of their text.
+    ' The licence query and key store of Database.DatesParametersCounts.vb (GetIfIsLicensed, the key sender): no hint of their text.
     Public Function STRINGS_Get_Licensed() As String
         Return String.Empty
     End Function
