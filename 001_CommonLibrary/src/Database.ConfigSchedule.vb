@@ -120,7 +120,7 @@ Partial Public Class Database
 
                     res = New ZALVAVIAConfig(reader(cfc.Guid),
                                        reader(cfc.ServerPort).ToString,
-                                       CBool(True),
+                                       True,
                                        reader(cfc.MaxDayToKeep).ToString,
                                        CInt(reader(cfc.CaptureException)),
                                        reader(cfc.SmtpServer).ToString,

@@ -251,7 +251,7 @@ Partial Public Class Database
                                                                                  })
 
         result = Query("INSERT INTO Processor (Id_Computer, DeviceID, Availability, Architecture, CpuStatus, CurrentClockSpeed, MaxClockSpeed, L2CacheSize, Name, DatePC) VALUES (@Id_Computer, @DeviceID, @Availability, @Architecture, @CpuStatus, @CurrentClockSpeed, @MaxClockSpeed, @L2CacheSize, @Name, @DatePC)",
-                       CType(ParametersList.ToArray, DbParameter()))
+                       ParametersList.ToArray)
         Logger.Log(Logger.ErrorLevel.LOG_DEBUG, "SQL updating Processor pour l'ordinateur: " & Id_Computer & " - " & Escape(Name), 0)
 
         If result Is Nothing Then
@@ -274,7 +274,7 @@ Partial Public Class Database
                                                                                  })
 
         result = Query("INSERT INTO Disk (Id_Computer, Label, Size, Free, DatePC) VALUES (@Id_Computer, @Label, @Size, @Free, @DatePC)",
-                           CType(ParametersList.ToArray, DbParameter()))
+                           ParametersList.ToArray)
         Logger.Log(Logger.ErrorLevel.LOG_DEBUG, "SQL updating Disk for Computer id: " & Id_Computer & " - " & Escape(Label), 0)
 
         If result Is Nothing Then
@@ -300,7 +300,7 @@ Partial Public Class Database
                                                                                  })
 
         result = Query("INSERT INTO PhysicalDisk (Id_Computer, DeviceId, FriendlyName, MediaType, SerialNumber, FirmwareVersion, Size, DatePC) VALUES (@Id_Computer, @DeviceId, @FriendlyName, @MediaType, @SerialNumber, @FirmwareVersion, @Size, @DatePC)",
-                           CType(ParametersList.ToArray, DbParameter()))
+                           ParametersList.ToArray)
         Logger.Log(Logger.ErrorLevel.LOG_DEBUG, "SQL updating Disk for Computer id: " & Id_Computer & " - " & Escape(FriendlyName), 0)
 
         If result Is Nothing Then
@@ -326,7 +326,7 @@ Partial Public Class Database
                                                                                  })
 
         result = Query("INSERT INTO Startup (Id_Computer, Name, Caption, Description, Command, Location, User, DatePC) VALUES (@Id_Computer, @Name, @Caption, @Description, @Command, @Location, @User, @DatePC)",
-                           CType(ParametersList.ToArray, DbParameter()))
+                           ParametersList.ToArray)
         Logger.Log(Logger.ErrorLevel.LOG_DEBUG, "SQL updating Startup pour l'ordinateur: " & Id_Computer & " - " & Escape(Name), 0)
 
         If result Is Nothing Then
