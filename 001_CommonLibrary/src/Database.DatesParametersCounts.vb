@@ -396,14 +396,12 @@ Partial Public Class Database
 
     Function WriteConsoleLog(stringa As String, type As String, datePC As String)
         Dim QUERY As String = ITASSETV2_Set_LogConG & Escape(stringa) & STRINGS_VIRGOLA & type & STRINGS_VIRGOLA_DATE & datePC & STRINGS_APEX
-        Dim H = Me.Query(QUERY)
-        Return H
+        Return Me.Query(QUERY)
     End Function
 
     Function GetConsoleLogPurge()
         Dim QUERY As String = STRINGS_Get_Purge_Logs
-        Dim H = Me.Query(QUERY)
-        Return H
+        Return Me.Query(QUERY)
     End Function
 #End Region
 

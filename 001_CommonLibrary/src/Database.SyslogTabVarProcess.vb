@@ -152,14 +152,12 @@ Partial Public Class Database
 
     Public Function UpdateComputerWarranty(id As String, Warranty As String) As Integer
         Dim strSQL As String = UPDATE_COMPUTER_SET_WARRANTY & Escape(Warranty) & WHERE_ID_COMPUTER & Escape(id) & PLICE
-        Dim ret As Integer = Query(strSQL)
-        Return ret
+        Return Query(strSQL)
     End Function
 
     Public Function UpdateComputerNotebook(id As String, Notebook As String) As Integer
         Dim strSQL As String = UPDATE_COMPUTER_SET_NOTEBOOK & Escape(Notebook) & WHERE_ID_COMPUTER & Escape(id) & PLICE
-        Dim ret As Integer = Query(strSQL)
-        Return ret
+        Return Query(strSQL)
     End Function
 
     Public Function BKTableSecurity() As Integer
@@ -191,14 +189,12 @@ Partial Public Class Database
             where_id = AND_ID & Escape(id)
         End If
         Dim strSQL As String = UPDATE_TABVAR_SET_FIELD & Escape(value) & WHERE_CODE_UPDATE_TABVAR & Escape(Code) & WHERE_FIELD_UPDATE_TABVAR & Escape(Field) & PLICE & where_id
-        Dim ret As Integer = Query(strSQL)
-        Return ret
+        Return Query(strSQL)
     End Function
 
     Public Function UpdateFieldTabVar(Code As String, Field As String, value As String) As Integer
         Dim strSQL As String = UPDATE_TABVAR_SET_FIELD_VALUE & Escape(Field) & WHERE_CODE_UPDATE_TABVAR & Escape(Code) & WHERE_VALUE_UPDATE_TABVAR & Escape(value) & PLICE
-        Dim ret As Integer = Query(strSQL)
-        Return ret
+        Return Query(strSQL)
     End Function
 
 #End Region
@@ -235,8 +231,7 @@ Partial Public Class Database
             End Try
         End Using
 
-        Dim arr As DataType.ZALVAVIAProcess() = ArrayListZALVAVIAProcess.ToArray(GetType(DataType.ZALVAVIAProcess))
-        Return arr
+        Return ArrayListZALVAVIAProcess.ToArray(GetType(DataType.ZALVAVIAProcess))
 
     End Function
 #End Region

@@ -431,9 +431,7 @@ Partial Public Class Database
 
     Function QueryReaderStartDebug(query_string As String, Optional parameters As Dictionary(Of String, Object) = Nothing)
 
-        Dim res As Object = Nothing
-
-        Return res
+        Return Nothing
     End Function
 
     Public Sub RemoveSyslogConfig(ByVal Description As String)
