@@ -398,16 +398,16 @@ Partial Public Class Database
         Dim Temp3 As Object = Query(Database.Eraseinfopc3_Compnameasset & ComputerData(0).Id)
         Dim TempUSB As Object = Query(Database.Eraseinfopc1_USB & ComputerData(0).Id)
         Dim TempUSB2 As Object = Query(Database.Eraseinfopc2_USB & ComputerData(0).Id)
-        Dim Tempeko3 As Object = Query(Database.Eraseinfopc3_USB & ComputerData(0).Id)
-        Dim Tempeko4 As Object = Query(Database.Eraseinfopc4_USB & ComputerData(0).Id)
-        Dim Tempeko5 As Object = Query(Database.Eraseinfopc5_USB & ComputerData(0).Id)
-        Dim Tempeko6 As Object = Query(Database.Eraseinfopc6_USB & ComputerData(0).Id)
+        Dim TempUSB3 As Object = Query(Database.Eraseinfopc3_USB & ComputerData(0).Id)
+        Dim TempUSB4 As Object = Query(Database.Eraseinfopc4_USB & ComputerData(0).Id)
+        Dim TempUSB5 As Object = Query(Database.Eraseinfopc5_USB & ComputerData(0).Id)
+        Dim TempUSB6 As Object = Query(Database.Eraseinfopc6_USB & ComputerData(0).Id)
 
         If connection.State = ConnectionState.Open Then
             connection.Close()
         End If
         Logger.Log(Logger.ErrorLevel.LOG_INFO, Database.EraseInfoPcLOG + ComputerName, 0)
-        Return Tempeko6
+        Return TempUSB6
     End Function
 
 

@@ -18,7 +18,7 @@ Partial Public Class Searcher
 
         Dim NumeroSeriale As Object
 
-        Dim m_colNuovoItemsAdd As Object = CreateObject("WbemScripting.SWbemLocator")
+        Dim m_objSWbemLocator As Object = CreateObject("WbemScripting.SWbemLocator")
 
         ' WMI rejects explicit credentials on a connection to the local machine, so they are
         ' cleared and the current identity is used.
@@ -29,24 +29,24 @@ Partial Public Class Searcher
 
 
         Dim m_objSWbemServices As Object
-        Dim m_colNewTest As Object
+        Dim m_colItems As Object
         Dim ObjtMP As ITAssetTool.DataType.Computer = Nothing
 
         If user = "" Then
-            m_objSWbemServices = m_colNuovoItemsAdd.ConnectServer(Host)
+            m_objSWbemServices = m_objSWbemLocator.ConnectServer(Host)
         Else
             ' The locale argument is skipped, and the authority "NTLMDOMAIN:" plus the domain
             ' selects NTLM against that domain.
-            m_objSWbemServices = m_colNuovoItemsAdd.ConnectServer(Host, "ROOT\CIMV2", user, password, , "NTLMDOMAIN:" + dominio)
+            m_objSWbemServices = m_objSWbemLocator.ConnectServer(Host, "ROOT\CIMV2", user, password, , "NTLMDOMAIN:" + dominio)
         End If
 
-        m_colNewTest = m_objSWbemServices.InstancesOf("Win32_ComputerSystem")
+        m_colItems = m_objSWbemServices.InstancesOf("Win32_ComputerSystem")
 
         ' The BIOS serial is fetched once, before the loop, using the same credentials.
         NumeroSeriale = GetSerialNumberBios_new(Host, user, password, dominio)
 
         ' Only the last instance is kept. If the collection is empty, Nothing is returned.
-        For Each ComputerElement_itr As Object In m_colNewTest
+        For Each ComputerElement_itr As Object In m_colItems
             ' TotalPhysicalMemory is in bytes, and dividing by 1024 twice gives MB; for example,
             ' 17179869184 becomes 16384. CInt rounds the fractional part.
             ObjtMP = New ITAssetTool.DataType.Computer(
@@ -144,8 +144,8 @@ Partial Public Class Searcher
 
         Dim runas As Object
         Dim utenti_rows As Object
-        Dim m_colNuovoItemsAdd As Object = CreateObject("WbemScripting.SWbemLocator")
-        Dim m_objSWbemServices As Object = m_colNuovoItemsAdd.ConnectServer(host, "ROOT\CIMV2", user, password, , "NTLMDOMAIN:" + dominio)
+        Dim m_objSWbemLocator As Object = CreateObject("WbemScripting.SWbemLocator")
+        Dim m_objSWbemServices As Object = m_objSWbemLocator.ConnectServer(host, "ROOT\CIMV2", user, password, , "NTLMDOMAIN:" + dominio)
         ' ASSOCIATORS OF with ResultRole=GroupComponent lists the members of the host's local
         ' Administrators group.
         runas = "ASSOCIATORS OF {Win32_Group.Domain='" & host & "',Name='Administrators'} Where ResultRole=GroupComponent"
@@ -202,7 +202,7 @@ Partial Public Class Searcher
         Dim nomeuser As String = ""
         Dim nome_completo As String = ""
 
-        Dim m_colNuovoItemsAdd As Object = CreateObject("WbemScripting.SWbemLocator")
+        Dim m_objSWbemLocator As Object = CreateObject("WbemScripting.SWbemLocator")
 
         ' Same local-host rule as GetComputer_new: credentials are dropped for the local machine.
         If System.Net.Dns.GetHostName().ToUpper = Host.ToUpper Then
@@ -211,21 +211,21 @@ Partial Public Class Searcher
         End If
 
         Dim m_objSWbemServices As Object
-        Dim m_colNewTest As Object
+        Dim m_colItems As Object
 
 
         If user = "" Then
-            m_objSWbemServices = m_colNuovoItemsAdd.ConnectServer(Host)
+            m_objSWbemServices = m_objSWbemLocator.ConnectServer(Host)
         Else
-            m_objSWbemServices = m_colNuovoItemsAdd.ConnectServer(Host, "ROOT\CIMV2", user, password, , "NTLMDOMAIN:" + dominio)
+            m_objSWbemServices = m_objSWbemLocator.ConnectServer(Host, "ROOT\CIMV2", user, password, , "NTLMDOMAIN:" + dominio)
         End If
 
-        m_colNewTest = m_objSWbemServices.InstancesOf("Win32_UserAccount")
+        m_colItems = m_objSWbemServices.InstancesOf("Win32_UserAccount")
 
         ' An empty account list returns an empty list, not Nothing.
-        If m_colNewTest.Count <> 0 Then
+        If m_colItems.Count <> 0 Then
 
-            For Each ComputerElement_itr As Object In m_colNewTest
+            For Each ComputerElement_itr As Object In m_colItems
                 descrizione = ComputerElement_itr.Description
                 DescriUser = ComputerElement_itr.Caption
                 nome_completo = ComputerElement_itr.FullName
@@ -279,7 +279,7 @@ Partial Public Class Searcher
 
         Dim nome_utente As String = ""
 
-        Dim m_colNuovoItemsAdd As Object = CreateObject("WbemScripting.SWbemLocator")
+        Dim m_objSWbemLocator As Object = CreateObject("WbemScripting.SWbemLocator")
 
         If System.Net.Dns.GetHostName().ToUpper = Host.ToUpper Then
             user = ""
@@ -287,21 +287,21 @@ Partial Public Class Searcher
         End If
 
         Dim m_objSWbemServices As Object
-        Dim m_colNewTest As Object
+        Dim m_colItems As Object
 
         If user = "" Then
-            m_objSWbemServices = m_colNuovoItemsAdd.ConnectServer(Host)
+            m_objSWbemServices = m_objSWbemLocator.ConnectServer(Host)
         Else
-            m_objSWbemServices = m_colNuovoItemsAdd.ConnectServer(Host, "ROOT\CIMV2", user, password, , "NTLMDOMAIN:" + dominio)
+            m_objSWbemServices = m_objSWbemLocator.ConnectServer(Host, "ROOT\CIMV2", user, password, , "NTLMDOMAIN:" + dominio)
         End If
 
         tmpUser = Nothing
 
-        m_colNewTest = m_objSWbemServices.ExecQuery("SELECT * FROM Win32_ComputerSystem")
+        m_colItems = m_objSWbemServices.ExecQuery("SELECT * FROM Win32_ComputerSystem")
 
-        If m_colNewTest.Count <> 0 Then
+        If m_colItems.Count <> 0 Then
 
-            For Each ComputerElement_itr As Object In m_colNewTest
+            For Each ComputerElement_itr As Object In m_colItems
                 Dim SystemElement As Object = ComputerElement_itr.Item("Win32_ComputerSystem")
                 nome_utente = CStr(SystemElement.UserName)
                 descrizione = CStr(SystemElement.Caption)
