@@ -1,4 +1,0 @@
-Partial Class FormServer
-    Inherits System.Windows.Forms.Form
-
-End Class
