@@ -1,5 +1,5 @@
 ' Stand-in for the table of hidden strings My.Resources.language (002_ValleFen, column names and
-' headers of FormServer.17.Designer.vb). It holds no text: every member returns String.Empty.
+' headers of FormServer.ColumnSetup891To1082.Designer.vb). It holds no text: every member returns String.Empty.
 Namespace My.Resources
     Public Class language
         Public Shared Function aGe() As String

@@ -1,4 +1,4 @@
-' Names and headers of the grid columns that FormServer.23.Designer.vb creates (Global.Texts.UiText).
+' Names and headers of the grid columns that FormServer.ColumnSetup2246To2468.Designer.vb creates (Global.Texts.UiText).
 ' A name holds the column's own name; a header whose name gives only a number holds no text.
 Namespace Global.Texts
     Public Class UiText
