@@ -5,7 +5,7 @@ Imports CommonLibrary.ITAssetTool.DataType
 Partial Public Class FormServer
     Inherits System.Windows.Forms.Form
 
-    ' The grids track the Ctrl key as DataGridView1 does (FormServer.10.vb): EasyQuery.AddWhere reads
+    ' The grids track the Ctrl key as DataGridView1 does (FormServer.AuditAndAlertLists.vb): EasyQuery.AddWhere reads
     ' ctrl to add a clicked cell to the filter instead of replacing it.
     Private Sub Grid_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles ComputerDataGrid2.KeyDown, PrinterGrid.KeyDown, ProcessDataGrid2.KeyDown, ReportDataGrid2.KeyDown, ReportPCDataGrid2.KeyDown, ShareGrid.KeyDown, SoftwareDataGrid3.KeyDown, StartupGrid.KeyDown, gridOS.KeyDown, gridProcess.KeyDown, gridUser.KeyDown
         If e.KeyValue = 17 Then ctrl = True
@@ -46,7 +46,7 @@ Partial Public Class FormServer
     End Sub
 
 #Region "Computer list and date of the Processes, Startup and Shares tabs"
-    ' As ListBox16 and ComboBox24 do on the Printers tab (FormServer.18.vb): the chosen computer
+    ' As ListBox16 and ComboBox24 do on the Printers tab (FormServer.CredentialsAndPrinters.vb): the chosen computer
     ' starts the tab's filter and lists its scan dates; a chosen date is added to the filter.
     Private Function ComputerFilter(filter As String, list As ListBox, dates As Object, dateCombo As ComboBox) As String
         Dim selectedItem = CStr(list.SelectedItem)
@@ -261,7 +261,7 @@ Partial Public Class FormServer
         End If
     End Sub
 
-    ' Saved where the Settings tab loads them from (FormServer.2.vb, tab 17).
+    ' Saved where the Settings tab loads them from (FormServer.TabSelection.vb, tab 17).
     Private Sub ComboBox13_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox13.SelectedIndexChanged
         SaveTabVar(Language.GetInstance().ModuleAlert, Language.GetInstance().OSAntiVirusDefinitionText, ComboBox13.Text)
     End Sub
@@ -357,7 +357,7 @@ Partial Public Class FormServer
     End Sub
 
     ' Connection test of a host (TextBox24) with the directory credentials; ListBox20 shows the
-    ' outcome (FormServer.22.vb's Test and read_event_new write to it).
+    ' outcome (FormServer.RemoteChecks.vb's Test and read_event_new write to it).
     Private Sub Button44_Click(sender As Object, e As EventArgs) Handles Button44.Click
         ListBox20.Items.Clear()
         Try

@@ -1,4 +1,4 @@
-' Texts of the SNMP tab (FormServer.21.vb): the OIDs each name spells (standard MIB-II, HOST-RESOURCES,
+' Texts of the SNMP tab (FormServer.SnmpDevicePanel.vb): the OIDs each name spells (standard MIB-II, HOST-RESOURCES,
 ' Printer and UCD/LM-SENSORS objects; a trailing dot takes the row index), the record types and
 ' options of the MIB mappings, and labels. The parts of database filters that no file gives hold none.
 Partial Public Class FormServer

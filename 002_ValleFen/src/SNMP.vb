@@ -1,4 +1,4 @@
-' Texts that FormServer.22.vb reads from SNMP: an OID member holds the OID its name spells, the others
+' Texts that FormServer.RemoteChecks.vb reads from SNMP: an OID member holds the OID its name spells, the others
 ' what their names spell.
 Public Class SNMP
     Public Const T__1_3_6_1_2_1_2_2_1_19 As String = "1.3.6.1.2.1.2.2.1.19"

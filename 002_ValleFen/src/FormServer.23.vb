@@ -1,4 +1,0 @@
-Partial Public Class FormServer
-	Inherits System.Windows.Forms.Form
-
-End Class
