@@ -8,8 +8,9 @@ Imports CommonLibrary.ITAssetTool
 Imports CommonLibrary.ITAssetTool.DataType
 Imports ValleFen.ActiveDirectoryText
 
-' Members that only designer version B's code files hold (FormServer.11.2.vb, FormServer.7.2.vb,
-' FormServer.5.2.vb); those files stay out of the build, these members are built from here.
+' Members that only designer version B's code files hold (FormServer.AlertComputers.VersionB.vb,
+' FormServer.AlertFilterEditor.VersionB.vb, FormServer.AuditAndAlertLists.VersionB.vb); those files
+' stay out of the build, these members are built from here.
 Partial Public Class FormServer
     Inherits System.Windows.Forms.Form
 
