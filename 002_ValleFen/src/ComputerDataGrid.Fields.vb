@@ -1,7 +1,7 @@
 Imports CommonLibrary.ITAssetTool.DataType
 
-' The column indexes 0-12 and the fields of ComputerDataGrid that only ComputerDataGrid.vb (left
-' out of the build) declares; ComputerDataGrid.2.vb declares the indexes 13-20.
+' The column indexes 0-12 and the fields of ComputerDataGrid that only ComputerDataGrid.Repeat.vb (left
+' out of the build) declares; ComputerDataGrid.Populating.vb declares the indexes 13-20.
 Partial Public Class ComputerDataGrid
     Private Const ComputerNameColumnIndex As Integer = 0
     Private Const UserNameColumnIndex As Integer = 1

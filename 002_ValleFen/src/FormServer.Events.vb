@@ -39,7 +39,7 @@ Partial Public Class FormServer
     End Sub
 
     ' A click on a computer fills its detail grids (disks, network, ...) through the
-    ' populate_computer_extra timer, as the grid's older copy (ComputerDataGrid.vb) started it.
+    ' populate_computer_extra timer, as the grid's older copy (ComputerDataGrid.Repeat.vb) started it.
     Private Sub ComputerDataGrid2_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles ComputerDataGrid2.CellClick, ComputerDataGrid2.CellContentClick
         populate_computer_extra.Stop()
         populate_computer_extra.Start()

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Readable texts of the computer grid (ComputerDataGrid.2.vb, ComputerDataGrid.ColumnSetup.Designer.vb).
+''' Readable texts of the computer grid (ComputerDataGrid.Populating.vb, ComputerDataGrid.ColumnSetup.Designer.vb).
 ''' The swap and line markers feed the passphrase routine (rombo, linea, decypher) and hold no text.
 ''' </summary>
 Public NotInheritable Class Texts
