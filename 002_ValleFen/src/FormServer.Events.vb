@@ -1,7 +1,7 @@
 Imports CommonLibrary
 Imports CommonLibrary.ITAssetTool.DataType
 
-' Events of FormServer that no code handled (issue 4).
+' Events of FormServer that no code handled.
 Partial Public Class FormServer
     Inherits System.Windows.Forms.Form
 

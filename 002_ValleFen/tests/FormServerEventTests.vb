@@ -3,7 +3,7 @@ Imports CommonLibrary
 Imports ValleFen
 
 ''' <summary>
-''' FormServer's event handlers (issue 4), run through the events of its own controls: each control
+''' FormServer's event handlers, run through the events of its own controls: each control
 ''' is given to FormServer through its WithEvents member, which joins the Handles clauses, and the
 ''' control then raises the event as a user's action would. Helpers are FormServerTests'.
 ''' </summary>
