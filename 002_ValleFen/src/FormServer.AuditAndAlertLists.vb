@@ -171,10 +171,10 @@ Partial Public Class FormServer
     End Sub
 
     Private Sub DataGridView1_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles DataGridView1.KeyDown
-        If e.KeyValue = 17 Then ctrl = True
+        If e.KeyValue = Keys.ControlKey Then ctrl = True
     End Sub
     Private Sub DataGridView1_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles DataGridView1.KeyUp
-        If e.KeyValue = 17 Then ctrl = False
+        If e.KeyValue = Keys.ControlKey Then ctrl = False
     End Sub
 
     Private Sub CheckBox12_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox12.CheckedChanged

@@ -8,11 +8,11 @@ Partial Public Class FormServer
     ' The grids track the Ctrl key as DataGridView1 does (FormServer.AuditAndAlertLists.vb): EasyQuery.AddWhere reads
     ' ctrl to add a clicked cell to the filter instead of replacing it.
     Private Sub Grid_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles ComputerDataGrid2.KeyDown, PrinterGrid.KeyDown, ProcessDataGrid2.KeyDown, ReportDataGrid2.KeyDown, ReportPCDataGrid2.KeyDown, ShareGrid.KeyDown, SoftwareDataGrid3.KeyDown, StartupGrid.KeyDown, gridOS.KeyDown, gridProcess.KeyDown, gridUser.KeyDown
-        If e.KeyValue = 17 Then ctrl = True
+        If e.KeyValue = Keys.ControlKey Then ctrl = True
     End Sub
 
     Private Sub Grid_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles ComputerDataGrid2.KeyUp, PrinterGrid.KeyUp, ProcessDataGrid2.KeyUp, ReportDataGrid2.KeyUp, ReportPCDataGrid2.KeyUp, ShareGrid.KeyUp, SoftwareDataGrid3.KeyUp, StartupGrid.KeyUp, gridOS.KeyUp, gridProcess.KeyUp, gridUser.KeyUp
-        If e.KeyValue = 17 Then ctrl = False
+        If e.KeyValue = Keys.ControlKey Then ctrl = False
     End Sub
 
     ' Every second: once a query found the SQL Server unreachable (Database.SQLServerDown), the
