@@ -214,7 +214,7 @@ Public Class ProcessDataGrid
             End If
             ' Column 4 is Approved. If the decrypted role equals RRM.Manager, a message is shown
             ' and nothing is changed.
-            If e.ColumnIndex = 4 AndAlso e.RowIndex >= 0 Then
+            If e.ColumnIndex = ApprovedColumnIndex AndAlso e.RowIndex >= 0 Then
                 If FormServer.AES.AES_Decrypt(LoginForm.role, FormServer.pippa) = RRM.Manager Then
                     MsgBox(RRM.Manager_notr, , RRM.Alert_manager)
                     FormServer.Update_process_report = False

@@ -155,7 +155,7 @@ Public Class SoftwareDataGrid
 
         Dim valoreName As String = Me.Columns(clickedcol).Name
 
-        If e.ColumnIndex = 4 AndAlso e.RowIndex >= 0 Then
+        If e.ColumnIndex = MonitorColumnIndex AndAlso e.RowIndex >= 0 Then
             ' If the decrypted role matches baa.bae.Eu, the method shows a message and changes
             ' nothing.
             If ValleFen.FormServer.AES.AES_Decrypt(LoginForm.role, FormServer.pippa) = baa.bae.Eu Then
@@ -208,9 +208,9 @@ Public Class SoftwareDataGrid
                         End If
                         db.CangeSoftwareMonitor(mysoftware.Id_Software, Toggle)
                         If monitorstring = baa.bae.Gh Then
-                            Me.Rows(row).Cells(4).Value = False
+                            Me.Rows(row).Cells(MonitorColumnIndex).Value = False
                         Else
-                            Me.Rows(row).Cells(4).Value = True
+                            Me.Rows(row).Cells(MonitorColumnIndex).Value = True
                         End If
                         row += 1
                     Next
