@@ -233,7 +233,7 @@ Partial Public Class FormServer
         DEnable = baa.bai.bH()
         If sender.Rows.Count > 0 Then
             Dim CodiceHAshSelezionato As String = sender.Rows(sender.CurrentRow.Index).Cells(0).Value.ToString
-            If CodiceHAshSelezionato.ToString.Length = 0 Then
+            If CodiceHAshSelezionato.Length = 0 Then
 
                 Return
             End If

@@ -87,7 +87,7 @@ Partial Public Class FormServer
             MsgBox(My.Resources.Item(2401) + My.Resources.Item(147) + My.Resources.Item(148), MsgBoxStyle.OkOnly, My.Resources.Item(1))
             Exit Sub
         End If
-        If TextBox7.Text.ToString.Length = 0 Then
+        If TextBox7.Text.Length = 0 Then
             MsgBox(My.Resources.Item(2160), MsgBoxStyle.OkOnly, My.Resources.Item(1))
             Exit Sub
         End If
@@ -136,7 +136,7 @@ Partial Public Class FormServer
         populate_alert_update = False
         ' The operator text gets a resource suffix, and TextBox7 becomes the new AlertValue.
         AlertOperator = ListBox9.SelectedItem.ToString + My.Resources.Item(1361)
-        AlertValue = TextBox7.Text.ToString
+        AlertValue = TextBox7.Text
 
         Dim TempAlert As String = AlertItem + AlertOperator + My.Resources.Item(1360) + AlertValue + My.Resources.Item(1360)
 

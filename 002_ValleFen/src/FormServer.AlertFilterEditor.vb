@@ -52,7 +52,7 @@ Partial Public Class FormServer
                         ' entry and words(1) the ListBox9 entry. A field with no space makes
                         ' words(1) throw, and the Catch reports it and ends the load before any
                         ' control changes.
-                        Dim words As String() = field.ToString.Split(New Char() {" "c})
+                        Dim words As String() = field.Split(New Char() {" "c})
                         Dim word1 As String = words(1)
                         Dim word0 As String = words(0)
                         ' get the field object
@@ -61,9 +61,9 @@ Partial Public Class FormServer
                         ' 20-character field with the marker at index 12, Substring(12, 8) keeps
                         ' characters 12 to 19. If the marker is absent, IndexOf returns -1,
                         ' Substring throws and the load stops here.
-                        Dim index As Integer = field.ToString.IndexOf(baa.bai.bb)
+                        Dim index As Integer = field.IndexOf(baa.bai.bb)
 
-                        Dim cleanPath As String = field.Substring(index, field.ToString.Length - index)
+                        Dim cleanPath As String = field.Substring(index, field.Length - index)
 
                         Dim db_path As String = cleanPath
                         ' Every occurrence of the marker in the path, including the leading one,
@@ -277,14 +277,14 @@ Partial Public Class FormServer
             ' filled. For example, TextBox7 and ComboBox15 may already show the new row while
             ' ListBox8 and ListBox9 still hold older items.
             Try
-                Dim words As String() = field.ToString.Split(New Char() {" "c})
+                Dim words As String() = field.Split(New Char() {" "c})
                 Dim word1 As String = words(1)
                 Dim word0 As String = words(0)
                 ' get the field object
                 Dim x As Integer = 0
-                Dim index As Integer = field.ToString.IndexOf(baa.bai.bb)
+                Dim index As Integer = field.IndexOf(baa.bai.bb)
 
-                Dim cleanPath As String = field.Substring(index, field.ToString.Length - index)
+                Dim cleanPath As String = field.Substring(index, field.Length - index)
 
                 Dim db_path As String = cleanPath
                 db_path = db_path.Replace(baa.bai.bb, baa.bai.bH)

@@ -43,7 +43,7 @@ Partial Public Class FormServer
         alert_Name_remove = My.Resources.None
 
         AlertOperator = ListBox9.SelectedItem.ToString & My.Resources.vbnewline
-        AlertValue = TextBox7.Text.ToString()
+        AlertValue = TextBox7.Text
         AlertItem = ListBox8.SelectedItem.ToString & My.Resources.vbnewline
 
         If TextBox8.Text.Length = 0 Then
@@ -347,7 +347,7 @@ Partial Public Class FormServer
                 CheckBox13.Checked = CBool(cur6)
                 CheckBox20.Checked = CBool(cur7)
                 ComboBox16.Text = cur4
-                ComboBox17.Text = cur3.ToString().Trim()
+                ComboBox17.Text = cur3.Trim()
                 ComboBox15.Enabled = True
                 DataGridView4.Rows(0).Cells(0).Selected = True
                 DataGridView4.CurrentCell = DataGridView4.Rows(0).Cells(0)

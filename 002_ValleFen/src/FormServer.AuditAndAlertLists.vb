@@ -371,7 +371,7 @@ Partial Public Class FormServer
     End Sub
 
     Private Sub TextBox7_TextChanged(sender As Object, e As EventArgs) Handles TextBox7.TextChanged
-        AlertValue = TextBox7.Text.ToString
+        AlertValue = TextBox7.Text
 
         If populate_alert_update = False Then
             alert_update = True

@@ -22,7 +22,7 @@ Partial Public Class FormServer
 
         RichTextBox2.Clear()
         DataGridView1.Rows.Clear()
-        Dim whereSplitted = where.ToString.Split("'")
+        Dim whereSplitted = where.Split("'")
         Dim i As Integer = 0
         Dim minima_keyword As String = ""
 
@@ -191,7 +191,7 @@ Partial Public Class FormServer
 
                 If parola.ToString.ToUpper.Contains("[DATETIME]") = False And parola.ToString.ToUpper.Contains("[SOURCE]") = False And parola.ToString.ToUpper.Contains("[AUTHPROCESS]") = False And parola.ToString.ToUpper.Contains("[FILETRANSFERPROTOCOL]") = False And parola.ToString.ToUpper.Contains("[DOMAIN]") = False And parola.ToString.ToUpper.Contains("[USERPHASE]") = False And parola.ToString.ToUpper.Contains("[IDEVENT]") = False And parola.ToString.ToUpper.Contains("[ID_COMPUTER]") = False And parola.ToString.ToUpper.Contains("[ID_ORDER]") = False Then
                     If insert_date_first_field = True Then
-                        If minima_keyword.ToString.Contains("LIMIT") = False Then
+                        If minima_keyword.Contains("LIMIT") = False Then
                             parola = ReplaceFirst(parola, "AND", "")
                         End If
                         minima_keyword &= parola
@@ -206,7 +206,7 @@ Partial Public Class FormServer
             i = i + 1 'if you need to do anything with each word
         Next
         If whereSplitted.Count > 1 Then
-            If where.ToString.ToUpper.Contains("[DATETIME]") Then
+            If where.ToUpper.Contains("[DATETIME]") Then
             End If
         End If
         If CheckBox12.Checked = True Then
@@ -345,7 +345,7 @@ Partial Public Class FormServer
         RichTextBox2.Clear()
         DataGridView1.Rows.Clear()
 
-        Dim whereSplitted = where.ToString.Split("'")
+        Dim whereSplitted = where.Split("'")
         Dim sw As StreamWriter
 
         Try

@@ -201,17 +201,17 @@ Partial Public Class FormServer
         End Try
 
 
-        If TextBox22.Text.ToString.StartsWith(bai.NW) = True And TextBox23.Text.ToString.StartsWith(bai.NW) = False Then
+        If TextBox22.Text.StartsWith(bai.NW) = True And TextBox23.Text.StartsWith(bai.NW) = False Then
             MsgBox(bai.Nw, , bai.dJ)
             Exit Sub
         End If
 
-        If TextBox22.Text.ToString.StartsWith(bai.NX) = True And TextBox23.Text.ToString.StartsWith(bai.NX) = False Then
+        If TextBox22.Text.StartsWith(bai.NX) = True And TextBox23.Text.StartsWith(bai.NX) = False Then
             MsgBox(bai.Nw, , bai.dJ)
             Exit Sub
         End If
 
-        If TextBox22.Text.ToString.StartsWith(bai.Nx) = True And TextBox23.Text.ToString.StartsWith(bai.Nx) = False Then
+        If TextBox22.Text.StartsWith(bai.Nx) = True And TextBox23.Text.StartsWith(bai.Nx) = False Then
             MsgBox(bai.Nw, , bai.dJ)
             Exit Sub
         End If

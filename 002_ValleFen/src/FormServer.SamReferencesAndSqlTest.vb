@@ -371,7 +371,7 @@ Partial Public Class FormServer
     ''' thread is blocked for the attempts and the pause.
     ''' </summary>
     Private Function testSelectedPort(ByVal host As String, ByVal port As Integer) As Boolean
-        If host.ToString.Trim.Length > 0 Then
+        If host.Trim.Length > 0 Then
             Dim tcp As New System.Net.Sockets.TcpClient()
             Try
                 tcp.Connect(host, port)
@@ -448,7 +448,7 @@ Partial Public Class FormServer
         If TB_SQLUser.Text.Trim.Length > 0 And TB_MSSqlIstance.Text.Trim.Length > 0 And TB_SQLPassword.Text.Length > 0 Or ComboBox21.Text = Literals.AuthenticationWithoutUser Then
             ' Only the host part before the first backslash is probed: "srv01\SQLEXPRESS" gives
             ' "srv01", and the port comes from NumericUpDown13.
-            Dim find_ist As String() = TB_MSSqlIstance.Text.ToString.Split("\"c)
+            Dim find_ist As String() = TB_MSSqlIstance.Text.Split("\"c)
             Dim selected_ip As String = find_ist(0)
             Dim selected_port As Integer = NumericUpDown13.Value
 

@@ -100,7 +100,7 @@ Partial Public Class FormServer
             Exit Sub
         End If
 
-        If Trim(tbNameRuleSam.Text.ToString.Length()) = 0 Then
+        If Trim(tbNameRuleSam.Text.Length()) = 0 Then
             MsgBox(My.Resources.EMPTY_RULE_NAME, vbOKOnly, My.Resources.SAM_EDITING)
             Exit Sub
 
@@ -130,7 +130,7 @@ Partial Public Class FormServer
         End If
 
 
-        If tbFilterSam.Text.ToString.Length() > 7 Then 'filtro inserito
+        If tbFilterSam.Text.Length() > 7 Then 'filtro inserito
             If tbNameRuleSam.Text.Length() > 5 Then 'regola inserita
                 Dim checkedCount As Integer = 0
                 Dim index As Integer = 0

@@ -40,7 +40,7 @@ Partial Public Class FormServer
     Private Sub gridOS_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles gridOS.CellClick
         os = EasyQuery.AddWhere(sender, os, ctrl).ToString
         TextBox1.Text = os
-        If Not TextBox1.Text.ToString.Contains(baa.bai.Js()) Then
+        If Not TextBox1.Text.Contains(baa.bai.Js()) Then
             TextBox1.ForeColor = Color.Black
         End If
         If gridOS.Rows.Count > 0 Then
@@ -62,7 +62,7 @@ Partial Public Class FormServer
     Private Sub gridUser_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles gridUser.CellClick
         user = EasyQuery.AddWhere(sender, user, ctrl).ToString
         TextBox1.Text = user
-        If Not TextBox1.Text.ToString.Contains(baa.bai.Js()) Then
+        If Not TextBox1.Text.Contains(baa.bai.Js()) Then
             TextBox1.ForeColor = Color.Black
         End If
 
@@ -264,7 +264,7 @@ Partial Public Class FormServer
     End Sub
 
     Private Sub TextBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.Click
-        If TextBox1.Text.ToString.Contains(baa.bai.Jx()) Then
+        If TextBox1.Text.Contains(baa.bai.Jx()) Then
             reset_filter = True
             TextBox1.Text = baa.bai.bH()
             TextBox1.ForeColor = Color.Black

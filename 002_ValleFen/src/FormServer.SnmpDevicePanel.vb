@@ -436,7 +436,7 @@ Partial Public Class FormServer
                             ' numeric text, else it is shown as it was read.
                             Dim InterfaceTypeNumber As Integer
                             If InterfaceName.Length > 0 Then
-                                DatagridviewNetworkSNMP.Rows.Add(InterfaceNumber, NetworkName, If(Integer.TryParse(InterfaceName, InterfaceTypeNumber), CObj(InterfaceType(InterfaceTypeNumber)), InterfaceName), InterfaceTypeName, InterfaceMAC, InterfaceTrasmitted, InterfaceStatus, InterfaceReceived, InterfaceDateInstalled, EpochToDateTime(DateNetwork))
+                                DatagridviewNetworkSNMP.Rows.Add(InterfaceNumber, NetworkName, If(Integer.TryParse(InterfaceName, InterfaceTypeNumber), InterfaceType(InterfaceTypeNumber), InterfaceName), InterfaceTypeName, InterfaceMAC, InterfaceTrasmitted, InterfaceStatus, InterfaceReceived, InterfaceDateInstalled, EpochToDateTime(DateNetwork))
                             End If
                         Next
                         ' As in the other sections, the group box is shown or hidden and its

@@ -223,7 +223,7 @@ Partial Public Class FormServer
     Private Sub DataGridView5_CellClick_1(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView5.CellClick
         SyslogQ = EasyQuery.AddWhere(sender, SyslogQ, ctrl).ToString
         TextBox1.Text = SyslogQ
-        If Not TextBox1.Text.ToString.Contains(baa.bai.Js) Then TextBox1.ForeColor = Color.Black
+        If Not TextBox1.Text.Contains(baa.bai.Js) Then TextBox1.ForeColor = Color.Black
     End Sub
 
     Private Sub DataGridView5_SelectionChanged(sender As Object, e As EventArgs) Handles DataGridView5.SelectionChanged

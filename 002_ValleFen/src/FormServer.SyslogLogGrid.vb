@@ -99,7 +99,7 @@ Partial Public Class FormServer
                                     ColumnsNotRepeatList.Add(Trim(columnconfig))
 
                                     ' A VarTab separator goes before every name except the first.
-                                    If NoRepeatColumns.ToString.Length > 0 Then
+                                    If NoRepeatColumns.Length > 0 Then
                                         NoRepeatColumns = NoRepeatColumns & VarTab
                                     End If
 

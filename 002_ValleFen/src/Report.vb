@@ -547,8 +547,8 @@ Public Class Report
                     ' One database call per computer row fetches the last user of that computer,
                     ' so a long list means many queries.
                     Dim User As String = db.Get_Last_User_Used_a_Computer(k2.Id)
-                    If User.ToString.Length > 30 Then
-                        User = User.ToString.Substring(0, 30)
+                    If User.Length > 30 Then
+                        User = User.Substring(0, 30)
                     End If
 
                     ' The truncated manufacturer is cut from k2.Manufacturer again rather than
@@ -984,7 +984,7 @@ Public Class Report
         ' A filter text longer than 80 characters moves the body down to a 150-point top margin,
         ' leaving room for the filter line to wrap in the header. For example, a 95-character
         ' filter gets 150 points, and a 40-character one keeps 125.
-        If sessione.ToString.Length > 80 Then
+        If sessione.Length > 80 Then
             sez.PageSetup.TopMargin = 150
         End If
 

@@ -26,7 +26,7 @@ Public Class SQL_Connection
     ''' </summary>
     Private Function testSelectedPort(host As String, port As Integer) As Boolean
         Dim result As Boolean
-        If host.ToString.Trim.Length > 0 Then
+        If host.Trim.Length > 0 Then
             Dim client As New System.Net.Sockets.TcpClient()
 
             Try
