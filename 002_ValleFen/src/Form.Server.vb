@@ -16,13 +16,13 @@ Partial Public Class FormServer
             MsgBox(baa.bai.FC(), MsgBoxStyle.OkOnly, baa.bai.dI())
             Exit Sub
         End If
-        Dim g01p As New System.ServiceProcess.ServiceController(baa.bai.iS())
+        Dim controller As New System.ServiceProcess.ServiceController(baa.bai.iS())
         Try
-            g01p.Stop()
+            controller.Stop()
         Catch ex As Exception
             MsgBox(baa.bai.kM(), MsgBoxStyle.OkOnly, baa.bai.dI())
         End Try
-        g01p.Dispose()
+        controller.Dispose()
         Thread.Sleep(2500)
         Dim Stato As String = StatoServizio(baa.bai.iS())
         If Stato = baa.bai.BN() Then

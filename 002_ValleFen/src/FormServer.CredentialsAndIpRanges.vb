@@ -71,30 +71,30 @@ Partial Public Class FormServer
                     db.DeleteCredentialNoAudit(Item, AES.AES_Encrypt(ComboBox26.Text, pippa))
                     MsgBox(bai.NU, , bai.dJ)
 
-                    Dim finito17 As Object
-                    Dim finito23 As Object
-                    Dim finito24 As Object
+                    Dim snmpV12Logins As Object
+                    Dim snmpV3Logins As Object
+                    Dim sshLogins As Object
 
                     If separation = 17 Then
-                        finito17 = db.GetLoginAuthSNMPV12()
+                        snmpV12Logins = db.GetLoginAuthSNMPV12()
                         ListBox17.Items.Clear()
-                        For Each a As Object In finito17
+                        For Each a As Object In snmpV12Logins
                             ListBox17.Items.Add(AES.AES_Decrypt(a, pippa))
                         Next
                     End If
 
                     If separation = 23 Then
-                        finito23 = db.GetLoginAuthSNMPV3()
+                        snmpV3Logins = db.GetLoginAuthSNMPV3()
                         ListBox23.Items.Clear()
-                        For Each a As Object In finito23
+                        For Each a As Object In snmpV3Logins
                             ListBox23.Items.Add(AES.AES_Decrypt(a, pippa))
                         Next
                     End If
 
                     If separation = 24 Then
-                        finito24 = db.GetLoginAuthSSH()
+                        sshLogins = db.GetLoginAuthSSH()
                         ListBox24.Items.Clear()
-                        For Each a As Object In finito24
+                        For Each a As Object In sshLogins
                             ListBox24.Items.Add(AES.AES_Decrypt(a, pippa))
                         Next
                     End If
@@ -385,10 +385,10 @@ Partial Public Class FormServer
         DComputerName = ListBox19.SelectedItems(0).ToString()
         If DComputerName.ToString().Length = 0 Then
         Else
-            Dim Quark As String = ListBox19.SelectedItems(0).ToString()
+            Dim selectedComputer As String = ListBox19.SelectedItems(0).ToString()
 
-            Dim Results As Computer() = db.GetComputer(bai.KI + Quark + bai.bb, True)
-            Dim LastUser As String = db.Get_Last_User_Used_a_Computer(db.Get_Last_Id_ComputerName(Quark)).ToString
+            Dim Results As Computer() = db.GetComputer(bai.KI + selectedComputer + bai.bb, True)
+            Dim LastUser As String = db.Get_Last_User_Used_a_Computer(db.Get_Last_Id_ComputerName(selectedComputer)).ToString
             Dim UserResults As ZALVAVIAUser() = db.GetUser(bai.jK + LastUser + bai.bb, Nothing, Nothing, Nothing)
 
             DManufacturer = Results(0).Manufacturer

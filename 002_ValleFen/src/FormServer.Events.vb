@@ -209,14 +209,14 @@ Partial Public Class FormServer
             Dim uninst As Uninstall = db.GetUninstallString(riga, fullsw(0).Id_Software, False)
             If uninst IsNot Nothing Then
                 Dim utente As String = db.Get_Last_User_Used_a_Computer(riga.Id)
-                Dim iatusr As ZALVAVIAUser()
+                Dim userRecords As ZALVAVIAUser()
                 If db.GetIsMSSQL = False Then
-                    iatusr = db.GetUser(baa.bai.HL & utente & baa.bai.Hl, Nothing, Nothing, Nothing)
+                    userRecords = db.GetUser(baa.bai.HL & utente & baa.bai.Hl, Nothing, Nothing, Nothing)
                 Else
-                    iatusr = db.GetUser(baa.bai.HL & utente & baa.bai.bb, Nothing, Nothing, Nothing)
+                    userRecords = db.GetUser(baa.bai.HL & utente & baa.bai.bb, Nothing, Nothing, Nothing)
                 End If
                 Dim agent As New SocketClient()
-                If agent.Connect(iatusr(0).IP, baa.bai.HM) Then agent.SendObject(uninst)
+                If agent.Connect(userRecords(0).IP, baa.bai.HM) Then agent.SendObject(uninst)
             End If
         Next
     End Sub
@@ -289,9 +289,9 @@ Partial Public Class FormServer
             MsgBox(baa.bai.FC(), MsgBoxStyle.OkOnly, baa.bai.dI())
             Exit Sub
         End If
-        Dim g01p As New System.ServiceProcess.ServiceController(baa.bai.iS())
+        Dim controller As New System.ServiceProcess.ServiceController(baa.bai.iS())
         Try
-            g01p.Start()
+            controller.Start()
         Catch ex As Exception
             MsgBox(baa.bai.kM(), MsgBoxStyle.OkOnly, baa.bai.dI())
         End Try

@@ -124,7 +124,7 @@ Partial Public Class FormServer
                 Dim reference As List(Of CommonLibrary.ITAssetTool.DataType.Reference) = db.GetReference(Literals.ReferenceFilterStart & sams.Item(0).Id & Literals.ReferenceContractFilter & Escape(tbContractNumberSam.Text) & Literals.FilterEnd)
                 If reference.Count > 0 Then
                     'confronto
-                    Dim asdada = reference.Item(0).ContractNumber
+                    Dim storedContractNumber = reference.Item(0).ContractNumber
                 End If
 
             Else
@@ -416,12 +416,12 @@ Partial Public Class FormServer
 
 
         Try
-            Dim pippo32 As String = Application.StartupPath & Literals.SqlCheckFileName
+            Dim sqlCheckFile As String = Application.StartupPath & Literals.SqlCheckFileName
             ' Dir returns an empty string when nothing matches, so the file is deleted only if it
             ' exists; any error in this step is ignored.
-            Dim Check_File3 As String = Dir(pippo32)      ' Recupero il primo file del percorso.
+            Dim Check_File3 As String = Dir(sqlCheckFile)      ' Recupero il primo file del percorso.
             If Check_File3.Length <> 0 Then 'Se il file esiste
-                My.Computer.FileSystem.DeleteFile(pippo32)
+                My.Computer.FileSystem.DeleteFile(sqlCheckFile)
             End If
         Catch ex As Exception
         End Try

@@ -495,8 +495,8 @@ Partial Public Class FormServer
                     Dim software_all As Software() = db.GetSoftware(tbFilterSam.Text, Nothing, Nothing, False)
                     If software_all.Length > 0 Then
                         SamSoftware.Rows.Clear()
-                        For Each ifano As Software In software_all
-                            SamSoftware.Rows.Add(ifano.NomeSoftware, ifano.Vendor, ifano.VersioneSoftware)
+                        For Each softwareEntry As Software In software_all
+                            SamSoftware.Rows.Add(softwareEntry.NomeSoftware, softwareEntry.Vendor, softwareEntry.VersioneSoftware)
                         Next
                         If SamSoftware.Rows.Count > 0 Then
                             SamSoftware.Rows(SamSoftware.RowCount - 1).Selected = True
@@ -508,13 +508,13 @@ Partial Public Class FormServer
                     ' A, A and B give two rows, each with ALL in the vendor column.
                     Dim os_all As ZALVAVIAOperatingSystem() = db.GetOs(tbFilterSam.Text, Nothing)
                     SamSoftware.Rows.Clear()
-                    Dim ifano As New List(Of String)
+                    Dim listedVersions As New List(Of String)
                     If os_all.Length > 0 Then
 
-                        For Each iokia As ZALVAVIAOperatingSystem In os_all
-                            If ifano.Contains(iokia.VersionOS) = False Then
-                                SamSoftware.Rows.Add(iokia.NameOS, My.Resources.ALL, iokia.VersionOS)
-                                ifano.Add(iokia.VersionOS)
+                        For Each osEntry As ZALVAVIAOperatingSystem In os_all
+                            If listedVersions.Contains(osEntry.VersionOS) = False Then
+                                SamSoftware.Rows.Add(osEntry.NameOS, My.Resources.ALL, osEntry.VersionOS)
+                                listedVersions.Add(osEntry.VersionOS)
                             End If
 
                         Next
@@ -618,14 +618,14 @@ Partial Public Class FormServer
 
                     ' If NameSam is not in the list, nothing is reselected and the new item stays
                     ' selected without loading.
-                    Dim lll As Integer = 0
+                    Dim itemIndex As Integer = 0
                     For Each binaccia As String In ListBox4.Items
                         If binaccia = NameSam Then
                             SamUndo = True
-                            ListBox4.SelectedIndex = lll
+                            ListBox4.SelectedIndex = itemIndex
                             Exit For
                         End If
-                        lll = lll + 1
+                        itemIndex = itemIndex + 1
                     Next
 
                 End If

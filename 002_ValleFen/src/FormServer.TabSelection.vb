@@ -783,25 +783,25 @@ Partial Public Class FormServer
 
             ' The module key is the literal "HDDFoleder", spelled as the database expects. Folder
             ' and file settings are read as two separate TabVars under it.
-            Dim tmp123 As List(Of TabVar) = db.GetTabVar("HDDFoleder", Language.GetInstance().HDDFolder, Nothing, Nothing, Language.GetInstance().NotAssigned)
-            Dim tmp1234 As List(Of TabVar) = db.GetTabVar("HDDFoleder", Language.GetInstance().HDDFile, Nothing, Nothing, Language.GetInstance().NotAssigned)
+            Dim hddFolderVars As List(Of TabVar) = db.GetTabVar("HDDFoleder", Language.GetInstance().HDDFolder, Nothing, Nothing, Language.GetInstance().NotAssigned)
+            Dim hddFileVars As List(Of TabVar) = db.GetTabVar("HDDFoleder", Language.GetInstance().HDDFile, Nothing, Nothing, Language.GetInstance().NotAssigned)
 
-            If tmp123.Count > 0 Then
-                ComboBox27.Text = tmp123.Item(0).Value
+            If hddFolderVars.Count > 0 Then
+                ComboBox27.Text = hddFolderVars.Item(0).Value
             End If
 
-            If tmp1234.Count > 0 Then
+            If hddFileVars.Count > 0 Then
                 ' The string Value is converted to Decimal for the NumericUpDown. Non-numeric or
                 ' out-of-range values throw here.
-                NumericUpDown11.Value = tmp1234.Item(0).Value
+                NumericUpDown11.Value = hddFileVars.Item(0).Value
 
             End If
 
-            Dim tmp1235 As List(Of TabVar) = db.GetTabVar(Language.GetInstance().LogFilter, Language.GetInstance().Filter, Nothing, Nothing, Language.GetInstance().NotAssigned)
-            Dim tmp12351 As List(Of TabVar) = db.GetTabVar(Language.GetInstance().LogFilter, Language.GetInstance().HDDFile, Nothing, Nothing, Language.GetInstance().NotAssigned)
+            Dim logFilterVars As List(Of TabVar) = db.GetTabVar(Language.GetInstance().LogFilter, Language.GetInstance().Filter, Nothing, Nothing, Language.GetInstance().NotAssigned)
+            Dim logFileVars As List(Of TabVar) = db.GetTabVar(Language.GetInstance().LogFilter, Language.GetInstance().HDDFile, Nothing, Nothing, Language.GetInstance().NotAssigned)
 
-            If tmp1235.Count > 0 Then
-                ComboBox30.Text = tmp1235.Item(0).Value
+            If logFilterVars.Count > 0 Then
+                ComboBox30.Text = logFilterVars.Item(0).Value
             End If
 
             ' Schedules, exclusions and excluded hosts are refilled by their own routines after
@@ -820,10 +820,10 @@ Partial Public Class FormServer
                 Welcome.FormBorderStyle = FormBorderStyle.FixedSingle
                 Welcome.Show()
             End If
-            Dim cre1 As Object
-            cre1 = db.GetLogin
+            Dim loginCredentials As Object
+            loginCredentials = db.GetLogin
             ListBox14.Items.Clear()
-            For Each c As Object In cre1
+            For Each c As Object In loginCredentials
                 ' Logins are decrypted before display and deduplicated on the decrypted text. The
                 ' SNMP and SSH lists below are added without deduplication.
                 Dim decryptedLogin As String = AES.AES_Decrypt(CStr(c), pippa)
@@ -832,24 +832,24 @@ Partial Public Class FormServer
                 End If
             Next
 
-            Dim cre12 As Object
-            cre12 = db.GetLoginAuthSNMPV12
+            Dim snmpV12Logins As Object
+            snmpV12Logins = db.GetLoginAuthSNMPV12
             ListBox17.Items.Clear()
-            For Each c As Object In cre12
+            For Each c As Object In snmpV12Logins
                 ListBox17.Items.Add(AES.AES_Decrypt(c, pippa))
             Next
 
-            Dim cre13 As Object
-            cre13 = db.GetLoginAuthSNMPV3
+            Dim snmpV3Logins As Object
+            snmpV3Logins = db.GetLoginAuthSNMPV3
             ListBox23.Items.Clear()
-            For Each c As Object In cre13
+            For Each c As Object In snmpV3Logins
                 ListBox23.Items.Add(AES.AES_Decrypt(c, pippa))
             Next
 
-            Dim cre14 As Object
-            cre14 = db.GetLoginAuthSSH
+            Dim sshLogins As Object
+            sshLogins = db.GetLoginAuthSSH
             ListBox24.Items.Clear()
-            For Each c As Object In cre14
+            For Each c As Object In sshLogins
                 ListBox24.Items.Add(AES.AES_Decrypt(c, pippa))
             Next
 

@@ -351,16 +351,16 @@ Public Class ReportPCDataGrid
                         If Not uninst Is Nothing Then
                             Dim utente As String = db.Get_Last_User_Used_a_Computer(riga.Id)
 
-                            Dim iatusr As ZALVAVIAUser()
+                            Dim userRecords As ZALVAVIAUser()
 
                             If db.GetIsMSSQL = False Then
 
-                                iatusr = db.GetUser(baa.bai.HL & utente & baa.bai.Hl, Nothing, Nothing, Nothing)
+                                userRecords = db.GetUser(baa.bai.HL & utente & baa.bai.Hl, Nothing, Nothing, Nothing)
                             Else
-                                iatusr = db.GetUser(baa.bai.HL & utente & baa.bai.bb, Nothing, Nothing, Nothing)
+                                userRecords = db.GetUser(baa.bai.HL & utente & baa.bai.bb, Nothing, Nothing, Nothing)
                             End If
 
-                            If IsPortOpen(iatusr(0).IP, baa.bai.HM) = True Then
+                            If IsPortOpen(userRecords(0).IP, baa.bai.HM) = True Then
                                 If uninst.Uninstallation_String.ToString.Contains(baa.bai.HJ) Then
                                     FormServer.Instance.ContextMenuReportSW.Items(0).Enabled = True
                                 End If

@@ -145,11 +145,11 @@ Public Class SoftwareDataGrid
         If Me.Rows.Count = 0 Then Exit Sub
         ' Name, vendor and version of the clicked row are the key used to find its database
         ' records.
-        Dim pippo, pluto, foo As String
+        Dim selectedName, selectedVendor, selectedVersion As String
         Dim ActualRowIndex As Integer = Me.CurrentRow.Index
-        pippo = Me.Rows(ActualRowIndex).Cells(NameSoftwareColumnIndex).Value
-        pluto = Me.Rows(ActualRowIndex).Cells(VendorColumnIndex).Value
-        foo = Me.Rows(ActualRowIndex).Cells(VersionSoftwareColumnIndex).Value
+        selectedName = Me.Rows(ActualRowIndex).Cells(NameSoftwareColumnIndex).Value
+        selectedVendor = Me.Rows(ActualRowIndex).Cells(VendorColumnIndex).Value
+        selectedVersion = Me.Rows(ActualRowIndex).Cells(VersionSoftwareColumnIndex).Value
         Dim valore As String = CType(Me.CurrentCell.Value, String)
         Dim clickedcol As Integer = Me.CurrentCellAddress.X
 
@@ -229,7 +229,7 @@ Public Class SoftwareDataGrid
                 For Each mysoft In mysoftwarelist
                     ' Every record with the same name, vendor and version is switched, so
                     ' duplicates all change together.
-                    If mysoft.NomeSoftware = pippo And mysoft.Vendor = pluto And mysoft.VersioneSoftware = foo Then
+                    If mysoft.NomeSoftware = selectedName And mysoft.Vendor = selectedVendor And mysoft.VersioneSoftware = selectedVersion Then
                         Try
                             If CType(valore, Boolean) = False Then
                                 Toggle = True
