@@ -1,7 +1,7 @@
 ' Stand-in for the hidden strings that the Database and Searcher pieces read by bare names with no
 ' hint of their text (sq2..sq55, h, garrenor, the values fed to the passphrase routine rombo/cerchio/
 ' linea/decypher, ...). Their text is not in the project: this stand-in holds no text, every member
-' returns String.Empty (see README and /work/shared/STRINGS.md part 1).
+' returns String.Empty (see README).
 Friend Module HiddenStrings
     Public Function A() As String
         Return String.Empty

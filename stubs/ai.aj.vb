@@ -1,4 +1,4 @@
-' Stand-in for the table of hidden strings ai.aj that 007_Syslog/src/Syslog.vb reads (see STRINGS.md part 1).
+' Stand-in for the table of hidden strings ai.aj that 007_Syslog/src/Syslog.vb reads (see README).
 ' It holds no text: every member returns String.Empty. VB ignores case, so A() also serves a(), aa() serves aA(), and so on.
 Namespace ai
     Public NotInheritable Class aj

@@ -1,6 +1,6 @@
 ' Stand-in for a table of hidden strings (ta.tf, also read as tf under Imports ta): the code reads its text from this table, which no
 ' file of the project holds. This stand-in holds no text: every member returns String.Empty
-' (see /work/shared/STRINGS.md part 1 and README). A job that needs one of these strings stops there.
+' (see README). A job that needs one of these strings stops there.
 Namespace Global.ta
     Public Class tf
         Public Shared Function A() As String

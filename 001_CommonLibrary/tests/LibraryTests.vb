@@ -180,7 +180,7 @@ End Class
 ''' <summary>
 ''' Database's constructor stops at the passphrase routine (hidden strings): the tests create it
 ''' without its constructor and set what the constructor sets, a connection to a SQLite file of
-''' their own (STRINGS.md part 3).
+''' their own.
 ''' </summary>
 Public Class DatabaseTests
     Implements IDisposable

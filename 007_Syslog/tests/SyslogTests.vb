@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-' The receive-and-write path (FillLog, GetSyslogPriority) stops at its first line, a hidden string (STRINGS.md):
+' The receive-and-write path (FillLog, GetSyslogPriority) stops at its first line, a hidden string:
 ' see the README. What the five-minute files rest on and lies before that wall is tested here.
 Public Class SyslogTests
     Private Shared ReadOnly SyslogModule As Type = Type.GetType("Syslog.Syslog, Syslog", True)
