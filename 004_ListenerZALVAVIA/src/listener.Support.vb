@@ -3,7 +3,8 @@ Imports System.Net.Mail
 Imports CommonLibrary
 Imports CommonLibrary.ITAssetTool.DataType
 
-' Members of the listener that its files use and no file held.
+' The listener's module state, the hand-off of received objects to its queues, the programs it
+' starts, its mail and the helpers its pieces share.
 Partial Module listener
 
     Private poller_occupato As Boolean
