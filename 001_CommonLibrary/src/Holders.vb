@@ -1,6 +1,6 @@
 ' Readable holders of SQL text, column and table names and messages that the Database pieces and the
 
-' data classes read and that no file of the first commit defines; each holds the text its name spells
+' data classes read; each holds the text its name spells
 
 ' (a column holder holds the column's name).
 

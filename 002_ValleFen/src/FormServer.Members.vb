@@ -2,7 +2,7 @@ Imports CommonLibrary
 Imports CommonLibrary.ITAssetTool
 Imports CommonLibrary.ITAssetTool.DataType
 
-' Members of FormServer that its own code, the grids and the reports use and no file held: the
+' Members of FormServer that its own code, the grids and the reports use: the
 ' lists of what each tab shows, the fill methods of the tabs and a few helpers.
 Partial Public Class FormServer
     Inherits System.Windows.Forms.Form
