@@ -42,7 +42,7 @@ Partial Public Class Database
             End If
             res = Query(c_q.Ins, p.ToArray)
         Else
-            res = Query("update " & t.Config & " set " & cfc.ServerPort & c_q.eq & ServerPort & "," & cfc.MaxDayToKeep & c_q.eq & MaxDayToKeep & "," & cfc.CaptureException & c_q.eq & CaptureException & "," & cfc.SmtpServer & c_q.eq & SmtpServer & "," & cfc.SmtpPort & c_q.eq & SmtpPort & "," & cfc.SmtpUser & c_q.eq & SmtpUser & "," & cfc.SmtpPassword & c_q.eq & SmtpPassword & "," & cfc.ErrorLevel & c_q.eq & ErrorLevel & "," & cfc.RegistryLog & c_q.eq & RegistryLog.ToString & "," & cfc.MailFrom & c_q.eq & MailFrom & "," & cfc.SSLTSL & c_q.eq & SSLTSL.ToString & "," & cfc.Guid & c_q.eq & Guid.ToString & "," & cfc.MSSqlIstance & c_q.eq & MSSqlIstance.ToString & "," & cfc.SQLUser & c_q.eq & SQLUser.ToString & "," & cfc.SQLPassword & c_q.eq & SQLPassword.ToString & "," & cfc.KEY & c_q.eq & KEY.ToString & "," & cfc.Persistence & c_q.eq & Persistence.ToString & "," & cfc.domain_AD & c_q.eq & domain_AD.ToString & "," & cfc.Admin_AD & c_q.eq & Admin_AD.ToString & "," & cfc.Password_AD & c_q.eq & Password_AD.ToString & "," & cfc.Polling_minutes & c_q.eq & Polling_minutes.ToString & "," & cfc.Antivirus & c_q.eq & Antivirus.ToString & "," & cfc.SQLPort & c_q.eq & SQLPort.ToString & "'")
+            res = Query("update " & t.Config & " set " & cfc.ServerPort & c_q.eq & "@" & cfc.ServerPort & "," & cfc.MaxDayToKeep & c_q.eq & "@" & cfc.MaxDayToKeep & "," & cfc.CaptureException & c_q.eq & "@" & cfc.CaptureException & "," & cfc.SmtpServer & c_q.eq & "@" & cfc.SmtpServer & "," & cfc.SmtpPort & c_q.eq & "@" & cfc.SmtpPort & "," & cfc.SmtpUser & c_q.eq & "@" & cfc.SmtpUser & "," & cfc.SmtpPassword & c_q.eq & "@" & cfc.SmtpPassword & "," & cfc.ErrorLevel & c_q.eq & "@" & cfc.ErrorLevel & "," & cfc.RegistryLog & c_q.eq & "@" & cfc.RegistryLog & "," & cfc.MailFrom & c_q.eq & "@" & cfc.MailFrom & "," & cfc.SSLTSL & c_q.eq & "@" & cfc.SSLTSL & "," & cfc.Guid & c_q.eq & "@" & cfc.Guid & "," & cfc.MSSqlIstance & c_q.eq & "@" & cfc.MSSqlIstance & "," & cfc.SQLUser & c_q.eq & "@" & cfc.SQLUser & "," & cfc.SQLPassword & c_q.eq & "@" & cfc.SQLPassword & "," & cfc.KEY & c_q.eq & "@" & cfc.KEY & "," & cfc.Persistence & c_q.eq & "@" & cfc.Persistence & "," & cfc.domain_AD & c_q.eq & "@" & cfc.domain_AD & "," & cfc.Admin_AD & c_q.eq & "@" & cfc.Admin_AD & "," & cfc.Password_AD & c_q.eq & "@" & cfc.Password_AD & "," & cfc.Polling_minutes & c_q.eq & "@" & cfc.Polling_minutes & "," & cfc.Antivirus & c_q.eq & "@" & cfc.Antivirus & "," & cfc.SQLPort & c_q.eq & "@" & cfc.SQLPort, p.ToArray)
         End If
         Logger.Log(Logger.ErrorLevel.LOG_INFO, "Configuration committed", 0)
         Try
@@ -202,7 +202,7 @@ Partial Public Class Database
             {sc.filter, filter}
         }
         If CInt(AlreadyExist(TableList.Report, sqlwhere, qP, Nothing)) > 0 Then
-            res = Query("DELETE From " & t.Report & " where " & sc.Destination & c_q.eq & Destination & " AND " & sc.type & c_q.eq & "'" & type & "'" & " AND " & sc.frequency & c_q.eq & "'" & frequency & "'" & " AND " & sc.day & c_q.eq & "'" & day & "'" & " AND " & sc.hour & c_q.eq & "'" & hour & "'" & " AND " & sc.minute & c_q.eq & "'" & minute & "'" & " AND " & sc.filter & c_q.eq & "'" & filter & "'")
+            res = Query("DELETE From " & t.Report & " where " & sc.Destination & c_q.eq & "@" & sc.Destination & " AND " & sc.type & c_q.eq & "@" & sc.type & " AND " & sc.frequency & c_q.eq & "@" & sc.frequency & " AND " & sc.day & c_q.eq & "@" & sc.day & " AND " & sc.hour & c_q.eq & "@" & sc.hour & " AND " & sc.minute & c_q.eq & "@" & sc.minute & " AND " & sc.filter & c_q.eq & "@" & sc.filter, p.ToArray)
         Else
             MsgBox("Non ci sono schedule da eliminare con questo id")
         End If
@@ -214,7 +214,7 @@ Partial Public Class Database
     Public Function Setschedule(Destination, type, frequency, day, hour, minute, filter, qta) As Boolean
         Dim res = Nothing
         Dim sqlwhere As String
-        sqlwhere = " where " & sc.Destination & c_q.eq & Destination & " and " & sc.type & c_q.eq & "'" & type & "'" & " and " & sc.frequency & c_q.eq & "'" & frequency & "'"
+        sqlwhere = " where " & sc.Destination & c_q.eq & "@" & sc.Destination & " and " & sc.type & c_q.eq & "@" & sc.type & " and " & sc.frequency & c_q.eq & "@" & sc.frequency
         Dim AL As Integer = AlreadyExist(TableList.Report, sqlwhere, New Dictionary(Of String, Object) From {{sc.Destination, Destination}, {sc.type, type}, {sc.frequency, frequency}, {sc.filter, filter}, {sc.Qta, qta}}, Nothing)
         Dim p As New List(Of System.Data.Common.DbParameter)
         AddParameters(p, New Dictionary(Of String, Object) From {
@@ -230,7 +230,7 @@ Partial Public Class Database
         If AL <= 0 Then
             res = Query(c_q.InsS, p.ToArray)
         Else
-            res = Query("update " & t.Report & " set  " & sc.Destination & c_q.eq & Destination & "," & sc.type & c_q.eq & "'" & type & "'" & "," & sc.frequency & c_q.eq & "'" & frequency & "'" & "," & sc.day & c_q.eq & "'" & day & "'" & "," & sc.hour & c_q.eq & "'" & hour & "'" & "," & sc.minute & c_q.eq & "'" & minute & "'" & "," & sc.filter & c_q.eq & "'" & Escape(filter) & "'" & "," & sc.Qta & c_q.eq & "'" & qta & "'" & " where " & sc.Destination & c_q.eq & Destination & " AND " & sc.type & c_q.eq & "'" & type & "'" & " AND " & sc.frequency & c_q.eq & "'" & frequency & "'")
+            res = Query("update " & t.Report & " set  " & sc.Destination & c_q.eq & "@" & sc.Destination & "," & sc.type & c_q.eq & "@" & sc.type & "," & sc.frequency & c_q.eq & "@" & sc.frequency & "," & sc.day & c_q.eq & "@" & sc.day & "," & sc.hour & c_q.eq & "@" & sc.hour & "," & sc.minute & c_q.eq & "@" & sc.minute & "," & sc.filter & c_q.eq & "@" & sc.filter & "," & sc.Qta & c_q.eq & "@" & sc.Qta & " where " & sc.Destination & c_q.eq & "@" & sc.Destination & " AND " & sc.type & c_q.eq & "@" & sc.type & " AND " & sc.frequency & c_q.eq & "@" & sc.frequency, p.ToArray)
         End If
         Logger.Log(Logger.ErrorLevel.LOG_INFO, "Schedule setted", 0)
         If res Is Nothing Then Return False

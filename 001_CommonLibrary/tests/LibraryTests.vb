@@ -273,6 +273,35 @@ Public Class DatabaseTests
         Assert.Equal("6.1", p.DriverVersion)
     End Sub
 
+    Private Sub CreateReportTable()
+        Exec("CREATE TABLE Report (Id INTEGER PRIMARY KEY, Destination TEXT, type TEXT, frequency TEXT, day TEXT, hour TEXT, minute TEXT, filter TEXT, Qta TEXT)",
+             "INSERT INTO Report (Destination, type, frequency, day, hour, minute, filter, Qta) VALUES ('it@example.com', 'Software', 'Daily', '1', '8', '30', 'Vendor = ''O''Brien''', '5')",
+             "INSERT INTO Report (Destination, type, frequency, day, hour, minute, filter, Qta) VALUES ('it@example.com', 'Hardware', 'Daily', '1', '8', '30', '', '5')")
+    End Sub
+
+    Private Function ReportRows() As List(Of String)
+        Dim rows As New List(Of String)
+        Using c As New SQLiteConnection("Data Source=" & file & ";")
+            c.Open()
+            Using cmd = c.CreateCommand()
+                cmd.CommandText = "SELECT Destination, type, frequency, day, hour, minute, filter, Qta FROM Report ORDER BY Id"
+                Using r = cmd.ExecuteReader()
+                    While r.Read()
+                        rows.Add(String.Join("|", Enumerable.Range(0, 8).Select(Function(i) r(i).ToString)))
+                    End While
+                End Using
+            End Using
+        End Using
+        Return rows
+    End Function
+
+    <Fact>
+    Public Sub ScheduleUpdateStoresTheValuesAsGiven()
+        CreateReportTable()
+        Assert.True(db.Setschedule("it@example.com", "Software", "Daily", 2, 9, 15, "Vendor = 'O'Brien Ltd'", 10))
+        Assert.Equal({"it@example.com|Software|Daily|2|9|15|Vendor = 'O'Brien Ltd'|10", "it@example.com|Hardware|Daily|1|8|30||5"}, ReportRows())
+    End Sub
+
     <Fact>
     Public Sub PasswordChangeEventKeepsItsCategory()
         ' Not ciphertext: AES_Decrypt hands the message back as it is.
