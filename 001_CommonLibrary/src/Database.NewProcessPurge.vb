@@ -106,7 +106,7 @@ Partial Public Class Database
 
         Dim selectField As String = [String].Empty
 
-        If (Is_MSSQL()) Then
+        If (Is_MSSQL()) AndAlso where <> Nothing Then
             Dim whereName As String = where
 
             selectField = Database.TableFieldName

@@ -202,11 +202,11 @@ Partial Public Class Database
 #Region " GetProcess "
     Public Function GetProcess(Optional where As Object = Nothing, Optional limit As Object = 0) As DataType.ZALVAVIAProcess()
         Dim strSQL As String = A
-        If Not Is_MSSQL Then
+        If Not Is_MSSQL OrElse limit <= 0 Then
 
             strSQL = GET_PROCESS_MYSQL
         End If
-        If Is_MSSQL Then
+        If Is_MSSQL AndAlso limit > 0 Then
             strSQL = GET_PROCESS_SELECT_TOP & limit & GET_PROCESS_SELECT_TOP_SUBSTRING
         End If
         If where <> Nothing AndAlso where.Trim.Length > 0 Then
