@@ -332,7 +332,7 @@ Public Class ReportPCDataGrid
             Try
                 FormServer.Instance.PC_TO_Uninstall.Clear()
 
-                Dim retrpc As Computer() = db.GetComputer(baa.bai.bB & nomecomputer & baa.bai.bb, True)
+                Dim retrpc As Computer() = db.GetComputer(baa.bai.bB & Replace(nomecomputer, "'", "''") & baa.bai.bb, True)
                 If retrpc.Length = 1 Then
                     FormServer.PC_TO_Uninstall.Add(retrpc(0))
                 End If
@@ -342,7 +342,7 @@ Public Class ReportPCDataGrid
 
                 If FormServer.Instance.PC_TO_Uninstall.Count = 1 Then
 
-                    Dim fullsw As Software() = db.GetSoftware(baa.bai.Hj & FormServer.Instance.ReportDataGrid2.SoftwareSelected & baa.bai.HK & FormServer.Instance.ReportDataGrid2.VersioneSelected & baa.bai.Hk & FormServer.Instance.ReportDataGrid2.VendorSelected & baa.bai.bb, Nothing, Nothing, False)
+                    Dim fullsw As Software() = db.GetSoftware(baa.bai.Hj & Replace(FormServer.Instance.ReportDataGrid2.SoftwareSelected, "'", "''") & baa.bai.HK & Replace(FormServer.Instance.ReportDataGrid2.VersioneSelected, "'", "''") & baa.bai.Hk & Replace(FormServer.Instance.ReportDataGrid2.VendorSelected, "'", "''") & baa.bai.bb, Nothing, Nothing, False)
                     Dim uninst As Uninstall = Nothing
 
                     For Each riga As Computer In FormServer.Instance.PC_TO_Uninstall
@@ -355,9 +355,9 @@ Public Class ReportPCDataGrid
 
                             If db.GetIsMSSQL = False Then
 
-                                userRecords = db.GetUser(baa.bai.HL & utente & baa.bai.Hl, Nothing, Nothing, Nothing)
+                                userRecords = db.GetUser(baa.bai.HL & Replace(utente, "'", "''") & baa.bai.Hl, Nothing, Nothing, Nothing)
                             Else
-                                userRecords = db.GetUser(baa.bai.HL & utente & baa.bai.bb, Nothing, Nothing, Nothing)
+                                userRecords = db.GetUser(baa.bai.HL & Replace(utente, "'", "''") & baa.bai.bb, Nothing, Nothing, Nothing)
                             End If
 
                             If IsPortOpen(userRecords(0).IP, baa.bai.HM) = True Then
@@ -393,7 +393,7 @@ Public Class ReportPCDataGrid
 
             Dim column_name As String = Me.Columns(c).Name
 
-            Dim fullsw1 As Software() = db.GetSoftware(baa.bai.Hj & FormServer.Instance.ReportDataGrid2.Rows(FormServer.Instance.ReportDataGrid2.CurrentRow.Index).Cells(0).Value & baa.bai.Hm & FormServer.Instance.ReportDataGrid2.Rows(FormServer.Instance.ReportDataGrid2.CurrentRow.Index).Cells(2).Value & baa.bai.bb, Nothing, Nothing, False)
+            Dim fullsw1 As Software() = db.GetSoftware(baa.bai.Hj & Replace(FormServer.Instance.ReportDataGrid2.Rows(FormServer.Instance.ReportDataGrid2.CurrentRow.Index).Cells(0).Value, "'", "''") & baa.bai.Hm & Replace(FormServer.Instance.ReportDataGrid2.Rows(FormServer.Instance.ReportDataGrid2.CurrentRow.Index).Cells(2).Value, "'", "''") & baa.bai.bb, Nothing, Nothing, False)
 
             If ReportDataGrid.columselected = 5 Then
                 colonna = 5
@@ -430,7 +430,7 @@ Public Class ReportPCDataGrid
                             For Each comp_inst As Computer In InternalPCReportList
 
 
-                                Dim rc As Computer() = db.GetComputer(baa.bai.Hn & Rows(i3).Cells(0).Value.ToString & baa.bai.bb, True)
+                                Dim rc As Computer() = db.GetComputer(baa.bai.Hn & Replace(Rows(i3).Cells(0).Value.ToString, "'", "''") & baa.bai.bb, True)
 
                                 If comp_inst.Id = rc(0).Id Then
 
@@ -498,7 +498,7 @@ Public Class ReportPCDataGrid
 
                             Next
 
-                            string_status_register = baa.bai.bB & nomecomputer & baa.bai.Hp & produttore & baa.bai.HQ & modello & baa.bai.bb
+                            string_status_register = baa.bai.bB & Replace(nomecomputer, "'", "''") & baa.bai.Hp & Replace(produttore, "'", "''") & baa.bai.HQ & Replace(modello, "'", "''") & baa.bai.bb
                             db.GetComputer(string_status_register, True)
 
                             Dim i4 As Integer = 0
@@ -599,7 +599,7 @@ Public Class ReportPCDataGrid
 
                 Else
 
-                    string_status_register = baa.bai.bB & nomecomputer & baa.bai.Hp & produttore & baa.bai.HQ & modello & baa.bai.bb
+                    string_status_register = baa.bai.bB & Replace(nomecomputer, "'", "''") & baa.bai.Hp & Replace(produttore, "'", "''") & baa.bai.HQ & Replace(modello, "'", "''") & baa.bai.bb
 
                     Dim comp As Computer() = db.GetComputer(string_status_register, True)
                     db.ChangeApprovedSoftware(comp(0), id_software_, Nothing, False)
@@ -823,9 +823,9 @@ Public Class ReportPCDataGrid
 
                 If FormServer.CheckBox24.Checked = True Then
 
-                    fullsw = db.GetSoftware(baa.bai.Hj & FormServer.Instance.ReportDataGrid2.Rows(FormServer.Instance.ReportDataGrid2.CurrentRow.Index).Cells(0).Value & baa.bai.Hm & FormServer.Instance.ReportDataGrid2.Rows(FormServer.Instance.ReportDataGrid2.CurrentRow.Index).Cells(2).Value & baa.bai.bb, Nothing, Nothing, False)
+                    fullsw = db.GetSoftware(baa.bai.Hj & Replace(FormServer.Instance.ReportDataGrid2.Rows(FormServer.Instance.ReportDataGrid2.CurrentRow.Index).Cells(0).Value, "'", "''") & baa.bai.Hm & Replace(FormServer.Instance.ReportDataGrid2.Rows(FormServer.Instance.ReportDataGrid2.CurrentRow.Index).Cells(2).Value, "'", "''") & baa.bai.bb, Nothing, Nothing, False)
                 Else
-                    fullsw = db.GetSoftware(baa.bai.Hj & FormServer.Instance.ReportDataGrid2.Rows(FormServer.Instance.ReportDataGrid2.CurrentRow.Index).Cells(0).Value & baa.bai.bb, Nothing, Nothing, False)
+                    fullsw = db.GetSoftware(baa.bai.Hj & Replace(FormServer.Instance.ReportDataGrid2.Rows(FormServer.Instance.ReportDataGrid2.CurrentRow.Index).Cells(0).Value, "'", "''") & baa.bai.bb, Nothing, Nothing, False)
                 End If
 
                 If InternalPCReportList.Count >= 1 Then
@@ -839,7 +839,7 @@ Public Class ReportPCDataGrid
                     For Each comp_inst As Computer In InternalPCReportList
 
 
-                        Dim rc As Computer() = db.GetComputer(baa.bai.Hn & Rows(i).Cells(0).Value & baa.bai.bb, True)
+                        Dim rc As Computer() = db.GetComputer(baa.bai.Hn & Replace(Rows(i).Cells(0).Value, "'", "''") & baa.bai.bb, True)
 
                         For Each pc As Computer In rc
                             If comp_inst.Id = pc.Id Then
@@ -901,7 +901,7 @@ Public Class ReportPCDataGrid
 
                     Next
 
-                    string_status_register = baa.bai.bB & nomecomputer & baa.bai.Hp & produttore & baa.bai.HQ & modello & baa.bai.bb
+                    string_status_register = baa.bai.bB & Replace(nomecomputer, "'", "''") & baa.bai.Hp & Replace(produttore, "'", "''") & baa.bai.HQ & Replace(modello, "'", "''") & baa.bai.bb
                     db.GetComputer(string_status_register, True)
                     Dim i4 As Integer = 0
 
