@@ -890,12 +890,12 @@ Partial Public Class ComputerDataGrid
                     If Not CBool(var) Then
 
                         CurrentCell.Value = True
-                        db.SetStatusPC(All_computers_with_name(0).Id, _disable)
+                        db.SetStatusPC(All_computers_with_name(0).Id, _enable)
 
                     Else
 
                         CurrentCell.Value = False
-                        db.SetStatusPC(All_computers_with_name(0).Id, _enable)
+                        db.SetStatusPC(All_computers_with_name(0).Id, _disable)
                     End If
                 End If
             End If
