@@ -45,7 +45,7 @@ Partial Public Class FormServer
                 If ListView2.SelectedItems(0).Text = snmpD.IP Then
                     ' Single quotes in the IP are doubled so the value cannot end the SQL string
                     ' literal early.
-                    Dim ListOfSnmpData As OID() = db.GetOID("(SR Like '%" & Replace(snmpD.IP, "'", "''") & "%')")
+                    Dim ListOfSnmpData As OID() = db.GetOID("(SR = '" & Replace(snmpD.IP, "'", "''") & "')")
                     ' With no stored rows the labels stay blank, the tables are cleared and hidden
                     ' and Button50 is disabled.
                     If ListOfSnmpData.Length > 0 Then
@@ -53,7 +53,7 @@ Partial Public Class FormServer
                         ' query keeps only rows from that scan, so older scans cannot override its
                         ' values.
                         DevLastScan = ListOfSnmpData(0).Datepc
-                        ListOfSnmpData = db.GetOID("(SR Like '%" & Replace(snmpD.IP, "'", "''") & "%') and Datepc = " & DevLastScan)
+                        ListOfSnmpData = db.GetOID("(SR = '" & Replace(snmpD.IP, "'", "''") & "') and Datepc = " & DevLastScan)
                         Label130.Text = snmpD.Name
                         Label139.Text = snmpD.Description
                         Label131.Text = snmpD.OIDDescription
