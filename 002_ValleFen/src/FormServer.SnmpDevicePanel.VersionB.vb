@@ -150,6 +150,7 @@ Partial Public Class FormServer
                         Dim memoryTotal As Decimal = 0
                         Dim memorySupercacheTotal As Decimal = 0
                         Dim memoryDataDate As Integer = 0
+                        Dim memoryFreeMib As Decimal? = Nothing
                         For Each SnmpOID As OID In ListOfSnmpData  'scan the oid on this device
                             ' Raw values are divided by a million. For example, 8000000 is shown
                             ' as 8.
@@ -166,7 +167,7 @@ Partial Public Class FormServer
                                         ' The date is only taken from MIB entries when the
                                         ' built-in OIDs gave none, and the first one found wins.
                                         If memoryDataDate = 0 Then memoryDataDate = SnmpOID.Datepc
-                                        memoryUsed = SnmpOID.Value
+                                        memoryFreeMib = CDec(SnmpOID.Value)
                                     End If
                                     If mibOne.NewOID = SnmpOID.OID And mibOne.Options = "total" Then
                                         If memoryDataDate = 0 Then memoryDataDate = SnmpOID.Datepc
@@ -175,6 +176,7 @@ Partial Public Class FormServer
                                 Next
                             End If
                         Next 'mibOne
+                        If memoryFreeMib.HasValue Then memoryUsed = memoryFree - memoryFreeMib.Value
                         ' Columns are used, free, total. With memoryFree 16 and memoryUsed 6 the
                         ' row reads 6, 10, 16.
                         If memoryFree > 0 Or memoryUsed > 0 Then DatagridviewMemorySNMP.Rows.Add("Memory", memoryUsed, memoryFree - memoryUsed, memoryFree, ManagementDate.EpochToDateTime(memoryDataDate))
