@@ -416,6 +416,7 @@ Partial Public Class FormServer
                 tbFilterSam.Text = listasam(0).Filter
                 CheckBox7.Checked = listasam(0).Status
                 tbNameRuleSam.Text = listasam(0).Name
+                TextBox6.Text = listasam(0).Description
                 ' A core equal to the TUTI resource value is shown as 1 rather than parsed.
                 If Trim(listasam(0).Core) <> My.Resources.TUTI Then
                     NumericUpDown6.Value = listasam(0).Core
