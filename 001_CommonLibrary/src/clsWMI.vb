@@ -153,9 +153,9 @@ Imports System.ServiceProcess
                 If m_OperatingSystem.NameOS.ToString.ToLower.Contains(Constants.MicrosoftWindows) Then
                     result = db.GetKey()
                 End If
-                ' Antivirus must hold at least one entry when this line runs. With an empty list,
-                ' Antivirus(0) throws into the outer Catch, which clears m_Computer.
-                m_Antivirus = Searcher.GetAntivirus_new(host, user, password, dominio, result, m_SoftwareList, Antivirus(0))
+                ' The first entry of Antivirus is the service name for the last fallback; an empty
+                ' list gives that fallback no name to look for.
+                m_Antivirus = Searcher.GetAntivirus_new(host, user, password, dominio, result, m_SoftwareList, If(Antivirus.Count > 0, Antivirus(0), Nothing))
                 m_Uptime = Searcher.GetUpTime_new(host, user, password, dominio)
                 m_Network = Searcher.GetNetwork_New(host, user, password, dominio)
                 m_Notebook = Searcher.GetNotebook_new(host, user, password, dominio)
