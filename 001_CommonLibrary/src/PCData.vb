@@ -304,7 +304,7 @@ Public Class PCData
         Public Sub New(Id)
             Dim sqlitemydataAdapter As SQLiteDataAdapter
             Dim myconnect As SQLiteConnection
-            Dim cs As String = "Data Source=.\db.sqlite;"
+            Dim cs As String = "Data Source=" & Application.StartupPath & "\db.sqlite;"
             Dim mydata As DataSet = New DataSet
             Dim dtrow As DataRow()
             myconnect = New SQLiteConnection(cs)

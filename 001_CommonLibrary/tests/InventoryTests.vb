@@ -97,3 +97,32 @@ Public Class InventoryTests
         End Try
     End Sub
 End Class
+
+Public Class ComputerRecordTests
+    <Fact>
+    Public Sub ComputerIsReadFromTheDatabaseBesideTheProgramWhateverTheWorkingFolder()
+        ' The library names the database beside the program in Main.GetDatabase.
+        Dim dbFile = Main.GetDatabase().Substring("Data Source=".Length).TrimEnd(";"c)
+        Assert.False(File.Exists(dbFile))
+        Dim elsewhere = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "cwd-" & Guid.NewGuid().ToString("N"))).FullName
+        Dim cwd = Environment.CurrentDirectory
+        Try
+            Using c As New System.Data.SQLite.SQLiteConnection("Data Source=" & dbFile & ";")
+                c.Open()
+                Using cmd = c.CreateCommand()
+                    cmd.CommandText = "CREATE TABLE computer (Id INTEGER PRIMARY KEY, ComputerName TEXT, Manufacturer TEXT, Model TEXT, SystemType TEXT, PhisycalMemory TEXT, Date INTEGER);" &
+                                      "INSERT INTO computer VALUES (1, 'pc-01', 'LENOVO', 'T480', 'x64', '16384', 1600000000)"
+                    cmd.ExecuteNonQuery()
+                End Using
+            End Using
+            Environment.CurrentDirectory = elsewhere
+            Dim pc As New PCData.Computer(1)
+            Assert.Equal({"pc-01", "LENOVO", "16384"}, {pc.ComputerName, pc.Manufacturer, pc.PhisycalMemory})
+        Finally
+            Environment.CurrentDirectory = cwd
+            System.Data.SQLite.SQLiteConnection.ClearAllPools()
+            File.Delete(dbFile)
+            Directory.Delete(elsewhere, True)
+        End Try
+    End Sub
+End Class

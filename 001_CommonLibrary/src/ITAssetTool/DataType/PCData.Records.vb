@@ -330,9 +330,7 @@ Namespace ITAssetTool.DataType
             Dim myconnect As SQLiteConnection
             Dim Datab As Database
             Dim Softwaredatarow As DataRow()
-            ' This path is built from the application folder. Computer.New(Id) instead uses
-            ' ".\db.sqlite", which resolves against the current working directory, so both find
-            ' the same file only when the two folders are the same.
+            ' This path is built from the application folder, as in Computer.New(Id).
             Dim cs As String = "Data Source=" & Application.StartupPath & "\db.sqlite;"
             myconnect = New SQLiteConnection(cs)
             ' The whole software table is read into memory and filtered there. The cost of each
