@@ -804,7 +804,7 @@ Public Class ManagementDate
                                         rettaData1 = rettaData1.AddYears(anno1 - 1971)
                                         rettaData2 = rettaData2.AddYears(anno1 - 1971)
                                     Else
-                                        rettaData2 = rettaData2.AddYears(anno1 - 1971)
+                                        rettaData2 = rettaData2.AddYears(Date.MaxValue.Year - rettaData2.Year)
                                     End If
 
                                     ' An empty time field leaves rettaData1 at zero and pushes
@@ -999,7 +999,7 @@ Public Class ManagementDate
 
                                 rettaData2 = rettaData2.AddYears(anno1 - 1970)
                             Else
-                                rettaData2 = rettaData2.AddYears(anno1 - 1970)
+                                rettaData2 = rettaData2.AddYears(Date.MaxValue.Year - rettaData2.Year)
 
                             End If
 

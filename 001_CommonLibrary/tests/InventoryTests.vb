@@ -126,3 +126,18 @@ Public Class ComputerRecordTests
         End Try
     End Sub
 End Class
+
+''' <summary>Partial dates of a query: a missing part widens the range up to the end of that part.</summary>
+Public Class PartialDateTests
+    <Fact>
+    Public Sub DateWithoutYearSpansEveryYear()
+        Dim result = ManagementDate.ManagementDate("Fine precedente isnull(x) = 'AS12:00AS15AS03AS0'", Nothing, True)
+        Assert.Contains("'1970-03-15' and 9999-03-15'", result)
+    End Sub
+
+    <Fact>
+    Public Sub DateAndTimeWithoutYearSpansEveryYear()
+        Dim result = ManagementDate.ManagementDate("Fine precedente isnull(x) = 'AS12:45:00.0AS15AS03AS0AS.AS10AS20'", Nothing, True)
+        Assert.Contains("'1971.03.15' and 9999.03.15'", result)
+    End Sub
+End Class
