@@ -77,10 +77,13 @@ Public Class SocketServerWMI
             If TypeOf o Is Ping Then
                 Console.WriteLine(Now & My.tf.Tm() & connectionNumber)
                 RaiseEvent OnObjectReceived(o, connectionNumber)
+                ' A packet that came in the same chunk is still in the converter's buffer.
+                InternalDataReceived(New Byte() {}, connectionNumber)
                 Exit Sub
             ElseIf (msg IsNot Nothing) Then
                 RaiseEvent OnObjectReceived(o, connectionNumber)
                 Console.WriteLine(Now & My.tf.TN() & connectionNumber)
+                InternalDataReceived(New Byte() {}, connectionNumber)
 
             End If
         End If

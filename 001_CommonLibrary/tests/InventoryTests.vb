@@ -141,3 +141,23 @@ Public Class PartialDateTests
         Assert.Contains("'1971.03.15' and 9999.03.15'", result)
     End Sub
 End Class
+
+''' <summary>Packets the listener's socket hands to the converter, several to a received chunk.</summary>
+Public Class PacketStreamTests
+    Private Shared Function Framed(obj As Object) As Byte()
+        Dim data = ObjectConverter.ObjectToByteArray(obj)
+        Dim header(ObjectConverter.packetLengthSize - 1) As Byte
+        Array.Copy(BitConverter.GetBytes(data.Length), header, 4)
+        Return header.Concat(data).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub EveryPacketOfOneChunkIsReceived()
+        Dim server As New SocketServerWMI
+        Dim received As New List(Of Object)
+        AddHandler server.OnObjectReceived, Sub(o, id) received.Add(o)
+        server.InternalClientConnected(3)
+        server.InternalDataReceived(Framed("first").Concat(Framed("second")).ToArray(), 3)
+        Assert.Equal({"first", "second"}, received.Cast(Of String).ToArray())
+    End Sub
+End Class
