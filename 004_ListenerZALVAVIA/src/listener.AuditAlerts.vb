@@ -502,7 +502,7 @@ Partial Module listener
 
                     Console.WriteLine(Now() & ListenerTexts.AuditCheckLog())
 
-                    If CInt(db.AlreadyExist(TableList.TabVar, ListenerTexts.TabVarFilterStart() & Computer.ComputerName & ListenerTexts.TabVarFilterValue() & CurrentAudit & ListenerTexts.FilterEnd(), Nothing, Nothing)) = 0 Then
+                    If CInt(db.AlreadyExist(TableList.TabVar, ListenerTexts.TabVarFilterStart() & EscapeLiteral(Computer.ComputerName) & ListenerTexts.TabVarFilterValue() & CurrentAudit & ListenerTexts.FilterEnd(), Nothing, Nothing)) = 0 Then
                         db.AddTabVar(ListenerTexts.CounterKeyPrefix() & Computer.ComputerName, CurrentAudit, ListenerTexts.InitialCounter())
                     Else
                         Dim TabVarCounterList As New List(Of TabVar)

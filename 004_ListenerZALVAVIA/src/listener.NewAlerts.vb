@@ -41,7 +41,7 @@ Partial Module listener
                     End If
                 End If
             Next
-            Dim ID_C As Computer() = db.GetComputer(da.dg.aj() & Computer.ComputerName & da.dg.ab(), True)
+            Dim ID_C As Computer() = db.GetComputer(da.dg.aj() & EscapeLiteral(Computer.ComputerName) & da.dg.ab(), True)
             Dim c As Integer = 0
             If ID_C.Count > 0 Then c = ID_C(0).Id
             Dim and_c As String = da.dg.bw() & c & da.dg.ab()

@@ -389,7 +389,7 @@ Partial Module listener
                     Send_Mail(actual_email, GlobalString.AlertTriggered + email, message_not)
                     Console.WriteLine(Now & " - E-Mail Send for  Software Alert Begin with Software ")
 
-                    If db.AlreadyExist(TableList.CounterAlert, GlobalString.CounterAlertSelect1 + Computer.ComputerName + GlobalString.CounterAlertSelect2 + email + GlobalString.underscore, Nothing, Nothing) = 0 Then
+                    If db.AlreadyExist(TableList.CounterAlert, GlobalString.CounterAlertSelect1 + EscapeLiteral(Computer.ComputerName) + GlobalString.CounterAlertSelect2 + email + GlobalString.underscore, Nothing, Nothing) = 0 Then
                         db.AddTabVar(GlobalString.AlertPrefixTab + Computer.ComputerName, email, GlobalString.OtOt08)
                     Else
                         Dim ActualBc As New List(Of TabVar)

@@ -323,7 +323,7 @@ Partial Module listener
 
                 ' The repeat counter is per computer and group, not per user. The first notice
                 ' creates it with da.dg.BZ and later notices add 1.
-                If db.AlreadyExist(TableList.TabVar, da.dg.bM & Computer.ComputerName & da.dg.By & notice_list & da.dg.ab, Nothing, Nothing) = 0 Then
+                If db.AlreadyExist(TableList.TabVar, da.dg.bM & EscapeLiteral(Computer.ComputerName) & da.dg.By & notice_list & da.dg.ab, Nothing, Nothing) = 0 Then
 
                     db.AddTabVar(da.dg.bJ & Computer.ComputerName, notice_list, da.dg.BZ)
                 Else
