@@ -265,7 +265,8 @@ Partial Module listener
         Else
             ' A secondary copy delays its first poll according to the numeric suffix of its
             ' folder. With suffix 2, licenza is 3, so a Pooling_minutes of 60 waits 20 minutes. No
-            ' suffix gives 1, and a parse failure gives 5.
+            ' suffix gives 1, and a parse failure gives 5. An empty Pooling_minutes (polling off)
+            ' waits nothing.
             Dim licenza As Integer
             licenza = 1
 
@@ -282,9 +283,11 @@ Partial Module listener
                 licenza = 5
 
             End Try
-            Console.WriteLine(Now & Localization.eNE19 & CDbl(config.Pooling_minutes) / licenza & Localization.eNE20)
+            If config.Pooling_minutes.Length > 0 Then
+                Console.WriteLine(Now & Localization.eNE19 & CDbl(config.Pooling_minutes) / licenza & Localization.eNE20)
 
-            Threading.Thread.Sleep((60000 * (config.Pooling_minutes / licenza)))
+                Threading.Thread.Sleep((60000 * (config.Pooling_minutes / licenza)))
+            End If
 
         End If
 
