@@ -41,13 +41,14 @@ Partial Module listener
                     End If
                     status = True
                 ' Every wildcard is removed to build the pattern. A leading wildcard means a
-                ' suffix match and a trailing one means a prefix match. With both, either match is
-                ' enough, which is not a contains test. A value with no wildcard never matches.
+                ' suffix match and a trailing one means a prefix match. With both, the pattern may
+                ' sit anywhere in the field. A value with no wildcard never matches.
                 Case AlertQueryText.LikeOperator()
                     '-- Begin
                     Dim varFilter As String = value.ToUpper().Replace(AlertQueryText.WildcardSymbol(), AlertQueryText.EmptyText())
                     If ((value.ToUpper().StartsWith(AlertQueryText.WildcardSymbol())) AndAlso (Computer.ComputerName.ToUpper().EndsWith(varFilter))) Then status = True
                     If ((value.ToUpper().EndsWith(AlertQueryText.WildcardSymbol())) AndAlso (Computer.ComputerName.ToUpper().StartsWith(varFilter))) Then status = True
+                    If ((value.ToUpper().StartsWith(AlertQueryText.WildcardSymbol())) AndAlso (value.ToUpper().EndsWith(AlertQueryText.WildcardSymbol())) AndAlso (Computer.ComputerName.ToUpper().Contains(varFilter))) Then status = True
                 ' This operator sets nothing, so status stays False.
                 Case AlertQueryText.EndOperator()
                     '-- End 
@@ -74,6 +75,7 @@ Partial Module listener
                     ' The wildcard tests here use the value as given, while the pattern and the
                     ' field are upper-cased.
                     If ((value.EndsWith(AlertQueryText.WildcardSymbol())) AndAlso (Computer.Manufacturer.ToUpper().StartsWith(varFilter))) Then status = True
+                    If ((value.StartsWith(AlertQueryText.WildcardSymbol())) AndAlso (value.EndsWith(AlertQueryText.WildcardSymbol())) AndAlso (Computer.Manufacturer.ToUpper().Contains(varFilter))) Then status = True
             End Select
         End If
         '---------Verificao COMPUTER MODEL------------'
@@ -95,6 +97,7 @@ Partial Module listener
                     Dim varFilter As String = value.ToUpper().Replace(AlertQueryText.WildcardSymbol(), AlertQueryText.EmptyText())
                     If ((value.StartsWith(AlertQueryText.WildcardSymbol())) AndAlso (Computer.Model.ToUpper().EndsWith(varFilter))) Then status = True
                     If ((value.EndsWith(AlertQueryText.WildcardSymbol())) AndAlso (Computer.Model.ToUpper().StartsWith(varFilter))) Then status = True
+                    If ((value.StartsWith(AlertQueryText.WildcardSymbol())) AndAlso (value.EndsWith(AlertQueryText.WildcardSymbol())) AndAlso (Computer.Model.ToUpper().Contains(varFilter))) Then status = True
                 Case AlertQueryText.EndOperator()
                     '-- End 
             End Select
@@ -119,6 +122,7 @@ Partial Module listener
                     Dim varFilter As String = value.ToUpper().Replace(AlertQueryText.WildcardSymbol(), AlertQueryText.EmptyText())
                     If ((value.StartsWith(AlertQueryText.WildcardSymbol())) AndAlso (Computer.SystemType.ToUpper().EndsWith(varFilter))) Then status = True
                     If ((value.EndsWith(AlertQueryText.WildcardSymbol())) AndAlso (Computer.SystemType.ToUpper().StartsWith(varFilter))) Then status = True
+                    If ((value.StartsWith(AlertQueryText.WildcardSymbol())) AndAlso (value.EndsWith(AlertQueryText.WildcardSymbol())) AndAlso (Computer.SystemType.ToUpper().Contains(varFilter))) Then status = True
                 Case AlertQueryText.EndOperator()
                     '-- End
             End Select
@@ -157,6 +161,7 @@ Partial Module listener
                     Dim varFilter As String = value.Replace(AlertQueryText.WildcardSymbol(), AlertQueryText.EmptyText())
                     If ((value.StartsWith(AlertQueryText.WildcardSymbol())) AndAlso (Computer.PhisycalMemory.EndsWith(varFilter))) Then status = True
                     If ((value.EndsWith(AlertQueryText.WildcardSymbol())) AndAlso (Computer.PhisycalMemory.StartsWith(varFilter))) Then status = True
+                    If ((value.StartsWith(AlertQueryText.WildcardSymbol())) AndAlso (value.EndsWith(AlertQueryText.WildcardSymbol())) AndAlso (Computer.PhisycalMemory.Contains(varFilter))) Then status = True
                 Case AlertQueryText.EndOperator()
                     '-- End 
             End Select
@@ -180,6 +185,7 @@ Partial Module listener
                     Dim varFilter As String = value.ToUpper().Replace(AlertQueryText.WildcardSymbol(), AlertQueryText.EmptyText())
                     If ((value.StartsWith(AlertQueryText.WildcardSymbol())) AndAlso (Computer.WinFirewall.ToUpper().EndsWith(varFilter))) Then status = True
                     If ((value.EndsWith(AlertQueryText.WildcardSymbol())) AndAlso (Computer.WinFirewall.ToUpper().StartsWith(varFilter))) Then status = True
+                    If ((value.StartsWith(AlertQueryText.WildcardSymbol())) AndAlso (value.EndsWith(AlertQueryText.WildcardSymbol())) AndAlso (Computer.WinFirewall.ToUpper().Contains(varFilter))) Then status = True
             End Select
         End If
         '--------Verificao antivirus BASE----------'
@@ -201,6 +207,7 @@ Partial Module listener
                     Dim varFilter As String = value.ToUpper().Replace(AlertQueryText.WildcardSymbol(), AlertQueryText.EmptyText())
                     If ((value.StartsWith(AlertQueryText.WildcardSymbol())) AndAlso (Computer.Antivirus.ToUpper().EndsWith(varFilter))) Then status = True
                     If ((value.EndsWith(AlertQueryText.WildcardSymbol())) AndAlso (Computer.Antivirus.ToUpper().StartsWith(varFilter))) Then status = True
+                    If ((value.StartsWith(AlertQueryText.WildcardSymbol())) AndAlso (value.EndsWith(AlertQueryText.WildcardSymbol())) AndAlso (Computer.Antivirus.ToUpper().Contains(varFilter))) Then status = True
             End Select
         End If
         '--------Verificao Enable----------'
@@ -222,6 +229,7 @@ Partial Module listener
                     Dim varFilter As String = value.ToUpper().Replace(AlertQueryText.WildcardSymbol(), AlertQueryText.EmptyText())
                     If ((value.StartsWith(AlertQueryText.WildcardSymbol())) AndAlso (Computer.Enable.ToUpper().EndsWith(varFilter))) Then status = True
                     If ((value.EndsWith(AlertQueryText.WildcardSymbol())) AndAlso (Computer.Enable.ToUpper().StartsWith(varFilter))) Then status = True
+                    If ((value.StartsWith(AlertQueryText.WildcardSymbol())) AndAlso (value.EndsWith(AlertQueryText.WildcardSymbol())) AndAlso (Computer.Enable.ToUpper().Contains(varFilter))) Then status = True
             End Select
         End If
 

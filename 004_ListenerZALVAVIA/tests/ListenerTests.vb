@@ -22,6 +22,15 @@ Public Class AlertTests
         Assert.False(Invoke("VerificaAlertComputer", Rule("e", "Enable = 'False'"), Pc))
     End Sub
 
+    ' A pattern with the wildcard at both ends matches its text inside the field, not only at its start or end.
+    <Fact>
+    Sub ComputerRules_WithWildcardsOnBothEnds_MatchTextInsideTheField()
+        Assert.True(Invoke("VerificaAlertComputer", Rule("f", "Manufacturer Start '%cm%'"), Pc))
+        Assert.True(Invoke("VerificaAlertComputer", Rule("g", "Name Start '%C%'"), Pc))
+        Assert.True(Invoke("VerificaAlertComputer", Rule("h", "PhisycalMemoryPerc Start '%19%'"), Pc))
+        Assert.False(Invoke("VerificaAlertComputer", Rule("i", "Manufacturer Start '%XY%'"), Pc))
+    End Sub
+
     ' A computer alert that matches stops before its mail at Get_Last_User_Used_a_Computer (a hidden
     ' query); the notice it would send reaches the configured SMTP server.
     <Fact>
