@@ -73,8 +73,8 @@ Partial Module listener
                     If lista_parametri(0) = "Name" Then
                         ' Text fields compare case-insensitively for = and <>. Start uses % as a
                         ' wildcard. A leading % tests the end of the field and a trailing % tests
-                        ' the start. "%X%" matches if either test holds, not if X merely appears
-                        ' inside. Start with no % never matches.
+                        ' the start. "%X%" matches wherever X appears in the field. Start with no %
+                        ' never matches.
                         Select Case sconj
                             Case "="
                                 If Computer.ComputerName.ToUpper = v_a.ToUpper Then
@@ -96,9 +96,10 @@ Partial Module listener
                                         boo_chek = True
                                     End If
                                 End If
+                                If v_a.StartsWith("%") AndAlso v_a.EndsWith("%") AndAlso Computer.ComputerName.ToUpper.Contains(v_c) Then boo_chek = True
                             ' NotStart is true if any applicable test fails to match. For "%X%"
-                            ' that is "does not end with X" or "does not start with X". With no %,
-                            ' it is plain inequality against the value.
+                            ' that is "does not hold X". With no %, it is plain inequality against
+                            ' the value.
                             Case "NotStart"
                                 Dim v_c As String = v_a.ToUpper.Replace("%", "")
                                 If v_a.ToUpper.StartsWith("%") Then
@@ -116,6 +117,7 @@ Partial Module listener
                                         boo_chek = True
                                     End If
                                 End If
+                                If v_a.StartsWith("%") AndAlso v_a.EndsWith("%") Then boo_chek = Not Computer.ComputerName.ToUpper.Contains(v_c)
                         End Select
                     End If
                     If lista_parametri(0) = "Manufacturer" Then
@@ -140,6 +142,7 @@ Partial Module listener
                                         boo_chek = True
                                     End If
                                 End If
+                                If v_a.StartsWith("%") AndAlso v_a.EndsWith("%") AndAlso Computer.Manufacturer.ToUpper.Contains(v_c) Then boo_chek = True
                             Case "NotStart"
                                 Dim v_c As String = v_a.ToUpper.Replace("%", "")
                                 If v_a.ToUpper.StartsWith("%") Then
@@ -157,6 +160,7 @@ Partial Module listener
                                         boo_chek = True
                                     End If
                                 End If
+                                If v_a.StartsWith("%") AndAlso v_a.EndsWith("%") Then boo_chek = Not Computer.Manufacturer.ToUpper.Contains(v_c)
                         End Select
                     End If
                     If lista_parametri(0) = "Model" Then
@@ -181,6 +185,7 @@ Partial Module listener
                                         boo_chek = True
                                     End If
                                 End If
+                                If v_a.StartsWith("%") AndAlso v_a.EndsWith("%") AndAlso Computer.Model.ToUpper.Contains(v_c) Then boo_chek = True
                             Case "NotStart"
                                 Dim v_c As String = v_a.ToUpper.Replace("%", "")
                                 If v_a.ToUpper.StartsWith("%") Then
@@ -198,6 +203,7 @@ Partial Module listener
                                         boo_chek = True
                                     End If
                                 End If
+                                If v_a.StartsWith("%") AndAlso v_a.EndsWith("%") Then boo_chek = Not Computer.Model.ToUpper.Contains(v_c)
                         End Select
                     End If
                     If lista_parametri(0) = "SystemType" Then
@@ -222,6 +228,7 @@ Partial Module listener
                                         boo_chek = True
                                     End If
                                 End If
+                                If v_a.StartsWith("%") AndAlso v_a.EndsWith("%") AndAlso Computer.SystemType.ToUpper.Contains(v_c) Then boo_chek = True
                             Case "NotStart"
                                 Dim v_c As String = v_a.ToUpper.Replace("%", "")
                                 If v_a.ToUpper.StartsWith("%") Then
@@ -239,6 +246,7 @@ Partial Module listener
                                         boo_chek = True
                                     End If
                                 End If
+                                If v_a.StartsWith("%") AndAlso v_a.EndsWith("%") Then boo_chek = Not Computer.SystemType.ToUpper.Contains(v_c)
                         End Select
                     End If
                     ' PhisycalMemory is compared as a string against v_a for = and <>. The ordering
@@ -282,6 +290,7 @@ Partial Module listener
                                         boo_chek = True
                                     End If
                                 End If
+                                If v_a.StartsWith("%") AndAlso v_a.EndsWith("%") AndAlso Computer.PhisycalMemory.Contains(v_c) Then boo_chek = True
                             Case "NotStart"
                                 Dim v_c As String = v_a.Replace("%", "")
                                 If v_a.StartsWith("%") Then
@@ -299,6 +308,7 @@ Partial Module listener
                                         boo_chek = True
                                     End If
                                 End If
+                                If v_a.StartsWith("%") AndAlso v_a.EndsWith("%") Then boo_chek = Not Computer.PhisycalMemory.Contains(v_c)
                         End Select
                     End If
                     If lista_parametri(0) = "WinFirewall" Then
@@ -323,6 +333,7 @@ Partial Module listener
                                         boo_chek = True
                                     End If
                                 End If
+                                If v_a.StartsWith("%") AndAlso v_a.EndsWith("%") AndAlso Computer.WinFirewall.ToUpper.Contains(v_c) Then boo_chek = True
                             Case "NotStart"
                                 Dim v_c As String = v_a.ToUpper.Replace("%", "")
                                 If v_a.StartsWith("%") Then
@@ -341,6 +352,7 @@ Partial Module listener
                                     End If
 
                                 End If
+                                If v_a.StartsWith("%") AndAlso v_a.EndsWith("%") Then boo_chek = Not Computer.WinFirewall.ToUpper.Contains(v_c)
                         End Select
                     End If
                     If lista_parametri(0) = "Antivirus" Then
@@ -365,6 +377,7 @@ Partial Module listener
                                         boo_chek = True
                                     End If
                                 End If
+                                If v_a.StartsWith("%") AndAlso v_a.EndsWith("%") AndAlso Computer.Antivirus.ToUpper.Contains(v_c) Then boo_chek = True
                             Case "NotStart"
                                 Dim v_c As String = v_a.ToUpper.Replace("%", "")
                                 If v_a.StartsWith("%") Then
@@ -382,6 +395,7 @@ Partial Module listener
                                         boo_chek = True
                                     End If
                                 End If
+                                If v_a.StartsWith("%") AndAlso v_a.EndsWith("%") Then boo_chek = Not Computer.Antivirus.ToUpper.Contains(v_c)
                         End Select
                     End If
                     If lista_parametri(0) = "Enable" Then
@@ -406,6 +420,7 @@ Partial Module listener
                                         boo_chek = True
                                     End If
                                 End If
+                                If v_a.StartsWith("%") AndAlso v_a.EndsWith("%") AndAlso Computer.Enable.ToUpper.Contains(v_c) Then boo_chek = True
                             Case "NotStart"
                                 Dim v_c As String = v_a.ToUpper.Replace("%", "")
                                 If v_a.StartsWith("%") Then
@@ -423,6 +438,7 @@ Partial Module listener
                                         boo_chek = True
                                     End If
                                 End If
+                                If v_a.StartsWith("%") AndAlso v_a.EndsWith("%") Then boo_chek = Not Computer.Enable.ToUpper.Contains(v_c)
                         End Select
                     End If
                     ' The recipient is taken from the last row with this name, so rows of one

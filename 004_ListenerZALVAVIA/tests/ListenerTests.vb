@@ -100,6 +100,14 @@ Public Class AlertTests
         Assert.True(ReachesTheMail("AlertComputer", New List(Of String) From {"vendor-watch", "retired"}, Pc, 1))
     End Sub
 
+    ' A computer alert whose pattern has the wildcard at both ends matches its text inside the field.
+    <Fact>
+    Sub ComputerAlert_WithWildcardsOnBothEnds_MatchesTextInsideTheField()
+        SetField("db", NewDatabase(TempFile("alert-computer-like.sqlite"), ComputerTable, TabVarTable))
+        SetField("AlertList", New List(Of Alert) From {Rule("vendor-like", "Manufacturer Start '%cm%'")})
+        Assert.True(ReachesTheMail("AlertComputer", New List(Of String) From {"vendor-like"}, Pc, 1))
+    End Sub
+
     ' A free-space rule compares amounts: 5 000 000 000 bytes free is less than 10 000 000 000.
     <Fact>
     Sub DiskAlert_ComparesFreeSpaceAsNumbers()
