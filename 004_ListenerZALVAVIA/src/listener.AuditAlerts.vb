@@ -141,13 +141,13 @@ Partial Module listener
                                     ' A leading wildcard tests ends-with, a trailing one tests
                                     ' starts-with, and no wildcard tests equality, all in upper
                                     ' case. With the wildcard at both ends of abc, an event
-                                    ' starting or ending with ABC matches, but one holding it only
-                                    ' in the middle does not. A wildcard only inside the value
-                                    ' matches nothing.
+                                    ' holding ABC anywhere matches. A wildcard only inside the
+                                    ' value matches nothing.
                                     Case ListenerTexts.OpLike()
                                         Dim config_contains As String = valore.ToUpper.Replace(ListenerTexts.Wildcard(), ListenerTexts.EmptyText())
                                         If (valore.StartsWith(ListenerTexts.Wildcard()) AndAlso ev.IdEvent.ToUpper.EndsWith(config_contains)) Then trovato_campo = True
                                         If ((valore.ToUpper.EndsWith(ListenerTexts.Wildcard())) AndAlso (ev.IdEvent.ToUpper.StartsWith(config_contains))) Then trovato_campo = True
+                                        If ((valore.StartsWith(ListenerTexts.Wildcard())) AndAlso (valore.ToUpper.EndsWith(ListenerTexts.Wildcard())) AndAlso (ev.IdEvent.ToUpper.Contains(config_contains))) Then trovato_campo = True
                                         If ((valore.Contains(ListenerTexts.Wildcard()) = False) AndAlso (ev.IdEvent.ToUpper = config_contains)) Then trovato_campo = True
 
                                     Case ListenerTexts.OpNotLike()
@@ -155,6 +155,7 @@ Partial Module listener
                                         trovato_campo = True
                                         If (valore.StartsWith(ListenerTexts.Wildcard()) AndAlso ev.IdEvent.ToUpper.EndsWith(config_contains)) Then trovato_campo = False
                                         If (valore.ToUpper.EndsWith(ListenerTexts.Wildcard()) AndAlso ev.IdEvent.ToUpper.StartsWith(config_contains)) Then trovato_campo = False
+                                        If (valore.StartsWith(ListenerTexts.Wildcard()) AndAlso valore.ToUpper.EndsWith(ListenerTexts.Wildcard())) Then trovato_campo = Not ev.IdEvent.ToUpper.Contains(config_contains)
                                         If ((valore.Contains(ListenerTexts.Wildcard()) = False) AndAlso ev.IdEvent.ToUpper = config_contains) Then trovato_campo = False
 
                                 End Select
@@ -200,6 +201,7 @@ Partial Module listener
                                         Dim config_contains As String = valore.ToUpper.Replace(ListenerTexts.Wildcard(), ListenerTexts.EmptyText())
                                         If (valore.StartsWith(ListenerTexts.Wildcard()) AndAlso ev.Type.ToUpper.EndsWith(config_contains)) Then trovato_campo = True
                                         If ((valore.ToUpper.EndsWith(ListenerTexts.Wildcard())) AndAlso (ev.Type.ToUpper.StartsWith(config_contains))) Then trovato_campo = True
+                                        If ((valore.StartsWith(ListenerTexts.Wildcard())) AndAlso (valore.ToUpper.EndsWith(ListenerTexts.Wildcard())) AndAlso (ev.Type.ToUpper.Contains(config_contains))) Then trovato_campo = True
                                         If ((valore.Contains(ListenerTexts.Wildcard()) = False) AndAlso (ev.Type.ToUpper = config_contains)) Then trovato_campo = True
 
                                     Case ListenerTexts.OpNotLike()
@@ -207,6 +209,7 @@ Partial Module listener
                                         trovato_campo = True
                                         If (valore.StartsWith(ListenerTexts.Wildcard()) AndAlso ev.Type.ToUpper.EndsWith(config_contains)) Then trovato_campo = False
                                         If (valore.ToUpper.EndsWith(ListenerTexts.Wildcard()) AndAlso ev.Type.ToUpper.StartsWith(config_contains)) Then trovato_campo = False
+                                        If (valore.StartsWith(ListenerTexts.Wildcard()) AndAlso valore.ToUpper.EndsWith(ListenerTexts.Wildcard())) Then trovato_campo = Not ev.Type.ToUpper.Contains(config_contains)
                                         If ((valore.Contains(ListenerTexts.Wildcard()) = False) AndAlso ev.Type.ToUpper = config_contains) Then trovato_campo = False
 
                                 End Select
@@ -237,6 +240,7 @@ Partial Module listener
                                         Dim config_contains As String = valore.ToUpper.Replace(ListenerTexts.Wildcard(), ListenerTexts.EmptyText())
                                         If (valore.StartsWith(ListenerTexts.Wildcard()) AndAlso ev.Description.ToUpper.EndsWith(config_contains)) Then trovato_campo = True
                                         If ((valore.ToUpper.EndsWith(ListenerTexts.Wildcard())) AndAlso (ev.Description.ToUpper.StartsWith(config_contains))) Then trovato_campo = True
+                                        If ((valore.StartsWith(ListenerTexts.Wildcard())) AndAlso (valore.ToUpper.EndsWith(ListenerTexts.Wildcard())) AndAlso (ev.Description.ToUpper.Contains(config_contains))) Then trovato_campo = True
                                         If ((valore.Contains(ListenerTexts.Wildcard()) = False) AndAlso (ev.Description.ToUpper = config_contains)) Then trovato_campo = True
 
                                     Case ListenerTexts.OpNotLike()
@@ -244,6 +248,7 @@ Partial Module listener
                                         trovato_campo = True
                                         If (valore.StartsWith(ListenerTexts.Wildcard()) AndAlso ev.Description.ToUpper.EndsWith(config_contains)) Then trovato_campo = False
                                         If (valore.ToUpper.EndsWith(ListenerTexts.Wildcard()) AndAlso ev.Description.ToUpper.StartsWith(config_contains)) Then trovato_campo = False
+                                        If (valore.StartsWith(ListenerTexts.Wildcard()) AndAlso valore.ToUpper.EndsWith(ListenerTexts.Wildcard())) Then trovato_campo = Not ev.Description.ToUpper.Contains(config_contains)
                                         If ((valore.Contains(ListenerTexts.Wildcard()) = False) AndAlso ev.Description.ToUpper = config_contains) Then trovato_campo = False
 
                                 End Select
@@ -269,6 +274,7 @@ Partial Module listener
                                         Dim config_contains As String = valore.ToUpper.Replace(ListenerTexts.Wildcard(), ListenerTexts.EmptyText())
                                         If (valore.StartsWith(ListenerTexts.Wildcard()) AndAlso ev.UserName.ToUpper.EndsWith(config_contains)) Then trovato_campo = True
                                         If ((valore.ToUpper.EndsWith(ListenerTexts.Wildcard())) AndAlso (ev.UserName.ToUpper.StartsWith(config_contains))) Then trovato_campo = True
+                                        If ((valore.StartsWith(ListenerTexts.Wildcard())) AndAlso (valore.ToUpper.EndsWith(ListenerTexts.Wildcard())) AndAlso (ev.UserName.ToUpper.Contains(config_contains))) Then trovato_campo = True
                                         If ((valore.Contains(ListenerTexts.Wildcard()) = False) AndAlso (ev.UserName.ToUpper = config_contains)) Then trovato_campo = True
 
                                     Case ListenerTexts.OpNotLike()
@@ -276,6 +282,7 @@ Partial Module listener
                                         trovato_campo = True
                                         If (valore.StartsWith(ListenerTexts.Wildcard()) AndAlso ev.UserName.ToUpper.EndsWith(config_contains)) Then trovato_campo = False
                                         If (valore.ToUpper.EndsWith(ListenerTexts.Wildcard()) AndAlso ev.UserName.ToUpper.StartsWith(config_contains)) Then trovato_campo = False
+                                        If (valore.StartsWith(ListenerTexts.Wildcard()) AndAlso valore.ToUpper.EndsWith(ListenerTexts.Wildcard())) Then trovato_campo = Not ev.UserName.ToUpper.Contains(config_contains)
                                         If ((valore.Contains(ListenerTexts.Wildcard()) = False) AndAlso ev.UserName.ToUpper = config_contains) Then trovato_campo = False
 
                                 End Select
@@ -301,6 +308,7 @@ Partial Module listener
                                         Dim config_contains As String = valore.ToUpper.Replace(ListenerTexts.Wildcard(), ListenerTexts.EmptyText())
                                         If (valore.StartsWith(ListenerTexts.Wildcard()) AndAlso ev.Domain.ToUpper.EndsWith(config_contains)) Then trovato_campo = True
                                         If ((valore.ToUpper.EndsWith(ListenerTexts.Wildcard())) AndAlso (ev.Domain.ToUpper.StartsWith(config_contains))) Then trovato_campo = True
+                                        If ((valore.StartsWith(ListenerTexts.Wildcard())) AndAlso (valore.ToUpper.EndsWith(ListenerTexts.Wildcard())) AndAlso (ev.Domain.ToUpper.Contains(config_contains))) Then trovato_campo = True
                                         If ((valore.Contains(ListenerTexts.Wildcard()) = False) AndAlso (ev.Domain.ToUpper = config_contains)) Then trovato_campo = True
 
                                     Case ListenerTexts.OpNotLike()
@@ -308,6 +316,7 @@ Partial Module listener
                                         trovato_campo = True
                                         If (valore.StartsWith(ListenerTexts.Wildcard()) AndAlso ev.Domain.ToUpper.EndsWith(config_contains)) Then trovato_campo = False
                                         If (valore.ToUpper.EndsWith(ListenerTexts.Wildcard()) AndAlso ev.Domain.ToUpper.StartsWith(config_contains)) Then trovato_campo = False
+                                        If (valore.StartsWith(ListenerTexts.Wildcard()) AndAlso valore.ToUpper.EndsWith(ListenerTexts.Wildcard())) Then trovato_campo = Not ev.Domain.ToUpper.Contains(config_contains)
                                         If ((valore.Contains(ListenerTexts.Wildcard()) = False) AndAlso ev.Domain.ToUpper = config_contains) Then trovato_campo = False
 
                                 End Select
@@ -334,6 +343,7 @@ Partial Module listener
                                         Dim config_contains As String = valore.ToUpper.Replace(ListenerTexts.Wildcard(), ListenerTexts.EmptyText())
                                         If (valore.StartsWith(ListenerTexts.Wildcard()) AndAlso ev.Source.ToUpper.EndsWith(config_contains)) Then trovato_campo = True
                                         If ((valore.ToUpper.EndsWith(ListenerTexts.Wildcard())) AndAlso (ev.Source.ToUpper.StartsWith(config_contains))) Then trovato_campo = True
+                                        If ((valore.StartsWith(ListenerTexts.Wildcard())) AndAlso (valore.ToUpper.EndsWith(ListenerTexts.Wildcard())) AndAlso (ev.Source.ToUpper.Contains(config_contains))) Then trovato_campo = True
                                         If ((valore.Contains(ListenerTexts.Wildcard()) = False) AndAlso (ev.Source.ToUpper = config_contains)) Then trovato_campo = True
 
                                     Case ListenerTexts.OpNotLike()
@@ -341,6 +351,7 @@ Partial Module listener
                                         trovato_campo = True
                                         If (valore.StartsWith(ListenerTexts.Wildcard()) AndAlso ev.Source.ToUpper.EndsWith(config_contains)) Then trovato_campo = False
                                         If (valore.ToUpper.EndsWith(ListenerTexts.Wildcard()) AndAlso ev.Source.ToUpper.StartsWith(config_contains)) Then trovato_campo = False
+                                        If (valore.StartsWith(ListenerTexts.Wildcard()) AndAlso valore.ToUpper.EndsWith(ListenerTexts.Wildcard())) Then trovato_campo = Not ev.Source.ToUpper.Contains(config_contains)
                                         If ((valore.Contains(ListenerTexts.Wildcard()) = False) AndAlso ev.Source.ToUpper = config_contains) Then trovato_campo = False
 
                                 End Select
@@ -391,6 +402,7 @@ Partial Module listener
                                         Dim config_contains As String = valore.ToUpper.Replace(ListenerTexts.Wildcard(), ListenerTexts.EmptyText())
                                         If (valore.StartsWith(ListenerTexts.Wildcard()) AndAlso count.ToString.EndsWith(config_contains)) Then trovato_campo = True
                                         If ((valore.EndsWith(ListenerTexts.Wildcard())) AndAlso (count.ToString.StartsWith(config_contains))) Then trovato_campo = True
+                                        If ((valore.StartsWith(ListenerTexts.Wildcard())) AndAlso (valore.EndsWith(ListenerTexts.Wildcard())) AndAlso (count.ToString.Contains(config_contains))) Then trovato_campo = True
                                         If ((valore.Contains(ListenerTexts.Wildcard()) = False) AndAlso (count.ToString = config_contains)) Then trovato_campo = True
 
                                     Case ListenerTexts.OpNotLike()
@@ -398,6 +410,7 @@ Partial Module listener
                                         trovato_campo = True
                                         If (valore.StartsWith(ListenerTexts.Wildcard()) AndAlso count.ToString.EndsWith(config_contains)) Then trovato_campo = False
                                         If (valore.EndsWith(ListenerTexts.Wildcard()) AndAlso count.ToString.StartsWith(config_contains)) Then trovato_campo = False
+                                        If (valore.StartsWith(ListenerTexts.Wildcard()) AndAlso valore.EndsWith(ListenerTexts.Wildcard())) Then trovato_campo = Not count.ToString.Contains(config_contains)
                                         If ((valore.Contains(ListenerTexts.Wildcard()) = False) AndAlso count.ToString = config_contains) Then trovato_campo = False
 
                                 End Select

@@ -108,6 +108,39 @@ Public Class AlertTests
         Assert.True(ReachesTheMail("AlertComputer", New List(Of String) From {"vendor-like"}, Pc, 1))
     End Sub
 
+    ' An audit rule whose pattern has the wildcard at both ends matches (Start) or fails to match
+    ' (NotStart) an event holding its text inside the field. Each run stops after its first event's
+    ' mail, or waits at Database.GetAlert when it sends none, so the not-like run goes first and
+    ' the like run's mail shows how far both have come.
+    <Fact>
+    Sub AuditAlert_WithWildcardsOnBothEnds_MatchesTextInsideTheField()
+        Dim ev As New Evento("1", "4625", "Audit Failure", "An account failed to log on", "jdoe", "CONTOSO", "", "Security", "", "", "")
+        Using smtp As New LocalSmtp
+            SetField("config", NewConfig(smtp.Port))
+            SetField("AlertList", New List(Of Alert) From {
+                New Alert("Audit", "not-failed", "Description NotStart '%failed%'", "ops@test.local", "", True, 5, "Daily", False),
+                New Alert("Audit", "failed", "Description Start '%failed%'", "ops@test.local", "", True, 5, "Daily", False)})
+            For Each name In {"not-failed", "failed"}
+                SetField("db", NewDatabase(TempFile("alert-audit-" & name & ".sqlite"), ComputerTable, TabVarTable))
+                Dim args As Object() = {New List(Of String) From {name}, New List(Of Evento) From {ev}, Pc, 1}
+                Dim t As New Threading.Thread(Sub()
+                                                  Try
+                                                      Invoke("AlertAudit", args)
+                                                  Catch
+                                                  End Try
+                                              End Sub) With {.IsBackground = True}
+                t.Start()
+                Dim until = DateTime.Now.AddSeconds(If(name = "failed", 30, 3))
+                Do While smtp.Mails().Count = 0 AndAlso DateTime.Now < until
+                    Threading.Thread.Sleep(100)
+                Loop
+            Next
+            Dim mails = smtp.Mails()
+            Assert.Single(mails)
+            Assert.Contains("Subject: Contoso - Found new At Risk :failed", mails(0))
+        End Using
+    End Sub
+
     ' A free-space rule compares amounts: 5 000 000 000 bytes free is less than 10 000 000 000.
     <Fact>
     Sub DiskAlert_ComparesFreeSpaceAsNumbers()
