@@ -94,7 +94,7 @@ Partial Module listener
                                         End If
                                     ' The joker position picks the test. A leading joker tests the
                                     ' end of the label, and a trailing joker tests its start. With
-                                    ' a joker at both ends, either test can match. With no joker,
+                                    ' a joker at both ends, the text may sit anywhere. With no joker,
                                     ' this case never matches. Replace removes every joker, not
                                     ' only the outer ones.
                                     Case ITAssetTool.Function.Inizia_por
@@ -110,6 +110,7 @@ Partial Module listener
                                                 outalert = True
                                             End If
                                         End If
+                                        If Value.StartsWith(ITAssetTool.Function.Character_Joker) AndAlso Value.ToUpper().EndsWith(ITAssetTool.Function.Character_Joker) AndAlso d.Label.ToUpper().Contains(ss) Then outalert = True
 
                                     Case ITAssetTool.Function.Non_inizia_por
                                         Dim s As String = Value.ToUpper().Replace(ITAssetTool.Function.Character_Joker, "")
@@ -123,6 +124,7 @@ Partial Module listener
                                                 outalert = True
                                             End If
                                         End If
+                                        If Value.StartsWith(ITAssetTool.Function.Character_Joker) AndAlso Value.ToUpper().EndsWith(ITAssetTool.Function.Character_Joker) Then outalert = Not d.Label.ToUpper().Contains(s)
                                         ' With no joker, "does not start with" becomes a plain
                                         ' inequality against the whole label.
                                         If Not Value.Contains(ITAssetTool.Function.Character_Joker) Then
@@ -173,6 +175,7 @@ Partial Module listener
                                                 outalert = True
                                             End If
                                         End If
+                                        If Value.StartsWith(ITAssetTool.Function.Character_Joker) AndAlso Value.EndsWith(ITAssetTool.Function.Character_Joker) AndAlso d.Size.Contains(s) Then outalert = True
 
                                     Case ITAssetTool.Function.Non_inizia_por
                                         Dim s As String = Value.Replace(ITAssetTool.Function.Character_Joker, "")
@@ -186,6 +189,7 @@ Partial Module listener
                                                 outalert = True
                                             End If
                                         End If
+                                        If Value.StartsWith(ITAssetTool.Function.Character_Joker) AndAlso Value.EndsWith(ITAssetTool.Function.Character_Joker) Then outalert = Not d.Size.Contains(s)
                                         If Not Value.Contains(ITAssetTool.Function.Character_Joker) Then
                                             If Not d.Size.ToUpper() = s Then
                                                 outalert = True
@@ -234,6 +238,7 @@ Partial Module listener
                                                 outalert = True
                                             End If
                                         End If
+                                        If Value.StartsWith(ITAssetTool.Function.Character_Joker) AndAlso Value.EndsWith(ITAssetTool.Function.Character_Joker) AndAlso d.Free.Contains(s) Then outalert = True
                                     Case ITAssetTool.Function.Non_inizia_por
                                         Dim s As String = Value.Replace(ITAssetTool.Function.Character_Joker, "")
                                         If Value.StartsWith(ITAssetTool.Function.Character_Joker) Then
@@ -246,6 +251,7 @@ Partial Module listener
                                                 outalert = True
                                             End If
                                         End If
+                                        If Value.StartsWith(ITAssetTool.Function.Character_Joker) AndAlso Value.EndsWith(ITAssetTool.Function.Character_Joker) Then outalert = Not d.Free.Contains(s)
                                         If Not Value.Contains(ITAssetTool.Function.Character_Joker) Then
                                             If Not d.Free.ToUpper() = s Then
                                                 outalert = True

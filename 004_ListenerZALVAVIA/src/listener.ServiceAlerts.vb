@@ -119,8 +119,8 @@ Partial Module listener
                                     Case WildCardStart
                                         ' elem is the value upper-cased with every wildcard
                                         ' removed. A leading wildcard tests the end of the field
-                                        ' and a trailing one tests the start. With both, either
-                                        ' test is enough. With no wildcard at either end, this
+                                        ' and a trailing one tests the start. With both, the text
+                                        ' may sit anywhere. With no wildcard at either end, this
                                         ' case leaves test false.
                                         Dim elem As String = valoredefault.ToUpper.Replace(WildCard, String.Empty)
                                         If valoredefault.StartsWith(WildCard) Then
@@ -133,9 +133,10 @@ Partial Module listener
                                                 test = True
                                             End If
                                         End If
+                                        If valoredefault.StartsWith(WildCard) AndAlso valoredefault.ToUpper.EndsWith(WildCard) AndAlso Row.Name.ToUpper.Contains(elem) Then test = True
                                     Case WildCardNotStart
                                         ' Any single failing end check sets test. A value with
-                                        ' wildcards at both ends matches when either end differs.
+                                        ' wildcards at both ends matches when the field does not hold it.
                                         ' A value with no wildcard matches on plain inequality.
                                         Dim elem As String = valoredefault.ToUpper.Replace(WildCard, String.Empty)
                                         If valoredefault.StartsWith(WildCard) Then
@@ -148,6 +149,7 @@ Partial Module listener
                                                 test = True
                                             End If
                                         End If
+                                        If valoredefault.StartsWith(WildCard) AndAlso valoredefault.EndsWith(WildCard) Then test = Not Row.Name.ToUpper.Contains(elem)
                                         If Not valoredefault.Contains(WildCard) Then
                                             If Not Row.Name.ToUpper = elem Then
                                                 test = True
@@ -177,6 +179,7 @@ Partial Module listener
                                                 test = True
                                             End If
                                         End If
+                                        If valoredefault.StartsWith(WildCard) AndAlso valoredefault.ToUpper.EndsWith(WildCard) AndAlso Row.Caption.ToUpper.Contains(elem) Then test = True
                                     Case WildCardNotStart
                                         Dim elem As String = valoredefault.ToUpper.Replace(WildCard, String.Empty)
                                         If valoredefault.StartsWith(WildCard) Then
@@ -189,6 +192,7 @@ Partial Module listener
                                                 test = True
                                             End If
                                         End If
+                                        If valoredefault.StartsWith(WildCard) AndAlso valoredefault.EndsWith(WildCard) Then test = Not Row.Caption.ToUpper.Contains(elem)
                                         If Not valoredefault.Contains(WildCard) Then
                                             If Not Row.Caption.ToUpper = elem Then
                                                 test = True
@@ -218,6 +222,7 @@ Partial Module listener
                                                 test = True
                                             End If
                                         End If
+                                        If valoredefault.StartsWith(WildCard) AndAlso valoredefault.ToUpper.EndsWith(WildCard) AndAlso Row.Started.ToUpper.Contains(elem) Then test = True
                                     Case WildCardNotStart
                                         Dim elem As String = valoredefault.ToUpper.Replace(WildCard, String.Empty)
                                         If valoredefault.StartsWith(WildCard) Then
@@ -230,6 +235,7 @@ Partial Module listener
                                                 test = True
                                             End If
                                         End If
+                                        If valoredefault.StartsWith(WildCard) AndAlso valoredefault.EndsWith(WildCard) Then test = Not Row.Started.ToUpper.Contains(elem)
                                         If Not valoredefault.Contains(WildCard) Then
                                             If Not Row.Started.ToUpper = elem Then
                                                 test = True
@@ -259,6 +265,7 @@ Partial Module listener
                                                 test = True
                                             End If
                                         End If
+                                        If valoredefault.StartsWith(WildCard) AndAlso valoredefault.ToUpper.EndsWith(WildCard) AndAlso Row.StartMode.ToUpper.Contains(elem) Then test = True
                                     Case WildCardNotStart
                                         Dim elem As String = valoredefault.ToUpper.Replace(WildCard, String.Empty)
                                         If valoredefault.StartsWith(WildCard) Then
@@ -271,6 +278,7 @@ Partial Module listener
                                                 test = True
                                             End If
                                         End If
+                                        If valoredefault.StartsWith(WildCard) AndAlso valoredefault.EndsWith(WildCard) Then test = Not Row.StartMode.ToUpper.Contains(elem)
                                         If Not valoredefault.Contains(WildCard) Then
                                             If Not Row.StartMode.ToUpper = elem Then
                                                 test = True

@@ -152,7 +152,7 @@ Partial Module listener
                                     Case GlobalString.StartWith
                                         ' All LikePerc marks are removed from the pattern. A
                                         ' leading mark matches by suffix and a trailing one by
-                                        ' prefix; with both, either match is enough. With no mark,
+                                        ' prefix; with both, the text may sit anywhere. With no mark,
                                         ' monitor stays False in this case.
                                         Dim v_q As String = value_query.ToUpper.Replace(GlobalString.LikePerc, GlobalString.empty)
 
@@ -166,6 +166,7 @@ Partial Module listener
                                                 monitor = True
                                             End If
                                         End If
+                                        If value_query.StartsWith(GlobalString.LikePerc) AndAlso value_query.ToUpper.EndsWith(GlobalString.LikePerc) AndAlso Sw.NomeSoftware.ToUpper.Contains(v_q) Then monitor = True
 
                                     Case GlobalString.Differ
                                         Dim v_q As String = value_query.ToUpper.Replace(GlobalString.LikePerc, GlobalString.empty)
@@ -180,6 +181,7 @@ Partial Module listener
                                                 monitor = True
                                             End If
                                         End If
+                                        If value_query.StartsWith(GlobalString.LikePerc) AndAlso value_query.EndsWith(GlobalString.LikePerc) Then monitor = Not Sw.NomeSoftware.ToUpper.Contains(v_q)
 
                                         ' With no LikePerc mark this case falls back to a plain
                                         ' case-insensitive inequality.
@@ -222,6 +224,7 @@ Partial Module listener
                                                 monitor = True
                                             End If
                                         End If
+                                        If value_query.StartsWith(GlobalString.LikePerc) AndAlso value_query.ToUpper.EndsWith(GlobalString.LikePerc) AndAlso Sw.Vendor.ToUpper.Contains(v_q) Then monitor = True
 
                                     Case GlobalString.Differ
                                         Dim v_q As String = value_query.ToUpper.Replace(GlobalString.LikePerc, GlobalString.empty)
@@ -236,6 +239,7 @@ Partial Module listener
                                                 monitor = True
                                             End If
                                         End If
+                                        If value_query.StartsWith(GlobalString.LikePerc) AndAlso value_query.EndsWith(GlobalString.LikePerc) Then monitor = Not Sw.Vendor.ToUpper.Contains(v_q)
 
                                         If Not value_query.Contains(GlobalString.LikePerc) Then
                                             If Sw.Vendor.ToUpper <> v_q Then
@@ -278,6 +282,7 @@ Partial Module listener
                                                 monitor = True
                                             End If
                                         End If
+                                        If value_query.StartsWith(GlobalString.LikePerc) AndAlso value_query.ToUpper.EndsWith(GlobalString.LikePerc) AndAlso Sw.VersioneSoftware.ToUpper.Contains(v_q) Then monitor = True
 
                                     Case GlobalString.Differ
                                         Dim v_q As String = value_query.ToUpper.Replace(GlobalString.LikePerc, GlobalString.empty)
@@ -292,6 +297,7 @@ Partial Module listener
                                                 monitor = True
                                             End If
                                         End If
+                                        If value_query.StartsWith(GlobalString.LikePerc) AndAlso value_query.EndsWith(GlobalString.LikePerc) Then monitor = Not Sw.VersioneSoftware.ToUpper.Contains(v_q)
 
                                         If Not value_query.Contains(GlobalString.LikePerc) Then
                                             If Sw.VersioneSoftware.ToUpper <> v_q Then
