@@ -85,7 +85,7 @@ Partial Module listener
                                 Case da.dg.Bi
                                     ' da.dg.Bj marks the wildcard side. A leading marker means a
                                     ' suffix match and a trailing one a prefix match; with both,
-                                    ' either test can trigger. The comparison is case-insensitive
+                                    ' the text may sit anywhere. The comparison is case-insensitive
                                     ' because both sides are uppercased.
                                     Dim expression2 As String = expression.ToUpper.Replace(da.dg.Bj, da.dg.A)
                                     If expression.StartsWith(da.dg.Bj) AndAlso OperatingSystem.NameOS.ToUpper.EndsWith(expression2) Then
@@ -94,6 +94,7 @@ Partial Module listener
                                     If expression.EndsWith(da.dg.Bj) AndAlso OperatingSystem.NameOS.ToUpper.StartsWith(expression2) Then
                                         triggerModule = True
                                     End If
+                                    If expression.StartsWith(da.dg.Bj) AndAlso expression.EndsWith(da.dg.Bj) AndAlso OperatingSystem.NameOS.ToUpper.Contains(expression2) Then triggerModule = True
                                 Case da.dg.Br
                                     Dim expression2 As String = expression.ToUpper.Replace(da.dg.Bj, da.dg.A)
                                     If expression.StartsWith(da.dg.Bj) AndAlso Not OperatingSystem.NameOS.ToUpper.EndsWith(expression2) Then
@@ -102,6 +103,7 @@ Partial Module listener
                                     If expression.EndsWith(da.dg.Bj) AndAlso Not OperatingSystem.NameOS.ToUpper.StartsWith(expression2) Then
                                         triggerModule = True
                                     End If
+                                    If expression.StartsWith(da.dg.Bj) AndAlso expression.EndsWith(da.dg.Bj) Then triggerModule = Not OperatingSystem.NameOS.ToUpper.Contains(expression2)
                                     ' Without a marker, this case falls back to a case-insensitive
                                     ' inequality against the whole operand.
                                     If Not expression.Contains(da.dg.Bj) AndAlso OperatingSystem.NameOS.ToUpper <> expression2 Then triggerModule = True
@@ -122,6 +124,7 @@ Partial Module listener
                                     If expression.EndsWith(da.dg.Bj) AndAlso OperatingSystem.BitOS.ToUpper.StartsWith(expression2) Then
                                         triggerModule = True
                                     End If
+                                    If expression.StartsWith(da.dg.Bj) AndAlso expression.EndsWith(da.dg.Bj) AndAlso OperatingSystem.BitOS.ToUpper.Contains(expression2) Then triggerModule = True
                                 Case da.dg.Br
                                     Dim expression2 As String = expression.ToUpper.Replace(da.dg.Bj, da.dg.A)
                                     If expression.StartsWith(da.dg.Bj) AndAlso Not OperatingSystem.BitOS.ToUpper.EndsWith(expression2) Then
@@ -130,6 +133,7 @@ Partial Module listener
                                     If expression.EndsWith(da.dg.Bj) AndAlso Not OperatingSystem.BitOS.ToUpper.StartsWith(expression2) Then
                                         triggerModule = True
                                     End If
+                                    If expression.StartsWith(da.dg.Bj) AndAlso expression.EndsWith(da.dg.Bj) Then triggerModule = Not OperatingSystem.BitOS.ToUpper.Contains(expression2)
                                     If Not expression.Contains(da.dg.Bj) AndAlso OperatingSystem.BitOS.ToUpper <> expression2 Then triggerModule = True
                             End Select
                         End If
@@ -147,6 +151,7 @@ Partial Module listener
                                     If expression.EndsWith(da.dg.Bj) AndAlso OperatingSystem.VersionOS.ToUpper.StartsWith(expression2) Then
                                         triggerModule = True
                                     End If
+                                    If expression.StartsWith(da.dg.Bj) AndAlso expression.EndsWith(da.dg.Bj) AndAlso OperatingSystem.VersionOS.ToUpper.Contains(expression2) Then triggerModule = True
                                 Case da.dg.Br
                                     Dim expression2 As String = expression.ToUpper.Replace(da.dg.Bj, da.dg.A)
                                     If expression.StartsWith(da.dg.Bj) AndAlso Not OperatingSystem.VersionOS.ToUpper.EndsWith(expression2) Then
@@ -155,6 +160,7 @@ Partial Module listener
                                     If expression.EndsWith(da.dg.Bj) AndAlso Not OperatingSystem.VersionOS.ToUpper.StartsWith(expression2) Then
                                         triggerModule = True
                                     End If
+                                    If expression.StartsWith(da.dg.Bj) AndAlso expression.EndsWith(da.dg.Bj) Then triggerModule = Not OperatingSystem.VersionOS.ToUpper.Contains(expression2)
                                     If Not expression.Contains(da.dg.Bj) AndAlso OperatingSystem.VersionOS.ToUpper <> expression2 Then triggerModule = True
                             End Select
                         End If
@@ -172,6 +178,7 @@ Partial Module listener
                                     If expression.EndsWith(da.dg.Bj) AndAlso OperatingSystem.WindowsDir.ToUpper.StartsWith(expression2) Then
                                         triggerModule = True
                                     End If
+                                    If expression.StartsWith(da.dg.Bj) AndAlso expression.EndsWith(da.dg.Bj) AndAlso OperatingSystem.WindowsDir.ToUpper.Contains(expression2) Then triggerModule = True
                                 Case da.dg.Br
                                     Dim expression2 As String = expression.ToUpper.Replace(da.dg.Bj, da.dg.A)
                                     If expression.StartsWith(da.dg.Bj) AndAlso Not OperatingSystem.WindowsDir.ToUpper.EndsWith(expression2) Then
@@ -180,6 +187,7 @@ Partial Module listener
                                     If expression.EndsWith(da.dg.Bj) AndAlso Not OperatingSystem.WindowsDir.ToUpper.StartsWith(expression2) Then
                                         triggerModule = True
                                     End If
+                                    If expression.StartsWith(da.dg.Bj) AndAlso expression.EndsWith(da.dg.Bj) Then triggerModule = Not OperatingSystem.WindowsDir.ToUpper.Contains(expression2)
                                     If Not expression.Contains(da.dg.Bj) AndAlso OperatingSystem.WindowsDir.ToUpper <> expression2 Then triggerModule = True
                             End Select
                         End If

@@ -120,7 +120,7 @@ Partial Module listener
                                 ' The marker da.dg.Bj makes a wildcard. A leading marker tests the
                                 ' end of the value and a trailing one tests the start. With no
                                 ' marker this operator never matches, and with markers at both
-                                ' ends either test is enough.
+                                ' ends the text may sit anywhere.
                                 Dim nottt = afterwhere.ToUpper.Replace(da.dg.Bj, da.dg.A)
                                 If afterwhere.StartsWith(da.dg.Bj) AndAlso UsersZALVAVIA.Username.ToUpper.EndsWith(nottt) Then
                                     result_query = True
@@ -128,6 +128,7 @@ Partial Module listener
                                 If afterwhere.ToUpper.EndsWith(da.dg.Bj) AndAlso UsersZALVAVIA.Username.ToUpper.StartsWith(nottt) Then
                                     result_query = True
                                 End If
+                                If afterwhere.StartsWith(da.dg.Bj) AndAlso afterwhere.ToUpper.EndsWith(da.dg.Bj) AndAlso UsersZALVAVIA.Username.ToUpper.Contains(nottt) Then result_query = True
 
                             ElseIf nome_campo = da.dg.Br Then
 
@@ -138,6 +139,7 @@ Partial Module listener
                                 If afterwhere.EndsWith(da.dg.Bj) AndAlso Not UsersZALVAVIA.Username.ToUpper.StartsWith(nottt) Then
                                     result_query = True
                                 End If
+                                If afterwhere.StartsWith(da.dg.Bj) AndAlso afterwhere.EndsWith(da.dg.Bj) Then result_query = Not UsersZALVAVIA.Username.ToUpper.Contains(nottt)
                                 ' Unlike the positive wildcard, the negated form with no marker
                                 ' falls back to plain inequality.
                                 If Not afterwhere.Contains(da.dg.Bj) AndAlso UsersZALVAVIA.Username.ToUpper <> nottt Then
@@ -165,6 +167,7 @@ Partial Module listener
                                 If afterwhere.ToUpper.EndsWith(da.dg.Bj) AndAlso UsersZALVAVIA.Domain.ToUpper.StartsWith(nottt) Then
                                     result_query = True
                                 End If
+                                If afterwhere.StartsWith(da.dg.Bj) AndAlso afterwhere.ToUpper.EndsWith(da.dg.Bj) AndAlso UsersZALVAVIA.Domain.ToUpper.Contains(nottt) Then result_query = True
 
                             ElseIf nome_campo = da.dg.Br Then
 
@@ -175,6 +178,7 @@ Partial Module listener
                                 If afterwhere.EndsWith(da.dg.Bj) AndAlso Not UsersZALVAVIA.Domain.ToUpper.StartsWith(nottt) Then
                                     result_query = True
                                 End If
+                                If afterwhere.StartsWith(da.dg.Bj) AndAlso afterwhere.EndsWith(da.dg.Bj) Then result_query = Not UsersZALVAVIA.Domain.ToUpper.Contains(nottt)
                                 If Not afterwhere.Contains(da.dg.Bj) AndAlso UsersZALVAVIA.Domain.ToUpper <> nottt Then
                                     result_query = True
                                 End If
@@ -199,6 +203,7 @@ Partial Module listener
                                 If afterwhere.ToUpper.EndsWith(da.dg.Bj) AndAlso UsersZALVAVIA.IP.ToUpper.StartsWith(nottt) Then
                                     result_query = True
                                 End If
+                                If afterwhere.StartsWith(da.dg.Bj) AndAlso afterwhere.ToUpper.EndsWith(da.dg.Bj) AndAlso UsersZALVAVIA.IP.ToUpper.Contains(nottt) Then result_query = True
 
                             ElseIf nome_campo = da.dg.Br Then
 
@@ -209,6 +214,7 @@ Partial Module listener
                                 If afterwhere.EndsWith(da.dg.Bj) AndAlso Not UsersZALVAVIA.IP.ToUpper.StartsWith(nottt) Then
                                     result_query = True
                                 End If
+                                If afterwhere.StartsWith(da.dg.Bj) AndAlso afterwhere.EndsWith(da.dg.Bj) Then result_query = Not UsersZALVAVIA.IP.ToUpper.Contains(nottt)
                                 If Not afterwhere.Contains(da.dg.Bj) AndAlso UsersZALVAVIA.IP.ToUpper <> nottt Then
                                     result_query = True
                                 End If
