@@ -204,16 +204,16 @@ Partial Public Class FormServer
     ' ReportPCDataGrid.OnCellMouseDown put in PC_TO_Uninstall (it enables these items only when the
     ' computer's agent port is open): the uninstall command is sent to that agent.
     Private Sub UninstallToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles UninstallToolStripMenuItem.Click, ToolStripMenuItem1.Click
-        Dim fullsw As Software() = db.GetSoftware(baa.bai.Hj & Replace(ReportDataGrid2.SoftwareSelected, "'", "''") & baa.bai.HK & Replace(ReportDataGrid2.VersioneSelected, "'", "''") & baa.bai.Hk & Replace(ReportDataGrid2.VendorSelected, "'", "''") & baa.bai.bb, Nothing, Nothing, False)
+        Dim fullsw As Software() = db.GetSoftware(baa.bai.Hj & Escape(ReportDataGrid2.SoftwareSelected) & baa.bai.HK & Escape(ReportDataGrid2.VersioneSelected) & baa.bai.Hk & Escape(ReportDataGrid2.VendorSelected) & baa.bai.bb, Nothing, Nothing, False)
         For Each riga As Computer In PC_TO_Uninstall
             Dim uninst As Uninstall = db.GetUninstallString(riga, fullsw(0).Id_Software, False)
             If uninst IsNot Nothing Then
                 Dim utente As String = db.Get_Last_User_Used_a_Computer(riga.Id)
                 Dim userRecords As ZALVAVIAUser()
                 If db.GetIsMSSQL = False Then
-                    userRecords = db.GetUser(baa.bai.HL & Replace(utente, "'", "''") & baa.bai.Hl, Nothing, Nothing, Nothing)
+                    userRecords = db.GetUser(baa.bai.HL & Escape(utente) & baa.bai.Hl, Nothing, Nothing, Nothing)
                 Else
-                    userRecords = db.GetUser(baa.bai.HL & Replace(utente, "'", "''") & baa.bai.bb, Nothing, Nothing, Nothing)
+                    userRecords = db.GetUser(baa.bai.HL & Escape(utente) & baa.bai.bb, Nothing, Nothing, Nothing)
                 End If
                 Dim agent As New SocketClient()
                 If agent.Connect(userRecords(0).IP, baa.bai.HM) Then agent.SendObject(uninst)
