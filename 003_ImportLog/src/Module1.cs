@@ -98,7 +98,8 @@ namespace ImportLog
                 {
                     Console.WriteLine("Non ci sono regole valide tra le associazioni dell'allarme principale");
                     CommonLibrary.Logger.Log(CommonLibrary.Logger.ErrorLevel.FAIL, DateAndTime.Now + " - Programma Terminato", 0);
-                    Console.ReadKey();
+                    if (Environment.UserInteractive && !Console.IsInputRedirected)
+                        Console.ReadKey();
                     return;
                 }
                 else
