@@ -522,15 +522,15 @@ Partial Public Class Database
                 Try
                     For Each singolotarget In value.Value
                         If Not IsNumeric(singolotarget) Then
-                            singolotarget = singleTick + singolotarget + singleTick
+                            singolotarget = singleTick + Escape(singolotarget) + singleTick
                         End If
 
                         If OS = True Then
-                            target = singleTick + ID_software(0).ToString + _Th + singleTick
+                            target = singleTick + Escape(ID_software(0).ToString + _Th) + singleTick
                         Else
-                            target = singleTick + ID_software(0).ToString + _Rh + singleTick
+                            target = singleTick + Escape(ID_software(0).ToString + _Rh) + singleTick
                         End If
-                        sql += comma + Escape(ID_sam) + _And_i + Escape(target) + _and_i + Escape(type) + and_i + Escape(singolotarget) + b_Giou_Ox_
+                        sql += comma + Escape(ID_sam) + _And_i + target + _and_i + Escape(type) + and_i + singolotarget + b_Giou_Ox_
                     Next
                 Catch ex As Exception
                     Logger.Log(Logger.ErrorLevel.LOG_ERR, String.Format(SAM_Table_ALTERED_Errors_SAM_Table, System.Environment.NewLine, DateTime.Now, tb_Query + sql, ex.Message), 0)
