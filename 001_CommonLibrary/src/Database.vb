@@ -20,7 +20,7 @@ Partial Public Class Database
     Private connessione As DbConnection
     Private tocco As String = ""
     Public pippa As String = A
-    Public ReadOnly DatabaseFilename As String = ""
+    Public ReadOnly DatabaseFilename As String = "db.sqlite"
     Private Name_ As String
     Private Enabled_ As Boolean
     Private DHCPEnabled_ As String
