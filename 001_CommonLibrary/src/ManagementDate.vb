@@ -1074,10 +1074,9 @@ Public Class ManagementDate
     Public Shared Function datamancante(ByVal str1 As String)
         Dim datam As String
 
-        ' datam starts as the character count of str1 in text form, for example "7" for
-        ' "12/2023". The loop only runs while datam is ten characters long. The function has
-        ' no As clause, so the result is returned as Object.
-        datam = str1.Length
+        ' datam starts empty. The loop only runs while datam is ten characters long. The
+        ' function has no As clause, so the result is returned as Object.
+        datam = String.Empty
 
         Do While datam.Length = 10
             If str1.Length = 4 Or str1.Length = 7 Then

@@ -140,6 +140,12 @@ Public Class PartialDateTests
         Dim result = ManagementDate.ManagementDate("Fine precedente isnull(x) = 'AS12:45:00.0AS15AS03AS0AS.AS10AS20'", Nothing, True)
         Assert.Contains("'1971.03.15' and 9999.03.15'", result)
     End Sub
+
+    <Fact>
+    Public Sub DateWithoutYearKeepsItsText()
+        Dim result = ManagementDate.ManagementDate_bk("isnull(DatePC) < '15/03/.'", Nothing, True)
+        Assert.Contains("'15/03/.'", result)
+    End Sub
 End Class
 
 ''' <summary>Packets the listener's socket hands to the converter, several to a received chunk.</summary>
