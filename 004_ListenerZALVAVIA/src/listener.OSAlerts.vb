@@ -197,6 +197,7 @@ Partial Module listener
                         ' True, which works as AND.
                         If i = 0 Then
                             row_true = triggerModule
+                            triggerConcat = True
                             email = a.Email
                         Else
                             ' email is replaced on the first row and when a combining branch runs, so the address
@@ -220,9 +221,9 @@ Partial Module listener
                         End If
 
                     ElseIf a.ObjectTM = da.dg.BQ() Then
-                        ' triggerConcat is set only for rows after the first of this type, and it
-                        ' is reset for each name. The recovery notice at the end depends on
-                        ' it.
+                        ' triggerConcat is set by a first row of the da.dg.Ce() type and here by
+                        ' a later row that matches; it is reset for each name. The recovery
+                        ' notice at the end depends on it.
                         trigger = VerificaAlertComputer(a, Computer)
                         Module_Find = False
                         email = a.Email

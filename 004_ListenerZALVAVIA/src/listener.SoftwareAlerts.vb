@@ -339,6 +339,7 @@ Partial Module listener
                             If n_bc = 0 Then
                                 'Questo controllo lo faccio per avviare un primo controllo
                                 Da_Alertare = monitor
+                                Send = True
                                 actual_email = Al.Email
                             Else
                                 'Questa parte seve per capire se ho degli alert con and/or

@@ -229,9 +229,10 @@ Partial Module listener
                         email = avv.Email
                         ' The first alert of the group sets the result and later alerts combine
                         ' into it. result_notice is not reset between groups; calculate_notice
-                        ' starts False for each group.
+                        ' starts False for each group and is set by a first alert of this kind.
                         If countAlertForGroup = 0 Then
                             result_notice = result_query
+                            calculate_notice = True
                         Else
                             ' Together these two checks leave result_notice equal to result_notice
                             ' And result_query.
@@ -256,8 +257,8 @@ Partial Module listener
                         result_alert = VerificaAlertComputer(avv, Computer)
                         email = avv.Email
                         ' A later computer alert that does not match clears result_notice under
-                        ' da.dg.Bq, and calculate_notice always. calculate_notice becomes True only
-                        ' when a later alert matches.
+                        ' da.dg.Bq, and calculate_notice always. A later computer alert sets
+                        ' calculate_notice only when it matches.
                         If countAlertForGroup = 0 Then
                             result_notice = result_alert
                         ElseIf result_alert Then
@@ -353,9 +354,9 @@ Partial Module listener
                 If SelectAlert(0).Recover Then
 
 
-                    ' Recovery needs a notice marker, no current match, and a computer alert that
-                    ' fired during this evaluation. Repeat notices suppressed by the counter are
-                    ' not undone here.
+                    ' Recovery needs a notice marker, no current match, and calculate_notice:
+                    ' a first alert of the user kind, or a later computer alert that matched.
+                    ' Repeat notices suppressed by the counter are not undone here.
                     If db.GetTabVar(da.dg.Bt, id_computer, notice_list & da.dg.BU & UsersZALVAVIA.Username, Nothing, da.dg.A()).Count > 0 And Not result_notice And calculate_notice Then
 
 
