@@ -344,7 +344,7 @@ Partial Module listener
                     ' MailSend. Later alerts read it back, parse it as a number and store it plus
                     ' one. The else branch expects GetTabVar to return a row, otherwise an(0)
                     ' throws.
-                    If CInt(db.AlreadyExist(TableList.Alert, Name_name & EscapeLiteral(Computer.ComputerName) & Written_in_Alert_with_name & alert_name & ListaPortApertiT, Nothing, Nothing)) = 0 Then
+                    If CInt(db.AlreadyExist(TableList.TabVar, Name_name & EscapeLiteral(Computer.ComputerName) & Written_in_Alert_with_name & alert_name & ListaPortApertiT, Nothing, Nothing)) = 0 Then
                         db.AddTabVar(Conn & Computer.ComputerName, alert_name, MailSend)
                     Else
                         Dim an As New List(Of TabVar)
