@@ -433,7 +433,7 @@ Partial Module listener
                                 argomento = conn(tabulazione) & task.destination & conn(tabulazione) & type_task & conn(tabulazione) & task.Id
                                 Dim pp As New Thread(AddressOf ThreadTask)
                                 pp.IsBackground = True
-                                pp.Start()
+                                pp.Start(argomento)
                                 Console.WriteLine(Now & " eseguo " & task.destination & conn(tabulazione) & type_task & conn(tabulazione) & task.Id)
 
                                 Try
@@ -461,7 +461,7 @@ Partial Module listener
                                     argomento = conn(tabulazione) & task.destination & conn(tabulazione) & type_task & conn(tabulazione) & task.Id
                                     Dim pp As New Thread(AddressOf ThreadTask)
                                     pp.IsBackground = True
-                                    pp.Start()
+                                    pp.Start(argomento)
 
                                     Console.WriteLine(Now & " eseguo " & task.destination & conn(tabulazione) & type_task & conn(tabulazione) & task.Id)
 
@@ -484,7 +484,7 @@ Partial Module listener
                                     Dim pp As New Thread(AddressOf ThreadTask)
 
                                     pp.IsBackground = True
-                                    pp.Start()
+                                    pp.Start(argomento)
                                     Console.WriteLine(Now & " eseguo " & task.destination & conn(tabulazione) & type_task & conn(tabulazione) & task.Id)
 
                                 Catch ex As Exception

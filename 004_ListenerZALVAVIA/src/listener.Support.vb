@@ -32,14 +32,15 @@ Partial Module listener
         CheckConnectedTimer_Tick(Nothing, Nothing)
     End Sub
 
-    ' Runs the report program (005) with the schedule's destination, type and id.
-    Private Sub ThreadTask()
-        RunProgram(AppText.ReportExecutable(), argomento)
+    ' Runs the report program (005) with the schedule's destination, type and id, as argomento
+    ' held them when the thread was started.
+    Private Sub ThreadTask(arguments As Object)
+        RunProgram(AppText.ReportExecutable(), arguments)
     End Sub
 
     ' Runs the syslog import program (003) with the script's arguments.
-    Private Sub ImportSyslogTask()
-        RunProgram(AppText.SyslogExecutable(), argomento)
+    Private Sub ImportSyslogTask(arguments As Object)
+        RunProgram(AppText.SyslogExecutable(), arguments)
     End Sub
 
     Private Sub RunProgram(exe As String, arguments As String)

@@ -691,7 +691,7 @@ Partial Module listener
                                 argomento = AppText.ArgumentSeparator() & tc.destination & AppText.ArgumentSeparator() & action & AppText.ArgumentSeparator() & tc.Id
                                 Dim ThreadReport As Threading.Thread = New Threading.Thread(AddressOf ThreadTask)
                                 ThreadReport.IsBackground = True
-                                ThreadReport.Start()
+                                ThreadReport.Start(argomento)
                                 ConsoleLog(Now() & AppText.ReportStartMessage() & tc.destination & AppText.ArgumentSeparator() & action & AppText.ArgumentSeparator() & tc.Id)
                                 Try
                                     elabora_report()
@@ -717,7 +717,7 @@ Partial Module listener
                                 argomento = AppText.ArgumentSeparator() & tc.destination & AppText.ArgumentSeparator() & action & AppText.ArgumentSeparator() & tc.Id
                                 Dim ThreadReport As Threading.Thread = New Threading.Thread(AddressOf ThreadTask)
                                 ThreadReport.IsBackground = True
-                                ThreadReport.Start()
+                                ThreadReport.Start(argomento)
                                 ConsoleLog(Now() & AppText.ReportStartMessage() & tc.destination & AppText.ArgumentSeparator() & action & AppText.ArgumentSeparator() & tc.Id)
                             Catch ex As Exception
                                 db_occupato = False
@@ -736,7 +736,7 @@ Partial Module listener
                                 argomento = AppText.ArgumentSeparator() & tc.destination & AppText.ArgumentSeparator() & action & AppText.ArgumentSeparator() & tc.Id
                                 Dim ThreadReport As Threading.Thread = New Threading.Thread(AddressOf ThreadTask)
                                 ThreadReport.IsBackground = True
-                                ThreadReport.Start()
+                                ThreadReport.Start(argomento)
                                 ConsoleLog(Now() & AppText.ReportStartMessage() & tc.destination & AppText.ArgumentSeparator() & action & AppText.ArgumentSeparator() & tc.Id)
                             Catch ex As Exception
                                 db_occupato = False
@@ -766,7 +766,7 @@ Partial Module listener
                             argomento = AppText.DailyReportArgument()
                             Dim ThreadReport As Threading.Thread = New Threading.Thread(AddressOf ThreadTask)
                             ThreadReport.IsBackground = True
-                            ThreadReport.Start()
+                            ThreadReport.Start(argomento)
                         Catch ex As Exception
                             db_occupato = False
                             Logger.Log(Logger.ErrorLevel.Err, AppText.ReportErrorLog() & messageLog1, 208)
@@ -795,7 +795,7 @@ Partial Module listener
                             argomento = resultScript(0).Field.ToString & AppText.ScriptArgumentSeparator() & resultScript(0).Value.ToString & AppText.Delimiter()
                             Dim ThreadReport As Threading.Thread = New Threading.Thread(AddressOf ImportSyslogTask)
                             ThreadReport.IsBackground = True
-                            ThreadReport.Start()
+                            ThreadReport.Start(argomento)
                             ConsoleLog(Now() & AppText.ScriptStartMessage() & resultScript(0).Field.ToString & AppText.ArgumentSeparator() & resultScript(0).Value.ToString)
                         Catch ex As Exception
                             db_occupato = False
