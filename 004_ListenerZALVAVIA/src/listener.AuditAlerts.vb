@@ -119,22 +119,22 @@ Partial Module listener
                                         End If
 
                                     Case ListenerTexts.OpGreater()
-                                        If ev.IdEvent > valore Then
+                                        If Val(ev.IdEvent) > Val(valore) Then
                                             trovato_campo = True
                                         End If
 
                                     Case ListenerTexts.OpGreaterOrEqual()
-                                        If ev.IdEvent >= valore Then
+                                        If Val(ev.IdEvent) >= Val(valore) Then
                                             trovato_campo = True
                                         End If
 
                                     Case ListenerTexts.OpLess()
-                                        If ev.IdEvent < valore Then
+                                        If Val(ev.IdEvent) < Val(valore) Then
                                             trovato_campo = True
                                         End If
 
                                     Case ListenerTexts.OpLessOrEqual()
-                                        If ev.IdEvent <= valore Then
+                                        If Val(ev.IdEvent) <= Val(valore) Then
                                             trovato_campo = True
                                         End If
 
@@ -178,22 +178,22 @@ Partial Module listener
                                         End If
 
                                     Case ListenerTexts.OpGreater()
-                                        If ev.Type > valore Then
+                                        If Val(ev.Type) > Val(valore) Then
                                             trovato_campo = True
                                         End If
 
                                     Case ListenerTexts.OpGreaterOrEqual()
-                                        If ev.Type >= valore Then
+                                        If Val(ev.Type) >= Val(valore) Then
                                             trovato_campo = True
                                         End If
 
                                     Case ListenerTexts.OpLess()
-                                        If ev.Type < valore Then
+                                        If Val(ev.Type) < Val(valore) Then
                                             trovato_campo = True
                                         End If
 
                                     Case ListenerTexts.OpLessOrEqual()
-                                        If ev.Type <= valore Then
+                                        If Val(ev.Type) <= Val(valore) Then
                                             trovato_campo = True
                                         End If
 

@@ -141,6 +141,33 @@ Public Class AlertTests
         End Using
     End Sub
 
+    ' An ordering rule on the event id compares numbers: event 4625 is above 999.
+    <Fact>
+    Sub AuditAlert_ComparesTheEventIdAsANumber()
+        Dim ev As New Evento("1", "4625", "3", "An account failed to log on", "jdoe", "CONTOSO", "", "Security", "", "", "")
+        Using smtp As New LocalSmtp
+            SetField("config", NewConfig(smtp.Port))
+            SetField("db", NewDatabase(TempFile("alert-audit-id.sqlite"), ComputerTable, TabVarTable))
+            SetField("AlertList", New List(Of Alert) From {
+                New Alert("Audit", "high-ids", "IdEvent > '999'", "ops@test.local", "", True, 5, "Daily", False)})
+            Dim args As Object() = {New List(Of String) From {"high-ids"}, New List(Of Evento) From {ev}, Pc, 1}
+            Dim t As New Threading.Thread(Sub()
+                                              Try
+                                                  Invoke("AlertAudit", args)
+                                              Catch
+                                              End Try
+                                          End Sub) With {.IsBackground = True}
+            t.Start()
+            Dim until = DateTime.Now.AddSeconds(30)
+            Do While smtp.Mails().Count = 0 AndAlso DateTime.Now < until
+                Threading.Thread.Sleep(100)
+            Loop
+            Dim mails = smtp.Mails()
+            Assert.Single(mails)
+            Assert.Contains("Subject: Contoso - Found new At Risk :high-ids", mails(0))
+        End Using
+    End Sub
+
     ' A free-space rule compares amounts: 5 000 000 000 bytes free is less than 10 000 000 000.
     <Fact>
     Sub DiskAlert_ComparesFreeSpaceAsNumbers()
