@@ -142,7 +142,8 @@ Partial Module listener
     Private Const FromClient As String = "<h>The last User Used on this computer is: "
     Private Const AlertInstallationSubject As String = "Contoso - Found new At Risk :"
     Private Const AlertSendSuccess As String = " - Adding count to TabVar"
-    Private Const Name_name As String = "alert_s_"
+    ' The repeat counter is stored under Conn & the computer name, and Conn joins no parts.
+    Private Const Name_name As String = ""
     Private Const Written_in_Alert_with_name As String = "' and Value = '"
     Private Const ListaPortApertiT As String = "'"
     Private Const Name_alert As String = "AND Value = '"
