@@ -350,7 +350,7 @@ Partial Public Class FormServer
         db.SetCredential(user, pass, type, status)
 
         If ComboBox26.Text = bae.ML Then
-            If db.AlreadyExist(TableList.TAbVar, bae.Mo & Escape(TextBox21.Text) & bae.MP & AES_Encrypt(bae.Mp & ComboBox34.Text & bae.MQ & TextBox19.Text, pippa) & bae.Bx, Nothing, Nothing) = 0 Then
+            If db.GetTabVar(bae.Mq, Escape(TextBox21.Text) & bae.MR).Count = 0 Then
 
                 db.AddTabVar(bae.Mq, Escape(TextBox21.Text) & bae.MR, AES_Encrypt(bae.Mp & ComboBox34.Text & bae.MQ & TextBox19.Text, pippa))
 
@@ -359,7 +359,7 @@ Partial Public Class FormServer
                 db.UpdateTabVar(bae.Mq, Escape(TextBox21.Text) & bae.MR, AES_Encrypt(bae.Mp & ComboBox34.Text & bae.MQ & TextBox19.Text, pippa), bae.bb)
             End If
 
-            If db.AlreadyExist(TableList.TAbVar, bae.Mo & Escape(TextBox21.Text) & bae.MP & AES_Encrypt(bae.Mr & ComboBox35.Text & bae.MQ & TextBox5.Text, pippa) & bae.Bx, Nothing, Nothing) = 0 Then
+            If db.GetTabVar(bae.Mq, Escape(TextBox21.Text) & bae.MS).Count = 0 Then
 
                 db.AddTabVar(bae.Mq, Escape(TextBox21.Text) & bae.MS, AES_Encrypt(bae.Mr & ComboBox35.Text & bae.MQ & TextBox5.Text, pippa))
 

@@ -470,7 +470,7 @@ Partial Public Class FormServer
             ' Each holds an encrypted string built from a label, a combo value, a type label and a
             ' text box value. Each row is inserted if missing and updated otherwise.
             If ComboBox26.Text = ZALVAVIAString.protocol_vnc Then
-                If db.AlreadyExist(TableList.tab_variables, ZALVAVIAConst.select_tabvar & Escape(TextBox21.Text) & ZALVAVIAString.protocol & AES.AES_Encrypt(ZALVAVIAString.password & ComboBox34.Text & ZALVAVIAString.type_ & TextBox19.Text, pippa) & ZALVAVIAConst.EXT_CRED, Nothing, Nothing) = 0 Then
+                If db.GetTabVar(ZALVAVIAString.network, Escape(TextBox21.Text) & ZALVAVIAString.firmwarePassword).Count = 0 Then
                     db.AddTabVar(ZALVAVIAString.network, Escape(TextBox21.Text) & ZALVAVIAString.firmwarePassword, AES.AES_Encrypt(ZALVAVIAString.password & ComboBox34.Text & ZALVAVIAString.type_ & TextBox19.Text, pippa))
                 Else
                     db.UpdateTabVar(ZALVAVIAString.network, Escape(TextBox21.Text) & ZALVAVIAString.firmwarePassword, AES.AES_Encrypt(ZALVAVIAString.password & ComboBox34.Text & ZALVAVIAString.type_ & TextBox19.Text, pippa), ZALVAVIAConst.empty)
@@ -478,7 +478,7 @@ Partial Public Class FormServer
 
                 ' The secret row's existence decides whether the user is added to ListBox23. An
                 ' updated secret leaves the list unchanged.
-                If db.AlreadyExist(TableList.tab_variables, ZALVAVIAConst.select_tabvar & Escape(TextBox21.Text) & ZALVAVIAString.protocol & AES.AES_Encrypt(ZALVAVIAString.secret & ComboBox35.Text & ZALVAVIAString.type_ & TextBox5.Text, pippa) & ZALVAVIAConst.EXT_CRED, Nothing, Nothing) = 0 Then
+                If db.GetTabVar(ZALVAVIAString.network, Escape(TextBox21.Text) & ZALVAVIAString.vpn_credential_share).Count = 0 Then
                     db.AddTabVar(ZALVAVIAString.network, Escape(TextBox21.Text) & ZALVAVIAString.vpn_credential_share, AES.AES_Encrypt(ZALVAVIAString.secret & ComboBox35.Text & ZALVAVIAString.type_ & TextBox5.Text, pippa))
                     ListBox23.Items.Add(Trim(TextBox21.Text))
                 Else
