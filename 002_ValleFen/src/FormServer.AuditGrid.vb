@@ -213,7 +213,7 @@ Partial Public Class FormServer
         End If
         Dim sw As StreamWriter
         Try
-            sw = File.CreateText("\CevSoftware.txt")
+            sw = File.CreateText(Path.Combine(Path.GetTempPath(), "CevSoftware.txt"))
             sw.WriteLine("Id_Computer|ID_Event|TYPE|Description|User|Domain|Source|DateTime")
         Catch ex As Exception
             MsgBox("Impossibile applicare i filtri", MsgBoxStyle.OkOnly, "Like HD")
@@ -349,7 +349,7 @@ Partial Public Class FormServer
         Dim sw As StreamWriter
 
         Try
-            sw = File.CreateText("\CevSoftware.txt")
+            sw = File.CreateText(Path.Combine(Path.GetTempPath(), "CevSoftware.txt"))
             sw.WriteLine("Id_Computer|ID_Event|TYPE|Description|User|Domain|Source|DateTime")
         Catch ex As Exception
             MsgBox("Impossibile applicare i filtri", MsgBoxStyle.OkOnly, "Like HD")

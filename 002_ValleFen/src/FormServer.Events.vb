@@ -154,7 +154,7 @@ Partial Public Class FormServer
             Case 11
                 file = My.Resources.Str.LM
             Case 13
-                file = "\CevSoftware.txt"
+                file = IO.Path.Combine(IO.Path.GetTempPath(), "CevSoftware.txt")
             Case 15
                 file = MainPath & CurrentServer.Id & ".typ"
         End Select
