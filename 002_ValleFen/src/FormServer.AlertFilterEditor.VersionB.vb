@@ -65,11 +65,11 @@ Partial Public Class FormServer
                         ComboBox15.Text = Trim(id)
                         Dim new3 As Boolean = True
                         ListBox7.Items.Clear()
-                        ' Only the first row whose object differs from DXERR.hO is taken. If every
-                        ' row holds DXERR.hO, or the grid has no rows, new3 stays True and all
-                        ' eight objects are offered instead.
+                        ' The clicked row's object is taken when it differs from DXERR.hO, else
+                        ' the first row's that differs. If every row holds DXERR.hO, or the grid
+                        ' has no rows, new3 stays True and all eight objects are offered instead.
                         For Each row In DataGridView4.Rows
-                            If row.cells(1).Value <> DXERR.hO Then
+                            If row.cells(1).Value <> DXERR.hO And (Al_descr = DXERR.hO Or row.cells(1).Value = Al_descr) Then
                                 ListBox7.Items.Add(row.cells(1).Value)
                                 new3 = False
                                 Exit For
@@ -250,7 +250,7 @@ Partial Public Class FormServer
                 Dim new3 As Boolean = True
                 ListBox7.Items.Clear()
                 For Each row In DataGridView4.Rows
-                    If row.cells(1).Value <> DXERR.hO Then
+                    If row.cells(1).Value <> DXERR.hO And (Al_descr = DXERR.hO Or row.cells(1).Value = Al_descr) Then
                         ListBox7.Items.Add(row.cells(1).Value)
                         new3 = False
                         Exit For

@@ -75,12 +75,12 @@ Partial Public Class FormServer
                         ComboBox15.Text = Trim(asset)
                         Dim isdir As Boolean = True
                         ListBox7.Items.Clear()
-                        ' Only the first row whose object differs from the fixed entry is added,
-                        ' followed by that entry, giving two choices. If every row's object equals
-                        ' that entry, or there are no rows, the eight fixed objects are listed
-                        ' instead.
+                        ' The clicked row's object, or with the fixed entry clicked the first
+                        ' row's object that differs from it, is added, followed by that entry,
+                        ' giving two choices. If every row's object equals that entry, or there
+                        ' are no rows, the eight fixed objects are listed instead.
                         For Each row In DataGridView4.Rows
-                            If row.cells(1).value <> baa.bai.iO Then
+                            If row.cells(1).value <> baa.bai.iO And (object1 = baa.bai.iO Or row.cells(1).value = object1) Then
                                 ListBox7.Items.Add(row.cells(1).value)
                                 isdir = False
                                 Exit For
@@ -293,7 +293,7 @@ Partial Public Class FormServer
                 Dim isdir As Boolean = True
                 ListBox7.Items.Clear()
                 For Each row In DataGridView4.Rows
-                    If row.cells(1).value <> baa.bai.iO Then
+                    If row.cells(1).value <> baa.bai.iO And (object1 = baa.bai.iO Or row.cells(1).value = object1) Then
                         ListBox7.Items.Add(row.cells(1).value)
                         isdir = False
                         Exit For
