@@ -206,20 +206,19 @@ Partial Public Class FormServer
                                 If SnmpOID.OID = "1.3.6.1.4.1.4413.1.1.1.1.4.4.1.22." & t Then storageDataDate = SnmpOID.Datepc
                             Next
                             ' The MIB pass runs after the built-in OIDs, so its matches overwrite
-                            ' them. NewOID is compared without t, so a match sets the same value
-                            ' for every index.
+                            ' them. NewOID is a prefix: with index t the match is NewOID & t.
                             For Each mibOne As MIB In ListOfMIB
                                 If mibOne.Vendor = snmpD.OIDDescription And mibOne.Type = "Storage" Then
                                     For Each SnmpOID As OID In ListOfSnmpData  'scan the oid on this device
-                                        If mibOne.NewOID = SnmpOID.OID And mibOne.Options = "name" Then
+                                        If mibOne.NewOID & t = SnmpOID.OID And mibOne.Options = "name" Then
                                             If storageDataDate = 0 Then storageDataDate = SnmpOID.Datepc
                                             storageName = SnmpOID.Value
                                         End If
-                                        If mibOne.NewOID = SnmpOID.OID And mibOne.Options = "total" Then
+                                        If mibOne.NewOID & t = SnmpOID.OID And mibOne.Options = "total" Then
                                             If storageDataDate = 0 Then storageDataDate = SnmpOID.Datepc
                                             storageTotal = SnmpOID.Value
                                         End If
-                                        If mibOne.NewOID = SnmpOID.OID And mibOne.Options = "used" Then
+                                        If mibOne.NewOID & t = SnmpOID.OID And mibOne.Options = "used" Then
                                             If storageDataDate = 0 Then storageDataDate = SnmpOID.Datepc
                                             storageUsed = SnmpOID.Value
                                         End If

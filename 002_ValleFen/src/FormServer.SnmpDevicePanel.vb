@@ -291,24 +291,23 @@ Partial Public Class FormServer
                                 End If
                             Next
                             For Each OIDToCheck As MIB In ListOfMIB
-                                ' Vendor storage mappings match NewOID with no index appended, so
-                                ' the same vendor name, size and used values land on every index
-                                ' from 1 to 64.
+                                ' Vendor storage mappings match NewOID followed by the disk index,
+                                ' as the processor mappings do.
                                 If OIDToCheck.Vendor = S.OIDDescription And OIDToCheck.Type = txa_StorageType Then
                                     'Disk OID convert logic
                                     For Each L In ListOFOid_DB
 
-                                        If OIDToCheck.NewOID = L.OID And OIDToCheck.Options = txa_OptionStorageName Then
+                                        If OIDToCheck.NewOID & CounterDisk = L.OID And OIDToCheck.Options = txa_OptionStorageName Then
                                             If DateStorage = 0 Then DateStorage = L.Datepc
                                             DiskName = L.Value
                                         End If
 
-                                        If OIDToCheck.NewOID = L.OID And OIDToCheck.Options = txa_OptionStorageSize Then
+                                        If OIDToCheck.NewOID & CounterDisk = L.OID And OIDToCheck.Options = txa_OptionStorageSize Then
                                             If DateStorage = 0 Then DateStorage = L.Datepc
                                             DiskSizeMB = CDec(L.Value)
                                         End If
 
-                                        If OIDToCheck.NewOID = L.OID And OIDToCheck.Options = txa_OptionStorageUsed Then
+                                        If OIDToCheck.NewOID & CounterDisk = L.OID And OIDToCheck.Options = txa_OptionStorageUsed Then
                                             If DateStorage = 0 Then DateStorage = L.Datepc
                                             DiskFreeMB = CDec(L.Value)
                                         End If
