@@ -266,35 +266,35 @@ Partial Public Class FormServer
                             For Each mibOne As MIB In ListOfMIB
                                 If mibOne.Vendor = snmpD.OIDDescription And mibOne.Type = "Network" Then
                                     For Each SnmpOID As OID In ListOfSnmpData  'scan the oid on this device
-                                        If mibOne.NewOID = SnmpOID.OID And mibOne.Options = "name" Then
+                                        If mibOne.NewOID & t = SnmpOID.OID And mibOne.Options = "name" Then
                                             If networkDataDate = 0 Then networkDataDate = SnmpOID.Datepc
                                             networkInterfaceNO = SnmpOID.Value
                                         End If
-                                        If mibOne.NewOID = SnmpOID.OID And mibOne.Options = "type" Then
+                                        If mibOne.NewOID & t = SnmpOID.OID And mibOne.Options = "type" Then
                                             If networkDataDate = 0 Then networkDataDate = SnmpOID.Datepc
                                             networkInterfaceType = SnmpOID.Value
                                         End If
-                                        If mibOne.NewOID = SnmpOID.OID And mibOne.Options = "status" Then
+                                        If mibOne.NewOID & t = SnmpOID.OID And mibOne.Options = "status" Then
                                             If networkDataDate = 0 Then networkDataDate = SnmpOID.Datepc
                                             networkInterfaceStatus = SnmpOID.Value
                                         End If
-                                        If mibOne.NewOID = SnmpOID.OID And mibOne.Options = "laststate" Then
+                                        If mibOne.NewOID & t = SnmpOID.OID And mibOne.Options = "laststate" Then
                                             If networkDataDate = 0 Then networkDataDate = SnmpOID.Datepc
                                             networkInterfaceLast = SnmpOID.Value
                                         End If
-                                        If mibOne.NewOID = SnmpOID.OID And mibOne.Options = "address" Then
+                                        If mibOne.NewOID & t = SnmpOID.OID And mibOne.Options = "address" Then
                                             If networkDataDate = 0 Then networkDataDate = SnmpOID.Datepc
                                             networkInterfaceAddress = SnmpOID.Value
                                         End If
-                                        If mibOne.NewOID = SnmpOID.OID And mibOne.Options = "admin" Then
+                                        If mibOne.NewOID & t = SnmpOID.OID And mibOne.Options = "admin" Then
                                             If networkDataDate = 0 Then networkDataDate = SnmpOID.Datepc
                                             networkadminStatus = SnmpOID.Value
                                         End If
-                                        If mibOne.NewOID = SnmpOID.OID And mibOne.Options = "lastbit" Then
+                                        If mibOne.NewOID & t = SnmpOID.OID And mibOne.Options = "lastbit" Then
                                             If networkDataDate = 0 Then networkDataDate = SnmpOID.Datepc
                                             networkInterfaceLastbit = SnmpOID.Value
                                         End If
-                                        If mibOne.NewOID = SnmpOID.OID And mibOne.Options = "nextbit" Then
+                                        If mibOne.NewOID & t = SnmpOID.OID And mibOne.Options = "nextbit" Then
                                             If networkDataDate = 0 Then networkDataDate = SnmpOID.Datepc
                                             networkInterfaceNextbit = SnmpOID.Value
                                         End If
@@ -331,11 +331,11 @@ Partial Public Class FormServer
                             For Each mibOne As MIB In ListOfMIB
                                 If mibOne.Vendor = snmpD.OIDDescription And mibOne.Type = "Fan" Then
                                     For Each SnmpOID As OID In ListOfSnmpData  'scan the oid on this device
-                                        If mibOne.NewOID = SnmpOID.OID And mibOne.Options = "type" Then
+                                        If mibOne.NewOID & t = SnmpOID.OID And mibOne.Options = "type" Then
                                             If fanDataDate = 0 Then fanDataDate = SnmpOID.Datepc
                                             fanRPM = SnmpOID.Value
                                         End If
-                                        If mibOne.NewOID = SnmpOID.OID And mibOne.Options = "temperature" Then
+                                        If mibOne.NewOID & t = SnmpOID.OID And mibOne.Options = "temperature" Then
                                             If fanDataDate = 0 Then fanDataDate = SnmpOID.Datepc
                                             fanCurrent = SnmpOID.Value
                                         End If
@@ -375,15 +375,15 @@ Partial Public Class FormServer
                             For Each mibOne As MIB In ListOfMIB
                                 If mibOne.Vendor = snmpD.OIDDescription And mibOne.Type = "PrinterSupplies" Then
                                     For Each SnmpOID As OID In ListOfSnmpData  'scan the oid on this device
-                                        If mibOne.NewOID = SnmpOID.OID And mibOne.Options = "name" Then
+                                        If mibOne.NewOID & c = SnmpOID.OID And mibOne.Options = "name" Then
                                             If printerSuppliesDataDate = 0 Then printerSuppliesDataDate = SnmpOID.Datepc
                                             printerSuppliesName = SnmpOID.Value
                                         End If
-                                        If mibOne.NewOID = SnmpOID.OID And mibOne.Options = "type" Then
+                                        If mibOne.NewOID & c = SnmpOID.OID And mibOne.Options = "type" Then
                                             If printerSuppliesDataDate = 0 Then printerSuppliesDataDate = SnmpOID.Datepc
                                             printerSuppliesUnit = SnmpOID.Value
                                         End If
-                                        If mibOne.NewOID = SnmpOID.OID And mibOne.Options = "levelCurrent" Then
+                                        If mibOne.NewOID & c = SnmpOID.OID And mibOne.Options = "levelCurrent" Then
                                             If printerSuppliesDataDate = 0 Then printerSuppliesDataDate = SnmpOID.Datepc
                                             printerSuppliesValue = CDec(SnmpOID.Value)
                                         End If
@@ -421,15 +421,15 @@ Partial Public Class FormServer
                             For Each mibOne As MIB In ListOfMIB
                                 If mibOne.Vendor = snmpD.OIDDescription And mibOne.Type = "Temperature" Then
                                     For Each SnmpOID As OID In ListOfSnmpData  'scan the oid on this device
-                                        If mibOne.NewOID = SnmpOID.OID And mibOne.Options = "name" Then
+                                        If mibOne.NewOID & t = SnmpOID.OID And mibOne.Options = "name" Then
                                             If DataDate = 0 Then DataDate = SnmpOID.Datepc
                                             TempCurrent = SnmpOID.Value
                                         End If
-                                        If mibOne.NewOID = SnmpOID.OID And mibOne.Options = "type" Then
+                                        If mibOne.NewOID & t = SnmpOID.OID And mibOne.Options = "type" Then
                                             If DataDate = 0 Then DataDate = SnmpOID.Datepc
                                             TempCapability = SnmpOID.Value
                                         End If
-                                        If mibOne.NewOID = SnmpOID.OID And mibOne.Options = "temperature" Then
+                                        If mibOne.NewOID & t = SnmpOID.OID And mibOne.Options = "temperature" Then
                                             If DataDate = 0 Then DataDate = SnmpOID.Datepc
                                             TempUnit = SnmpOID.Value
                                         End If

@@ -384,45 +384,45 @@ Partial Public Class FormServer
                                 End If
                             Next
                             For Each OIDToCheck As MIB In ListOfMIB
-                                ' Vendor network mappings match NewOID with no index, so one
-                                ' matching record sets its field on every interface index.
+                                ' Vendor network mappings match NewOID followed by the interface
+                                ' index.
                                 If OIDToCheck.Vendor = S.OIDDescription And OIDToCheck.Type = txa_NETWORKType Then
                                     For Each L In ListOFOid_DB
 
                                         ' The name is filled by the mapping option shared with the
                                         ' storage name, and each other field has its own option
                                         ' constant below.
-                                        If OIDToCheck.NewOID = L.OID And OIDToCheck.Options = txa_OptionStorageName Then
+                                        If OIDToCheck.NewOID & CounterNetwork = L.OID And OIDToCheck.Options = txa_OptionStorageName Then
                                             If DateNetwork = 0 Then DateNetwork = L.Datepc
                                             NetworkName = L.Value
                                         End If
-                                        If OIDToCheck.NewOID = L.OID And OIDToCheck.Options = txa_OptionInterfaceName Then
+                                        If OIDToCheck.NewOID & CounterNetwork = L.OID And OIDToCheck.Options = txa_OptionInterfaceName Then
                                             If DateNetwork = 0 Then DateNetwork = L.Datepc
                                             InterfaceName = L.Value
                                         End If
-                                        If OIDToCheck.NewOID = L.OID And OIDToCheck.Options = txa_OptionInterfaceType Then
+                                        If OIDToCheck.NewOID & CounterNetwork = L.OID And OIDToCheck.Options = txa_OptionInterfaceType Then
                                             If DateNetwork = 0 Then DateNetwork = L.Datepc
                                             InterfaceTypeName = L.Value
                                         End If
-                                        If OIDToCheck.NewOID = L.OID And OIDToCheck.Options = txa_OptionInterfaceMAC Then
+                                        If OIDToCheck.NewOID & CounterNetwork = L.OID And OIDToCheck.Options = txa_OptionInterfaceMAC Then
                                             If DateNetwork = 0 Then DateNetwork = L.Datepc
                                             InterfaceMAC = L.Value
                                         End If
-                                        If OIDToCheck.NewOID = L.OID And OIDToCheck.Options = txa_OptionInterfaceTrasmitted Then
+                                        If OIDToCheck.NewOID & CounterNetwork = L.OID And OIDToCheck.Options = txa_OptionInterfaceTrasmitted Then
                                             If DateNetwork = 0 Then DateNetwork = L.Datepc
                                             InterfaceTrasmitted = L.Value
                                         End If
-                                        If OIDToCheck.NewOID = L.OID And OIDToCheck.Options = txa_OptionInterfaceStatus Then
+                                        If OIDToCheck.NewOID & CounterNetwork = L.OID And OIDToCheck.Options = txa_OptionInterfaceStatus Then
                                             If DateNetwork = 0 Then DateNetwork = L.Datepc
                                             InterfaceStatus = L.Value
                                         End If
 
-                                        If OIDToCheck.NewOID = L.OID And OIDToCheck.Options = txa_OptionInterfaceReceived Then
+                                        If OIDToCheck.NewOID & CounterNetwork = L.OID And OIDToCheck.Options = txa_OptionInterfaceReceived Then
                                             If DateNetwork = 0 Then DateNetwork = L.Datepc
                                             InterfaceReceived = L.Value
                                         End If
 
-                                        If OIDToCheck.NewOID = L.OID And OIDToCheck.Options = txa_OptionInterfaceDateInstalled Then
+                                        If OIDToCheck.NewOID & CounterNetwork = L.OID And OIDToCheck.Options = txa_OptionInterfaceDateInstalled Then
                                             If DateNetwork = 0 Then DateNetwork = L.Datepc
                                             InterfaceDateInstalled = L.Value
                                         End If
@@ -475,11 +475,11 @@ Partial Public Class FormServer
                                         ' The vendor option shared with interface names supplies
                                         ' the current reading, and the option named for a minimum
                                         ' fills the maximum column.
-                                        If OIDToCheck.NewOID = L.OID And OIDToCheck.Options = txa_OptionInterfaceName Then
+                                        If OIDToCheck.NewOID & CounterFan = L.OID And OIDToCheck.Options = txa_OptionInterfaceName Then
                                             If DateFan = 0 Then DateFan = L.Datepc
                                             FanTemperature = CDec(L.Value)
                                         End If
-                                        If OIDToCheck.NewOID = L.OID And OIDToCheck.Options = txa_OptionMin Then
+                                        If OIDToCheck.NewOID & CounterFan = L.OID And OIDToCheck.Options = txa_OptionMin Then
                                             If DateFan = 0 Then DateFan = L.Datepc
                                             FanTemperatureMax = CDec(L.Value)
                                         End If
@@ -530,18 +530,18 @@ Partial Public Class FormServer
                             For Each OIDToCheck As MIB In ListOfMIB
                                 If OIDToCheck.Vendor = S.OIDDescription And OIDToCheck.Type = txa_PrinterType Then
                                     For Each L In ListOFOid_DB
-                                        If OIDToCheck.NewOID = L.OID And OIDToCheck.Options = txa_OptionStorageName Then
+                                        If OIDToCheck.NewOID & CounterPrinter = L.OID And OIDToCheck.Options = txa_OptionStorageName Then
                                             If DatePrinter = 0 Then DatePrinter = L.Datepc
                                             PrinterName = L.Value
                                         End If
                                         ' A vendor mapping can set the state directly from a
                                         ' stored value, which lets a row through the filter even
                                         ' when the standard name tests fail.
-                                        If OIDToCheck.NewOID = L.OID And OIDToCheck.Options = txa_OptionInterfaceName Then
+                                        If OIDToCheck.NewOID & CounterPrinter = L.OID And OIDToCheck.Options = txa_OptionInterfaceName Then
                                             If DatePrinter = 0 Then DatePrinter = L.Datepc
                                             PrinterState = L.Value
                                         End If
-                                        If OIDToCheck.NewOID = L.OID And OIDToCheck.Options = txa_OptionPrinterLevellHP Then
+                                        If OIDToCheck.NewOID & CounterPrinter = L.OID And OIDToCheck.Options = txa_OptionPrinterLevellHP Then
                                             If DatePrinter = 0 Then DatePrinter = L.Datepc
                                             PrinterPercent = CDec(L.Value)
                                         End If
@@ -588,19 +588,19 @@ Partial Public Class FormServer
                             Next
                             For Each OIDToCheck As MIB In ListOfMIB
                                 ' Vendor temperature mappings reuse the name, interface-name and
-                                ' minimum options to fill name, current and minimum, again with no
-                                ' index, so one record applies to all 32 indexes.
+                                ' minimum options to fill name, current and minimum, each matched
+                                ' at NewOID followed by the sensor index.
                                 If OIDToCheck.Vendor = S.OIDDescription And OIDToCheck.Type = txa_TemperatureType Then
                                     For Each L In ListOFOid_DB
-                                        If OIDToCheck.NewOID = L.OID And OIDToCheck.Options = txa_OptionStorageName Then
+                                        If OIDToCheck.NewOID & CounterTemperature = L.OID And OIDToCheck.Options = txa_OptionStorageName Then
                                             If DateTemperature = 0 Then DateTemperature = L.Datepc
                                             TemperatureName = L.Value
                                         End If
-                                        If OIDToCheck.NewOID = L.OID And OIDToCheck.Options = txa_OptionInterfaceName Then
+                                        If OIDToCheck.NewOID & CounterTemperature = L.OID And OIDToCheck.Options = txa_OptionInterfaceName Then
                                             If DateTemperature = 0 Then DateTemperature = L.Datepc
                                             TemperatureCurrent = CDec(L.Value)
                                         End If
-                                        If OIDToCheck.NewOID = L.OID And OIDToCheck.Options = txa_OptionMin Then
+                                        If OIDToCheck.NewOID & CounterTemperature = L.OID And OIDToCheck.Options = txa_OptionMin Then
                                             If DateTemperature = 0 Then DateTemperature = L.Datepc
                                             TemperatureMin = CDec(L.Value)
                                         End If
