@@ -108,6 +108,23 @@ Public Class AlertTests
         Assert.True(ReachesTheMail("AlertComputer", New List(Of String) From {"vendor-like"}, Pc, 1))
     End Sub
 
+    ' Runs the audit alert on its own thread and waits up to the given seconds for a mail: the
+    ' routine goes on past its mail, or waits at Database.GetAlert when it sends none.
+    Private Shared Sub RunAuditAlert(smtp As LocalSmtp, name As String, ev As Evento, seconds As Integer)
+        Dim args As Object() = {New List(Of String) From {name}, New List(Of Evento) From {ev}, Pc, 1}
+        Dim t As New Threading.Thread(Sub()
+                                          Try
+                                              Invoke("AlertAudit", args)
+                                          Catch
+                                          End Try
+                                      End Sub) With {.IsBackground = True}
+        t.Start()
+        Dim until = DateTime.Now.AddSeconds(seconds)
+        Do While smtp.Mails().Count = 0 AndAlso DateTime.Now < until
+            Threading.Thread.Sleep(100)
+        Loop
+    End Sub
+
     ' An audit rule whose pattern has the wildcard at both ends matches (Start) or fails to match
     ' (NotStart) an event holding its text inside the field. Each run stops after its first event's
     ' mail, or waits at Database.GetAlert when it sends none, so the not-like run goes first and
@@ -122,18 +139,7 @@ Public Class AlertTests
                 New Alert("Audit", "failed", "Description Start '%failed%'", "ops@test.local", "", True, 5, "Daily", False)})
             For Each name In {"not-failed", "failed"}
                 SetField("db", NewDatabase(TempFile("alert-audit-" & name & ".sqlite"), ComputerTable, TabVarTable))
-                Dim args As Object() = {New List(Of String) From {name}, New List(Of Evento) From {ev}, Pc, 1}
-                Dim t As New Threading.Thread(Sub()
-                                                  Try
-                                                      Invoke("AlertAudit", args)
-                                                  Catch
-                                                  End Try
-                                              End Sub) With {.IsBackground = True}
-                t.Start()
-                Dim until = DateTime.Now.AddSeconds(If(name = "failed", 30, 3))
-                Do While smtp.Mails().Count = 0 AndAlso DateTime.Now < until
-                    Threading.Thread.Sleep(100)
-                Loop
+                RunAuditAlert(smtp, name, ev, If(name = "failed", 30, 3))
             Next
             Dim mails = smtp.Mails()
             Assert.Single(mails)
@@ -150,18 +156,7 @@ Public Class AlertTests
             SetField("db", NewDatabase(TempFile("alert-audit-id.sqlite"), ComputerTable, TabVarTable))
             SetField("AlertList", New List(Of Alert) From {
                 New Alert("Audit", "high-ids", "IdEvent > '999'", "ops@test.local", "", True, 5, "Daily", False)})
-            Dim args As Object() = {New List(Of String) From {"high-ids"}, New List(Of Evento) From {ev}, Pc, 1}
-            Dim t As New Threading.Thread(Sub()
-                                              Try
-                                                  Invoke("AlertAudit", args)
-                                              Catch
-                                              End Try
-                                          End Sub) With {.IsBackground = True}
-            t.Start()
-            Dim until = DateTime.Now.AddSeconds(30)
-            Do While smtp.Mails().Count = 0 AndAlso DateTime.Now < until
-                Threading.Thread.Sleep(100)
-            Loop
+            RunAuditAlert(smtp, "high-ids", ev, 30)
             Dim mails = smtp.Mails()
             Assert.Single(mails)
             Assert.Contains("Subject: Contoso - Found new At Risk :high-ids", mails(0))
